@@ -1,0 +1,65 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cobertura3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cobertura4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cobertura5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cobertura6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cobertura7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cobertura8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cobertura9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator37 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cobertura0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mp_btn_28 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mp_btn_29 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents NoticiasDelDesarrolladorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogDeActualizacionesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator42 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents WebOficialToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlogOficialToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComunidadDeDesarrolloToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents phide3 As System.Windows.Forms.Panel
+    Friend WithEvents im06 As System.Windows.Forms.PictureBox
+    Friend WithEvents im08 As System.Windows.Forms.PictureBox
+    Friend WithEvents im10 As System.Windows.Forms.PictureBox
+    Friend WithEvents im12 As System.Windows.Forms.PictureBox
+    Friend WithEvents im14 As System.Windows.Forms.PictureBox
+    Friend WithEvents im13 As System.Windows.Forms.PictureBox
+    Friend WithEvents im11 As System.Windows.Forms.PictureBox
+    Friend WithEvents im09 As System.Windows.Forms.PictureBox
+    Friend WithEvents im07 As System.Windows.Forms.PictureBox
+    Friend WithEvents im05 As System.Windows.Forms.PictureBox
+    Friend WithEvents im04 As System.Windows.Forms.PictureBox
+    Friend WithEvents im03 As System.Windows.Forms.PictureBox
+    Friend WithEvents im02 As System.Windows.Forms.PictureBox
+    Friend WithEvents im01 As System.Windows.Forms.PictureBox
+    Friend WithEvents im00 As System.Windows.Forms.PictureBox
+    Friend WithEvents im28 As System.Windows.Forms.PictureBox
+    Friend WithEvents im26 As System.Windows.Forms.PictureBox
+    Friend WithEvents im27 As System.Windows.Forms.PictureBox
+    Friend WithEvents im25 As System.Windows.Forms.PictureBox
+    Friend WithEvents im16 As System.Windows.Forms.PictureBox
+    Friend WithEvents im18 As System.Windows.Forms.PictureBox
+    Friend WithEvents im20 As System.Windows.Forms.PictureBox
+    Friend WithEvents im23 As System.Windows.Forms.PictureBox
+    Friend WithEvents im24 As System.Windows.Forms.PictureBox
+    Friend WithEvents im22 As System.Windows.Forms.PictureBox
+    Friend WithEvents im21 As System.Windows.Forms.PictureBox
+    Friend WithEvents im19 As System.Windows.Forms.PictureBox
+    Friend WithEvents im17 As System.Windows.Forms.PictureBox
+    Friend WithEvents im15 As System.Windows.Forms.PictureBox
+    Friend WithEvents im29 As System.Windows.Forms.PictureBox
+    Friend WithEvents MENU_directorios As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents sp13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btn_gestor_archivos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AsistenteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpcionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuarchivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuestadisticasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuautocompletadoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class

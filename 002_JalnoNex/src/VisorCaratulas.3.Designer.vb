@@ -1,0 +1,4 @@
+Partial Class VisorCaratulas
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,70 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Set12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Set07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetTP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator39 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Set99 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServiciosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator51 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator52 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccesoAFilmaffinitycomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator55 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator54 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tcontrol_timers As System.Windows.Forms.Timer
+    Friend WithEvents btn_OtherOptions As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents CM_OtrasOpciones As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CambiarPuntuaciónToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CambiarCalidadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pComentariosSinopsis As System.Windows.Forms.Panel
+    Friend WithEvents btn_show_comentarios As System.Windows.Forms.Button
+    Friend WithEvents btn_show_sinopsis As System.Windows.Forms.Button
+    Friend WithEvents ActualizarListaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrdenarXCalificacionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OPC_VER5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OPC_VER6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OPC_VER7 As System.Windows.Forms.ToolStripMenuItem
+
+    Friend WithEvents c17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c14 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents c18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c16 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents c1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents c3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c5 As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents c6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cis_index As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cimagen As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents cp_index As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cprestada As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents clock_index As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clock As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents cdir As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ctitulo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cestado As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents cactores As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cdirector As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class

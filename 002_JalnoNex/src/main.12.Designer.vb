@@ -1,0 +1,51 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuimportarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuexportarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenudirectoriosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuopcionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenudiseñoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuayudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VentanaInicioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnSubOpciones As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnSubOpciones_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnSubBuscador As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSubPaneles As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents btnPanelAuxiliar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnPanelSinopsis As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSubGuardar_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ComplementosToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ConfiguraciónDelProgramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OPC_ShowComentarios2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSubComplementos As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnShowAllPanels As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btn_videopedia As System.Windows.Forms.Button
+    Friend WithEvents buscador_estandar As System.Windows.Forms.Panel
+    Friend WithEvents btnFullscreen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btn_videopedia2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ptop2 As System.Windows.Forms.Panel
+    Friend WithEvents logo2 As System.Windows.Forms.PictureBox
+    Friend WithEvents CambiarGéneroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CambiarPaísToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuscarPor7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConfiguraciónDeUsuariosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents logo_phoenix As System.Windows.Forms.PictureBox
+    Friend WithEvents btnSubCaratula As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnSubGuardar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+End Class

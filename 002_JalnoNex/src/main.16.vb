@@ -1,0 +1,807 @@
+Imports System.IO
+
+Partial Public Class main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Counts every row of lista_aux in one pass by rating, viewing status, age rating and the
+    ''' list, year, director, country, format, actor and genre columns, fills the Estadísticas form
+    ''' and shows it modally. BAJO_CONSUMO(True) set here is undone at en_salir on every exit.
+    ''' </summary>
+    Public Sub btn_estadisticas2()
+        BAJO_CONSUMO(True, False)
+        Dim LISTA() As String
+        Dim ANIOS() As String
+        Dim PAISES() As String
+        Dim DIRECTORES() As String
+
+
+        Dim INDEXACION_TODOS_GENEROS() As String
+        Dim GENEROS_TOTAL(), ACTORES_TOTAL() As String
+
+        Dim CONTADOR_LISTA() As Integer
+        Dim CONTADOR_GENEROS() As Integer
+        Dim CONTADOR_ANIOS() As Integer
+        Dim CONTADOR_PAIS() As Integer
+        Dim CONTADOR_DIR() As Integer
+
+        Dim CONTADOR_GENEROS_TOTAL(), CONTADOR_ACTORES_TOTAL() As Integer
+
+        Dim valor3, cum2, ValorFormacion As String
+
+        Dim PRESTADAS, NOPRESTADAS, calif2, Vistos1, calif3 As Integer
+        Dim valor_contador2, valor_contador3, Prestamos, SinPrestamos, contador_nst, numnst As Integer
+        Dim GENERO, valor_busq2, valor_busq3 As String
+        Dim Media As Decimal
+
+        Dim ValorMoneda As String
+
+        Dim ESTIMACIONsinEVALUAR, ESTIMACIONinútil, ESTIMACIONmala, ESTIMACIONfloja, ESTIMACIONregular As Integer
+        Dim ESTIMACIONpasable, ESTIMACIONinteresante, ESTIMACIONbuena, ESTIMACIONnotable, ESTIMACIONmuybuena, ESTIMACIONexcelente As Integer
+        Dim scalidad_baja, scalidad_media, scalidad_buena, scalidad_potente, scalidad_extrema, scalidad_otros As Integer
+
+        Dim ESTADISTICAS As New Estadísticas
+        Dim i As Integer = 0
+
+        Dim valor_contador As Integer = 0
+
+        ESTADISTICAS.tipo_lista_actual = False
+
+        CambiarColores(ESTADISTICAS.lista1)
+        CambiarColores(ESTADISTICAS.lista2)
+        CambiarColores(ESTADISTICAS.lista3)
+        CambiarColores(ESTADISTICAS.lista4)
+        CambiarColores(ESTADISTICAS.lista5)
+        CambiarColores(ESTADISTICAS.lista6)
+        CambiarColores(ESTADISTICAS.lista7)
+        CambiarColores(ESTADISTICAS.lista8)
+
+        Dim num_registros As Integer = lista_aux.Rows.Count
+
+        ' ReDim x(n) makes n + 1 slots. Each row adds at most one new list value, year, director
+        ' or country, so the free-slot counters never pass n - 1. Unused trailing slots stay
+        ' Nothing and are skipped when listing.
+        ReDim LISTA(num_registros)
+        ReDim ANIOS(num_registros)
+        ReDim DIRECTORES(num_registros)
+        ReDim PAISES(num_registros)
+        ReDim INDEXACION_TODOS_GENEROS(num_registros)
+        ' A row can hold several genres or actors, so these arrays start with one slot and grow by
+        ' one per new name instead of being sized by the row count.
+        ReDim ACTORES_TOTAL(0)
+        ReDim GENEROS_TOTAL(0)
+        ReDim CONTADOR_LISTA(num_registros)
+        ReDim CONTADOR_ANIOS(num_registros)
+        ReDim CONTADOR_DIR(num_registros)
+        ReDim CONTADOR_PAIS(num_registros)
+        ReDim CONTADOR_GENEROS(num_registros)
+        ReDim CONTADOR_ACTORES_TOTAL(0)
+        ReDim CONTADOR_GENEROS_TOTAL(0)
+
+
+        Dim si_ratio_vistas As String
+        Dim valor1 As String = ""
+
+        valor3 = ""
+        cum2 = ""
+        ValorFormacion = ""
+        GENERO = ""
+        valor_busq2 = ""
+        ValorMoneda = ""
+        valor_busq3 = ""
+        PRESTADAS = 0
+        NOPRESTADAS = 0
+        calif2 = 0
+        Vistos1 = 0
+        valor_contador2 = 0
+        calif3 = 0
+        valor_contador3 = 0
+        numnst = 0
+        contador_nst = 0
+        Media = 0
+        Prestamos = 0
+        SinPrestamos = 0
+        ESTIMACIONinútil = 0
+        ESTIMACIONmala = 0
+        ESTIMACIONfloja = 0
+        ESTIMACIONregular = 0
+        ESTIMACIONpasable = 0
+        ESTIMACIONinteresante = 0
+        ESTIMACIONbuena = 0
+        ESTIMACIONnotable = 0
+        ESTIMACIONmuybuena = 0
+        ESTIMACIONexcelente = 0
+        ESTIMACIONsinEVALUAR = 0
+
+        Dim SCALIDAD_PELICULA As String = 0
+
+        scalidad_baja = 0
+        scalidad_media = 0
+        scalidad_buena = 0
+        scalidad_potente = 0
+        scalidad_extrema = 0
+        scalidad_otros = 0
+
+        si_ratio_vistas = ""
+
+        ' Replaces the array sized above with the one GestorFormatos.GetListFormats returns.
+        INDEXACION_TODOS_GENEROS = GestorFormatos.GetListFormats
+
+        Try
+
+            ESTADISTICAS.btn_filtrar_x_seleccion.Visible = False
+            ESTADISTICAS.Contiene.Visible = False
+
+            ' Loads from the database only when nothing is loaded yet. The second check then
+            ' decides whether there is anything to count.
+            If lista_aux.Rows.Count = 0 Then cargar_datos_solo_bbdd(False)
+
+            If lista_aux.Rows.Count = 0 Then
+                Dim INFO_AVANZ As New info_avanzada
+                INFO_AVANZ.aviso_extendido(3, "No hay información disponible.")
+                ' Either dialog result leaves through en_salir, so the statistics window is not
+                ' shown and BAJO_CONSUMO is still reset.
+                If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then GoTo en_salir
+                GoTo en_salir
+            End If
+
+            While i < lista_aux.Rows.Count
+                ' Progress is refreshed only every tenth row.
+                If ((i Mod 10) = 0) Then
+                    PROGRESO("3", lista_aux.Rows.Count, i, "Recopilando información de: " & lista_aux.Item(a4.Index, i).Value)
+                End If
+
+                ' Lowercased so that "No vista" matches whatever its case.
+                si_ratio_vistas = lista_aux.Item(a5.Index, i).Value.ToString.ToLower
+
+                ' Any value without "no vista", including an empty cell, counts as seen (numnst,
+                ' shown in G1).
+                If (si_ratio_vistas.Contains("no vista") = True) Then
+                    contador_nst += 1
+                Else
+                    numnst += 1
+                End If
+
+                ' The first match wins, checked from 01 upwards. A value holding none of 01 to 10
+                ' counts as unrated. Because this is a substring test, any other text in the cell
+                ' that contains these digits also matches.
+                If (si_ratio_vistas.Contains("01")) Then
+                    ESTIMACIONinútil += 1
+                Else
+                    If (si_ratio_vistas.Contains("02")) Then
+                        ESTIMACIONmala += 1
+                    Else
+                        If (si_ratio_vistas.Contains("03")) Then
+                            ESTIMACIONfloja += 1
+                        Else
+                            If (si_ratio_vistas.Contains("04")) Then
+                                ESTIMACIONregular += 1
+                            Else
+                                If (si_ratio_vistas.Contains("05")) Then
+                                    ESTIMACIONpasable += 1
+                                Else
+                                    If (si_ratio_vistas.Contains("06")) Then
+                                        ESTIMACIONinteresante += 1
+                                    Else
+                                        If (si_ratio_vistas.Contains("07")) Then
+                                            ESTIMACIONbuena += 1
+                                        Else
+                                            If (si_ratio_vistas.Contains("08")) Then
+                                                ESTIMACIONnotable += 1
+                                            Else
+                                                If (si_ratio_vistas.Contains("09")) Then
+                                                    ESTIMACIONmuybuena += 1
+                                                Else
+                                                    If (si_ratio_vistas.Contains("10")) Then
+                                                        ESTIMACIONexcelente += 1
+                                                    Else
+                                                        ESTIMACIONsinEVALUAR += 1
+                                                    End If
+                                                End If
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                            End If
+                        End If
+                    End If
+                End If
+
+                Try
+
+                    SCALIDAD_PELICULA = lista_aux.Item(a1.Index, i).Value.ToString.ToLower
+
+                    ' SCALIDAD_PELICULA is a String compared with numbers, so each test converts
+                    ' it to a number. A non-numeric cell throws, the Catch swallows it, and that
+                    ' row lands in no age-rating bucket, not even scalidad_otros.
+                    If SCALIDAD_PELICULA = 99 Then
+                        scalidad_baja += 1
+                    Else
+                        If SCALIDAD_PELICULA = 18 Then
+                            scalidad_media += 1
+                        Else
+                            If SCALIDAD_PELICULA = 16 Then
+                                scalidad_buena += 1
+                            Else
+                                If SCALIDAD_PELICULA = 12 Then
+                                    scalidad_potente += 1
+                                Else
+                                    If SCALIDAD_PELICULA = 7 Then
+                                        scalidad_extrema += 1
+                                    Else
+                                        scalidad_otros += 1
+                                    End If
+                                End If
+                            End If
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+
+                valor1 = lista_aux.Item(a5.Index, i).Value.ToString
+                valor1 = obtener_putuacion(valor1)
+
+                valor3 = lista_aux.Item(a8.Index, i).Value.ToString
+
+                ' -1 is treated as not yet present. PRESTADAS then doubles as the next free index
+                ' of LISTA and CONTADOR_LISTA, which keeps both arrays aligned.
+                valor_contador = buscarEnArray(LISTA, valor3)
+
+                If (valor_contador = -1) Then
+                    LISTA(PRESTADAS) = valor3
+                    CONTADOR_LISTA(PRESTADAS) += 1
+                    PRESTADAS += 1
+                Else
+                    CONTADOR_LISTA(valor_contador) += 1
+                End If
+
+                cum2 = lista_aux.Item(a9.Index, i).Value.ToString
+
+                valor_contador = buscarEnArray(ANIOS, cum2)
+
+                If (valor_contador = -1) Then
+                    ANIOS(NOPRESTADAS) = cum2
+                    CONTADOR_ANIOS(NOPRESTADAS) += 1
+                    NOPRESTADAS += 1
+                Else
+                    CONTADOR_ANIOS(valor_contador) += 1
+                End If
+
+                ValorFormacion = lista_aux.Item(a10.Index, i).Value.ToString
+
+                valor_contador = buscarEnArray(DIRECTORES, ValorFormacion)
+
+                If (valor_contador = -1) Then
+                    DIRECTORES(calif2) = ValorFormacion
+                    CONTADOR_DIR(calif2) += 1
+                    calif2 += 1
+                Else
+                    CONTADOR_DIR(valor_contador) += 1
+                End If
+
+                GENERO = lista_aux.Item(a11.Index, i).Value.ToString
+
+                valor_contador = buscarEnArray(PAISES, GENERO)
+
+                If (valor_contador = -1) Then
+                    PAISES(Vistos1) = GENERO
+                    CONTADOR_PAIS(Vistos1) += 1
+                    Vistos1 += 1
+                Else
+                    CONTADOR_PAIS(valor_contador) += 1
+                End If
+
+
+                ' A failure here skips only this row's format count.
+                Try
+
+                    valor_busq2 = Me.lista(cformato.Index, i).Value.ToString
+
+                    valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
+
+                    If (valor_contador = -1) Then
+                        INDEXACION_TODOS_GENEROS(valor_contador2) = valor_busq2
+                        CONTADOR_GENEROS(valor_contador2) += 1
+                        valor_contador2 += 1
+                    Else
+                        CONTADOR_GENEROS(valor_contador) += 1
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+
+
+                ' The Try covers the whole split loop. A failure on one name skips the remaining
+                ' names of that row, not the row's other statistics.
+                Try
+
+                    Dim valores21() As String = New String(50) {}
+
+                    valor_busq3 = lista_aux.Item(a7.Index, i).Value.ToString
+                    ' Spaces around commas are removed so that "Drama , Comedia" and
+                    ' "Drama,Comedia" both split into "Drama" and "Comedia". The double-space
+                    ' replace runs once, so three spaces shrink to two, not one.
+                    valor_busq3 = valor_busq3.Replace(" , ", ",")
+                    valor_busq3 = valor_busq3.Replace(" ,", ",")
+                    valor_busq3 = valor_busq3.Replace(", ", ",")
+                    valor_busq3 = valor_busq3.Replace("  ", " ")
+                    valores21 = valor_busq3.Split(",")
+                    For Each Val As String In valores21
+
+                        valor_busq3 = Val
+
+                        valor_contador = buscarEnArray(GENEROS_TOTAL, valor_busq3)
+
+                        If (valor_contador = -1) Then
+                            GENEROS_TOTAL(valor_contador3) = valor_busq3
+                            CONTADOR_GENEROS_TOTAL(valor_contador3) += 1
+                            ' New String(n) {} has n + 1 elements, so the copy is one slot longer.
+                            ' After this block GENEROS_TOTAL.Length is always valor_contador3 + 1,
+                            ' and the last slot is the free one written next.
+                            Dim nuevoArray1() As String = New String(GENEROS_TOTAL.Length) {}
+                            Dim nuevoArray11() As Integer = New Integer(CONTADOR_GENEROS_TOTAL.Length) {}
+                            For i2 = 0 To GENEROS_TOTAL.Length - 1
+                                nuevoArray1(i2) = GENEROS_TOTAL(i2)
+                                nuevoArray11(i2) = CONTADOR_GENEROS_TOTAL(i2)
+                            Next
+                            ReDim GENEROS_TOTAL(GENEROS_TOTAL.Length)
+                            ReDim CONTADOR_GENEROS_TOTAL(GENEROS_TOTAL.Length)
+
+                            GENEROS_TOTAL = nuevoArray1
+                            CONTADOR_GENEROS_TOTAL = nuevoArray11
+                            valor_contador3 += 1
+                        Else
+                            CONTADOR_GENEROS_TOTAL(valor_contador) += 1
+                        End If
+
+                    Next
+
+                Catch ex As Exception
+
+                End Try
+
+                Try
+
+                    Dim valores1() As String = New String(50) {}
+
+                    ValorMoneda = lista_aux.Item(a6.Index, i).Value.ToString
+                    ValorMoneda = ValorMoneda.Replace(" , ", ",")
+                    ValorMoneda = ValorMoneda.Replace(" ,", ",")
+                    ValorMoneda = ValorMoneda.Replace(", ", ",")
+                    ValorMoneda = ValorMoneda.Replace("  ", " ")
+                    valores1 = ValorMoneda.Split(",")
+                    For Each Val As String In valores1
+
+                        ValorMoneda = Val
+
+                        valor_contador = buscarEnArray(ACTORES_TOTAL, ValorMoneda)
+
+                        If (valor_contador = -1) Then
+                            ' Grows the same way as the genres: calif3 always indexes the single
+                            ' free slot at the end of ACTORES_TOTAL.
+                            ACTORES_TOTAL(calif3) = ValorMoneda
+                            CONTADOR_ACTORES_TOTAL(calif3) += 1
+                            Dim nuevoArray1() As String = New String(ACTORES_TOTAL.Length) {}
+                            Dim nuevoArray11() As Integer = New Integer(CONTADOR_ACTORES_TOTAL.Length) {}
+                            For i2 = 0 To ACTORES_TOTAL.Length - 1
+                                nuevoArray1(i2) = ACTORES_TOTAL(i2)
+                                nuevoArray11(i2) = CONTADOR_ACTORES_TOTAL(i2)
+                            Next
+                            ReDim ACTORES_TOTAL(ACTORES_TOTAL.Length)
+                            ReDim CONTADOR_ACTORES_TOTAL(ACTORES_TOTAL.Length)
+
+                            ACTORES_TOTAL = nuevoArray1
+                            CONTADOR_ACTORES_TOTAL = nuevoArray11
+                            calif3 += 1
+                        Else
+                            CONTADOR_ACTORES_TOTAL(valor_contador) += 1
+                        End If
+
+                    Next
+
+                Catch ex As Exception
+
+                End Try
+
+                If lista_aux.Item(a1.Index, i).Value = "1" Then
+                    Prestamos += 1
+                Else
+                    SinPrestamos += 1
+                End If
+
+                ' Cancelling jumps to en_salir, so the partly filled statistics window is never
+                ' shown.
+                If CancelarOperacion() = True Then GoTo en_salir
+                i += 1
+            End While
+
+            Try
+
+                ' This is a weighted mean over rated titles only, because the divisor drops
+                ' ESTIMACIONsinEVALUAR. Example: two titles at 07 and one at 06 give 20 / 3 =
+                ' 6.666…. If every title is unrated the divisor is zero, the result cannot become
+                ' a Decimal, and the Catch sets Media to 0.
+                Media = ((ESTIMACIONinútil * 1) + (ESTIMACIONmala * 2) + (ESTIMACIONfloja * 3) + (ESTIMACIONregular * 4) + (ESTIMACIONpasable * 5) + (ESTIMACIONinteresante * 6) + (ESTIMACIONbuena * 7) + (ESTIMACIONnotable * 8) + (ESTIMACIONmuybuena * 9) + (ESTIMACIONexcelente * 10)) / (lista_aux.Rows.Count - ESTIMACIONsinEVALUAR)
+                ' Truncates rather than rounds, to at most four characters: 6.666… becomes 6.66
+                ' and 10 stays 10. The text is converted back to Decimal with the current
+                ' culture's decimal separator.
+                Media = Media.ToString.Substring(0, Math.Min(4, Media.ToString.Length))
+
+            Catch ex As Exception
+                Media = 0
+            End Try
+
+            ESTADISTICAS.G0.Text = lista_aux.Rows.Count
+            ESTADISTICAS.G1.Text = numnst
+            ESTADISTICAS.G2.Text = contador_nst
+            ESTADISTICAS.G3.Text = Media
+            ESTADISTICAS.G4.Text = scalidad_baja
+            ESTADISTICAS.G5.Text = scalidad_media
+            ESTADISTICAS.G6.Text = scalidad_buena
+            ESTADISTICAS.G7.Text = scalidad_potente
+            ESTADISTICAS.G8.Text = scalidad_extrema
+            ESTADISTICAS.G9.Text = scalidad_otros
+
+            ESTADISTICAS.lista1.Rows.Clear()
+            ESTADISTICAS.lista1.Rows.Add("10 - Excelente", ESTIMACIONexcelente)
+            ESTADISTICAS.lista1.Rows.Add("09 - Muy buena", ESTIMACIONmuybuena)
+            ESTADISTICAS.lista1.Rows.Add("08 - Notable", ESTIMACIONnotable)
+            ESTADISTICAS.lista1.Rows.Add("07 - Buena", ESTIMACIONbuena)
+            ESTADISTICAS.lista1.Rows.Add("06 - Interesante", ESTIMACIONinteresante)
+            ESTADISTICAS.lista1.Rows.Add("05 - Pasable", ESTIMACIONpasable)
+            ESTADISTICAS.lista1.Rows.Add("04 - Regular", ESTIMACIONregular)
+            ESTADISTICAS.lista1.Rows.Add("03 - Floja", ESTIMACIONfloja)
+            ESTADISTICAS.lista1.Rows.Add("02 - Mala", ESTIMACIONmala)
+            ESTADISTICAS.lista1.Rows.Add("01 - Muy mala", ESTIMACIONinútil)
+
+            Dim cont As Integer = 0
+            Dim cont_reg As String = ""
+            For Each valor11 As String In LISTA
+                cont_reg = valor11
+                Try
+                    ' Comparing a String with Nothing treats Nothing as "", so empty cells are
+                    ' skipped as well as unused slots. cont still advances on skipped entries so
+                    ' it stays aligned with CONTADOR_LISTA.
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista2.Rows.Add(cont_reg, CONTADOR_LISTA(cont))
+                    End If
+                Catch ex As Exception
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In ANIOS
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista3.Rows.Add(cont_reg, CONTADOR_ANIOS(cont))
+                    End If
+                Catch ex As Exception
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In DIRECTORES
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista4.Rows.Add(cont_reg, CONTADOR_DIR(cont))
+                    End If
+                Catch ex As Exception
+
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In PAISES
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista5.Rows.Add(cont_reg, CONTADOR_PAIS(cont))
+                    End If
+                Catch ex As Exception
+
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In INDEXACION_TODOS_GENEROS
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista6.Rows.Add(cont_reg.ToUpper, CONTADOR_GENEROS(cont))
+                    End If
+                Catch EX As Exception
+
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In ACTORES_TOTAL
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista7.Rows.Add(cont_reg, CONTADOR_ACTORES_TOTAL(cont))
+                    End If
+                Catch ex As Exception
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In GENEROS_TOTAL
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista8.Rows.Add(cont_reg, CONTADOR_GENEROS_TOTAL(cont))
+                    End If
+                Catch ex As Exception
+                End Try
+                cont += 1
+            Next
+
+        Catch ex As Exception
+
+        End Try
+        ' This is also reached when the outer Try caught an error, so the window may show only the
+        ' lists filled before it.
+        ocultar_progreso(True)
+        ESTADISTICAS.ShowDialog()
+en_salir:
+        If goProgress.Visible Then ocultar_progreso(True)
+        BAJO_CONSUMO(False, False)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the search controls from a statistics entry and runs the search. CONTIENE_TERMINO sets
+    ''' Contiene.
+    ''' </summary>
+    Public Sub filtrado_estadisticas(TIPO_BUSQ As Integer, Val As String, CONTIENE_TERMINO As Boolean)
+
+        ' An empty Val leaves the search fields untouched, but NewBusqueda still runs with
+        ' whatever search is already set.
+        If Val = "" Then
+        Else
+            If CONTIENE_TERMINO = True Then
+                Contiene.Checked = True
+            Else
+                Contiene.Checked = False
+            End If
+            Try
+
+                Dim valor_busq As String = Val
+                t_busq.SelectedIndex = TIPO_BUSQ
+
+                ' A comma means a multi-valued cell such as actors or genres, so the user picks
+                ' one value. If the dialog does not return Yes, busqueda keeps its previous text
+                ' while t_busq has already changed.
+                If valor_busq.Contains(",") Then
+                    OcultarGlobales(True)
+                    Dim SP As New SeleccionIndividual
+                    SP.VALOR = valor_busq
+                    If SP.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+                        valor_busq = SP.lista.Text
+                        busqueda.Text = valor_busq
+                    End If
+                Else
+                    busqueda.Text = valor_busq
+                End If
+
+            Catch ex As Exception
+
+            End Try
+
+        End If
+
+        NewBusqueda()
+
+    End Sub
+
+    Private Sub VErColumnasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VErColumnasToolStripMenuItem.Click
+        ' Both columns follow cdir's visibility, so they always toggle together.
+        If cdir.Visible = False Then
+            cdir.Visible = True
+            c3.Visible = True
+        Else
+            cdir.Visible = False
+            c3.Visible = False
+        End If
+    End Sub
+
+    Private Sub ImprimirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimirToolStripMenuItem.Click
+        imprimir()
+    End Sub
+
+    ''' <summary>
+    ''' These three columns need custom ordering. lista_filtrado maps its own column names (c2, c14,
+    ''' c16) to the same routines.
+    ''' </summary>
+    Private Sub lista_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles lista.Sorted
+        If lista.SortedColumn.Name = "clock" Then
+            ordenarXcalificacion()
+            Exit Sub
+        End If
+        If lista.SortedColumn.Name = "cimagen" Then
+            ordenarXis()
+            Exit Sub
+        End If
+        If lista.SortedColumn.Name = "cprestada" Then
+            ordenarXprestadas()
+        End If
+    End Sub
+    Private Sub lista_filtrado_Sorted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lista_filtrado.Sorted
+        If lista_filtrado.SortedColumn.Name = "c2" Then
+            ordenarXcalificacion()
+            Exit Sub
+        End If
+        If lista_filtrado.SortedColumn.Name = "c14" Then
+            ordenarXis()
+            Exit Sub
+        End If
+        If lista_filtrado.SortedColumn.Name = "c16" Then
+            ordenarXprestadas()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens ErroresSistema non-modally on the two HTML event logs in d_datos.
+    ''' </summary>
+    Public Sub cargar_registro_eventos()
+
+        ' Loops because one Replace pass turns "\\\" into "\\". For example, "C:\datos\\\" needs
+        ' two passes to become "C:\datos\". d_datos itself is updated. The file names are appended
+        ' directly, so d_datos must end with a separator.
+        While d_datos.Contains("\\")
+            d_datos = d_datos.Replace("\\", "\")
+        End While
+        Dim f_reg1 As String = d_datos + "registro_eventos1.html"
+        Dim f_reg2 As String = d_datos + "registro_eventos2.html"
+        Dim ERROR_SISTEMA As New ErroresSistema
+        ERROR_SISTEMA.f_reg1 = f_reg1
+        ERROR_SISTEMA.f_reg2 = f_reg2
+        ERROR_SISTEMA.tipoREGISTRO(1)
+        ERROR_SISTEMA.Show()
+
+    End Sub
+
+    Public Sub NewMostrarFavs()
+
+        ' Nothing for an Integer is 0, so this test means the grid has rows.
+        If lista.Rows.Count <> Nothing Then
+            solicitar_cambios_favoritos("S_CARGAR_LISTA_FAVS", "", -1)
+        End If
+
+        goFavoritos.MiFavControl.aviso_generico.Text = "Lista de selección de títulos.."
+        goFavoritos.MiFavControl.tipo_recom.Visible = False
+        AbrirFavs()
+
+        If goFavoritos.WindowState = FormWindowState.Minimized Then
+            goFavoritos.WindowState = FormWindowState.Normal
+        End If
+
+        goFavoritos.MiFavControl.OrdenarImagenes()
+        goFavoritos.centrarEnPantalla()
+
+    End Sub
+    Private Sub BuscarVideos1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuscarVideos1.Click
+        cargar_Actores_peli_actual()
+    End Sub
+    Private Sub BuscarVideos2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuscarVideos2.Click
+        cargar_Actores_peli_actual()
+    End Sub
+
+    Public Sub btn_exportar1()
+        BAJO_CONSUMO(True, False)
+        ' Whichever grid is visible decides whose rows are checked and exported.
+        If lista.Visible = True Then
+            If lista.Rows.Count <> Nothing Then
+                exportar("seleccion")
+            Else
+                Dim INFO_AVANZ As New info_avanzada
+                INFO_AVANZ.aviso_extendido(3, "No hay ninguna fila seleccionada")
+                INFO_AVANZ.ShowDialog()
+            End If
+        Else
+            If lista_filtrado.Rows.Count <> Nothing Then
+                exportar("seleccion")
+            Else
+                Dim INFO_AVANZ As New info_avanzada
+                INFO_AVANZ.aviso_extendido(3, "No hay ninguna fila seleccionada")
+                INFO_AVANZ.ShowDialog()
+            End If
+        End If
+        BAJO_CONSUMO(False, False)
+    End Sub
+
+    Public Sub btn_exportar2()
+        If lista.Visible = True Then
+            If lista.Rows.Count <> Nothing Then
+                exportar("tabla")
+            Else
+                Dim INFO_AVANZ As New info_avanzada
+                INFO_AVANZ.aviso_extendido(3, "No hay información para exportar")
+                If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
+            End If
+        Else
+            If lista_filtrado.Rows.Count <> Nothing Then
+                exportar("tabla")
+            Else
+                Dim INFO_AVANZ As New info_avanzada
+                INFO_AVANZ.aviso_extendido(3, "No hay información para exportar")
+                If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
+            End If
+        End If
+    End Sub
+
+    Public Sub btn_exportar3()
+        ' Checks lista_aux, the full set, whatever grid is visible.
+        If lista_aux.Rows.Count <> Nothing Then
+            exportar("bbdd")
+        Else
+            Dim INFO_AVANZ As New info_avanzada
+            INFO_AVANZ.aviso_extendido(3, "No hay información para exportar")
+            If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
+        End If
+    End Sub
+    Public Sub exportar(TIPO As String)
+
+        Dim TIPOS As New TiposExport
+
+        ' TIPO_EXPORTACION 1 to 5 selects the matching exporter. Any other value, or a dialog
+        ' closed without OK, exports nothing.
+        If TIPOS.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If TIPOS.TIPO_EXPORTACION = 1 Then
+                exportar_html(TIPO)
+            Else
+                If TIPOS.TIPO_EXPORTACION = 2 Then
+                    exportar_csv(TIPO)
+                Else
+                    If TIPOS.TIPO_EXPORTACION = 3 Then
+                        exportar_txt(TIPO)
+                    Else
+                        If TIPOS.TIPO_EXPORTACION = 4 Then
+                            exportar_cnt(TIPO)
+                        Else
+                            If TIPOS.TIPO_EXPORTACION = 5 Then
+                                exportar_int(TIPO)
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+        Else
+            Exit Sub
+        End If
+
+    End Sub
+
+    Public Sub ver_catalogos()
+
+        Try
+            ' Does nothing if the folder already exists. Process.Start on a folder path opens it
+            ' in the shell's file browser.
+            My.Computer.FileSystem.CreateDirectory(d_export)
+            System.Diagnostics.Process.Start(d_export)
+        Catch ex As Exception
+            Dim INFO_AVANZ As New info_avanzada
+            INFO_AVANZ.aviso_extendido(3, "Se ha producido un error al realizar la operación")
+            If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
+        End Try
+
+    End Sub
+
+End Class

@@ -1,0 +1,32 @@
+Imports VideOrganizer.clases.basedts
+Imports System.Security.Cryptography
+Imports System.Security.Cryptography.Xml
+Imports System.Windows.Forms.ControlValidationSummary
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.Security
+Imports Microsoft.Win32
+Imports System.Windows.Threading
+Imports System.Threading.Thread
+Imports VideOrganizer.clases.export
+Imports VideOrganizer.clases.FileMeta
+Imports VideOrganizer.clases.UserControls
+Imports VideOrganizer.clases
+Imports VideOrganizer.claseCOOK
+Imports VideOrganizer.clases.help
+Imports VideOrganizer.clases.Haikei
+Imports VideOrganizer.clases.reports
+Imports VideOrganizer.clases.basedts.tiposbasicos
+Imports VideOrganizer.clases.UI.skins
+Imports VideOrganizer.clases.utilidades
+Imports VideOrganizer.data.access.dataAC
+Imports VideOrganizer.clases.UI
+Imports VideOrganizer.clases.UI.UC
+Imports VideOrganizer.Traceo
+Imports VideOrganizer.Imports_Sources
+Imports clases.charts
+Imports VideOrganizer.clases.config
+Imports VideOrganizer.clases.UI.forms
+Partial Public Class main
+    Inherits System.Windows.Forms.Form
+
+End Class

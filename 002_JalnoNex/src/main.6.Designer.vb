@@ -1,0 +1,55 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents MENU_archivo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_opciones As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lista As System.Windows.Forms.DataGridView
+    Friend WithEvents pdown As System.Windows.Forms.Panel
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents estado As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tcontrol_eventos As System.Windows.Forms.Timer
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btn_photo As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btn_play As System.Windows.Forms.Button
+    Friend WithEvents caratula_vacia As System.Windows.Forms.PictureBox
+    Friend WithEvents OFD As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents bbusq1 As System.Windows.Forms.Button
+    Friend WithEvents bbusq2 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents led_imagenes As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btn_del As System.Windows.Forms.Button
+    Friend WithEvents btn_copiar As System.Windows.Forms.Button
+    Friend WithEvents FBD As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents MENU_ayuda As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents wbhide1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents ptop1 As System.Windows.Forms.Panel
+    Friend WithEvents logo1 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoloLectura As System.Windows.Forms.CheckBox
+    Friend WithEvents lab1 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents nicon As System.Windows.Forms.NotifyIcon
+    Friend WithEvents t_busq As System.Windows.Forms.ComboBox
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents lista_filtrado As System.Windows.Forms.DataGridView
+    Friend WithEvents Contiene As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_imprimir As System.Windows.Forms.Button
+    Friend WithEvents pbarrera As System.Windows.Forms.Panel
+    Friend WithEvents btn_servicios As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewImageColumn2 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents caratula_restringida As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_changename As System.Windows.Forms.Button
+    Friend WithEvents SFD As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents img_NULL As System.Windows.Forms.PictureBox
+    Friend WithEvents logo_1_on As System.Windows.Forms.PictureBox
+    Friend WithEvents CM As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cm_restaurar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cm_ocultar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirDelProgramaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CM_TABLA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CargarUbicacionArchivo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sp3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sp5 As System.Windows.Forms.ToolStripMenuItem
+End Class

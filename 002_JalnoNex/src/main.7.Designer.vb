@@ -1,0 +1,60 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Friend WithEvents BuscarPor1 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarPor2 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarPor4 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarPor5 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents sp8 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarPor9 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarPor8 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarPor3 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarVideos1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_actores As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents busqueda As System.Windows.Forms.ComboBox
+    Friend WithEvents b_actores As System.Windows.Forms.ComboBox
+    Friend WithEvents b_directores As System.Windows.Forms.ComboBox
+    Friend WithEvents num_directores As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents num_actores As System.Windows.Forms.ToolStripStatusLabel
+	Friend WithEvents b_titulos As System.Windows.Forms.ComboBox
+	Friend WithEvents OrdenDeRepartoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_actores_no_sort As System.Windows.Forms.ToolStripComboBox
+	Friend WithEvents OrdenAlfabeticoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents BuscarVideos2 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_act_web1 As System.Windows.Forms.ToolStripComboBox
+	Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_act_web2 As System.Windows.Forms.ToolStripComboBox
+	Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents btn_autocomplete1 As System.Windows.Forms.Button
+	Friend WithEvents Rellenar5 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents MENU_autocompletado As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents indicador_cuenta As System.Windows.Forms.ToolStripStatusLabel
+	Friend WithEvents Rellenar4 As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents OcionesOcultasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents TeclaRapidaPlay As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents lista_aux As System.Windows.Forms.DataGridView
+	Friend WithEvents btn_add As System.Windows.Forms.Button
+	Friend WithEvents DeveloperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents RedimensionarTodasLasImagenesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents DataGridViewImageColumn4 As System.Windows.Forms.DataGridViewImageColumn
+	Friend WithEvents MENU_diseño As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+	Friend WithEvents TeclaRapidaFavs As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents tapa As System.Windows.Forms.PictureBox
+	Friend WithEvents caratula As System.Windows.Forms.Panel
+	Friend WithEvents caratula_aux As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa3 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa2 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa1 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa6 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa9 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa5 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa4 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa8 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa7 As System.Windows.Forms.PictureBox
+	Friend WithEvents tapa_off As System.Windows.Forms.PictureBox
+	Friend WithEvents ToolStripSeparator36 As System.Windows.Forms.ToolStripSeparator
+#End Region
+End Class

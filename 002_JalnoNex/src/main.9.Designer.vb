@@ -1,0 +1,63 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EnInternetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TítuloToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RepartoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DirectorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaísToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GéneroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AñoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator44 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BúsquedaInternaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator45 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator46 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopiarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpcionesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator47 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CM_Servicios As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AccesoAZonaDvdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btn_cm_favs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuscarTítuloActualEnZonaDvdcomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sp1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btn_prestamos As System.Windows.Forms.Button
+    Friend WithEvents btn_prestar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btn_devolver As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents t_condicionante As System.Windows.Forms.ComboBox
+    Friend WithEvents phide As System.Windows.Forms.Panel
+    Friend WithEvents MENU_importar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents p_modo_lista As System.Windows.Forms.Panel
+    Friend WithEvents logo_prestado As System.Windows.Forms.PictureBox
+    Friend WithEvents p_info_extendido As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents extend_titulo As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents extend_año As System.Windows.Forms.Label
+    Friend WithEvents extend_genero As System.Windows.Forms.Label
+    Friend WithEvents extend_pais As System.Windows.Forms.Label
+    Friend WithEvents extend_director As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents extend_imagen As System.Windows.Forms.PictureBox
+    Friend WithEvents extend_reparto As System.Windows.Forms.Label
+    Friend WithEvents extend_prestada As System.Windows.Forms.PictureBox
+    Friend WithEvents extend_rate As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_RATE As System.Windows.Forms.Button
+    Friend WithEvents ptoolbar As System.Windows.Forms.Panel
+    Friend WithEvents ptoolbar_adm As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents CM_Rate As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SeleccionaLaCalificaciónParaLosTítulosSeleccionadosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator38 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Set18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Set16 As System.Windows.Forms.ToolStripMenuItem
+
+End Class
