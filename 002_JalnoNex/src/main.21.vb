@@ -24,7 +24,7 @@ Partial Public Class main
 
         ' d_export is created before the dialog opens, so it exists even when the export is
         ' cancelled.
-        My.Computer.FileSystem.CreateDirectory(d_export)
+        My.Computer.FileSystem.CreateDirectory(Sistema.d_export)
 
         Dim ruta_html, ruta_final, carpeta, SALIDA, SINOPSIS As String
 
@@ -64,7 +64,7 @@ Partial Public Class main
         If CuentaAdministrador = False Then
             ExportOpciones.d_export = "C:\"
         Else
-            ExportOpciones.d_export = d_export
+            ExportOpciones.d_export = Sistema.d_export
         End If
 
         ' Size "3", the unchanged copy, stays in force when no SIZE option is checked.
@@ -993,7 +993,7 @@ saltar5:
                     Process.Start(ruta_html)
                 Catch ex As Exception
                     Try
-                        Process.Start(d_export)
+                        Process.Start(Sistema.d_export)
                     Catch ex2 As Exception
                     End Try
                 End Try

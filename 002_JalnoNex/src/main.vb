@@ -125,7 +125,7 @@ Partial Public Class main
     Private goRecomendaciones As Favoritos
     Private goErroresSistema As ErroresSistema
     Private goVideOpedia As VideOrganizerPC.visorVideopedia
-    Private goPanelReproduccion As VideOrganizerPC.panelReproduccion
+    Private goPanelReproduccion As panelReproduccion
 
 
     ''' <summary>
@@ -134,12 +134,6 @@ Partial Public Class main
     ''' </summary>
     Private ESTADO_TOPMOST As Boolean
     Private MODO_CONSUMO_REDUCIDO As Boolean
-    ''' <summary>
-    ''' Win32 call that sets the minimum and maximum working-set size of a process. Passing -1 for
-    ''' both bounds asks Windows to trim the working set as far as it can. Failure comes back as a
-    ''' False return value, not as an exception, so callers have to check the result if it matters.
-    ''' </summary>
-    Private Declare Auto Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal procHandle As IntPtr, ByVal min As Int32, ByVal max As Int32) As Boolean
 
     Private ROWFOLDER As Integer
 
