@@ -117,3 +117,14 @@ Partial Class Estadísticas
     Friend WithEvents tcontrol As System.Windows.Forms.Timer
     Public tipo_lista_actual As Boolean
 End Class
+Namespace Global.Nexus.Windows.Forms
+    Public Class PieChart
+        Inherits System.Windows.Forms.Control
+        Public Enum TextDisplayTypes
+            Always
+        End Enum
+        Public Property Radius As Single
+        Public Property Thickness As Single
+        Public Property TextDisplayMode As TextDisplayTypes
+    End Class
+End Namespace

@@ -34,14 +34,3 @@ Namespace Global.IWshRuntimeLibrary
         End Function
     End Class
 End Namespace
-Namespace Global.Nexus.Windows.Forms
-    Public Class PieChart
-        Inherits System.Windows.Forms.Control
-        Public Enum TextDisplayTypes
-            Always
-        End Enum
-        Public Property Radius As Single
-        Public Property Thickness As Single
-        Public Property TextDisplayMode As TextDisplayTypes
-    End Class
-End Namespace
