@@ -1,0 +1,93 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class RenameBox
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.nombre = New System.Windows.Forms.TextBox
+        Me.btnCANCEL = New System.Windows.Forms.Button
+        Me.btnOK = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'nombre
+        '
+        Me.nombre.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.nombre.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
+        Me.nombre.BackColor = System.Drawing.Color.Lavender
+        Me.nombre.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.nombre.ForeColor = System.Drawing.Color.Black
+        Me.nombre.Location = New System.Drawing.Point(12, 12)
+        Me.nombre.Name = "nombre"
+        Me.nombre.Size = New System.Drawing.Size(355, 22)
+        Me.nombre.TabIndex = 0
+        '
+        'btnCANCEL
+        '
+        Me.btnCANCEL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCANCEL.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCANCEL.ForeColor = System.Drawing.Color.Black
+        Me.btnCANCEL.Location = New System.Drawing.Point(12, 40)
+        Me.btnCANCEL.Name = "btnCANCEL"
+        Me.btnCANCEL.Size = New System.Drawing.Size(130, 30)
+        Me.btnCANCEL.TabIndex = 2
+        Me.btnCANCEL.Text = "Cancelar"
+        Me.btnCANCEL.UseVisualStyleBackColor = True
+        '
+        'btnOK
+        '
+        Me.btnOK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnOK.Font = New System.Drawing.Font("Verdana", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnOK.ForeColor = System.Drawing.Color.Black
+        Me.btnOK.Location = New System.Drawing.Point(237, 40)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(130, 30)
+        Me.btnOK.TabIndex = 1
+        Me.btnOK.Text = "Aceptar"
+        Me.btnOK.UseVisualStyleBackColor = True
+        '
+        'RenameBox
+        '
+        Me.AcceptButton = Me.btnOK
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.White
+        Me.CancelButton = Me.btnCANCEL
+        Me.ClientSize = New System.Drawing.Size(379, 82)
+        Me.Controls.Add(Me.btnCANCEL)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.nombre)
+        Me.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.Black
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "RenameBox"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Introduce el nombre:"
+        Me.TopMost = True
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents nombre As System.Windows.Forms.TextBox
+    Friend WithEvents btnCANCEL As System.Windows.Forms.Button
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+End Class
