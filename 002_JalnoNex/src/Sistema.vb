@@ -10,7 +10,6 @@ Public Class Sistema
     Public Const USAR_SEGURIDAD_DATOS As Boolean = False 'PARA USAR SEGURIDAD ELEGIR TRUE
 
     Public Shared version_actual_s As String = "v.1.5.6 (Update 5)"
-    Public Shared voMain As New main
     Public Shared VERSION_REGISTRADA As Boolean = False
     Public Shared CuentaAdministrador As Boolean
     Public Shared CuentaRate As String
@@ -312,6 +311,9 @@ Public Class Sistema
 
     'CONTROL DE MENU
     Public Shared MENU_SELECCIONADO As Integer = 0
+
+    'VENTANA PRINCIPAL: la última, su constructor ya usa las carpetas de arriba
+    Public Shared voMain As New main
 
 End Class
 

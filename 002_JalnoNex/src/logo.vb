@@ -196,7 +196,7 @@ Public Class logo
         CheckResolution()
         CheckLibrerias()
 
-        Dim ventana_main As New main
+        Dim ventana_main As main = Sistema.voMain
         Try
             Me.Hide()
             ventana_main.ShowDialog()

@@ -66,7 +66,7 @@ Partial Public Class main
             ' Only the first line of the settings file is read and decrypted. It holds every
             ' option as one string of fields separated by "@", so no saved value may itself
             ' contain "@".
-            linea = AES.Decrypt(leer_opciones.ReadLine, PASS_DEF, "SALT_PLACEHOLDER", "SHA1", 5, "IV_PLACEHOLDER16", 256)
+            linea = AES.Decrypt(leer_opciones.ReadLine, PASS_DEF, "s@lTvAlUe", "SHA1", 5, "@1B2c3D4e5F6g7H8", 256)
 
             Dim split As String() = linea.Split("@")
 
