@@ -3,7 +3,7 @@ Imports System.Text
 Public Class GestorPrestamos
 
     Dim d_programa As String = My.Application.Info.DirectoryPath & "\"
-    Dim d_prestamos As String = d_programa & "Prestamos\"
+    Dim d_prestamos As String = d_programa & "prestamos\"
     Dim f_prestamos As String = d_prestamos & "ListaPrestamos.ini"
     Dim f_prestamos_terminados As String = d_prestamos & "ListaPrestamosTerminados.ini"
 

@@ -1,5 +1,5 @@
 Public Class SeleccionCopias
-    Dim d_backup As String = My.Application.Info.DirectoryPath & "\Backup\"
+    Dim d_backup As String = My.Application.Info.DirectoryPath & "\backup\"
 
     Private Sub SeleccionCopias_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         tcontrol.Enabled = False

@@ -206,7 +206,7 @@ Public Class Sistema
     Public Shared d_imagenes As String = ""
     Public Shared d_sinopsis As String = ""
     Public Shared d_backup As String = Sistema.d_programa + "backup\"
-    Public Shared d_peliculas As String = Sistema.d_programa + "películas\"
+    Public Shared d_peliculas As String = Sistema.d_programa + "Películas\"
     Public Shared d_recomendaciones As String = Sistema.d_programa + "recomendaciones\"
     Public Shared d_export As String = Sistema.d_programa + "catalogos\"
     Public Shared d_graphs As String = Sistema.d_programa + "gráficos\"

@@ -643,7 +643,7 @@ Partial Public Class main
             ' first row is selected.
             lista.Sort(ctitulo, System.ComponentModel.ListSortDirection.Ascending)
             lista_filtrado.Sort(c4, System.ComponentModel.ListSortDirection.Ascending)
-            SeleccionarPrimeraFila()
+            SelectPrimeraFila()
         Catch ex As Exception
 
         End Try
@@ -652,7 +652,7 @@ Partial Public Class main
         Try
             lista.Sort(caño, System.ComponentModel.ListSortDirection.Ascending)
             lista_filtrado.Sort(c10, System.ComponentModel.ListSortDirection.Ascending)
-            SeleccionarPrimeraFila()
+            SelectPrimeraFila()
         Catch ex As Exception
 
         End Try
@@ -661,7 +661,7 @@ Partial Public Class main
         Try
             lista.Sort(cfecha_mod, System.ComponentModel.ListSortDirection.Ascending)
             lista_filtrado.Sort(c15, System.ComponentModel.ListSortDirection.Ascending)
-            SeleccionarPrimeraFila()
+            SelectPrimeraFila()
         Catch ex As Exception
 
         End Try

@@ -96,7 +96,6 @@ Partial Public Class main
                     Dim nueva_Fila_aux As Integer = lista_aux.Rows.Count - 1
 
                     'AGREGAMOS UNA FILA A LA LISTA RESPALDO.
-                    lista_aux.Rows.Add()
                     lista_aux(a4.Index, nueva_Fila_aux).Value = peli.NOMBRE
                     lista_aux(a5.Index, nueva_Fila_aux).Value = peli.PUNTUACION
                     lista_aux(a6.Index, nueva_Fila_aux).Value = peli.ACTORES

@@ -17,7 +17,7 @@ Partial Public Class main
             If R = -1 Then
                 R = ObtenerRowSelected()
             End If
-            Dim titulo As String = ObtenerTituloSeleccionado(R, False)
+            Dim titulo As String = ObtenerTituloSeleccionado(R, True)
             ' The synopsis is d_sinopsis & titulo & ".ini". The image check looks only at the
             ' first cover, 001.jpg.
             Dim txt As Boolean = My.Computer.FileSystem.FileExists(d_sinopsis & titulo & ".ini")

@@ -6,7 +6,7 @@ Partial Public Class panelConfiguracion
 
     Dim d_programa As String = My.Application.Info.DirectoryPath & "\"
     Public d_peliculas_def As String = d_programa & "Películas\"
-    Dim f_videos As String = ""
+    Dim f_videos As String = d_config & "DirVideos.ini"
 
     Sub CERRAR()
         voMain.solicitarCierreVentana(Me.Name)
@@ -42,8 +42,6 @@ Partial Public Class panelConfiguracion
         ' Makes sure the default folder that LostFocus falls back to exists; CreateDirectory does
         ' nothing if it is already there.
         My.Computer.FileSystem.CreateDirectory(d_peliculas_def)
-        ' f_videos stays empty until Load runs, so establecer_ruta must not be called before the
-        ' form has loaded.
         f_videos = d_config & "DirVideos.ini"
     End Sub
 
