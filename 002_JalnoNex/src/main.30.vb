@@ -490,8 +490,9 @@ Partial Public Class main
             entradas.Text = IB.valor.Text
         End If
 
+        ' El navegador separa los títulos con vbCr.
         Dim titulo As String = ""
-        For Each linea As String In entradas.Lines
+        For Each linea As String In entradas.Text.Replace(vbLf, vbCr).Split(vbCr)
             titulo = linea.Trim
             If titulo <> "" Then
                 RowsAdd(2, titulo)
@@ -530,10 +531,11 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
-    ''' Con la búsqueda por fecha (índice 8) propone las fechas de la lista.
+    ''' Con la búsqueda por fecha (índice 8) propone las fechas de la lista. tipo_busqueda vacía las
+    ''' propuestas al cambiar de campo, así que se rellenan una vez por cambio.
     ''' </summary>
     Public Sub eval_busqueda_por_fecha()
-        If t_busq.SelectedIndex = 8 Then
+        If t_busq.SelectedIndex = 8 And busqueda.Items.Count = 0 Then
             Dim fila As Integer = 0
             Dim fecha As String = ""
             While fila < lista.Rows.Count
