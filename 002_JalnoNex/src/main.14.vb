@@ -527,7 +527,7 @@ Partial Public Class main
             Call BAJO_CONSUMO(False, False)
         End If
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, ActualizarListaToolStripMenuItem.Click
         actualizar_lista_con_posible_confirmacion()
     End Sub
     ''' <summary>
@@ -585,7 +585,7 @@ Partial Public Class main
         seleccionar_imagen_local()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_play.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_play.Click, TeclaRapidaPlay.Click
         btn_reproducir()
     End Sub
 

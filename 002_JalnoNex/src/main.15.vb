@@ -490,7 +490,7 @@ fin:
         BAJO_CONSUMO(False, False)
 
     End Sub
-    Private Sub GuardarCambiosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GuardarCambiosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mp_btn_03.Click, btnSubGuardar.Click
 
         guardar_datos(False)
 
@@ -798,7 +798,7 @@ fin:
         renombrar_archivo_seleccionado()
 
     End Sub
-    Private Sub SalirDelProgramaToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SalirDelProgramaToolStripMenuItem1.Click
+    Private Sub SalirDelProgramaToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SalirDelProgramaToolStripMenuItem1.Click, mp_btn_06.Click
         salir(False)
     End Sub
 

@@ -583,7 +583,7 @@ Partial Public Class main
         If goRecomendaciones.Visible Then goRecomendaciones.Activate()
 
     End Sub
-    Private Sub btn_cm_favs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cm_favs.Click
+    Private Sub btn_cm_favs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cm_favs.Click, TeclaRapidaFavs.Click, ToolStripMenuItem13.Click
         NewMostrarFavs()
     End Sub
     Private Sub btn_favs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_favs.Click
@@ -600,7 +600,7 @@ Partial Public Class main
             goRecomendaciones.Hide()
         End If
     End Sub
-    Private Sub MostrarPanelDeRecomendacionesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cm_recom.Click
+    Private Sub MostrarPanelDeRecomendacionesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cm_recom.Click, ToolStripMenuItem12.Click
         ' Unlike btn_recom, this always rebuilds the suggestions, even when the panel is already
         ' open.
         Recomendaciones(True)

@@ -377,7 +377,7 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
         Try
             ' Suggests existing collection folder names. A missing BBDD folder or any read error
             ' just leaves the suggestions empty.
-            Dim directoryToSearch As String = My.Application.Info.DirectoryPath + "\BBDD\"
+            Dim directoryToSearch As String = d_bbdd
             Dim di As New DirectoryInfo(directoryToSearch)
             Dim aryDi As DirectoryInfo() = di.GetDirectories("**", SearchOption.TopDirectoryOnly)
             GBBDD.bbdd_NUEVAS.AutoCompleteCustomSource.Clear()

@@ -271,13 +271,13 @@ Partial Public Class main
 #End Region
 
 #Region "AUTOCOMPLETAR DATOS"
-    Private Sub btn_autocomplete0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autocomplete0.Click
+    Private Sub btn_autocomplete0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autocomplete0.Click, mp_btn_09.Click, Rellenar4.Click
         btn_autocompletar_tabla()
     End Sub
-    Private Sub btn_autocomplete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autocomplete1.Click
+    Private Sub btn_autocomplete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autocomplete1.Click, mp_btn_10.Click
         datos_automaticos("diferentes")
     End Sub
-    Private Sub btn_autocomplete2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autocomplete2.Click
+    Private Sub btn_autocomplete2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_autocomplete2.Click, mp_btn_11.Click
         datos_automaticos("iguales")
     End Sub
 

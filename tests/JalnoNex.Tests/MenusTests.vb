@@ -1,0 +1,221 @@
+Imports System.Text
+Imports System.Windows.Forms
+Imports JalnoNex
+
+' The main window's menus, strip buttons and option items, clicked (PerformClick) on Sistema.voMain
+' as the program builds it. The window is never shown, so its grids count as hidden and the code
+' takes the lista_filtrado branches. Modal dialogs are answered from a timer.
+Public Class MenusTests
+    Implements IDisposable
+
+    Private ReadOnly m As main = Sistema.voMain
+    Private ReadOnly antes As String()
+
+    Public Sub New()
+        If Directory.Exists(Sistema.d_def_bbdd) Then Directory.Delete(Sistema.d_def_bbdd, True)
+        antes = Directory.GetFileSystemEntries(Sistema.d_programa)
+        Sistema.LOGUEADO = True
+        Sistema.CuentaAdministrador = True
+        Sistema.CuentaRate = "99"
+        m.GetNewBBDD("")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Sistema.INICIADO = False
+        Sistema.LOGUEADO = False
+        Sistema.CuentaAdministrador = False
+        Sistema.CuentaRate = Nothing
+        m.ocultar_menu()
+        m.lista.Rows.Clear()
+        m.lista_filtrado.Rows.Clear()
+        m.lista_aux.Rows.Clear()
+        m.lista_imagenes.Items.Clear()
+        If Directory.Exists(Sistema.d_def_bbdd) Then Directory.Delete(Sistema.d_def_bbdd, True)
+        For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
+            If Not antes.Contains(entrada) Then
+                If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
+            End If
+        Next
+    End Sub
+
+    ' Runs accion while a timer answers each modal window that opens with responder, and closes
+    ' anything still modal after 10 s so that nothing hangs.
+    Private Shared Sub ConDialogos(ByVal responder As Action(Of Form), ByVal accion As Action)
+        Dim ticks As Integer = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick,
+                Sub()
+                    ticks += 1
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        If f.Visible AndAlso f.Modal Then
+                            If ticks > 100 Then f.Close() Else responder(f)
+                        End If
+                    Next
+                End Sub
+            t.Start()
+            accion()
+        End Using
+    End Sub
+
+    Private Shared Function Visibles(ByVal ParamArray botones() As ToolStripItem) As Boolean()
+        Return botones.Select(Function(b) b.Available).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Archivo_agrega_un_titulo_y_lo_guarda_en_el_catalogo()
+        m.MENU_archivo.PerformClick()
+        Assert.Equal(1, Sistema.MENU_SELECCIONADO)
+        Assert.All(Visibles(m.mp_btn_01, m.mp_btn_02, m.mp_btn_03, m.mp_btn_06), Sub(v) Assert.True(v))
+        Assert.False(m.mp_btn_14.Available)
+
+        ConDialogos(Sub(f)
+                        If TypeOf f Is voInputBox Then
+                            CType(f, voInputBox).valor.Text = "Alien"
+                            CType(f, voInputBox).btnOK.PerformClick()
+                        End If
+                    End Sub,
+                    Sub() m.mp_btn_01.PerformClick())
+        Assert.Equal("Alien", m.lista.Rows(0).Cells("ctitulo").Value)
+
+        Sistema.INICIADO = True
+        ConDialogos(Sub(f) f.DialogResult = DialogResult.Yes, Sub() m.mp_btn_03.PerformClick())
+        Assert.Contains("<NOMBRE> Alien </NOMBRE>", File.ReadAllText(Sistema.f_bbdd))
+
+        m.mp_btn_00.PerformClick()
+        Assert.Equal(0, Sistema.MENU_SELECCIONADO)
+        Assert.False(m.mp_btn_01.Available)
+    End Sub
+
+    <Fact>
+    Public Sub Exportar_la_tabla_escribe_sus_filas()
+        Dim archivo As String = Sistema.d_export & "tabla_menu.csv"
+        For Each t As String In {"Alien", "Blade Runner"}
+            Dim r As Integer = m.lista_filtrado.Rows.Add()
+            m.lista_filtrado.Rows(r).Cells("c4").Value = t
+            m.lista_filtrado.Rows(r).Cells("c7").Value = "Ridley Scott"
+        Next
+
+        m.MenuexportarToolStripMenuItem.PerformClick()
+        Assert.Equal(5, Sistema.MENU_SELECCIONADO)
+        Assert.All(Visibles(m.mp_btn_14, m.mp_btn_15, m.mp_btn_16, m.mp_btn_17), Sub(v) Assert.True(v))
+
+        ConDialogos(Sub(f)
+                        If TypeOf f Is TiposExport Then
+                            CType(f, TiposExport).opc2.Checked = True
+                            CType(f, TiposExport).btnOK.PerformClick()
+                        ElseIf TypeOf f Is RenameBox Then
+                            CType(f, RenameBox).nombre.Text = "tabla_menu"
+                            f.DialogResult = DialogResult.OK
+                        Else
+                            f.DialogResult = DialogResult.Yes
+                        End If
+                    End Sub,
+                    Sub() m.mp_btn_15.PerformClick())
+
+        Dim lineas As String() = File.ReadAllLines(archivo, Encoding.Default)
+        Assert.Equal(3, lineas.Length)
+        Assert.StartsWith("""Alien"";"""";""Ridley Scott""", lineas(1))
+        Assert.StartsWith("""Blade Runner""", lineas(2))
+    End Sub
+
+    <Fact>
+    Public Sub Estadisticas_muestra_las_del_catalogo()
+        m.lista_aux.Rows.Add(Nothing, "18", "", "", "Alien", "08 - Notable", "Sigourney Weaver", "Ridley Scott", "Reino Unido", "Terror", "1979", "", "DVD", "avi")
+        m.lista_aux.Rows.Add(Nothing, "0", "", "", "Up", "No vista", "Ed Asner", "Pete Docter", "Estados Unidos", "Animación", "2009", "", "HD", "mkv")
+        m.MENU_estadisticas.PerformClick()
+        Assert.All(Visibles(m.mp_btn_07, m.mp_btn_08), Sub(v) Assert.True(v))
+
+        Dim total As String = Nothing
+        ConDialogos(Sub(f)
+                        If TypeOf f Is Estadísticas Then
+                            total = CType(f, Estadísticas).G0.Text
+                            f.Close()
+                        End If
+                    End Sub,
+                    Sub() m.mp_btn_08.PerformClick())
+        Assert.Equal("2", total)
+    End Sub
+
+    <Fact>
+    Public Sub Diseño_cambia_la_cubierta_y_abre_el_editor_de_skins_y_los_colores_de_las_tablas()
+        m.MENU_diseño.PerformClick()
+        Assert.All(Visibles(m.mp_btn_23, m.mp_btn_24, m.mp_btn_27), Sub(v) Assert.True(v))
+
+        Dim coberturas As ToolStripMenuItem() = {m.cobertura0, m.cobertura1, m.cobertura2, m.cobertura3, m.cobertura4, m.cobertura5, m.cobertura6, m.cobertura7, m.cobertura8, m.cobertura9}
+        Dim previa As Integer = Array.FindIndex(coberturas, Function(c) c.Checked)
+        m.cobertura5.PerformClick()
+        Assert.Same(m.tapa5.Image, m.tapa.Image)
+        m.TeclaRapida_next_cobertura.PerformClick()
+        Assert.True(m.cobertura6.Checked)
+        Assert.False(m.cobertura5.Checked)
+        m.cargar_cobertura(Math.Max(previa, 0))
+
+        m.mp_btn_24.PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of skinMaker)().Single().Visible)
+        m.mp_btn_24.PerformClick()
+        Assert.False(Application.OpenForms.OfType(Of skinMaker)().Any(Function(f) f.Visible))
+
+        Directory.CreateDirectory(Sistema.d_schemes)
+        Try
+            ConDialogos(Sub(f)
+                            If TypeOf f Is SeleccionColorTablas Then
+                                CType(f, SeleccionColorTablas).preview1.Text = "010; 020; 030"
+                                CType(f, SeleccionColorTablas).Button2.PerformClick()
+                            End If
+                        End Sub,
+                        Sub() m.mp_btn_27.PerformClick())
+            Assert.Equal(Drawing.Color.FromArgb(10, 20, 30), m.lista_filtrado.RowsDefaultCellStyle.BackColor)
+        Finally
+            File.Delete(Sistema.d_schemes & "Ultimo.sch")
+            m.cargar_config_color()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Ver_oculta_y_muestra_sus_columnas()
+        Dim opciones As ToolStripMenuItem() = {m.OPC_VER1, m.OPC_VER2, m.OPC_VER3, m.OPC_VER4, m.OPC_VER5, m.OPC_VER6, m.OPC_VER7}
+        Dim estado As Boolean() = opciones.Select(Function(o) o.Checked).ToArray()
+        Try
+            m.MarcarTodasToolStripMenuItem.PerformClick()
+            m.OPC_VER3.PerformClick()
+            Assert.False(m.OPC_VER3.Checked)
+            Assert.False(m.cformato.Visible)
+            Assert.False(m.c12.Visible)
+            Assert.True(m.ccalidad.Visible)
+
+            m.DesmarcarTodasToolStripMenuItem.PerformClick()
+            Assert.All(New DataGridViewColumn() {m.cestado, m.c5, m.cimagen, m.c14, m.clock, m.c2}, Sub(c) Assert.False(c.Visible))
+            m.OPC_VER6.PerformClick()
+            Assert.True(m.cprestada.Visible)
+            Assert.True(m.c16.Visible)
+        Finally
+            For i As Integer = 0 To opciones.Length - 1
+                If opciones(i).Checked <> estado(i) Then opciones(i).PerformClick()
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Apariencia_marca_los_paneles_y_los_comentarios()
+        Dim sinopsis As Boolean = m.btnPanelSinopsis.Checked
+        Dim auxiliar As Boolean = m.btnPanelAuxiliar.Checked
+        Dim comentarios As Boolean = m.OPC_ShowComentarios1.Checked
+        Try
+            m.btnHideAllPanels.PerformClick()
+            Assert.False(m.btnPanelSinopsis.Checked Or m.btnPanelAuxiliar.Checked)
+            m.btnPanelAuxiliar.PerformClick()
+            Assert.True(m.btnPanelAuxiliar.Checked)
+            m.btnShowAllPanels.PerformClick()
+            Assert.True(m.btnPanelSinopsis.Checked And m.btnPanelAuxiliar.Checked)
+
+            m.OPC_ShowComentarios2.PerformClick()
+            Assert.NotEqual(comentarios, m.OPC_ShowComentarios1.Checked)
+            m.OPC_ShowComentarios1.PerformClick()
+            Assert.Equal(comentarios, m.OPC_ShowComentarios2.Checked)
+        Finally
+            m.btnPanelSinopsis.Checked = sinopsis
+            m.btnPanelAuxiliar.Checked = auxiliar
+        End Try
+    End Sub
+
+End Class
