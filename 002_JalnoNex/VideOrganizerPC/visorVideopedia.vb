@@ -8,7 +8,8 @@
 ''' <remarks>
 ''' The main window is this window's Owner: the main window shows it with Show(Me) or sets Owner.
 ''' This library cannot refer to the program, so its requests to the main window
-''' (solicitarCierreVentana, solicitar_filtrado_desde_videopedia) are late-bound calls on Owner.
+''' (solicitarCierreVentana, solicitar_filtrado_desde_videopedia, capturarImagenVideOpedia) are late-bound
+''' calls on Owner.
 ''' </remarks>
 Public Class visorVideopedia
 
@@ -186,6 +187,17 @@ Public Class visorVideopedia
 
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
         buscador()
+    End Sub
+
+    Private Sub foto_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles foto.DoubleClick
+        ' A name with no picture yet: the main window captures one from the web
+        ' (capturarImagenVideOpedia), and the VideOpedia is read again to show it.
+        Dim principal As Object = Me.Owner
+        If principal IsNot Nothing AndAlso nombreActual <> "" AndAlso foto.Image Is Nothing Then
+            principal.capturarImagenVideOpedia(nombreActual)
+            cargarDisponibles()
+            mostrar(nombreActual)
+        End If
     End Sub
 
     Private Sub btnFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFiltrar.Click

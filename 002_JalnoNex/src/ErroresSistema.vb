@@ -8,8 +8,8 @@ Public Class ErroresSistema
     Public f_reg2 As String
 
     Dim d_programa As String = My.Application.Info.DirectoryPath & "\"
-    Dim d_config As String = d_programa & "Configuración" & "\"
-    Dim d_errores As String = d_config & "Errores Sistema" & "\"
+    Dim d_config As String = d_programa & "configuración" & "\"
+    Dim d_errores As String = d_config & "errores sistema" & "\"
     Dim f_log2 As String = d_errores & "ErroresSistema.ini"
     Dim f_log3 As String = d_errores & "ErrorsLog.ini"
 

@@ -1,6 +1,6 @@
 Public Class NuevoPrestamo
     Dim d_programa As String = My.Application.Info.DirectoryPath & "\"
-    Dim d_prestamos As String = d_programa & "Prestamos\"
+    Dim d_prestamos As String = d_programa & "prestamos\"
     Dim f_lista_conocidos As String = d_prestamos & "ListaConocidos.ini"
 
     Private Sub NuevoPrestamo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

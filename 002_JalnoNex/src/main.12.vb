@@ -17,6 +17,7 @@ Partial Public Class main
                 lista.ReadOnly = True
                 lista_filtrado.ReadOnly = True
                 tbSinopsis.ReadOnly = True
+                tbComentarios.ReadOnly = True
                 If Not SoloLectura.Checked Then
                     SoloLectura.Checked = True
                     ' The balloon is shown only when the box had to be ticked, not on every call.
@@ -27,6 +28,7 @@ Partial Public Class main
                     lista.ReadOnly = True
                     lista_filtrado.ReadOnly = True
                     tbSinopsis.ReadOnly = True
+                tbComentarios.ReadOnly = True
                     ' Switching an admin into read-only mode saves the data.
                     guardar_datos(False)
                 Else
@@ -49,6 +51,7 @@ Partial Public Class main
                     c12.ReadOnly = True
                     c15.ReadOnly = True
                     tbSinopsis.ReadOnly = False
+                    tbComentarios.ReadOnly = False
                 End If
             End If
         Catch ex As Exception
@@ -382,6 +385,8 @@ Partial Public Class main
             V.ShowDialog()
             CheckVersionRegistrada()
         End If
+        ' An unregistered copy shows the registration notice; loginCuenta hides it from users.
+        pregistrar.Visible = Not Sistema.VERSION_REGISTRADA
         loginCuenta()
         If LOGUEADO Then
             If CuentaAdministrador Then

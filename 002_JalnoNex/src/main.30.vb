@@ -478,16 +478,15 @@ Partial Public Class main
 #Region "ENTRADAS Y AUTOCOMPLETADO"
 
     ''' <summary>
-    ''' Agrega una ENTRADA BBDD por cada línea; sin líneas, pide el título.
+    ''' Agrega una ENTRADA BBDD por cada línea; sin líneas, pide los títulos (NewImgVirtual).
     ''' </summary>
     Public Sub BotonAddEntrada(ByVal entradas As RichTextBox)
 
         If entradas.Text = "" Then
             OcultarGlobales(True)
-            Dim IB As New voInputBox
-            IB.Text = "Introduce el título de la película:"
-            If Not IB.ShowDialog = Windows.Forms.DialogResult.OK Then Exit Sub
-            entradas.Text = IB.valor.Text
+            Dim NV As New NewImgVirtual
+            If Not NV.ShowDialog = Windows.Forms.DialogResult.OK Then Exit Sub
+            entradas.Text = NV.nombres.Text
         End If
 
         ' El navegador separa los títulos con vbCr.
