@@ -69,9 +69,9 @@ Public Class MenusTests
         Assert.False(m.mp_btn_14.Available)
 
         ConDialogos(Sub(f)
-                        If TypeOf f Is voInputBox Then
-                            CType(f, voInputBox).valor.Text = "Alien"
-                            CType(f, voInputBox).btnOK.PerformClick()
+                        If TypeOf f Is NewImgVirtual Then
+                            CType(f, NewImgVirtual).nombres.Text = "Alien"
+                            CType(f, NewImgVirtual).btn_ok.PerformClick()
                         End If
                     End Sub,
                     Sub() m.mp_btn_01.PerformClick())
