@@ -115,6 +115,7 @@ Public Class buscarResultadosFA
                 Stream = New System.IO.StreamReader(Response.GetResponseStream, System.Text.Encoding.Default, True)
 
                 htmlCode = Stream.ReadToEnd
+                Stream.Close()
             Catch ex As Exception
                 htmlCode = ""
             End Try

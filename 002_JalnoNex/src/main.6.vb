@@ -572,6 +572,8 @@ Partial Public Class main
     ''' </summary>
     Public Sub RedimensionarImagen(ByVal CREAR_MINIATURAS As Boolean, ByVal RUTA As String, Optional ByVal W As Integer = 386, Optional ByVal H As Integer = 548)
         ' Nothing happens unless the resize option is on and the file is an existing .jpg.
+        ' GDI+ loads and saves by the native path, where "\" is no separator outside Windows.
+        RUTA = RUTA.Replace("\", IO.Path.DirectorySeparatorChar)
         If goCFG.OPC_redimensionar.Checked Then
             If My.Computer.FileSystem.FileExists(RUTA) And System.IO.Path.GetExtension(RUTA).ToLower = ".jpg" Then
                 Dim EmtryPic56 As New PictureBox

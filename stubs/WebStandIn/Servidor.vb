@@ -1,7 +1,8 @@
 ' Stand-in for outside servers: the film site, the update server, the library host and the news host
 ' that the program calls cannot be reached from here. This small HTTP proxy on 127.0.0.1 answers for
-' them from the files in data\ beside the exe. Start: mono WebStandIn.exe [port] (8181 by default),
-' then run the program with http_proxy=http://127.0.0.1:<port>. Any other host or path gets a 404.
+' them from the files in data\ beside the exe. Start: mono WebStandIn.exe [port] [data folder] (8181
+' and data\ by default), then run the program with http_proxy=http://127.0.0.1:<port>. Any other host
+' or path gets a 404.
 
 ''' <summary>
 ''' Plain HTTP/1.1 over a TcpListener: one request a connection, answered with Content-Length and
@@ -23,11 +24,12 @@ Module Servidor
     ''' </summary>
     Public ReadOnly Pagina As Encoding = Encoding.GetEncoding(1252)
 
-    Public ReadOnly d_datos As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
+    Public d_datos As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
 
     Sub Main(ByVal args As String())
         Dim puerto As Integer = 8181
         If args.Length > 0 Then puerto = CInt(args(0))
+        If args.Length > 1 Then d_datos = args(1)
         Dim escucha As New TcpListener(IPAddress.Loopback, puerto)
         escucha.Start()
         Console.WriteLine("Stand-in web server on 127.0.0.1:" & puerto & " (data: " & d_datos & ")")

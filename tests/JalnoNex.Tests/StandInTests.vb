@@ -6,26 +6,10 @@ Public Class StandInTests
 
     <Fact>
     Public Sub filmaffinity_buscarInfo_reads_a_film_several_results_and_no_result_from_the_stand_in()
-        Dim escucha As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        escucha.Start()
-        Dim puerto As Integer = CType(escucha.LocalEndpoint, Net.IPEndPoint).Port
-        escucha.Stop()
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebStandIn", "WebStandIn.exe")
-        Dim servidor As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & puerto) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim proxyAnterior As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
-        Dim d_imagenes As String = Path.Combine(Path.GetTempPath(), "standin" & puerto) & Path.DirectorySeparatorChar
+        Dim servidor As New ServidorStandIn
+        Dim d_imagenes As String = Path.Combine(Path.GetTempPath(), "standin" & servidor.Puerto) & Path.DirectorySeparatorChar
         Dim salida As String = Path.GetTempFileName()
         Try
-            For i As Integer = 1 To 100
-                Try
-                    Using New Net.Sockets.TcpClient("127.0.0.1", puerto)
-                    End Using
-                    Exit For
-                Catch ex As Net.Sockets.SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
-            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & puerto)
             Directory.CreateDirectory(d_imagenes)
             Dim fa As New VideorganizerScripts.filmaffinity
             fa.DescargarImagenes(True)
@@ -49,9 +33,7 @@ Public Class StandInTests
             fa.buscarInfo("Pelicula Inexistente", 0, "", salida)
             Assert.Equal({"Pelicula Inexistente", "", "", "", "", "", ""}, leer())
         Finally
-            Net.WebRequest.DefaultWebProxy = proxyAnterior
-            servidor.Kill()
-            servidor.WaitForExit()
+            servidor.Dispose()
             File.Delete(salida)
             If Directory.Exists(d_imagenes) Then Directory.Delete(d_imagenes, True)
         End Try

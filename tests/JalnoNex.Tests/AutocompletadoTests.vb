@@ -1,0 +1,144 @@
+Imports System.Windows.Forms
+Imports JalnoNex
+
+''' <summary>
+''' Issue 8: filling films from the film site through the program's own path (main.datos_automaticos,
+''' which loads scripts\VideorganizerScripts.dll) against the stand-in web server. The main window is
+''' never shown, so its grids count as hidden and the program takes its lista_filtrado branches.
+''' </summary>
+Public Class AutocompletadoTests
+    Implements IDisposable
+
+    Private ReadOnly m As main = Sistema.voMain
+    Private ReadOnly antes As String()
+    Private ReadOnly servidor As New ServidorStandIn
+    Private ReadOnly cfg As panelConfiguracion = CType(GetType(main).GetField("goCFG", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(m), panelConfiguracion)
+    Private ReadOnly descargar As Boolean = cfg.OPC_descargarImagenes.Checked
+    Private ReadOnly redimensionar As Boolean = cfg.OPC_redimensionar.Checked
+
+    Public Sub New()
+        If Directory.Exists(Sistema.d_def_bbdd) Then Directory.Delete(Sistema.d_def_bbdd, True)
+        antes = Directory.GetFileSystemEntries(Sistema.d_programa)
+        Sistema.LOGUEADO = True
+        Sistema.CuentaAdministrador = True
+        cfg.OPC_descargarImagenes.Checked = True
+        cfg.OPC_redimensionar.Checked = True
+        m.GetNewBBDD("")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        servidor.Dispose()
+        cfg.OPC_descargarImagenes.Checked = descargar
+        cfg.OPC_redimensionar.Checked = redimensionar
+        Sistema.LOGUEADO = False
+        Sistema.CuentaAdministrador = False
+        Filtrado.Rows.Clear()
+        Directory.Delete(Sistema.d_def_bbdd, True)
+        For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
+            If Not antes.Contains(entrada) Then
+                If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
+            End If
+        Next
+    End Sub
+
+    Private ReadOnly Property Filtrado As DataGridView
+        Get
+            Return CType(m.Controls.Find("lista_filtrado", True)(0), DataGridView)
+        End Get
+    End Property
+
+    Private Function Fila(ByVal titulo As String) As DataGridViewRow
+        Dim r As DataGridViewRow = Filtrado.Rows(Filtrado.Rows.Add())
+        r.Cells("c4").Value = titulo
+        r.Cells("c1").Value = "0"
+        r.Selected = True
+        Return r
+    End Function
+
+    Private Shared Function Valores(ByVal r As DataGridViewRow) As Object()
+        Return {"c6", "c7", "c8", "c9", "c10"}.Select(Function(c) r.Cells(c).Value).ToArray()
+    End Function
+
+    ' Acts on the first list of results (buscarResultadosFA) that main opens, in place of its browser's
+    ' events (under Mono its WebBrowser loads no page) or of the user; a later one is cancelled.
+    Private Shared Function EnLaLista(ByVal accion As Action(Of buscarResultadosFA)) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        Dim hecho As Boolean = False
+        AddHandler t.Tick, Sub()
+                               Dim lista As buscarResultadosFA = Application.OpenForms.OfType(Of buscarResultadosFA).FirstOrDefault(Function(f) f.Visible AndAlso f.DialogResult = DialogResult.None)
+                               If lista Is Nothing Then Exit Sub
+                               t.Stop()
+                               Try
+                                   If Not hecho Then hecho = True : accion(lista)
+                               Finally
+                                   If lista.DialogResult = DialogResult.None Then lista.DialogResult = DialogResult.Cancel
+                                   t.Start()
+                               End Try
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub Rellenar_dos_peliculas_escribe_sus_datos_sinopsis_y_caratulas()
+        Dim fauno As DataGridViewRow = Fila("El laberinto del fauno")
+        Dim mar As DataGridViewRow = Fila("Mar adentro [DVDRip]")
+
+        m.datos_automaticos("diferentes")
+
+        Assert.Equal(New Object() {"Ivana Baquero, Sergi López, Maribel Verdú, Doug Jones, Ariadna Gil, Álex Angulo",
+                                   "Guillermo del Toro", "España", "Fantástico, Drama, Bélico", "2006"}, Valores(fauno))
+        Assert.Equal(New Object() {"Javier Bardem, Belén Rueda, Lola Dueñas, Mabel Rivera, Celso Bugallo",
+                                   "Alejandro Amenábar", "España", "Drama", "2004"}, Valores(mar))
+        Assert.StartsWith("SINOPSIS: Ramón lleva casi treinta años en cama", File.ReadAllText(Sistema.d_sinopsis & "Mar Adentro.ini", Text.Encoding.Default))
+        Using caratula As New Drawing.Bitmap(Path.Combine(Sistema.d_imagenes.Replace("\", "/"), "El Laberinto del Fauno", "001.jpg"))
+            Assert.Equal(New Drawing.Size(386, 548), caratula.Size)
+        End Using
+        Assert.True(File.Exists(Sistema.d_imagenes & "Mar Adentro\001.jpg"))
+    End Sub
+
+    <Fact>
+    Public Sub Un_titulo_que_el_sitio_no_conoce_deja_la_fila_como_estaba()
+        Dim r As DataGridViewRow = Fila("Pelicula Inexistente")
+        r.Cells("c7").Value = "Nadie"
+        Dim buscado As String = ""
+
+        Using EnLaLista(Sub(lista)
+                            buscado = lista.busq.Text
+                            lista.btnAbortar1.PerformClick()
+                        End Sub)
+            m.datos_automaticos("diferentes")
+        End Using
+
+        Assert.Equal("Pelicula Inexistente", buscado)
+        Assert.Equal(New Object() {Nothing, "Nadie", Nothing, Nothing, Nothing}, Valores(r))
+        Assert.False(File.Exists(Sistema.d_sinopsis & "Pelicula Inexistente.ini"))
+    End Sub
+
+    <Fact>
+    Public Sub Con_varios_resultados_la_ficha_elegida_en_la_lista_rellena_la_fila()
+        Dim r As DataGridViewRow = Fila("La guerra")
+        Dim resultados As String = Sistema.d_programa & "resultados.html"
+        Dim paginas As Boolean() = Nothing
+
+        Using EnLaLista(Sub(lista)
+                            ' The search pages as the list's hidden browser would load them: films
+                            ' on the first, none on the next, then the page of results.
+                            Dim busqueda As String = "http://www.filmaffinity.com/es/search.php?stext=" & lista.busq.Text & "&stype=title&from="
+                            paginas = {lista.getInfoActual(lista.getSourceCode(busqueda & "0")), lista.getInfoActual(lista.getSourceCode(busqueda & "20"))}
+                            lista.cargarResultados()
+                            ' A click on the second film: the browser's status text is its link.
+                            Dim pagina As String = File.ReadAllText(resultados, Text.Encoding.Default)
+                            Dim enlace As String = Text.RegularExpressions.Regex.Match(pagina, "<a href=""([^""]*)""><b>La guerra de los mundos</b>").Groups(1).Value
+                            lista.seleccionarFicha(New Uri(resultados.Replace("\", "/")).AbsoluteUri & enlace)
+                        End Sub)
+            m.datos_automaticos("diferentes")
+        End Using
+
+        Assert.Equal({True, False}, paginas)
+        Assert.Equal(New Object() {"Tom Cruise, Dakota Fanning, Tim Robbins, Justin Chatwin, Miranda Otto",
+                                   "Steven Spielberg", "Estados Unidos", "Ciencia ficción, Thriller", "2005"}, Valores(r))
+        Assert.True(File.Exists(Sistema.d_imagenes & "La Guerra\001.jpg"))
+    End Sub
+
+End Class
