@@ -213,7 +213,7 @@ Public Class Sistema
     Public Shared d_prestamos As String = Sistema.d_programa + "prestamos\"
     Public Shared d_scripts As String = Sistema.d_programa + "scripts\"
     Public Shared d_config As String = Sistema.d_programa + "configuración\"
-    Public Shared d_licencias As String = Sistema.d_programa + "licencias\"
+    Public Shared d_licencias As String = Sistema.d_programa + "Licencias\"
     Public Shared d_errores As String = Sistema.d_config + "errores sistema\"
     Public Shared d_plantillas As String = Sistema.d_config + "plantillas\"
 

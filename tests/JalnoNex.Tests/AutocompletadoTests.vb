@@ -10,15 +10,13 @@ Public Class AutocompletadoTests
     Implements IDisposable
 
     Private ReadOnly m As main = Sistema.voMain
-    Private ReadOnly antes As String()
+    Private ReadOnly antes As String() = Directory.GetFileSystemEntries(Sistema.d_programa)
     Private ReadOnly servidor As New ServidorStandIn
     Private ReadOnly cfg As panelConfiguracion = CType(GetType(main).GetField("goCFG", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(m), panelConfiguracion)
     Private ReadOnly descargar As Boolean = cfg.OPC_descargarImagenes.Checked
     Private ReadOnly redimensionar As Boolean = cfg.OPC_redimensionar.Checked
 
     Public Sub New()
-        If Directory.Exists(Sistema.d_def_bbdd) Then Directory.Delete(Sistema.d_def_bbdd, True)
-        antes = Directory.GetFileSystemEntries(Sistema.d_programa)
         Sistema.LOGUEADO = True
         Sistema.CuentaAdministrador = True
         cfg.OPC_descargarImagenes.Checked = True
@@ -33,7 +31,6 @@ Public Class AutocompletadoTests
         Sistema.LOGUEADO = False
         Sistema.CuentaAdministrador = False
         Filtrado.Rows.Clear()
-        Directory.Delete(Sistema.d_def_bbdd, True)
         For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
             If Not antes.Contains(entrada) Then
                 If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
