@@ -57,6 +57,7 @@ Public Class EntornoTests
         Sistema.INICIADO = True
         Sistema.CuentaAdministrador = True
         m.GetNewBBDD("")
+        lista_aux.Rows.Clear()
         Try
             For Each p As String() In peliculas
                 Dim r As DataGridViewRow = lista.Rows(lista.Rows.Add())
