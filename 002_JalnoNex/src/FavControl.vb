@@ -381,7 +381,7 @@ Public Class FavControl
         Dim contador As Integer = 0
         If NOMBRE_USUARIO <> "" Then
             Try
-                f_favs = d_programa & "Recomendaciones\" & NOMBRE_USUARIO.ToUpper & "_favs.ini"
+                f_favs = d_recomendaciones & NOMBRE_USUARIO.ToUpper & "_favs.ini"
                 If nombres.Items.Count <> 0 Then
                     Dim OBJ_ESCRITOR As New System.IO.StreamWriter(f_favs, False, System.Text.Encoding.Default)
                     While contador < nombres.Items.Count

@@ -193,9 +193,9 @@ Public Class Sistema
     Public Shared d_programa As String = My.Application.Info.DirectoryPath + "\"
     Public Shared d_bbdd As String = Sistema.d_programa + "bbdd\"
     Public Shared d_def_bbdd As String = Sistema.d_bbdd + "defecto\"
-    Public Shared def_datos As String = Sistema.d_def_bbdd + "datos\"
-    Public Shared def_imagenes As String = Sistema.d_def_bbdd + "imagenes\"
-    Public Shared def_sinopsis As String = Sistema.d_def_bbdd + "sinopsis\"
+    Public Shared def_datos As String = Sistema.d_def_bbdd + "Datos\"
+    Public Shared def_imagenes As String = Sistema.d_def_bbdd + "Imagenes\"
+    Public Shared def_sinopsis As String = Sistema.d_def_bbdd + "Sinopsis\"
     Public Shared d_padre As String = ""
     ''' <summary>
     ''' Empty until set later. f_bbdd_old and LASTDIRECTORY are built from d_datos and d_imagenes at

@@ -121,7 +121,7 @@ Partial Public Class VisorCaratulas
         ' title are still refreshed below.
         Try
             img_actual = dir_actual.Text + archivo
-            iAUX.Load(img_actual)
+            iAUX.Load(img_actual.Replace("\", IO.Path.DirectorySeparatorChar))
             caratula.BackgroundImage = iNULL.Image
             caratula.BackgroundImage = iAUX.Image
         Catch ex As Exception
@@ -245,7 +245,7 @@ Partial Public Class VisorCaratulas
 
                 ' If no .jpg is left, this load throws, and the total, current value and default
                 ' image are all left unchanged.
-                iAUX.Load(dir_actual.Text & "001.jpg")
+                iAUX.Load((dir_actual.Text & "001.jpg").Replace("\", IO.Path.DirectorySeparatorChar))
                 caratula.BackgroundImage = iNULL.Image
                 caratula.BackgroundImage = iAUX.Image
                 ' The total must be set before the current value. Setting the current value fires

@@ -169,8 +169,8 @@ Public Class logo
 
     Public Sub evaluar_tamano_registro()
         Dim camino As String = My.Application.Info.DirectoryPath & "\"
-        Dim carp_actual As String = camino & "Configuración\"
-        Dim carp_error As String = carp_actual & "Errores Sistema\"
+        Dim carp_actual As String = camino & "configuración\"
+        Dim carp_error As String = carp_actual & "errores sistema\"
         Dim f_error As String = carp_error & "ErrorsLog.ini"
 
         Try
@@ -202,8 +202,8 @@ Public Class logo
             ventana_main.ShowDialog()
         Catch ex As Exception
             Dim camino As String = My.Application.Info.DirectoryPath & "\"
-            Dim carp_actual As String = camino & "Configuración\"
-            Dim carp_error As String = carp_actual & "Errores Sistema\"
+            Dim carp_actual As String = camino & "configuración\"
+            Dim carp_error As String = carp_actual & "errores sistema\"
 
             evaluar_tamano_registro()
             My.Computer.FileSystem.CreateDirectory(carp_actual)

@@ -211,7 +211,7 @@ Partial Public Class main
                         Dim contador_progreso As Integer = 0
                         Dim file_favs As String = ""
                         file_favs = indicador_cuenta.Text.Replace("[", "").Replace("]", "").ToUpper
-                        file_favs = d_programa & "Recomendaciones\" & nombre_usuario.ToUpper & "_favs.ini"
+                        file_favs = d_recomendaciones & nombre_usuario.ToUpper & "_favs.ini"
 
 
                         Dim reader As New StreamReader(file_favs, System.Text.Encoding.Default, True)

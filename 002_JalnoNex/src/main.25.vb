@@ -211,7 +211,7 @@ Partial Public Class main
 
                                         Dim img_pb As String = ultimaUbicacionXMLFiles & "\" & detalles_add(11)
 
-                                        pb.Load(img_pb)
+                                        pb.Load(img_pb.Replace("\", IO.Path.DirectorySeparatorChar))
                                         pb.SizeMode = PictureBoxSizeMode.AutoSize
 
                                         If GuardarImgFromPicturebox(pb, gsUbicacionFinalimg) Then
@@ -708,7 +708,7 @@ Partial Public Class main
 
     Public Function GuardarImgFromPicturebox(ByVal pic As PictureBox, ByVal destino As String) As Boolean
         Try
-            destino = destino.Replace("\\", "\")
+            destino = destino.Replace("\\", "\").Replace("\", IO.Path.DirectorySeparatorChar)
             Dim resized As New Bitmap(pic.Image, pic.Width, pic.Height)
             resized.Save(destino, Drawing.Imaging.ImageFormat.Jpeg)
             Return True

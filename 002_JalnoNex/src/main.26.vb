@@ -237,7 +237,7 @@ Partial Public Class main
                     ' The cover is loaded through a throwaway PictureBox. A bad or missing path
                     ' shows caratula_vacia.
                     Dim pcituref As New PictureBox
-                    pcituref.Load(path)
+                    pcituref.Load(path.Replace("\", IO.Path.DirectorySeparatorChar))
                     extend_imagen.BackgroundImage = pcituref.Image
                     extend_imagen.BackgroundImageLayout = ImageLayout.Stretch
                 Catch ex As Exception

@@ -295,7 +295,8 @@ Partial Public Class main
             End If
         Catch ex As Exception
         End Try
-        Return carpeta & imagen
+        ' GDI+ abre las imágenes por la ruta nativa, donde "\" no separa carpetas fuera de Windows.
+        Return (carpeta & imagen).Replace("\", IO.Path.DirectorySeparatorChar)
     End Function
 
     ''' <summary>
@@ -303,8 +304,7 @@ Partial Public Class main
     ''' </summary>
     Public Function GetNumImagenDefecto(ByVal titulo As String) As String
         Dim imagen As String = GetImagenDefecto(titulo)
-        imagen = imagen.Substring(imagen.LastIndexOf("\") + 1)
-        Return imagen.ToLower.Replace(".jpg", "")
+        Return IO.Path.GetFileName(imagen).ToLower.Replace(".jpg", "")
     End Function
 
     Public Sub SetImagenDefecto(ByVal nombre As String, Optional ByVal numero As String = "001")

@@ -199,7 +199,7 @@ Partial Public Class main
                 f.lreparto.Text = act
                 f.ldescripcion.Text = sinop
                 f.img_actual = img_actual
-                f.iAUX.Load(img_actual)
+                f.iAUX.Load(img_actual.Replace("\", IO.Path.DirectorySeparatorChar))
                 f.RATE_ACTUAL = rate
                 Dim resultado As DialogResult = Nothing
                 ' BAJO_CONSUMO is switched on only for the life of the dialog and switched off
@@ -379,7 +379,7 @@ Partial Public Class main
                                     ' is still recorded in lista_incluidos below.
                                     Do
                                         Try
-                                            auxPic.Load(URL)
+                                            auxPic.Load(URL.Replace("\", IO.Path.DirectorySeparatorChar))
                                             goVideOpedia.listaMiniaturas2.Images.Add(auxPic.Image)
                                             ' The id is the index of the image just added, so the
                                             ' image must be added before the ComboItem that refers
@@ -606,6 +606,9 @@ Partial Public Class main
     ''' Load errors are outside the Try and reach the caller.
     ''' </summary>
     Public Function ReducirImagenCatalogo(ByVal F_ORIGEN As String, Optional ByVal F_DESTINO As String = "", Optional ByVal Width As Integer = 386, Optional ByVal Height As Integer = 548) As Boolean
+        ' GDI+ loads and saves by the native path, where "\" is no separator outside Windows.
+        F_ORIGEN = F_ORIGEN.Replace("\", IO.Path.DirectorySeparatorChar)
+        F_DESTINO = F_DESTINO.Replace("\", IO.Path.DirectorySeparatorChar)
 
         If My.Computer.FileSystem.FileExists(F_ORIGEN) And System.IO.Path.GetExtension(F_ORIGEN).ToLower = ".jpg" Then
             Dim EmtryPic56 As New PictureBox

@@ -59,7 +59,7 @@ Public Class navegator
         Try
             If MODO_IMG And My.Computer.FileSystem.FileExists(IMAGEN_ACTUAL) And titulo <> "" Then
                 Dim PB As New PictureBox 'Para cargar previamente el archivo en el control para que no de error al cargar la imagen directamente en el fondo del pictureBox.
-                PB.Load(IMAGEN_ACTUAL)
+                PB.Load(IMAGEN_ACTUAL.Replace("\", IO.Path.DirectorySeparatorChar))
                 caratulaACTUAL.BackgroundImageLayout = ImageLayout.Stretch
                 caratulaACTUAL.BackgroundImage = PB.Image
                 tituloACTUAL.Text = titulo
@@ -111,7 +111,7 @@ Public Class navegator
     Public Sub AddImagen(ByVal ruta_imagen As String)
         Try
             Dim PB As New PictureBox
-            If My.Computer.FileSystem.FileExists(ruta_imagen) Then PB.Load(ruta_imagen) Else Exit Sub
+            If My.Computer.FileSystem.FileExists(ruta_imagen) Then PB.Load(ruta_imagen.Replace("\", IO.Path.DirectorySeparatorChar)) Else Exit Sub
             imagenes_para_guardar.Items.Add(ruta_imagen)
             PB.BackColor = Color.Black
             PB.BorderStyle = BorderStyle.FixedSingle

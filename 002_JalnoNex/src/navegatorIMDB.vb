@@ -126,6 +126,9 @@ Public Class navegatorIMDB
 
     Function procesar_imagen(ByVal ORIGEN As String, ByVal DESTINO As String)
         'Manipula la imagen en funcion de las necesidades.
+        ' GDI+ abre y guarda por la ruta nativa, donde "\" no separa carpetas fuera de Windows.
+        ORIGEN = ORIGEN.Replace("\", IO.Path.DirectorySeparatorChar)
+        DESTINO = DESTINO.Replace("\", IO.Path.DirectorySeparatorChar)
         Try
             Dim pic1 As New PictureBox
             If My.Computer.FileSystem.FileExists(ORIGEN) Then

@@ -145,7 +145,7 @@ Public Class skinMaker
                     If My.Computer.FileSystem.FileExists(DIR_IMAGEN_FONDO) Then
                         ' If this load throws, the catch below also skips the Items.Add, so the
                         ' skin is left out of the list.
-                        pictureBox.Load(DIR_IMAGEN_FONDO)
+                        pictureBox.Load(DIR_IMAGEN_FONDO.Replace("\", IO.Path.DirectorySeparatorChar))
                         listaMiniaturas1.Images.Add(pictureBox.Image)
                         img_indice = listaMiniaturas1.Images.Count - 1
                         Me.skinSeleccionada.Items.Add(New ComboItem(NOMBRE_SKIN, img_indice))

@@ -133,11 +133,11 @@ Public Class CatalogoTests
     Public Sub La_caratula_por_defecto_es_la_que_marca_Defecto_ini()
         Escribir(Sistema.d_imagenes & "Alien\001.jpg", "1")
         Escribir(Sistema.d_imagenes & "Alien\002.jpg", "2")
-        Assert.EndsWith("Alien\001.jpg", main.GetImagenDefecto("Alien"))
+        Assert.Equal(Path.GetFullPath(Sistema.d_imagenes & "Alien\001.jpg"), Path.GetFullPath(main.GetImagenDefecto("Alien")))
 
         m.SetImagenDefecto("alien", "002")
 
-        Assert.Equal(Sistema.d_imagenes & "Alien\002.jpg", main.GetImagenDefecto("Alien [DVDRip]"))
+        Assert.Equal(Path.GetFullPath(Sistema.d_imagenes & "Alien\002.jpg"), Path.GetFullPath(main.GetImagenDefecto("Alien [DVDRip]")))
         Assert.Equal("002", m.GetNumImagenDefecto("Alien"))
     End Sub
 
