@@ -4,7 +4,8 @@ Imports JalnoNex
 ''' <summary>
 ''' The program's start: logo (the splash the application opens) shows the licence on the first
 ''' start only and checks the licence, the screen and the libraries; then the main window that it
-''' shows, Sistema.voMain, logs the user in and loads its lists.
+''' shows, Sistema.voMain, logs the user in, shows the developer's news (from the stand-in server)
+''' and, with no films yet, the start window.
 ''' </summary>
 Public Class ArranqueTests
 
@@ -28,6 +29,8 @@ Public Class ArranqueTests
                     l.pass.Text = "1234"
                     l.btnOK.PerformClick()
                 End If
+            ElseIf TypeOf f Is soporte Then
+                f.Close()
             ElseIf TypeOf f Is VentanaInicio Then
                 DirectCast(f, VentanaInicio).btnCANCEL.PerformClick()
             End If
@@ -46,6 +49,8 @@ Public Class ArranqueTests
         AddHandler t.Tick, AddressOf Robot
         t.Start()
         Dim m As main = Sistema.voMain
+        File.Delete(Path.Combine(d, "newslog.dll"))
+        Dim srv As New ServidorStandIn
         Try
             Dim splash As New logo
             Assert.Equal(1, licencias)
@@ -59,7 +64,7 @@ Public Class ArranqueTests
 
             m.Show()
             Application.DoEvents()
-            Assert.Equal({"licencia", "VersionNoRegistrada", "login", "VentanaInicio"}, vistos.Where(Function(v) v <> "logo" AndAlso v <> "main").ToArray)
+            Assert.Equal({"licencia", "VersionNoRegistrada", "login", "soporte", "VentanaInicio"}, vistos.Where(Function(v) v <> "logo" AndAlso v <> "main").ToArray)
             Assert.True(Sistema.LOGUEADO)
             Assert.True(Sistema.CuentaAdministrador)
             Assert.True(Sistema.INICIADO)
@@ -70,10 +75,12 @@ Public Class ArranqueTests
             Assert.Equal(New String() {"Archivo", "Ver", "Estadísticas", "Autocompletado", "Importar", "Exportar", "Directorios", "Opciones", "Diseño", "Ayuda"}, m.MainMenu.Items.Cast(Of ToolStripItem).Where(Function(i) i.Visible).Select(Function(i) i.Text.Replace("&", "")).ToArray)
         Finally
             t.Stop()
+            srv.Dispose()
             m.Hide()
             Sistema.LOGUEADO = False
             Sistema.INICIADO = False
             File.Delete(usuarios)
+            File.Delete(Path.Combine(d, "newslog.dll"))
         End Try
     End Sub
 
