@@ -7,7 +7,7 @@ Public Class EstadisticasTests
     ' Director, País, Género, Año, Tamaño, Calidad, Formato.
     Private Shared Function MainConFilas() As main
         Dim m As main = Sistema.voMain
-        Dim aux As DataGridView = m.Controls.Find("lista_aux", True)(0)
+        Dim aux As DataGridView = m.lista_aux
         aux.Rows.Clear()
         aux.Rows.Add(Nothing, "18", "", "", "Alien", "08 - Notable", "Sigourney Weaver, John Hurt", "Ridley Scott", "Reino Unido", "Terror", "1979", "", "DVD", "avi")
         aux.Rows.Add(Nothing, "99", "", "", "Blade Runner", "08 - Notable", "Harrison Ford", "Ridley Scott", "Estados Unidos", "Ciencia ficción", "1982", "", "DVD", "mkv")
@@ -55,16 +55,21 @@ Public Class EstadisticasTests
     <Fact>
     Public Sub Las_estadisticas_del_catalogo_cuentan_cada_dato()
         Dim leido As New Dictionary(Of String, Object)
-        VerEstadisticas(MainConFilas(),
-            Sub(f)
-                For Each n As String In {"G0", "G1", "G2", "G4", "G5", "G8", "M1", "M3"}
-                    leido(n) = Texto(f, n)
-                Next
-                leido("Puntuación") = Cantidades(f, "lista1")
-                leido("País") = Cantidades(f, "lista2")
-                leido("Reparto") = Cantidades(f, "lista7")
-                leido("Director") = Cantidades(f, "lista8")
-            End Sub)
+        Dim m As main = MainConFilas()
+        Try
+            VerEstadisticas(m,
+                Sub(f)
+                    For Each n As String In {"G0", "G1", "G2", "G4", "G5", "G8", "M1", "M3"}
+                        leido(n) = Texto(f, n)
+                    Next
+                    leido("Puntuación") = Cantidades(f, "lista1")
+                    leido("País") = Cantidades(f, "lista2")
+                    leido("Reparto") = Cantidades(f, "lista7")
+                    leido("Director") = Cantidades(f, "lista8")
+                End Sub)
+        Finally
+            m.lista_aux.Rows.Clear()
+        End Try
 
         Assert.Equal("3", leido("G0"))
         Assert.Equal("2", leido("G1"))
