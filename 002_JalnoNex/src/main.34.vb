@@ -206,8 +206,12 @@ Partial Public Class main
 
     ''' <summary>
     ''' Pantalla completa: la ventana maximizada sin borde ni título; otra vez, la vuelve a poner.
+    ''' También con doble clic en la cabecera, los logos, las barras de herramientas y el buscador,
+    ''' como en la barra de título de una ventana.
     ''' </summary>
-    Private Sub btnFullscreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFullscreen.Click
+    Private Sub btnFullscreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFullscreen.Click, _
+        ptop1.MouseDoubleClick, ptop2.MouseDoubleClick, logo1.MouseDoubleClick, logo2.MouseDoubleClick, _
+        ptoolbar.MouseDoubleClick, ptoolbar_adm.MouseDoubleClick, buscador_estandar.MouseDoubleClick
         If Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None Then
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
         Else

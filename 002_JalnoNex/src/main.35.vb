@@ -251,6 +251,14 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
+    ''' El panel auxiliar sigue al ratón sobre las tablas; fuera de ellas, sobre los cuadros de texto,
+    ''' se oculta.
+    ''' </summary>
+    Private Sub tbSinopsis_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tbSinopsis.MouseMove, tbComentarios.MouseMove
+        PanelExtendidoMostrar(False)
+    End Sub
+
+    ''' <summary>
     ''' Escribe la sinopsis y, tras la línea de 40 guiones, los comentarios (cargar_sinopsis).
     ''' </summary>
     Public Sub guardar_sinopsis(ByVal fila As Integer)
