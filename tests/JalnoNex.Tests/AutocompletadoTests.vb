@@ -3,54 +3,28 @@ Imports JalnoNex
 
 ''' <summary>
 ''' Issue 8: filling films from the film site through the program's own path (main.datos_automaticos,
-''' which loads scripts\VideorganizerScripts.dll) against the stand-in web server. The main window is
-''' never shown, so its grids count as hidden and the program takes its lista_filtrado branches.
+''' which loads scripts\VideorganizerScripts.dll) against the stand-in web server.
 ''' </summary>
 Public Class AutocompletadoTests
-    Implements IDisposable
+    Inherits Programa
 
-    Private ReadOnly m As main = Sistema.voMain
-    Private ReadOnly antes As String() = Directory.GetFileSystemEntries(Sistema.d_programa)
     Private ReadOnly servidor As New ServidorStandIn
-    Private ReadOnly cfg As panelConfiguracion = CType(GetType(main).GetField("goCFG", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(m), panelConfiguracion)
+    Private ReadOnly cfg As panelConfiguracion = Privado(Of panelConfiguracion)("goCFG")
     Private ReadOnly descargar As Boolean = cfg.OPC_descargarImagenes.Checked
     Private ReadOnly redimensionar As Boolean = cfg.OPC_redimensionar.Checked
 
     Public Sub New()
-        Sistema.LOGUEADO = True
-        Sistema.CuentaAdministrador = True
         cfg.OPC_descargarImagenes.Checked = True
         cfg.OPC_redimensionar.Checked = True
-        m.GetNewBBDD("")
+        EntrarComoAdministrador()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         servidor.Dispose()
         cfg.OPC_descargarImagenes.Checked = descargar
         cfg.OPC_redimensionar.Checked = redimensionar
-        Sistema.LOGUEADO = False
-        Sistema.CuentaAdministrador = False
-        Filtrado.Rows.Clear()
-        For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
-            If Not antes.Contains(entrada) Then
-                If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
-            End If
-        Next
+        MyBase.Dispose()
     End Sub
-
-    Private ReadOnly Property Filtrado As DataGridView
-        Get
-            Return CType(m.Controls.Find("lista_filtrado", True)(0), DataGridView)
-        End Get
-    End Property
-
-    Private Function Fila(ByVal titulo As String) As DataGridViewRow
-        Dim r As DataGridViewRow = Filtrado.Rows(Filtrado.Rows.Add())
-        r.Cells("c4").Value = titulo
-        r.Cells("c1").Value = "0"
-        r.Selected = True
-        Return r
-    End Function
 
     Private Shared Function Valores(ByVal r As DataGridViewRow) As Object()
         Return {"c6", "c7", "c8", "c9", "c10"}.Select(Function(c) r.Cells(c).Value).ToArray()
@@ -59,27 +33,24 @@ Public Class AutocompletadoTests
     ' Acts on the first list of results (buscarResultadosFA) that main opens, in place of its browser's
     ' events (under Mono its WebBrowser loads no page) or of the user; a later one is cancelled.
     Private Shared Function EnLaLista(ByVal accion As Action(Of buscarResultadosFA)) As Timer
-        Dim t As New Timer With {.Interval = 100}
         Dim hecho As Boolean = False
-        AddHandler t.Tick, Sub()
-                               Dim lista As buscarResultadosFA = Application.OpenForms.OfType(Of buscarResultadosFA).FirstOrDefault(Function(f) f.Visible AndAlso f.DialogResult = DialogResult.None)
-                               If lista Is Nothing Then Exit Sub
-                               t.Stop()
-                               Try
-                                   If Not hecho Then hecho = True : accion(lista)
-                               Finally
-                                   If lista.DialogResult = DialogResult.None Then lista.DialogResult = DialogResult.Cancel
-                                   t.Start()
-                               End Try
-                           End Sub
-        t.Start()
-        Return t
+        Return Contestar(Sub(f)
+                             Dim lista As buscarResultadosFA = TryCast(f, buscarResultadosFA)
+                             If lista Is Nothing OrElse lista.DialogResult <> DialogResult.None Then Exit Sub
+                             Try
+                                 If Not hecho Then hecho = True : accion(lista)
+                             Finally
+                                 If lista.DialogResult = DialogResult.None Then lista.DialogResult = DialogResult.Cancel
+                             End Try
+                         End Sub)
     End Function
 
     <Fact>
     Public Sub Rellenar_dos_peliculas_escribe_sus_datos_sinopsis_y_caratulas()
         Dim fauno As DataGridViewRow = Fila("El laberinto del fauno")
+        fauno.Selected = True
         Dim mar As DataGridViewRow = Fila("Mar adentro [DVDRip]")
+        mar.Selected = True
 
         m.datos_automaticos("diferentes")
 
@@ -97,6 +68,7 @@ Public Class AutocompletadoTests
     <Fact>
     Public Sub Un_titulo_que_el_sitio_no_conoce_deja_la_fila_como_estaba()
         Dim r As DataGridViewRow = Fila("Pelicula Inexistente")
+        r.Selected = True
         r.Cells("c7").Value = "Nadie"
         Dim buscado As String = ""
 
@@ -115,6 +87,7 @@ Public Class AutocompletadoTests
     <Fact>
     Public Sub Con_varios_resultados_la_ficha_elegida_en_la_lista_rellena_la_fila()
         Dim r As DataGridViewRow = Fila("La guerra")
+        r.Selected = True
         Dim resultados As String = Sistema.d_programa & "resultados.html"
         Dim paginas As Boolean() = Nothing
 

@@ -2,55 +2,18 @@ Imports System.Text
 Imports System.Windows.Forms
 Imports JalnoNex
 
-' The catalogue jobs of the main window, run on Sistema.voMain as the program builds it. The window
-' is never shown (its Load would log in), so its grids count as hidden and the code takes the
-' lista_filtrado branches where it asks lista.Visible.
+' The catalogue jobs of the main window.
 Public Class CatalogoTests
-    Implements IDisposable
+    Inherits Programa
 
-    Private ReadOnly m As main = Sistema.voMain
-    Private ReadOnly antes As String()
     Private ReadOnly dirPelis As String = Sistema.d_programa & "PeliculasTest\"
 
+    ' Starts with no catalogue and no backups.
     Public Sub New()
-        For Each d As String In {Sistema.d_def_bbdd, Sistema.d_backup}
-            If Directory.Exists(d) Then Directory.Delete(d, True)
-        Next
-        antes = Directory.GetFileSystemEntries(Sistema.d_programa)
-        Sistema.LOGUEADO = True
-        Sistema.CuentaAdministrador = True
+        Apartar(Sistema.d_def_bbdd, Sistema.d_backup)
         Sistema.CuentaRate = "99"
-        m.GetNewBBDD("")
+        EntrarComoAdministrador()
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Sistema.INICIADO = False
-        Sistema.LOGUEADO = False
-        Sistema.CuentaAdministrador = False
-        Sistema.CuentaRate = Nothing
-        Grid("lista").Rows.Clear()
-        Grid("lista_filtrado").Rows.Clear()
-        Grid("lista_aux").Rows.Clear()
-        CType(m.Controls.Find("lista_imagenes", True)(0), ListBox).Items.Clear()
-        Directory.Delete(Sistema.d_def_bbdd, True)
-        For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
-            If Not antes.Contains(entrada) Then
-                If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
-            End If
-        Next
-    End Sub
-
-    Private Function Grid(nombre As String) As DataGridView
-        Return CType(m.Controls.Find(nombre, True)(0), DataGridView)
-    End Function
-
-    Private Function Celda(nombre As String, fila As Integer, columna As String) As Object
-        Return Grid(nombre).Rows(fila).Cells(columna).Value
-    End Function
-
-    Private Function Imagen(nombre As String) As Drawing.Image
-        Return CType(m.Controls.Find(nombre, True)(0), PictureBox).Image
-    End Function
 
     Private Shared Function Registro(titulo As String, director As String, bloqueo As String) As String
         Return "<PELICULA id=""1"">" & vbCrLf & "<NOMBRE> " & titulo & " </NOMBRE>" & vbCrLf &
@@ -65,22 +28,16 @@ Public Class CatalogoTests
         File.WriteAllText(ruta, texto, New UTF8Encoding(True))
     End Sub
 
-    ' Answers the program's modal dialogs: Yes to info_avanzada, the first copy in SeleccionCopias.
+    ' Yes to info_avanzada, the first copy in SeleccionCopias.
     Private Shared Function ResponderDialogos() As Timer
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If TypeOf f Is SeleccionCopias Then
-                        CType(f.Controls.Find("CopiaSeleccionada", True)(0), ComboBox).SelectedIndex = 0
-                        f.DialogResult = DialogResult.Yes
-                    ElseIf TypeOf f Is info_avanzada Then
-                        f.DialogResult = DialogResult.Yes
-                    End If
-                Next
-            End Sub
-        t.Start()
-        Return t
+        Return Contestar(Sub(f)
+                             If TypeOf f Is SeleccionCopias Then
+                                 CType(f, SeleccionCopias).CopiaSeleccionada.SelectedIndex = 0
+                                 f.DialogResult = DialogResult.Yes
+                             ElseIf TypeOf f Is info_avanzada Then
+                                 f.DialogResult = DialogResult.Yes
+                             End If
+                         End Sub)
     End Function
 
     <Fact>
@@ -92,13 +49,12 @@ Public Class CatalogoTests
 
         m.CargarDirConcreto(dirPelis)
 
-        Dim l As DataGridView = Grid("lista")
-        Assert.Equal(2, l.Rows.Count)
-        Assert.Equal({"Alien", "Blade Runner"}, {Celda("lista", 0, "ctitulo"), Celda("lista", 1, "ctitulo")})
-        Assert.Equal({"AVI", "MKV"}, {Celda("lista", 0, "cformato"), Celda("lista", 1, "cformato")})
-        Assert.Equal("Ridley Scott", Celda("lista", 0, "cdirector"))
-        Assert.Equal("16", Celda("lista", 0, "clock_index"))
-        Assert.Equal("", Celda("lista", 1, "cdirector"))
+        Assert.Equal(2, m.lista.Rows.Count)
+        Assert.Equal({"Alien", "Blade Runner"}, {m.lista("ctitulo", 0).Value, m.lista("ctitulo", 1).Value})
+        Assert.Equal({"AVI", "MKV"}, {m.lista("cformato", 0).Value, m.lista("cformato", 1).Value})
+        Assert.Equal("Ridley Scott", m.lista("cdirector", 0).Value)
+        Assert.Equal("16", m.lista("clock_index", 0).Value)
+        Assert.Equal("", m.lista("cdirector", 1).Value)
     End Sub
 
     <Fact>
@@ -110,11 +66,11 @@ Public Class CatalogoTests
         Try
             m.btn_img_virtuales(True)
 
-            Assert.Equal(2, Grid("lista").Rows.Count)
-            Assert.Equal("Matrix", Celda("lista", 1, "ctitulo"))
-            Assert.Equal(Sistema.EXTENSION_IMAGEN, Celda("lista", 1, "cformato"))
-            Assert.Equal("Wachowski", Celda("lista", 1, "cdirector"))
-            Assert.Equal("AVI", Celda("lista", 0, "cformato"))
+            Assert.Equal(2, m.lista.Rows.Count)
+            Assert.Equal("Matrix", m.lista("ctitulo", 1).Value)
+            Assert.Equal(Sistema.EXTENSION_IMAGEN, m.lista("cformato", 1).Value)
+            Assert.Equal("Wachowski", m.lista("cdirector", 1).Value)
+            Assert.Equal("AVI", m.lista("cformato", 0).Value)
         Finally
             m.btn_img_virtuales(False)
         End Try
@@ -122,11 +78,11 @@ Public Class CatalogoTests
 
     <Fact>
     Public Sub La_imagen_de_calificacion_sale_del_codigo_de_bloqueo()
-        Assert.NotSame(Imagen("rate16"), Imagen("rateTP"))
-        Assert.Same(Imagen("rate99"), m.GetRateImage("99"))
-        Assert.Same(Imagen("rate16"), m.GetRateImage("16"))
-        Assert.Same(Imagen("rate07"), m.GetRateImage("07"))
-        Assert.Same(Imagen("rateTP"), m.GetRateImage("0"))
+        Assert.NotSame(m.rate16.Image, m.rateTP.Image)
+        Assert.Same(m.rate99.Image, m.GetRateImage("99"))
+        Assert.Same(m.rate16.Image, m.GetRateImage("16"))
+        Assert.Same(m.rate07.Image, m.GetRateImage("07"))
+        Assert.Same(m.rateTP.Image, m.GetRateImage("0"))
     End Sub
 
     <Fact>
@@ -143,6 +99,7 @@ Public Class CatalogoTests
 
     <Fact>
     Public Sub Un_prestamo_pendiente_marca_el_titulo_como_prestado()
+        Apartar(Sistema.f_prestamos)
         Escribir(Sistema.f_prestamos, "Alien|Ana|01/12/2024|15/12/2024|pendiente" & vbCrLf &
                                       "Blade Runner|Luis|01/11/2024|15/11/2024|terminado" & vbCrLf)
         Assert.True(m.Prestada("Alien [DVDRip]"))
@@ -180,24 +137,22 @@ Public Class CatalogoTests
         Dim rtb As New RichTextBox With {.Text = "alien" & vbCr & "The Matrix"}
         m.BotonAddEntrada(rtb)
 
-        Assert.Equal(2, Grid("lista").Rows.Count)
-        Assert.Equal(2, Grid("lista_aux").Rows.Count)
-        Assert.Equal("Alien", Celda("lista", 0, "ctitulo"))
-        Assert.Equal(Sistema.EXTENSION_IMAGEN, Celda("lista", 1, "cformato"))
-        Assert.Equal("The Matrix", Celda("lista_aux", 1, "a4"))
+        Assert.Equal(2, m.lista.Rows.Count)
+        Assert.Equal(2, m.lista_aux.Rows.Count)
+        Assert.Equal("Alien", m.lista("ctitulo", 0).Value)
+        Assert.Equal(Sistema.EXTENSION_IMAGEN, m.lista("cformato", 1).Value)
+        Assert.Equal("The Matrix", m.lista_aux("a4", 1).Value)
     End Sub
 
     <Fact>
     Public Sub La_sinopsis_y_los_comentarios_se_separan_por_la_linea_de_guiones()
         Escribir(Sistema.d_sinopsis & "Alien.ini", "Un carguero." & vbCrLf & New String("-"c, 40) & vbCrLf & "Muy buena.")
-        Grid("lista_filtrado").Rows.Add()
-        Grid("lista_filtrado").Rows(0).Cells("c4").Value = "Alien"
-        Grid("lista_filtrado").Rows(0).Cells("c1").Value = "0"
+        Fila("Alien")
 
         m.cargar_sinopsis(0)
 
-        Assert.Equal("Un carguero.", m.Controls.Find("tbSinopsis", True)(0).Text)
-        Assert.Equal("Muy buena.", m.Controls.Find("tbComentarios", True)(0).Text)
+        Assert.Equal("Un carguero.", m.tbSinopsis.Text)
+        Assert.Equal("Muy buena.", m.tbComentarios.Text)
     End Sub
 
     <Fact>
@@ -205,29 +160,23 @@ Public Class CatalogoTests
         Escribir(Sistema.d_sinopsis & "Alien.ini", "Un carguero.")
         Sistema.CuentaAdministrador = False
         Sistema.CuentaRate = "12"
-        Grid("lista_filtrado").Rows.Add()
-        Grid("lista_filtrado").Rows(0).Cells("c4").Value = "Alien"
-        Grid("lista_filtrado").Rows(0).Cells("c1").Value = "18"
+        Fila("Alien", "18")
 
         Assert.True(m.fila_bloqueada_para_usuario_actual(0))
         m.cargar_sinopsis(0)
-        Assert.Equal("El contenido de esta película esta bloqueado", m.Controls.Find("tbSinopsis", True)(0).Text)
+        Assert.Equal("El contenido de esta película esta bloqueado", m.tbSinopsis.Text)
     End Sub
 
     <Fact>
     Public Sub Calificar_las_filas_seleccionadas_cambia_su_codigo_en_las_dos_listas()
         m.BotonAddEntrada(New RichTextBox With {.Text = "Alien"})
-        Dim f As DataGridView = Grid("lista_filtrado")
-        f.Rows.Add()
-        f.Rows(0).Cells("c4").Value = "Alien"
-        f.Rows(0).Cells("c1").Value = "0"
-        f.Rows(0).Selected = True
+        Fila("Alien").Selected = True
 
         m.bloquear_video("18")
 
-        Assert.Equal("18", Celda("lista_filtrado", 0, "c1"))
-        Assert.Same(Imagen("rate18"), Celda("lista_filtrado", 0, "c2"))
-        Assert.Equal("18", Celda("lista", 0, "clock_index"))
+        Assert.Equal("18", m.lista_filtrado("c1", 0).Value)
+        Assert.Same(m.rate18.Image, m.lista_filtrado("c2", 0).Value)
+        Assert.Equal("18", m.lista("clock_index", 0).Value)
     End Sub
 
     <Fact>

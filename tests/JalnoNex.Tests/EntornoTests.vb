@@ -7,22 +7,9 @@ Imports JalnoNex
 ''' server. Where the program ends its process (a newer version), it runs as a child process.
 ''' </summary>
 Public Class EntornoTests
-    Implements IDisposable
+    Inherits Programa
 
-    Private ReadOnly m As main = Sistema.voMain
-    Private ReadOnly antes As String() = Directory.GetFileSystemEntries(Sistema.d_programa)
     Private ReadOnly contador As String = Sistema.d_config & "UnableToConnect.ini"
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Sistema.INICIADO = False
-        Sistema.LOGUEADO = False
-        Sistema.CuentaAdministrador = False
-        For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
-            If Not antes.Contains(entrada) Then
-                If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
-            End If
-        Next
-    End Sub
 
     Private Shared Function Esperar(ByVal condicion As Func(Of Boolean), ByVal segundos As Integer) As Boolean
         Dim hasta As Date = Date.Now.AddSeconds(segundos)
@@ -48,36 +35,29 @@ Public Class EntornoTests
 
     <Fact>
     Public Sub El_catalogo_con_acentos_se_lee_tal_como_lo_guardo_guardar_datos()
-        Dim lista As DataGridView = CType(m.Controls.Find("lista", True)(0), DataGridView)
-        Dim lista_aux As DataGridView = CType(m.Controls.Find("lista_aux", True)(0), DataGridView)
         Dim peliculas As String()() = {
             New String() {"Cañas y Barro", "No vista", "Victoria Vera, José Bódalo", "Rafael Romero Marchent", "España", "Drama, Época", "1978", "DVDRip", "12"},
             New String() {"La Niña de tus Ojos", "08 - Notable", "Penélope Cruz, Antonio Resines", "Fernando Trueba", "España", "Comedia, Música", "1998", "DivX", "07"}}
-        Sistema.LOGUEADO = True
+        EntrarComoAdministrador()
         Sistema.INICIADO = True
-        Sistema.CuentaAdministrador = True
-        m.GetNewBBDD("")
-        lista_aux.Rows.Clear()
-        Try
-            For Each p As String() In peliculas
-                Dim r As DataGridViewRow = lista.Rows(lista.Rows.Add())
-                For i As Integer = 0 To 8
-                    r.Cells({"ctitulo", "cestado", "cactores", "cdirector", "cpais", "cgenero", "caño", "ccalidad", "clock_index"}(i)).Value = p(i)
-                Next
-                r.Cells("cformato").Value = "AVI"
+        m.lista_aux.Rows.Clear()
+        For Each p As String() In peliculas
+            Dim r As DataGridViewRow = m.lista.Rows(m.lista.Rows.Add())
+            For i As Integer = 0 To 8
+                r.Cells({"ctitulo", "cestado", "cactores", "cdirector", "cpais", "cgenero", "caño", "ccalidad", "clock_index"}(i)).Value = p(i)
             Next
+            r.Cells("cformato").Value = "AVI"
+        Next
 
-            m.guardar_datos(False)
-            m.cargar_datos()
+        m.guardar_datos(False)
+        m.cargar_datos()
+        ' Its caller (CargarDirConcreto) hides the progress window cargar_datos leaves open.
+        m.ocultar_progreso()
 
-            Dim leidas = lista_aux.Rows.Cast(Of DataGridViewRow).Select(Function(r) {"a4", "a5", "a6", "a7", "a8", "a9", "a10", "a11", "a1"}.Select(Function(c) CStr(r.Cells(c).Value)).ToArray())
-            Assert.Equal(peliculas, leidas.ToArray())
-            ' Written in the machine's code page, as catalogues made on it are.
-            Assert.Contains("<ACTORES> Penélope Cruz, Antonio Resines </ACTORES>", File.ReadAllText(Sistema.f_bbdd, Text.Encoding.GetEncoding(1252)))
-        Finally
-            lista.Rows.Clear()
-            lista_aux.Rows.Clear()
-        End Try
+        Dim leidas = m.lista_aux.Rows.Cast(Of DataGridViewRow).Select(Function(r) {"a4", "a5", "a6", "a7", "a8", "a9", "a10", "a11", "a1"}.Select(Function(c) CStr(r.Cells(c).Value)).ToArray())
+        Assert.Equal(peliculas, leidas.ToArray())
+        ' Written in the machine's code page, as catalogues made on it are.
+        Assert.Contains("<ACTORES> Penélope Cruz, Antonio Resines </ACTORES>", File.ReadAllText(Sistema.f_bbdd, Text.Encoding.GetEncoding(1252)))
     End Sub
 
     <Fact>
@@ -104,18 +84,14 @@ Public Class EntornoTests
     <Fact>
     Public Sub Las_noticias_nuevas_se_muestran_una_vez()
         Dim vistas As Integer = 0
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f As soporte In Application.OpenForms.OfType(Of soporte).Where(Function(x) x.Visible).ToList()
-                                       vistas += 1
-                                       f.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            Using New ServidorStandIn
-                m.buscar_noticias()
-                m.buscar_noticias()
-            End Using
+        Using t As Timer = Contestar(Sub(f)
+                                         If TypeOf f Is soporte Then
+                                             vistas += 1
+                                             f.Close()
+                                         End If
+                                     End Sub), s As New ServidorStandIn
+            m.buscar_noticias()
+            m.buscar_noticias()
         End Using
         Assert.Equal(1, vistas)
         Assert.Equal(3, CInt(File.ReadAllText(Sistema.d_programa & "newslog.dll")))
@@ -126,6 +102,7 @@ Public Class EntornoTests
         Dim datos As String = Path.Combine(Path.GetTempPath(), "version_nueva" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(datos)
         File.WriteAllText(Path.Combine(datos, "version.txt"), "1,565")
+        Apartar(Sistema.d_licencias)
         Directory.CreateDirectory(Sistema.d_licencias)
         File.WriteAllText(Sistema.d_licencias & "licencia.dll", "x")
         Try
@@ -152,6 +129,7 @@ Public Class EntornoTests
     Public Sub El_arranque_no_espera_a_la_red_con_o_sin_servidores()
         ' The licence already accepted: the first window then checks the licence, which makes Licencias\.
         If Not File.Exists(Sistema.f_licenciaAceptada) Then File.WriteAllText(Sistema.f_licenciaAceptada, "14/12/2026 10:00:00")
+        Apartar(Sistema.d_licencias)
         Dim proxy As String
         Using s As New ServidorStandIn
             proxy = s.Url

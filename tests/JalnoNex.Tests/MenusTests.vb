@@ -2,59 +2,21 @@ Imports System.Text
 Imports System.Windows.Forms
 Imports JalnoNex
 
-' The main window's menus, strip buttons and option items, clicked (PerformClick) on Sistema.voMain
-' as the program builds it. The window is never shown, so its grids count as hidden and the code
-' takes the lista_filtrado branches. Modal dialogs are answered from a timer.
+' The main window's menus, strip buttons and option items, clicked (PerformClick). Modal dialogs
+' are answered from a timer.
 Public Class MenusTests
-    Implements IDisposable
+    Inherits Programa
 
-    Private ReadOnly m As main = Sistema.voMain
-    Private ReadOnly antes As String()
-
+    ' Starts with no catalogue.
     Public Sub New()
-        If Directory.Exists(Sistema.d_def_bbdd) Then Directory.Delete(Sistema.d_def_bbdd, True)
-        antes = Directory.GetFileSystemEntries(Sistema.d_programa)
-        Sistema.LOGUEADO = True
-        Sistema.CuentaAdministrador = True
+        Apartar(Sistema.d_def_bbdd)
         Sistema.CuentaRate = "99"
-        m.GetNewBBDD("")
+        EntrarComoAdministrador()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Sistema.INICIADO = False
-        Sistema.LOGUEADO = False
-        Sistema.CuentaAdministrador = False
-        Sistema.CuentaRate = Nothing
+    Public Overrides Sub Dispose()
         m.ocultar_menu()
-        m.lista.Rows.Clear()
-        m.lista_filtrado.Rows.Clear()
-        m.lista_aux.Rows.Clear()
-        m.lista_imagenes.Items.Clear()
-        If Directory.Exists(Sistema.d_def_bbdd) Then Directory.Delete(Sistema.d_def_bbdd, True)
-        For Each entrada As String In Directory.GetFileSystemEntries(Sistema.d_programa)
-            If Not antes.Contains(entrada) Then
-                If Directory.Exists(entrada) Then Directory.Delete(entrada, True) Else File.Delete(entrada)
-            End If
-        Next
-    End Sub
-
-    ' Runs accion while a timer answers each modal window that opens with responder, and closes
-    ' anything still modal after 10 s so that nothing hangs.
-    Private Shared Sub ConDialogos(ByVal responder As Action(Of Form), ByVal accion As Action)
-        Dim ticks As Integer = 0
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick,
-                Sub()
-                    ticks += 1
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If f.Visible AndAlso f.Modal Then
-                            If ticks > 100 Then f.Close() Else responder(f)
-                        End If
-                    Next
-                End Sub
-            t.Start()
-            accion()
-        End Using
+        MyBase.Dispose()
     End Sub
 
     Private Shared Function Visibles(ByVal ParamArray botones() As ToolStripItem) As Boolean()
@@ -68,17 +30,20 @@ Public Class MenusTests
         Assert.All(Visibles(m.mp_btn_01, m.mp_btn_02, m.mp_btn_03, m.mp_btn_06), Sub(v) Assert.True(v))
         Assert.False(m.mp_btn_14.Available)
 
-        ConDialogos(Sub(f)
-                        If TypeOf f Is NewImgVirtual Then
-                            CType(f, NewImgVirtual).nombres.Text = "Alien"
-                            CType(f, NewImgVirtual).btn_ok.PerformClick()
-                        End If
-                    End Sub,
-                    Sub() m.mp_btn_01.PerformClick())
+        Using Contestar(Sub(f)
+                            If TypeOf f Is NewImgVirtual Then
+                                CType(f, NewImgVirtual).nombres.Text = "Alien"
+                                CType(f, NewImgVirtual).btn_ok.PerformClick()
+                            End If
+                        End Sub)
+            m.mp_btn_01.PerformClick()
+        End Using
         Assert.Equal("Alien", m.lista.Rows(0).Cells("ctitulo").Value)
 
         Sistema.INICIADO = True
-        ConDialogos(Sub(f) f.DialogResult = DialogResult.Yes, Sub() m.mp_btn_03.PerformClick())
+        Using Contestar(Sub(f) f.DialogResult = DialogResult.Yes)
+            m.mp_btn_03.PerformClick()
+        End Using
         Assert.Contains("<NOMBRE> Alien </NOMBRE>", File.ReadAllText(Sistema.f_bbdd))
 
         m.mp_btn_00.PerformClick()
@@ -99,18 +64,19 @@ Public Class MenusTests
         Assert.Equal(5, Sistema.MENU_SELECCIONADO)
         Assert.All(Visibles(m.mp_btn_14, m.mp_btn_15, m.mp_btn_16, m.mp_btn_17), Sub(v) Assert.True(v))
 
-        ConDialogos(Sub(f)
-                        If TypeOf f Is TiposExport Then
-                            CType(f, TiposExport).opc2.Checked = True
-                            CType(f, TiposExport).btnOK.PerformClick()
-                        ElseIf TypeOf f Is RenameBox Then
-                            CType(f, RenameBox).nombre.Text = "tabla_menu"
-                            f.DialogResult = DialogResult.OK
-                        Else
-                            f.DialogResult = DialogResult.Yes
-                        End If
-                    End Sub,
-                    Sub() m.mp_btn_15.PerformClick())
+        Using Contestar(Sub(f)
+                            If TypeOf f Is TiposExport Then
+                                CType(f, TiposExport).opc2.Checked = True
+                                CType(f, TiposExport).btnOK.PerformClick()
+                            ElseIf TypeOf f Is RenameBox Then
+                                CType(f, RenameBox).nombre.Text = "tabla_menu"
+                                f.DialogResult = DialogResult.OK
+                            Else
+                                f.DialogResult = DialogResult.Yes
+                            End If
+                        End Sub)
+            m.mp_btn_15.PerformClick()
+        End Using
 
         Dim lineas As String() = File.ReadAllLines(archivo, Encoding.Default)
         Assert.Equal(3, lineas.Length)
@@ -126,13 +92,14 @@ Public Class MenusTests
         Assert.All(Visibles(m.mp_btn_07, m.mp_btn_08), Sub(v) Assert.True(v))
 
         Dim total As String = Nothing
-        ConDialogos(Sub(f)
-                        If TypeOf f Is Estadísticas Then
-                            total = CType(f, Estadísticas).G0.Text
-                            f.Close()
-                        End If
-                    End Sub,
-                    Sub() m.mp_btn_08.PerformClick())
+        Using Contestar(Sub(f)
+                            If TypeOf f Is Estadísticas Then
+                                total = CType(f, Estadísticas).G0.Text
+                                f.Close()
+                            End If
+                        End Sub)
+            m.mp_btn_08.PerformClick()
+        End Using
         Assert.Equal("2", total)
     End Sub
 
@@ -155,15 +122,17 @@ Public Class MenusTests
         m.mp_btn_24.PerformClick()
         Assert.False(Application.OpenForms.OfType(Of skinMaker)().Any(Function(f) f.Visible))
 
+        Apartar(Sistema.d_schemes & "Ultimo.sch")
         Directory.CreateDirectory(Sistema.d_schemes)
         Try
-            ConDialogos(Sub(f)
-                            If TypeOf f Is SeleccionColorTablas Then
-                                CType(f, SeleccionColorTablas).preview1.Text = "010; 020; 030"
-                                CType(f, SeleccionColorTablas).Button2.PerformClick()
-                            End If
-                        End Sub,
-                        Sub() m.mp_btn_27.PerformClick())
+            Using Contestar(Sub(f)
+                                If TypeOf f Is SeleccionColorTablas Then
+                                    CType(f, SeleccionColorTablas).preview1.Text = "010; 020; 030"
+                                    CType(f, SeleccionColorTablas).Button2.PerformClick()
+                                End If
+                            End Sub)
+                m.mp_btn_27.PerformClick()
+            End Using
             Assert.Equal(Drawing.Color.FromArgb(10, 20, 30), m.lista_filtrado.RowsDefaultCellStyle.BackColor)
         Finally
             File.Delete(Sistema.d_schemes & "Ultimo.sch")

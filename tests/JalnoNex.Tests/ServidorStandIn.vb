@@ -53,7 +53,7 @@ Friend Class ServidorStandIn
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Net.WebRequest.DefaultWebProxy = proxyAnterior
-        servidor.Kill()
+        If Not servidor.HasExited Then servidor.Kill()
         servidor.WaitForExit()
     End Sub
 
