@@ -73,7 +73,7 @@ Public Class FavControl
             Else : n_pelicula = RUTA_PELICULA
             End If
 
-            main.FiltrarCadenas(n_pelicula, True)
+            voMain.FiltrarCadenas(n_pelicula, True)
             Dim rImg As String = main.GetImagenDefecto(n_pelicula)
 
             If Not nombres.Items.Contains(n_pelicula) Then
@@ -201,7 +201,7 @@ Public Class FavControl
             End If
         End If
 
-        main.FiltrarCadenas(ForzarTitulo, True)
+        voMain.FiltrarCadenas(ForzarTitulo, True)
         SOLICITUD_GUARDAR_RECOMENDACION = ForzarTitulo
         SOLICITUD_ACTUALIZAR = modos.SelectedIndex
     End Sub
@@ -230,7 +230,7 @@ Public Class FavControl
             For Each ss As PictureBox In pcontenedor.Controls
                 Dim nm_pic As String = ss.Name.ToLower.Replace("imagen_", "")
                 Dim nm_list As String = nombres.Text.ToLower
-                main.FiltrarCadenas(nm_list, True)
+                voMain.FiltrarCadenas(nm_list, True)
                 nm_list = nm_list.ToLower
                 If nm_pic = nm_list Then
                     ss.Visible = False

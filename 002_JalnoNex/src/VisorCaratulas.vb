@@ -53,7 +53,7 @@ Partial Public Class VisorCaratulas
     ''' "VideOrganizer.DefaultImage=007.jpg". Write errors are ignored.
     ''' </summary>
     Public Sub SetImagenDefecto(nombre As String, Optional numero As String = "001")
-        Call main.FiltrarCadenas(nombre, True)
+        Call voMain.FiltrarCadenas(nombre, True)
         ' The folder name is appended directly, so d_imagenes must already end with a path
         ' separator.
         Dim filename As String = (d_imagenes & nombre)

@@ -338,7 +338,7 @@ Public Class navegator
                                 titulo = titulo.Replace("  ", " ")
                             End While
                             If titulo <> "" Then
-                                main.FiltrarCadenas(titulo, True)
+                                voMain.FiltrarCadenas(titulo, True)
                                 If Not TitulosCapturados.Items.Contains(titulo) Then TitulosCapturados.Items.Add(titulo)
                             End If
                         Catch ex As Exception
@@ -356,7 +356,7 @@ Public Class navegator
                             If titulo <> "" And Not titulo.Contains("<") And Not titulo.Contains(">") And Not titulo.Contains("'") Then
                                 origen = titulo.Split("("c)
                                 If origen.Length > 0 Then titulo = origen(0)
-                                main.FiltrarCadenas(titulo, True)
+                                voMain.FiltrarCadenas(titulo, True)
                                 If Not TitulosCapturados.Items.Contains(titulo) Then TitulosCapturados.Items.Add(titulo)
                             End If
                         Catch ex As Exception
