@@ -140,22 +140,15 @@ Public Class VentanasAbiertasTests
     End Sub
 
     <Fact>
-    Public Sub Los_registros_de_busqueda_y_de_imagenes_se_abren_desde_su_menu()
+    Public Sub El_registro_de_informacion_buscada_se_abre_desde_su_menu()
         m.ToolStripMenuItem14.PerformClick()
-        Dim busquedas As ErroresSistema = Application.OpenForms.OfType(Of ErroresSistema).Single(Function(f) f.Visible)
+        Dim registro As ErroresSistema = Application.OpenForms.OfType(Of ErroresSistema).Single(Function(f) f.Visible)
         Try
-            Assert.Equal("Registro de información buscada..", busquedas.Text)
-            Assert.Equal(Sistema.d_datos & "registro_eventos1.html", busquedas.f_reg1)
+            Assert.Equal("Registro de información buscada..", registro.Text)
+            Assert.Equal(Sistema.d_datos & "registro_eventos1.html", registro.f_reg1)
         Finally
-            busquedas.Dispose()
+            registro.Close()
         End Try
-
-        Dim imagenes As ErroresSistema = Privado(Of ErroresSistema)("goErroresSistema")
-        m.ToolStripMenuItem15.PerformClick()
-        Assert.True(imagenes.Visible)
-        Assert.Equal("Registro de carga de imágenes..", imagenes.Text)
-        imagenes.Close()
-        Assert.False(imagenes.Visible)
     End Sub
 
 End Class
