@@ -28,8 +28,8 @@ Partial Public Class VisorCaratulas
         Try
             ' The folder name is the last segment of the cover's directory, e.g.
             ' "...\Covers\Alien\005.jpg" gives "Alien".
-            Dim img As String = System.IO.Path.GetDirectoryName(img_actual)
-            Dim aux As String() = img.Split("\"c)
+            Dim img As String = System.IO.Path.GetDirectoryName(img_actual.Replace("\", IO.Path.DirectorySeparatorChar))
+            Dim aux As String() = img.Split(IO.Path.DirectorySeparatorChar)
             Dim carpeta As String = aux(aux.Length - 1)
 
             Dim numero As String = Me.contador_actual.Value.ToString()

@@ -39,7 +39,7 @@ Partial Public Class main
 
             QuitarAcentos(DETALLES)
 
-            Return ""
+            Return DETALLES
         Catch
             Return "No hay datos."
         End Try

@@ -98,6 +98,30 @@ Public Class CatalogoTests
     End Sub
 
     <Fact>
+    Public Sub En_el_visor_de_caratulas_aplicar_deja_por_defecto_la_que_se_ve()
+        Directory.CreateDirectory(Sistema.d_imagenes.Replace("\", "/") & "Alien")
+        For Each n As String In {"001", "002"}
+            Using b As New Drawing.Bitmap(4, 4)
+                b.Save(Sistema.d_imagenes.Replace("\", "/") & "Alien/" & n & ".jpg", Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        Dim r As DataGridViewRow = Fila("Alien")
+        For Each c As String In {"c5", "c8", "c11"}
+            r.Cells(c).Value = ""
+        Next
+        r.Selected = True
+        Using Contestar(Sub(f)
+                            If TypeOf f Is VisorCaratulas Then
+                                Pulsar(CType(f, VisorCaratulas).btn_next)
+                                Pulsar(CType(f, VisorCaratulas).btn_apply)
+                            End If
+                        End Sub)
+            m.ToolStripMenuItem6.PerformClick()
+        End Using
+        Assert.Equal("002", m.GetNumImagenDefecto("Alien"))
+    End Sub
+
+    <Fact>
     Public Sub Un_prestamo_pendiente_marca_el_titulo_como_prestado()
         Apartar(Sistema.f_prestamos)
         Escribir(Sistema.f_prestamos, "Alien|Ana|01/12/2024|15/12/2024|pendiente" & vbCrLf &

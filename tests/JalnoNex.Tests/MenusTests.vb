@@ -85,6 +85,28 @@ Public Class MenusTests
     End Sub
 
     <Fact>
+    Public Sub Exportar_a_INT_pone_la_sinopsis_sin_el_credito_del_sitio()
+        Dim r As DataGridViewRow = Fila("Alien")
+        For Each c As String In {"c5", "c6", "c7", "c8", "c9", "c10"}
+            r.Cells(c).Value = "-"
+        Next
+        Directory.CreateDirectory(Sistema.d_sinopsis)
+        File.WriteAllText(Sistema.d_sinopsis & "Alien.ini", "SINOPSIS: Un carguero vuelve a la Tierra. (FILMAFFINITY)", Encoding.Default)
+        Using Contestar(Sub(f)
+                            If TypeOf f Is TiposExport Then
+                                CType(f, TiposExport).opc5.Checked = True
+                                CType(f, TiposExport).btnOK.PerformClick()
+                            Else
+                                f.DialogResult = DialogResult.Yes
+                            End If
+                        End Sub)
+            m.mp_btn_15.PerformClick()
+        End Using
+        Assert.Contains("<b>Alien</b>", File.ReadAllText(Sistema.d_export & "INT/index.html", Encoding.Default))
+        Assert.Contains("<br>Un carguero vuelve a la Tierra.</td>", File.ReadAllText(Sistema.d_export & "INT/index.html", Encoding.Default))
+    End Sub
+
+    <Fact>
     Public Sub Estadisticas_muestra_las_del_catalogo()
         m.lista_aux.Rows.Add(Nothing, "18", "", "", "Alien", "08 - Notable", "Sigourney Weaver", "Ridley Scott", "Reino Unido", "Terror", "1979", "", "DVD", "avi")
         m.lista_aux.Rows.Add(Nothing, "0", "", "", "Up", "No vista", "Ed Asner", "Pete Docter", "Estados Unidos", "Animación", "2009", "", "HD", "mkv")
