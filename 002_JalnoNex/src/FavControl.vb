@@ -76,7 +76,7 @@ Public Class FavControl
             voMain.FiltrarCadenas(n_pelicula, True)
             Dim rImg As String = main.GetImagenDefecto(n_pelicula)
 
-            If Not nombres.Items.Contains(n_pelicula) Then
+            If Not nombres.Items.Contains(n_pelicula.ToUpper) Then
                 Try
                     Dim pic As New PictureBox
                     pic.BackColor = Color.Black
@@ -126,7 +126,7 @@ Public Class FavControl
 
                 eval_cantidad()
                 Return True
-            Else : Return False
+            Else : contador_objetos -= 1 : Return False
             End If
         Else
             Return False

@@ -274,9 +274,7 @@ Partial Public Class main
                     While contador_favoritos < lista.Rows.Count
                         ' First pass: exact, case-insensitive title match. The first match wins.
                         If lista.Item(ctitulo.Index, contador_favoritos).Value.ToString.ToLower = ficha.ToLower Then
-                            ' The path is lowercased. FileExists below still finds it because
-                            ' Windows paths are case-insensitive.
-                            dir_aux = lista.Item(cdir.Index, contador_favoritos).Value.ToString.ToLower
+                            dir_aux = lista.Item(cdir.Index, contador_favoritos).Value.ToString
                             Exit While
                         Else
                             contador_favoritos += 1
@@ -297,7 +295,7 @@ Partial Public Class main
 
                             ' tal y cual han venido por parametro solo que filtrados y aceptando busquedas por coincidencias cruzadas..
                             If Tempo.ToLower = ficha.ToLower Then
-                                dir_aux = lista.Item(cdir.Index, contador_favoritos).Value.ToString.ToLower
+                                dir_aux = lista.Item(cdir.Index, contador_favoritos).Value.ToString
                                 Exit While
                             Else
                                 contador_favoritos += 1

@@ -163,6 +163,67 @@ Public Class MenusTests
     End Sub
 
     <Fact>
+    Public Sub Añadir_dos_veces_un_titulo_a_favoritos_lo_guarda_una_vez()
+        Apartar(Sistema.d_recomendaciones)
+        Directory.CreateDirectory(Sistema.d_recomendaciones.Replace("\", "/"))
+        Directory.CreateDirectory(Sistema.d_imagenes.Replace("\", "/") & "Alien")
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(Sistema.d_imagenes.Replace("\", "/") & "Alien/001.jpg", Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim r As DataGridViewRow = Fila("Alien")
+        For Each c As String In {"c3", "c5", "c8", "c11"}
+            r.Cells(c).Value = ""
+        Next
+        r.Selected = True
+        m.InicializarVariables()
+        m.indicador_cuenta.Text = "[ANA]"
+        Dim favoritos As FavControl = Privado(Of Favoritos)("goFavoritos").MiFavControl
+        Try
+            Pulsar(m.btn_recom2)
+            Pulsar(m.btn_recom2)
+            Assert.Equal(1, favoritos.pcontenedor.Controls.Count)
+            Assert.Equal(1, favoritos.contador_objetos)
+            Assert.Equal({"ALIEN"}, File.ReadAllLines(Sistema.d_recomendaciones & "ANA_favs.ini"))
+        Finally
+            favoritos.AccionBorrar()
+            Privado(Of Favoritos)("goFavoritos").Hide()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Reproducir_desde_favoritos_abre_el_archivo_con_mayusculas_en_su_ruta()
+        Dim video As String = Sistema.d_programa.Replace("\", "/") & "Videos/Alien.sh"
+        Directory.CreateDirectory(Path.GetDirectoryName(video))
+        File.WriteAllText(video, "#!/bin/sh" & vbLf & "touch ""$0.visto""" & vbLf)
+        Process.Start("chmod", "+x " & video).WaitForExit()
+        Directory.CreateDirectory(Sistema.d_imagenes.Replace("\", "/") & "Alien")
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(Sistema.d_imagenes.Replace("\", "/") & "Alien/001.jpg", Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        m.lista.Rows(m.lista.Rows.Add()).Cells(m.ctitulo.Index).Value = "Alien"
+        m.lista.Rows(0).Cells(m.cdir.Index).Value = video
+        Dim favoritos As FavControl = Privado(Of Favoritos)("goFavoritos").MiFavControl
+        Try
+            favoritos.AddImg(video)
+            favoritos.nombres.SelectedIndex = 0
+            Pulsar(favoritos.btn_play)
+            ' What main's timer does with the request (the whole tick also updates the toolbar).
+            Dim ficha As String = favoritos.SOLICITUD_REPRODUCIR
+            favoritos.SOLICITUD_REPRODUCIR = ""
+            Using Contestar(Sub(f) If TypeOf f Is info_avanzada Then f.DialogResult = DialogResult.Yes)
+                m.solicitar_cambios_favoritos("S_REPRODUCIR", ficha)
+            End Using
+            For i As Integer = 1 To 50
+                If File.Exists(video & ".visto") Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.True(File.Exists(video & ".visto"))
+        Finally
+            favoritos.AccionBorrar()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Ver_oculta_y_muestra_sus_columnas()
         Dim opciones As ToolStripMenuItem() = {m.OPC_VER1, m.OPC_VER2, m.OPC_VER3, m.OPC_VER4, m.OPC_VER5, m.OPC_VER6, m.OPC_VER7}
         Dim estado As Boolean() = opciones.Select(Function(o) o.Checked).ToArray()
