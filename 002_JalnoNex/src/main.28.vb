@@ -308,9 +308,8 @@ Partial Public Class main
                         d_ori = System.IO.Path.GetDirectoryName(archivo.FullName) & "\"
                         ' The destination is a subfolder of the file's own folder, chosen by the
                         ' first letter of the name. For example, "C:\Pelis\Alien.avi" goes to
-                        ' "C:\Pelis\a\Alien.avi". Windows paths ignore case, so this reaches the
-                        ' "A" folder.
-                        d_dest = GetDirectorioAlfabetico(Path.GetFileNameWithoutExtension(archivo.FullName)) & "\"
+                        ' "C:\Pelis\A\Alien.avi", the upper-case folder created above.
+                        d_dest = GetDirectorioAlfabetico(Path.GetFileNameWithoutExtension(archivo.FullName)).ToUpper & "\"
                         archivo_ = Path.GetFileName(archivo.FullName)
                         ruta = d_ori + d_dest + archivo_
                         Try

@@ -84,7 +84,7 @@ Public Class renombrador
                     extension = System.IO.Path.GetExtension(file.FullName)              'Obtenemos la extensión del archivo.. se necesita la ruta completa del archivo...
                     If GestorFormatos.ExtensionValida(extension) Then                    'Si la extensión esta autorizada..
                         extension = extension.ToLower.Replace(".", "").ToUpper          'Formateamos un poco la extensión para mostrarla al usuario. 
-                        .Rows.Add(file.FullName, nombre, extension, nombre)             'Añadimos los datos obtenidos a nuestro datagridview..
+                        .Rows.Add(file.FullName, nombre, extension)             'Añadimos los datos obtenidos a nuestro datagridview..
                     Else
 
                     End If
