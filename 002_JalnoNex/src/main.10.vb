@@ -680,14 +680,18 @@ Partial Public Class main
 
                 aux_str = ""
                 Try
-                    aux_str = CStr(lista.Item(cdir.Index, selec).Value)
+                    ' While a search shows lista_filtrado, selec is a row of that grid; lista's row is
+                    ' the one holding the same file.
+                    Dim fila_lista As Integer = selec
+                    If lista.Visible = False Then fila_lista = lista.Rows.Cast(Of DataGridViewRow).First(Function(f) CStr(f.Cells(cdir.Index).Value) = ruta).Index
+                    aux_str = CStr(lista.Item(cdir.Index, fila_lista).Value)
                     ' Every occurrence of the old title in the full path is replaced, not only the
                     ' file name. For example, "D:\Cine\Alien.avi" renamed to "Aliens" becomes
                     ' "D:\Cine\Aliens.avi".
                     aux_str = aux_str.Replace(titulo, nuevo_titulo)
 
-                    lista.Item(ctitulo.Index, selec).Value = nuevo_titulo
-                    lista.Item(cdir.Index, selec).Value = aux_str
+                    lista.Item(ctitulo.Index, fila_lista).Value = nuevo_titulo
+                    lista.Item(cdir.Index, fila_lista).Value = aux_str
 
                 Catch ex As Exception
 

@@ -223,4 +223,30 @@ Public Class CatalogoTests
         Assert.DoesNotContain("Matrix", File.ReadAllText(Sistema.f_bbdd))
     End Sub
 
+    <Fact>
+    Public Sub Renombrar_durante_una_busqueda_cambia_en_lista_la_fila_de_ese_archivo()
+        Escribir(dirPelis & "Alien.avi", "v")
+        Escribir(dirPelis & "Blade Runner.avi", "v")
+        m.CargarDirConcreto(dirPelis)
+        ' The search shows only Blade Runner, the second row of lista.
+        Dim r As DataGridViewRow = Fila("Blade Runner")
+        r.Cells("c3").Value = m.lista("cdir", 1).Value
+        r.Cells("c12").Value = "AVI"
+        r.Selected = True
+        Using Contestar(Sub(f)
+                            If TypeOf f Is RenameBox Then
+                                CType(f, RenameBox).nombre.Text = "Blade Runner 2"
+                                f.DialogResult = DialogResult.OK
+                            ElseIf TypeOf f Is info_avanzada Then
+                                f.DialogResult = DialogResult.Yes
+                            End If
+                        End Sub)
+            Pulsar(m.btn_changename)
+        End Using
+
+        Assert.True(File.Exists(dirPelis & "Blade Runner 2.avi"))
+        Assert.Equal({"Alien", "Blade Runner 2"}, {m.lista("ctitulo", 0).Value, m.lista("ctitulo", 1).Value})
+        Assert.Equal(dirPelis.Replace("\", "/") & "Blade Runner 2.avi", m.lista("cdir", 1).Value)
+    End Sub
+
 End Class
