@@ -69,7 +69,9 @@ Public Class AdminUsuarios
                     Return False
                 End If
             Next
-            If fila.Cells(c_tipo.Index).Value.ToString = TIPO_ADMINISTRADOR Then hay_admin = True
+            ' As login: a tipo without 18, 16, 12, 07 or tp is an administrator.
+            Dim t As String = fila.Cells(c_tipo.Index).Value.ToString.ToLower
+            If Not (t.Contains("18") Or t.Contains("16") Or t.Contains("12") Or t.Contains("07") Or t.Contains("tp")) Then hay_admin = True
         Next
         If hay_admin = False Then
             Dim info As New info_avanzada

@@ -54,6 +54,39 @@ Public Class VentanasTests
     End Sub
 
     <Fact>
+    Public Sub AdminUsuarios_saves_when_the_administrator_has_a_tipo_login_takes_as_administrator()
+        ' A users file whose administrator has the tipo "administrador" (login: any tipo without a rate).
+        Apartar(Sistema.d_programa & "Usuarios\")
+        Directory.CreateDirectory(Sistema.d_programa.Replace("\", "/") & "Usuarios")
+        File.WriteAllText(Sistema.d_programa & "Usuarios\Usuarios.ini", PhoenixLicenser.AES.Encrypt("Admin|admin|1234|administrador|si|Manual",
+            PhoenixLicenser.DES.CicloEncriptar("032506", "032506", 4), "s@lTvAlUe", "SHA1", 5, "@1B2c3D4e5F6g7H8", 256) & vbCrLf)
+        EntrarComoAdministrador()
+        Dim guardado As DialogResult
+        Dim pedido As Boolean = False
+        Using Contestar(Sub(f)
+                            If TypeOf f Is AdminUsuarios AndAlso Not pedido Then
+                                pedido = True
+                                Dim a As AdminUsuarios = DirectCast(f, AdminUsuarios)
+                                a.lista.Rows.Add("Luis", "luis", "y", "Mayores de 16 años", "Manual")
+                                a.BeginInvoke(New Action(Sub()
+                                                             Pulsar(a.btn_guardar)
+                                                             guardado = a.DialogResult
+                                                             If guardado <> DialogResult.Yes Then a.Close()
+                                                         End Sub))
+                            ElseIf TypeOf f Is info_avanzada Then
+                                f.DialogResult = DialogResult.Yes
+                            End If
+                        End Sub)
+            Pulsar(m.ConfiguraciónDeUsuariosToolStripMenuItem)
+        End Using
+        Assert.Equal(DialogResult.Yes, guardado)
+        Using l As New login
+            l.cargar_usuarios(False)
+            Assert.Equal({"ADMIN", "LUIS"}, l.user_upper.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub VentanaInicio_returns_the_chosen_option_and_Retry_for_virtual_entries()
         Using v As New VentanaInicio
             v.d_peliculas = Sistema.d_programa & "no_existe\"
