@@ -448,8 +448,8 @@ Partial Public Class main
 
                             'vuelco los datos en la lista de informacion del conjunto
                             If lista.Visible Then
-                                ' actual is the row's title as stored in the cell, used below as
-                                ' the target file name for the copied synopsis and poster.
+                                ' actual is the row's title as stored in the cell; cleaned below, it
+                                ' names the copied synopsis and poster.
                                 actual = lista.Item(ctitulo.Index, R).Value
                                 lista.Item(cestado.Index, R).Value = info_pelicula.PUNTUACION
                                 lista.Item(cactores.Index, R).Value = info_pelicula.ACTORES
@@ -501,17 +501,20 @@ Partial Public Class main
                             End If
 
                             'hacemos copia de la imagen y la sinopsis con el nuevo nombre en el directorio de imagenes
+                            ' Named by the cleaned title, as cargar_sinopsis and GetImagenDefecto read them.
+                            FiltrarCadenas(actual, True)
                             Try
-                                ' Both copies overwrite the current row's files. Each copy has its
-                                ' own catch, so a missing synopsis does not stop the poster copy.
+                                ' The synopsis copy overwrites the current row's; the poster becomes
+                                ' the row's next and default cover. Each copy has its own catch, so a
+                                ' missing synopsis does not stop the poster copy.
                                 My.Computer.FileSystem.CopyFile(d_sinopsis & info_pelicula.NOMBRE & ".ini", d_sinopsis & actual & ".ini", True)
                                 cargar_sinopsis(R)
                             Catch ex As Exception
                             End Try
 
                             Try
-                                My.Computer.FileSystem.CopyFile(d_imagenes & info_pelicula.NOMBRE & ".jpg", d_imagenes & actual & ".jpg", True)
-                                cargar_imagen(R)
+                                My.Computer.FileSystem.CopyFile(GetImagenDefecto(info_pelicula.NOMBRE), d_imagenes & actual & ".jpg", True)
+                                Actualizar_imagenes_version_1_5("", False, False)
                             Catch ex As Exception
                             End Try
 

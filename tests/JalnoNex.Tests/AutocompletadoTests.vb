@@ -111,4 +111,35 @@ Public Class AutocompletadoTests
         Assert.True(File.Exists(Sistema.d_imagenes & "La Guerra\001.jpg"))
     End Sub
 
+    <Fact>
+    Public Sub Una_entrada_parecida_elegida_da_a_la_fila_su_sinopsis_y_su_caratula()
+        Dim aux As DataGridViewRow = m.lista_aux.Rows(m.lista_aux.Rows.Add())
+        For Each c As String In {"a5", "a6", "a7", "a8", "a9", "a10", "a11"}
+            aux.Cells(c).Value = ""
+        Next
+        aux.Cells("a4").Value = "El Laberinto del Fauno"
+        aux.Cells("a1").Value = "0"
+        File.WriteAllText(Sistema.d_sinopsis & "El Laberinto del Fauno.ini", "Ofelia y el fauno.", Text.Encoding.Default)
+        Dim carpeta As String = Path.Combine(Sistema.d_imagenes.Replace("\", "/"), "El Laberinto del Fauno")
+        Directory.CreateDirectory(carpeta)
+        Using caratula As New Drawing.Bitmap(40, 60)
+            caratula.Save(Path.Combine(carpeta, "001.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim r As DataGridViewRow = Fila("El laberinto [DVDRip]")
+        r.Cells("c5").Value = "" : r.Cells("c8").Value = "" : r.Cells("c11").Value = ""
+        r.Selected = True
+
+        Using Contestar(Sub(f)
+                            Dim eleccion As SeleccionIndividual = TryCast(f, SeleccionIndividual)
+                            If eleccion Is Nothing Then Exit Sub
+                            eleccion.lista.SelectedItem = "el laberinto del fauno"
+                            eleccion.DialogResult = DialogResult.Yes
+                        End Sub)
+            m.datos_automaticos("iguales")
+        End Using
+
+        Assert.Equal("Ofelia y el fauno.", m.tbSinopsis.Text)
+        Assert.True(File.Exists(main.GetImagenDefecto("El laberinto [DVDRip]")))
+    End Sub
+
 End Class
