@@ -515,6 +515,7 @@ Partial Public Class main
                             Try
                                 My.Computer.FileSystem.CopyFile(GetImagenDefecto(info_pelicula.NOMBRE), d_imagenes & actual & ".jpg", True)
                                 Actualizar_imagenes_version_1_5("", False, False)
+                                cargar_imagen(R)
                             Catch ex As Exception
                             End Try
 
