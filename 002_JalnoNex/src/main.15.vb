@@ -126,6 +126,7 @@ Partial Public Class main
                     lista(cprestada.Index, nueva_fila2).Value = img_NULL.Image
                     lista(cformato.Index, nueva_fila2).Value = EXTENSION_IMAGEN
                     lista(cfecha_mod.Index, nueva_fila2).Value = ""
+                    lista(csinopsis.Index, nueva_fila2).Value = ""
 
                     evaluar_txt_img(nueva_fila2)
 

@@ -509,13 +509,13 @@ evaluar:
                             If Contiene.Checked = True Then
                                 If col1 > col2 Then add_fila_filtrada(tf)
                             Else
-                                If col1 < col2 Then add_fila_filtrada(tf)
+                                If col1 <= col2 Then add_fila_filtrada(tf)
                             End If
                         Case 1  ' menor que 
                             If Contiene.Checked = True Then
                                 If col1 < col2 Then add_fila_filtrada(tf)
                             Else
-                                If col1 > col2 Then add_fila_filtrada(tf)
+                                If col1 >= col2 Then add_fila_filtrada(tf)
                             End If
                         Case 2  ' mayor igual que
                             If Contiene.Checked = True Then
@@ -553,6 +553,7 @@ evaluar:
                             ' to "07" and "tp" maps to "0".
                             str_v = str_v.ToLower.Replace(",", Chr(183)).Replace("+", Chr(183))
                             cadenas = str_v.Split(Chr(183))
+                            Dim en_lista As Boolean = False
                             For Each cadena In cadenas
                                 Select Case cadena
                                     Case "7"
@@ -560,12 +561,9 @@ evaluar:
                                     Case "tp"
                                         cadena = "0"
                                 End Select
-                                If Contiene.Checked = True Then
-                                    If col1 = cadena Then add_fila_filtrada(tf)
-                                Else
-                                    If col1 <> cadena Then add_fila_filtrada(tf)
-                                End If
+                                If col1 = cadena Then en_lista = True
                             Next
+                            If en_lista = Contiene.Checked Then add_fila_filtrada(tf)
 
                         Else
                             ' A single value is checked in this order: "administrador" gives "99",
