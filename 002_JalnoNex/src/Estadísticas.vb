@@ -229,7 +229,7 @@ Public Class Estadísticas
                 If IO.Path.GetExtension(SFD.FileName).ToLower = ".bmp" Then formato = Drawing.Imaging.ImageFormat.Bmp
                 Using imagen As New Bitmap(PieChart1.Width, PieChart1.Height)
                     PieChart1.DrawToBitmap(imagen, New Rectangle(0, 0, imagen.Width, imagen.Height))
-                    imagen.Save(SFD.FileName, formato)
+                    imagen.Save(SFD.FileName.Replace("\", IO.Path.DirectorySeparatorChar), formato)
                 End Using
                 INFO_AVANZ.aviso_extendido(1, "El gráfico se ha guardado correctamente.")
             Catch ex As Exception

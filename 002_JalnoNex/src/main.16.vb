@@ -126,6 +126,10 @@ Partial Public Class main
 
         ' Replaces the array sized above with the one GestorFormatos.GetListFormats returns.
         INDEXACION_TODOS_GENEROS = GestorFormatos.GetListFormats
+        ' The known formats fill the first slots, so new ones go after them, with a counter for each slot.
+        valor_contador2 = INDEXACION_TODOS_GENEROS.Length
+        ReDim Preserve INDEXACION_TODOS_GENEROS(valor_contador2 + num_registros)
+        ReDim CONTADOR_GENEROS(valor_contador2 + num_registros)
 
         Try
 
@@ -297,7 +301,8 @@ Partial Public Class main
                 ' A failure here skips only this row's format count.
                 Try
 
-                    valor_busq2 = Me.lista(cformato.Index, i).Value.ToString
+                    ' The grid holds "AVI", the list of formats "avi".
+                    valor_busq2 = Me.lista(cformato.Index, i).Value.ToString.ToLower
 
                     valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
 

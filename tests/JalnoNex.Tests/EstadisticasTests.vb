@@ -73,4 +73,59 @@ Public Class EstadisticasTests
         Assert.Equal({"Reino Unido=1", "Estados Unidos=2"}, porciones("País"))
     End Sub
 
+    <Fact>
+    Public Sub Las_estadisticas_cuentan_cada_formato_de_los_videos_una_vez()
+        For Each titulo As String In {"Alien", "Blade Runner", "Up"}
+            m.lista_aux.Rows.Add(Nothing, "0", "", "", titulo, "No vista", "", "", "", "", "", "", "", "")
+        Next
+        ' The film list shows the extension in capitals.
+        For Each formato As String In {"AVI", "MKV", "AVI"}
+            m.lista.Rows(m.lista.Rows.Add()).Cells("cformato").Value = formato
+        Next
+        Dim formatos As List(Of String) = Nothing
+        Using Contestar(Sub(v)
+                            Dim f As Estadísticas = TryCast(v, Estadísticas)
+                            If f Is Nothing Then Exit Sub
+                            formatos = f.lista6.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString & "=" & r.Cells(1).Value.ToString).ToList()
+                            f.Close()
+                        End Sub)
+            Pulsar(m.mp_btn_08)
+        End Using
+
+        Assert.Equal({"AVI=2", "MKV=1"}, formatos.Where(Function(x) Not x.EndsWith("=0")))
+        ' Every known format has one row, also those no video has.
+        Assert.Equal(formatos.Count, formatos.Select(Function(x) x.Split("="c)(0)).Distinct().Count())
+        Assert.Contains("MP4=0", formatos)
+    End Sub
+
+    Private Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controles(x)))
+    End Function
+
+    <Fact>
+    Public Sub Guardar_grafico_lo_deja_en_la_carpeta_de_graficos()
+        ' The dialog leaves gráficos\ as the current folder, and Dispose deletes it.
+        Dim carpeta_actual As String = Environment.CurrentDirectory
+        Using f As New Estadísticas
+            f.lista2.Rows.Add("Reino Unido", 1)
+            f.Show()
+            f.categoria.SelectedIndex = 6
+            ' The save dialog opens in gráficos\ with a suggested name, replaced here.
+            Using Contestar(Sub(v)
+                                If v.Text.StartsWith("Indica") Then
+                                    Controles(v).OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("grafico")).Text = "pais.png"
+                                    Controles(v).OfType(Of Button)().Single(Function(b) b.Text = "Save").PerformClick()
+                                ElseIf TypeOf v Is info_avanzada Then
+                                    v.DialogResult = DialogResult.Yes
+                                End If
+                            End Sub)
+                Pulsar(f.Button2)
+            End Using
+            f.Close()
+        End Using
+        Environment.CurrentDirectory = carpeta_actual
+
+        Assert.True(File.Exists(Sistema.d_graphs.Replace("\", "/") & "pais.png"))
+    End Sub
+
 End Class
