@@ -178,6 +178,7 @@ Public Class MenusTests
         m.InicializarVariables()
         m.indicador_cuenta.Text = "[ANA]"
         Dim favoritos As FavControl = Privado(Of Favoritos)("goFavoritos").MiFavControl
+        favoritos.AccionBorrar()
         Try
             Pulsar(m.btn_recom2)
             Pulsar(m.btn_recom2)
