@@ -120,11 +120,7 @@ Public Class AutocompletadoTests
         aux.Cells("a4").Value = "El Laberinto del Fauno"
         aux.Cells("a1").Value = "0"
         File.WriteAllText(Sistema.d_sinopsis & "El Laberinto del Fauno.ini", "Ofelia y el fauno.", Text.Encoding.Default)
-        Dim carpeta As String = Path.Combine(Sistema.d_imagenes.Replace("\", "/"), "El Laberinto del Fauno")
-        Directory.CreateDirectory(carpeta)
-        Using caratula As New Drawing.Bitmap(40, 60)
-            caratula.Save(Path.Combine(carpeta, "001.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
+        Caratula("El Laberinto del Fauno")
         Dim r As DataGridViewRow = Fila("El laberinto [DVDRip]")
         r.Cells("c5").Value = "" : r.Cells("c8").Value = "" : r.Cells("c11").Value = ""
         r.Selected = True

@@ -99,12 +99,8 @@ Public Class CatalogoTests
 
     <Fact>
     Public Sub En_el_visor_de_caratulas_aplicar_deja_por_defecto_la_que_se_ve()
-        Directory.CreateDirectory(Sistema.d_imagenes.Replace("\", "/") & "Alien")
-        For Each n As String In {"001", "002"}
-            Using b As New Drawing.Bitmap(4, 4)
-                b.Save(Sistema.d_imagenes.Replace("\", "/") & "Alien/" & n & ".jpg", Drawing.Imaging.ImageFormat.Jpeg)
-            End Using
-        Next
+        Caratula("Alien", "001")
+        Caratula("Alien", "002")
         Dim r As DataGridViewRow = Fila("Alien")
         For Each c As String In {"c5", "c8", "c11"}
             r.Cells(c).Value = ""

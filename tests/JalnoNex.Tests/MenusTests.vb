@@ -166,10 +166,7 @@ Public Class MenusTests
     Public Sub Añadir_dos_veces_un_titulo_a_favoritos_lo_guarda_una_vez()
         Apartar(Sistema.d_recomendaciones)
         Directory.CreateDirectory(Sistema.d_recomendaciones.Replace("\", "/"))
-        Directory.CreateDirectory(Sistema.d_imagenes.Replace("\", "/") & "Alien")
-        Using b As New Drawing.Bitmap(4, 4)
-            b.Save(Sistema.d_imagenes.Replace("\", "/") & "Alien/001.jpg", Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
+        Caratula("Alien")
         Dim r As DataGridViewRow = Fila("Alien")
         For Each c As String In {"c3", "c5", "c8", "c11"}
             r.Cells(c).Value = ""
@@ -197,10 +194,7 @@ Public Class MenusTests
         Directory.CreateDirectory(Path.GetDirectoryName(video))
         File.WriteAllText(video, "#!/bin/sh" & vbLf & "touch ""$0.visto""" & vbLf)
         Process.Start("chmod", "+x " & video).WaitForExit()
-        Directory.CreateDirectory(Sistema.d_imagenes.Replace("\", "/") & "Alien")
-        Using b As New Drawing.Bitmap(4, 4)
-            b.Save(Sistema.d_imagenes.Replace("\", "/") & "Alien/001.jpg", Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
+        Caratula("Alien")
         m.lista.Rows(m.lista.Rows.Add()).Cells(m.ctitulo.Index).Value = "Alien"
         m.lista.Rows(0).Cells(m.cdir.Index).Value = video
         Dim favoritos As FavControl = Privado(Of Favoritos)("goFavoritos").MiFavControl

@@ -126,4 +126,13 @@ Public MustInherit Class Programa
         Lanzar(control, "OnClick")
     End Sub
 
+    ''' <summary>A small cover of the catalogue: Imagenes\titulo\numero.jpg.</summary>
+    Protected Shared Sub Caratula(ByVal titulo As String, Optional ByVal numero As String = "001")
+        Dim carpeta As String = Sistema.d_imagenes.Replace("\", "/") & titulo
+        Directory.CreateDirectory(carpeta)
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(carpeta & "/" & numero & ".jpg", Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+    End Sub
+
 End Class
