@@ -452,7 +452,6 @@ Partial Public Class main
 
             pregistrar.Visible = False
 
-            checkMenuContextualVisibilidad()
 
 
             SoloLectura.Enabled = False
@@ -468,6 +467,7 @@ Partial Public Class main
             goCFG.Recom_año.Enabled = True
 
         End If
+        checkMenuContextualVisibilidad()
 
         LOGUEADO = True
 
@@ -636,7 +636,7 @@ Partial Public Class main
             Exit Sub
         Else
             If restart = True Then
-                Process.Start(d_programa & My.Application.Info.AssemblyName & ".exe")
+                Process.Start(Application.ExecutablePath)
             End If
             End
         End If
@@ -668,7 +668,7 @@ Partial Public Class main
                     Me.Opacity = 0
                     tfade.Enabled = False
                     If restartAfterFade = True Then
-                        Process.Start(d_programa & My.Application.Info.AssemblyName & ".exe")
+                        Process.Start(Application.ExecutablePath)
                     End If
                     End
                 End If

@@ -63,5 +63,7 @@ Public Class soporte
     End Sub
 
     Private Sub soporte_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        noticiasYupdates()
+        tcontrol.Enabled = True
     End Sub
 End Class

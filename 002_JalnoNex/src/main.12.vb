@@ -475,8 +475,8 @@ Partial Public Class main
             If lista.Visible Then
                 For f = 0 To lista.Rows.Count - 1
 
-                    ' Setting Selected does not move the current row, so RowEnter does not fire.
-                    ' Picture and synopsis are loaded directly with index 0.
+                    ' Picture and synopsis are loaded directly with index 0; row 0 is then made the
+                    ' current row as well.
                     lista.Rows(f).Selected = False
                 Next
                 ' On an empty grid Rows(0) throws. The error is caught, and nothing is selected or
@@ -485,6 +485,7 @@ Partial Public Class main
                 cargar_imagen(0)
                 cargar_sinopsis(0)
                 RS1 = 0
+                lista.CurrentCell = lista.Rows(0).Cells("ctitulo")
             Else
                 For f = 0 To lista_filtrado.Rows.Count - 1
                     lista_filtrado.Rows(f).Selected = False
@@ -493,6 +494,7 @@ Partial Public Class main
                 cargar_imagen(0)
                 cargar_sinopsis(0)
                 RS1 = 0
+                lista_filtrado.CurrentCell = lista_filtrado.Rows(0).Cells("c4")
             End If
         Catch ex As Exception
         End Try

@@ -7,8 +7,10 @@ Partial Public Class main
     ''' Counts every row of lista_aux in one pass by rating, viewing status, age rating and the
     ''' list, year, director, country, format, actor and genre columns, fills the Estadísticas form
     ''' and shows it modally. BAJO_CONSUMO(True) set here is undone at en_salir on every exit.
+    ''' With lista_actual, only the rows whose title is in the visible list (lista, or lista_filtrado
+    ''' during a search) are counted.
     ''' </summary>
-    Public Sub btn_estadisticas2()
+    Public Sub btn_estadisticas2(Optional ByVal lista_actual As Boolean = False)
         BAJO_CONSUMO(True, False)
         Dim LISTA() As String
         Dim ANIOS() As String
@@ -45,7 +47,9 @@ Partial Public Class main
 
         Dim valor_contador As Integer = 0
 
-        ESTADISTICAS.tipo_lista_actual = False
+        ESTADISTICAS.tipo_lista_actual = lista_actual
+        Dim titulos_lista As New List(Of Object)(From r As DataGridViewRow In If(Me.lista.Visible, Me.lista, lista_filtrado).Rows Select r.Cells(If(Me.lista.Visible, ctitulo.Index, c4.Index)).Value)
+        Dim num_filas As Integer = 0
 
         CambiarColores(ESTADISTICAS.lista1)
         CambiarColores(ESTADISTICAS.lista2)
@@ -133,8 +137,8 @@ Partial Public Class main
 
         Try
 
-            ESTADISTICAS.btn_filtrar_x_seleccion.Visible = False
-            ESTADISTICAS.Contiene.Visible = False
+            ESTADISTICAS.btn_filtrar_x_seleccion.Visible = lista_actual
+            ESTADISTICAS.Contiene.Visible = lista_actual
 
             ' Loads from the database only when nothing is loaded yet. The second check then
             ' decides whether there is anything to count.
@@ -150,6 +154,8 @@ Partial Public Class main
             End If
 
             While i < lista_aux.Rows.Count
+                If lista_actual AndAlso Not titulos_lista.Contains(lista_aux.Item(a4.Index, i).Value) Then i += 1 : Continue While
+                num_filas += 1
                 ' Progress is refreshed only every tenth row.
                 If ((i Mod 10) = 0) Then
                     PROGRESO("3", lista_aux.Rows.Count, i, "Recopilando información de: " & lista_aux.Item(a4.Index, i).Value)
@@ -301,8 +307,9 @@ Partial Public Class main
                 ' A failure here skips only this row's format count.
                 Try
 
-                    ' The grid holds "AVI", the list of formats "avi".
-                    valor_busq2 = Me.lista(cformato.Index, i).Value.ToString.ToLower
+                    ' The grid holds "AVI", the list of formats "avi". The format is that of the row of
+                    ' lista holding this title.
+                    valor_busq2 = (From r As DataGridViewRow In Me.lista.Rows Where r.Cells(ctitulo.Index).Value = lista_aux.Item(a4.Index, i).Value Select r.Cells(cformato.Index).Value).First.ToString.ToLower
 
                     valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
 
@@ -429,7 +436,7 @@ Partial Public Class main
                 ' ESTIMACIONsinEVALUAR. Example: two titles at 07 and one at 06 give 20 / 3 =
                 ' 6.666…. If every title is unrated the divisor is zero, the result cannot become
                 ' a Decimal, and the Catch sets Media to 0.
-                Media = ((ESTIMACIONinútil * 1) + (ESTIMACIONmala * 2) + (ESTIMACIONfloja * 3) + (ESTIMACIONregular * 4) + (ESTIMACIONpasable * 5) + (ESTIMACIONinteresante * 6) + (ESTIMACIONbuena * 7) + (ESTIMACIONnotable * 8) + (ESTIMACIONmuybuena * 9) + (ESTIMACIONexcelente * 10)) / (lista_aux.Rows.Count - ESTIMACIONsinEVALUAR)
+                Media = ((ESTIMACIONinútil * 1) + (ESTIMACIONmala * 2) + (ESTIMACIONfloja * 3) + (ESTIMACIONregular * 4) + (ESTIMACIONpasable * 5) + (ESTIMACIONinteresante * 6) + (ESTIMACIONbuena * 7) + (ESTIMACIONnotable * 8) + (ESTIMACIONmuybuena * 9) + (ESTIMACIONexcelente * 10)) / (num_filas - ESTIMACIONsinEVALUAR)
                 ' Truncates rather than rounds, to at most four characters: 6.666… becomes 6.66
                 ' and 10 stays 10. The text is converted back to Decimal with the current
                 ' culture's decimal separator.
@@ -439,7 +446,7 @@ Partial Public Class main
                 Media = 0
             End Try
 
-            ESTADISTICAS.G0.Text = lista_aux.Rows.Count
+            ESTADISTICAS.G0.Text = num_filas
             ESTADISTICAS.G1.Text = numnst
             ESTADISTICAS.G2.Text = contador_nst
             ESTADISTICAS.G3.Text = Media

@@ -370,7 +370,8 @@ Partial Public Class main
                         Do While i < lista_aux.Rows.Count And tops < TAM
                             tops = tops + 1
                             PROGRESO("3", lista_aux.Rows.Count, i, "Creando contenedor (" & i + 1 & "/" & lista_aux.Rows.Count & ")")
-                            Dim titulo As String = ObtenerTituloSeleccionado(i, True)
+                            Dim titulo As String = lista_aux.Item(a4.Index, i).Value
+                            FiltrarCadenas(titulo, True)
                             Try
                                 Dim imagenBmp As New Bitmap(GetImagenDefecto(titulo))
                                 IMAGEN.AddImagen(titulo, imagenBmp)

@@ -36,6 +36,11 @@ Partial Public Class main
         cerrar_sesion()
     End Sub
 
+    '---- Estadísticas de la lista actual
+    Private Sub mp_btn_07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mp_btn_07.Click
+        btn_estadisticas2(True)
+    End Sub
+
     '---- Estadísticas de todo el catálogo (solo el administrador)
     Private Sub mp_btn_08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mp_btn_08.Click
         btn_estadisticas2()

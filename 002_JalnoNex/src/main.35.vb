@@ -15,7 +15,8 @@ Partial Public Class main
 
     ''' <summary>
     ''' Las demás páginas de CM_Servicios se abren como "Acceso a Filmaffinity": en el navegador del
-    ''' programa y solo con red. Las de ZonaDvd abren su portada.
+    ''' programa y solo con red. "Acceso a ZonaDvd" abre su portada; "Buscar título actual" busca el
+    ''' título seleccionado en ese sitio con una búsqueda web limitada a él (sin título, la portada).
     ''' </summary>
     Private Sub ServiciosWeb_Click(sender As System.Object, e As System.EventArgs) Handles _
         AccesoAZonaDvdToolStripMenuItem.Click, BuscarTítuloActualEnZonaDvdcomToolStripMenuItem.Click, _
@@ -27,7 +28,9 @@ Partial Public Class main
 
         Dim fa As String = "http://www.filmaffinity.com/" + IDIOMA_BUSQUEDA + "/"
         Dim url As String = "http://www.zonadvd.com/"
+        Dim titulo As String = ObtenerTituloSeleccionado(-1, True)
         Select Case True
+            Case sender Is BuscarTítuloActualEnZonaDvdcomToolStripMenuItem AndAlso titulo <> "" : url = "http://www.google.es/search?q=site:www.zonadvd.com+" + Uri.EscapeDataString(titulo)
             Case sender Is CarteleraEspañaToolStripMenuItem : url = fa + "cat_new_th_es.html"
             Case sender Is VerPróximosEstrenosEnEspañaToolStripMenuItem : url = fa + "cat_upc_th_es.html"
             Case sender Is YaALaVentaEnDVDBluRayToolStripMenuItem : url = fa + "cat_new_sa_es.html"

@@ -63,9 +63,9 @@ Partial Public Class main
             s_buscaactores = If(goCFG.buscador_actores_auto.Checked, "1", "0")
             s_buscadirectores = If(goCFG.buscador_directores_auto.Checked, "1", "0")
             s_MostrarImgVirtuales = If(goCFG.OPC_MOSTRAR_IMG_VIRTUALES.Checked, "1", "0")
-            ' An index of -1 (nothing selected) or 0 (the first entry) stores an empty skin field.
-            ' Any other choice also updates Sistema.SkinFile as a side effect.
-            If goSkin.skinSeleccionada.SelectedIndex <= 0 Then
+            ' The skin applied (NOMBRE_SKIN_ACTUAL, set by cargarSkin) is stored; the default skin
+            ' stores an empty field. Any other skin also updates Sistema.SkinFile as a side effect.
+            If goSkin.NOMBRE_SKIN_ACTUAL = "" Then
                 s_skin = ""
             Else
                 Sistema.SkinFile = goSkin.NOMBRE_SKIN_ACTUAL

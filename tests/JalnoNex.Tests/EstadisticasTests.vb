@@ -78,9 +78,11 @@ Public Class EstadisticasTests
         For Each titulo As String In {"Alien", "Blade Runner", "Up"}
             m.lista_aux.Rows.Add(Nothing, "0", "", "", titulo, "No vista", "", "", "", "", "", "", "", "")
         Next
-        ' The film list shows the extension in capitals.
-        For Each formato As String In {"AVI", "MKV", "AVI"}
-            m.lista.Rows(m.lista.Rows.Add()).Cells("cformato").Value = formato
+        ' The film list shows the extension in capitals; it also holds a video not in the catalogue.
+        For Each video As String() In {({"The Matrix", "MP4"}), ({"Up", "MKV"}), ({"Alien", "AVI"}), ({"Blade Runner", "AVI"})}
+            Dim r As DataGridViewRow = m.lista.Rows(m.lista.Rows.Add())
+            r.Cells("ctitulo").Value = video(0)
+            r.Cells("cformato").Value = video(1)
         Next
         Dim formatos As List(Of String) = Nothing
         Using Contestar(Sub(v)
@@ -97,10 +99,6 @@ Public Class EstadisticasTests
         Assert.Equal(formatos.Count, formatos.Select(Function(x) x.Split("="c)(0)).Distinct().Count())
         Assert.Contains("MP4=0", formatos)
     End Sub
-
-    Private Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controles(x)))
-    End Function
 
     <Fact>
     Public Sub Guardar_grafico_lo_deja_en_la_carpeta_de_graficos()

@@ -107,22 +107,25 @@ Public Class MenusTests
     End Sub
 
     <Fact>
-    Public Sub Estadisticas_muestra_las_del_catalogo()
+    Public Sub Estadisticas_muestra_las_del_catalogo_y_las_de_la_lista_actual()
         m.lista_aux.Rows.Add(Nothing, "18", "", "", "Alien", "08 - Notable", "Sigourney Weaver", "Ridley Scott", "Reino Unido", "Terror", "1979", "", "DVD", "avi")
         m.lista_aux.Rows.Add(Nothing, "0", "", "", "Up", "No vista", "Ed Asner", "Pete Docter", "Estados Unidos", "Animación", "2009", "", "HD", "mkv")
+        Fila("Up")
         m.MENU_estadisticas.PerformClick()
         Assert.All(Visibles(m.mp_btn_07, m.mp_btn_08), Sub(v) Assert.True(v))
 
-        Dim total As String = Nothing
+        Dim leido As New List(Of String)
         Using Contestar(Sub(f)
                             If TypeOf f Is Estadísticas Then
-                                total = CType(f, Estadísticas).G0.Text
+                                Dim e As Estadísticas = CType(f, Estadísticas)
+                                leido.Add(e.estado.Text & ": " & e.G0.Text & ", " & String.Join("|", e.lista8.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value)))
                                 f.Close()
                             End If
                         End Sub)
             m.mp_btn_08.PerformClick()
+            m.mp_btn_07.PerformClick()
         End Using
-        Assert.Equal("2", total)
+        Assert.Equal({"Estadísticas de todo el catálogo: 2, Ridley Scott|Pete Docter", "Estadísticas de la lista actual: 1, Pete Docter"}, leido)
     End Sub
 
     <Fact>

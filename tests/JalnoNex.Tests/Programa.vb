@@ -126,6 +126,11 @@ Public MustInherit Class Programa
         Lanzar(control, "OnClick")
     End Sub
 
+    ''' <summary>A window's controls and all the controls inside them.</summary>
+    Protected Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controles(x)))
+    End Function
+
     ''' <summary>A small cover of the catalogue: Imagenes\titulo\numero.jpg.</summary>
     Protected Shared Sub Caratula(ByVal titulo As String, Optional ByVal numero As String = "001")
         Dim carpeta As String = Sistema.d_imagenes.Replace("\", "/") & titulo

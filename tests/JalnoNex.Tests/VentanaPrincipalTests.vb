@@ -107,6 +107,81 @@ Public Class VentanaPrincipalTests
     End Sub
 
     <Fact>
+    Public Sub Exportar_cnt_de_la_base_de_datos_guarda_cada_titulo_con_sus_datos()
+        m.lista_aux.Rows.Add(Nothing, "0", "", "", "Alien", "08 - Notable", "Sigourney Weaver", "Ridley Scott", "Reino Unido", "Terror", "1979", "", "DVD", "avi")
+        m.lista_aux.Rows.Add(Nothing, "0", "", "", "Amelie", "09 - Muy buena", "Audrey Tautou", "Jean-Pierre Jeunet", "Francia", "Comedia", "2001", "", "DVD", "avi")
+        ' The visible list holds the films in another order.
+        Fila("Amelie")
+        Fila("Alien")
+        Using Contestar(Sub(f)
+                            If TypeOf f Is CNTsize Then
+                                DirectCast(f, CNTsize).SIZE_1.Checked = True
+                                DirectCast(f, CNTsize).btn_ok.PerformClick()
+                            ElseIf TypeOf f Is info_avanzada Then
+                                f.DialogResult = DialogResult.Yes
+                            ElseIf f.Text.StartsWith("Indica") Then
+                                Controles(f).OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("VideOrganizer_cnt")).Text = "catalogo.cnt"
+                                Controles(f).OfType(Of Button)().Single(Function(b) b.Text = "Save").PerformClick()
+                            End If
+                        End Sub)
+            m.exportar_cnt("bbdd")
+        End Using
+        ' The container holds the data container as a file, read back as the import reads it.
+        Dim datos As String = Path.GetTempFileName()
+        File.WriteAllText(datos, CntMaker.Deserialize(Sistema.d_cnt & "catalogo.cnt").GetFile("##CONTENEDOR_d"), Text.Encoding.Default)
+        Assert.StartsWith("Amelie:09 - Muy buena:Audrey Tautou:", CntMaker.Deserialize(datos).GetStr("Amelie"))
+        File.Delete(datos)
+    End Sub
+
+    <Fact>
+    Public Sub Tras_cargar_la_lista_la_primera_fila_es_la_seleccionada_y_la_actual()
+        For Each titulo As String In {"Amelie", "Alien", "Mar adentro"}
+            Fila(titulo)
+        Next
+        m.lista_filtrado.CurrentCell = m.lista_filtrado.Rows(2).Cells("c4")
+        m.SelectPrimeraFila()
+        Assert.Equal(0, m.lista_filtrado.CurrentRow.Index)
+        Assert.Equal({0}, m.lista_filtrado.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index))
+    End Sub
+
+    <Fact>
+    Public Sub Al_entrar_el_administrador_se_aplican_las_opciones_del_menu_de_la_tabla()
+        Dim cfg As panelConfiguracion = Privado(Of panelConfiguracion)("goCFG")
+        Dim prestamos As Boolean = cfg.OPC_Contextual6.Checked
+        Try
+            cfg.OPC_Contextual6.Checked = False
+            ' As the window is built at start.
+            m.btn_prestar.Visible = True
+            m.eval_tipo_cuenta(True, "99")
+            Assert.False(m.btn_prestar.Available)
+        Finally
+            cfg.OPC_Contextual6.Checked = prestamos
+            m.checkMenuContextualVisibilidad()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub La_skin_aplicada_se_guarda_y_se_vuelve_a_aplicar_al_arrancar()
+        Dim skin As skinMaker = Privado(Of skinMaker)("goSkin")
+        Directory.CreateDirectory(Sistema.d_config)
+        Directory.CreateDirectory(Sistema.d_skins_main)
+        File.WriteAllText(Sistema.d_skins_main & "Azul.voskin", "")
+        Sistema.CuentaAdministrador = True
+        Try
+            ' As at start: the skin editor's list has nothing chosen.
+            skin.skinSeleccionada.SelectedIndex = -1
+            skin.cargarSkin("Azul")
+            m.guardar_config()
+            Sistema.SkinFile = ""
+            m.cargar_config()
+            Assert.Equal("Azul", skin.NOMBRE_SKIN_ACTUAL)
+        Finally
+            Sistema.SkinFile = ""
+            skin.cargarSkin("")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Un_registro_de_errores_de_mas_de_2_MB_se_borra_y_uno_pequeño_se_queda()
         Dim grande As String = Sistema.d_errores & "UnhandledExceptions.ini"
         Dim pequeño As String = Sistema.d_errores & "ErrorsLog.ini"

@@ -86,6 +86,24 @@ Public Class VentanasAbiertasTests
     End Sub
 
     <Fact>
+    Public Sub Buscar_el_titulo_en_ZonaDvd_busca_el_seleccionado_en_ese_sitio()
+        Dim url As String = Nothing
+        Using Contestar(Sub(f As Form)
+                            If TypeOf f Is info_avanzada Then
+                                f.DialogResult = DialogResult.Yes
+                            ElseIf TypeOf f Is navegator Then
+                                url = DirectCast(f, navegator).URL_REQUEST
+                                f.DialogResult = DialogResult.Cancel
+                            End If
+                        End Sub)
+            m.lista_filtrado.Rows(0).Selected = True
+            Pulsar(m.BuscarTítuloActualEnZonaDvdcomToolStripMenuItem)
+        End Using
+
+        Assert.Equal("http://www.google.es/search?q=site:www.zonadvd.com+Alien", url)
+    End Sub
+
+    <Fact>
     Public Sub La_foto_de_una_persona_de_videOpedia_se_captura_en_navegatorIMDB()
         Dim persona As Object = Nothing
         Using Contestar(Sub(f As Form)

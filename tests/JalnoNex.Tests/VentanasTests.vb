@@ -21,6 +21,14 @@ Public Class VentanasTests
     End Sub
 
     <Fact>
+    Public Sub soporte_starts_its_network_check_when_it_opens()
+        Using s As New soporte
+            Cargar(s)
+            Assert.True(s.tcontrol.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RenameBox_can_be_shown_again_after_OK()
         Using r As New RenameBox, t As Timer = Contestar(Sub(f) If f Is r Then r.btnOK.PerformClick())
             Assert.Equal(DialogResult.OK, r.ShowDialog())
