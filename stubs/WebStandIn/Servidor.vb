@@ -188,7 +188,11 @@ Module Servidor
         cabecera.Append("Content-Type: " & r.Tipo & vbCrLf)
         cabecera.Append("Content-Length: " & r.Cuerpo.Length & vbCrLf)
         If r.Ubicacion <> "" Then cabecera.Append("Location: " & r.Ubicacion & vbCrLf)
-        cabecera.Append("Connection: close" & vbCrLf & vbCrLf)
+        ' A client behind a proxy (Mono's HttpWebRequest) reads Proxy-Connection, not Connection:
+        ' without it the connection counts as kept alive and the next request can go out on it
+        ' while it is being closed here, and fail.
+        cabecera.Append("Connection: close" & vbCrLf)
+        cabecera.Append("Proxy-Connection: close" & vbCrLf & vbCrLf)
         Dim bytes As Byte() = Encoding.ASCII.GetBytes(cabecera.ToString())
         flujo.Write(bytes, 0, bytes.Length)
         If conCuerpo Then flujo.Write(r.Cuerpo, 0, r.Cuerpo.Length)
