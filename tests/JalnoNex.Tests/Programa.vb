@@ -20,10 +20,16 @@ Public MustInherit Class Programa
     Private ReadOnly antes As New HashSet(Of String)(Directory.GetFileSystemEntries(raiz, "*", SearchOption.AllDirectories))
     ' Set-aside files with their bytes, and folders (Nothing), to put back in Dispose.
     Private ReadOnly apartados As New List(Of KeyValuePair(Of String, Byte()))
+    ' Modal windows that nobody answered (Contestar), which Dispose fails the test with; and the
+    ' Contestar that watches for them while the test has none of its own running.
+    Private Shared ReadOnly sinContestar As New List(Of String)
+    Private ReadOnly vigia As Timer
 
     ' The settings file, which the program rewrites from many places.
     Protected Sub New()
         Apartar(Sistema.f_config)
+        vigia = Contestar(Sub(f)
+                          End Sub)
     End Sub
 
     ''' <summary>Logs in an administrator on the default catalogue (GetNewBBDD("")).</summary>
@@ -65,6 +71,7 @@ Public MustInherit Class Programa
     End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        vigia.Dispose()
         Sistema.INICIADO = False
         Sistema.LOGUEADO = False
         Sistema.CuentaAdministrador = False
@@ -84,24 +91,35 @@ Public MustInherit Class Programa
             Directory.CreateDirectory(If(a.Value Is Nothing, a.Key, Path.GetDirectoryName(a.Key)))
             If a.Value IsNot Nothing Then File.WriteAllBytes(a.Key, a.Value)
         Next
+        ' The windows the test let go are finalized now, not during a later test: Mono's stand-in
+        ' browser engine resets its shared state whenever a WebBrowser is finalized, and a browser
+        ' created just before then can no longer navigate.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Dim ventanas As String = String.Join(", ", sinContestar)
+        sinContestar.Clear()
+        If ventanas <> "" Then Assert.Fail("Unanswered modal windows, closed after 5 s: " & ventanas)
     End Sub
 
     ''' <summary>
     ''' Until disposed, a timer hands each visible window to responder, as the user would answer it
-    ''' (a window already being answered is not handed again); after 10 s it closes the modal ones
-    ''' instead, so that nothing hangs.
+    ''' (a window already being answered is not handed again); a modal one still open after 5 s it
+    ''' closes instead, so that nothing hangs, and the test fails (Dispose).
     ''' </summary>
     Protected Shared Function Contestar(ByVal responder As Action(Of Form)) As Timer
         Dim t As New Timer With {.Interval = 100}
-        Dim ticks As Integer = 0
+        Dim ticks As New Dictionary(Of Form, Integer)
         Dim atendidas As New HashSet(Of Form)
         AddHandler t.Tick,
             Sub()
-                ticks += 1
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Not f.Visible OrElse atendidas.Contains(f) Then Continue For
-                    If ticks > 100 Then
-                        If f.Modal Then f.Close()
+                    ticks(f) = If(ticks.ContainsKey(f), ticks(f), 0) + 1
+                    If ticks(f) > 50 Then
+                        If f.Modal Then
+                            sinContestar.Add(f.GetType.Name)
+                            f.Close()
+                        End If
                         Continue For
                     End If
                     atendidas.Add(f)
@@ -126,9 +144,10 @@ Public MustInherit Class Programa
         Lanzar(control, "OnClick")
     End Sub
 
-    ''' <summary>A small cover of the catalogue: Imagenes\titulo\numero.jpg.</summary>
-    Protected Shared Sub Caratula(ByVal titulo As String, Optional ByVal numero As String = "001")
+    ''' <summary>A small cover of the catalogue: Imagenes\titulo\numero.jpg (one already there is set aside).</summary>
+    Protected Sub Caratula(ByVal titulo As String, Optional ByVal numero As String = "001")
         Dim carpeta As String = Sistema.d_imagenes.Replace("\", "/") & titulo
+        Apartar(carpeta & "/" & numero & ".jpg")
         Directory.CreateDirectory(carpeta)
         Using b As New Drawing.Bitmap(4, 4)
             b.Save(carpeta & "/" & numero & ".jpg", Drawing.Imaging.ImageFormat.Jpeg)
