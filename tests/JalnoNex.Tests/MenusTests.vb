@@ -176,6 +176,8 @@ Public Class MenusTests
         m.indicador_cuenta.Text = "[ANA]"
         Dim favoritos As FavControl = Privado(Of Favoritos)("goFavoritos").MiFavControl
         favoritos.AccionBorrar()
+        ' With rows in the grid, main's timer leaves its context menu enabled.
+        m.CM_TABLA.Enabled = True
         Try
             Pulsar(m.btn_recom2)
             Pulsar(m.btn_recom2)
