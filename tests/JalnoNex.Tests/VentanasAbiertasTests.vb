@@ -99,6 +99,10 @@ Public Class VentanasAbiertasTests
             m.lista_filtrado.Rows(0).Selected = True
             Pulsar(m.BuscarTítuloActualEnZonaDvdcomToolStripMenuItem)
         End Using
+        ' The tray notice that the page is loading.
+        For Each aviso As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name = "BalloonWindow").ToList()
+            aviso.Close()
+        Next
 
         Assert.Equal("http://www.google.es/search?q=site:www.zonadvd.com+Alien", url)
     End Sub
