@@ -64,6 +64,8 @@ Public Class ArranqueTests
                 Assert.Equal(New String() {"Archivo", "Ver", "Estadísticas", "Autocompletado", "Importar", "Exportar", "Directorios", "Opciones", "Diseño", "Ayuda"}, m.MainMenu.Items.Cast(Of ToolStripItem).Where(Function(i) i.Visible).Select(Function(i) i.Text.Replace("&", "")).ToArray)
             Finally
                 m.Hide()
+                ' main's Load puts its icon in the tray.
+                m.nicon.Visible = False
             End Try
         End Using
     End Sub
