@@ -48,8 +48,14 @@ Partial Public Class main
         Dim valor_contador As Integer = 0
 
         ESTADISTICAS.tipo_lista_actual = lista_actual
-        Dim titulos_lista As New List(Of Object)(From r As DataGridViewRow In If(Me.lista.Visible, Me.lista, lista_filtrado).Rows Select r.Cells(If(Me.lista.Visible, ctitulo.Index, c4.Index)).Value)
+        Dim titulos_lista As New HashSet(Of Object)(From r As DataGridViewRow In If(Me.lista.Visible, Me.lista, lista_filtrado).Rows Select r.Cells(If(Me.lista.Visible, ctitulo.Index, c4.Index)).Value)
         Dim num_filas As Integer = 0
+        ' The format of each title of lista (its first row), read once for the whole count.
+        Dim formato_de As New Dictionary(Of String, Object)
+        For Each r As DataGridViewRow In Me.lista.Rows
+            Dim t As String = CStr(r.Cells(ctitulo.Index).Value)
+            If t IsNot Nothing AndAlso Not formato_de.ContainsKey(t) Then formato_de(t) = r.Cells(cformato.Index).Value
+        Next
 
         CambiarColores(ESTADISTICAS.lista1)
         CambiarColores(ESTADISTICAS.lista2)
@@ -309,7 +315,7 @@ Partial Public Class main
 
                     ' The grid holds "AVI", the list of formats "avi". The format is that of the row of
                     ' lista holding this title.
-                    valor_busq2 = (From r As DataGridViewRow In Me.lista.Rows Where r.Cells(ctitulo.Index).Value = lista_aux.Item(a4.Index, i).Value Select r.Cells(cformato.Index).Value).First.ToString.ToLower
+                    valor_busq2 = formato_de(CStr(lista_aux.Item(a4.Index, i).Value)).ToString.ToLower
 
                     valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
 
