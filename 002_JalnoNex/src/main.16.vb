@@ -48,13 +48,20 @@ Partial Public Class main
         Dim valor_contador As Integer = 0
 
         ESTADISTICAS.tipo_lista_actual = lista_actual
-        Dim titulos_lista As New HashSet(Of Object)(From r As DataGridViewRow In If(Me.lista.Visible, Me.lista, lista_filtrado).Rows Select r.Cells(If(Me.lista.Visible, ctitulo.Index, c4.Index)).Value)
+        ' Titles are compared as cargar_datos compares them: cleaned, without accents and in lower case.
+        Dim clave As Func(Of Object, String) = Function(v)
+                                                   Dim t As String = CStr(v)
+                                                   FiltrarCadenas(t, True)
+                                                   QuitarAcentos(t)
+                                                   Return If(t, "").ToLower
+                                               End Function
+        Dim titulos_lista As New HashSet(Of String)(From r As DataGridViewRow In If(Me.lista.Visible, Me.lista, lista_filtrado).Rows Select clave(r.Cells(If(Me.lista.Visible, ctitulo.Index, c4.Index)).Value))
         Dim num_filas As Integer = 0
         ' The format of each title of lista (its first row), read once for the whole count.
         Dim formato_de As New Dictionary(Of String, Object)
         For Each r As DataGridViewRow In Me.lista.Rows
-            Dim t As String = CStr(r.Cells(ctitulo.Index).Value)
-            If t IsNot Nothing AndAlso Not formato_de.ContainsKey(t) Then formato_de(t) = r.Cells(cformato.Index).Value
+            Dim t As String = clave(r.Cells(ctitulo.Index).Value)
+            If Not formato_de.ContainsKey(t) Then formato_de(t) = r.Cells(cformato.Index).Value
         Next
 
         CambiarColores(ESTADISTICAS.lista1)
@@ -160,7 +167,7 @@ Partial Public Class main
             End If
 
             While i < lista_aux.Rows.Count
-                If lista_actual AndAlso Not titulos_lista.Contains(lista_aux.Item(a4.Index, i).Value) Then i += 1 : Continue While
+                If lista_actual AndAlso Not titulos_lista.Contains(clave(lista_aux.Item(a4.Index, i).Value)) Then i += 1 : Continue While
                 num_filas += 1
                 ' Progress is refreshed only every tenth row.
                 If ((i Mod 10) = 0) Then
@@ -315,7 +322,7 @@ Partial Public Class main
 
                     ' The grid holds "AVI", the list of formats "avi". The format is that of the row of
                     ' lista holding this title.
-                    valor_busq2 = formato_de(CStr(lista_aux.Item(a4.Index, i).Value)).ToString.ToLower
+                    valor_busq2 = formato_de(clave(lista_aux.Item(a4.Index, i).Value)).ToString.ToLower
 
                     valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
 

@@ -75,10 +75,11 @@ Public Class EstadisticasTests
 
     <Fact>
     Public Sub Las_estadisticas_cuentan_cada_formato_de_los_videos_una_vez()
-        For Each titulo As String In {"Alien", "Blade Runner", "Up"}
+        ' The catalogue keeps the titles as guardar_datos writes them, in lower case.
+        For Each titulo As String In {"alien", "blade runner", "up"}
             m.lista_aux.Rows.Add(Nothing, "0", "", "", titulo, "No vista", "", "", "", "", "", "", "", "")
         Next
-        ' The film list shows the extension in capitals; it also holds a video not in the catalogue.
+        ' The film list shows the file names and the extension in capitals; it also holds a video not in the catalogue.
         For Each video As String() In {({"The Matrix", "MP4"}), ({"Up", "MKV"}), ({"Alien", "AVI"}), ({"Blade Runner", "AVI"})}
             Dim r As DataGridViewRow = m.lista.Rows(m.lista.Rows.Add())
             r.Cells("ctitulo").Value = video(0)

@@ -109,8 +109,9 @@ Public Class MenusTests
     <Fact>
     Public Sub Estadisticas_muestra_las_del_catalogo_y_las_de_la_lista_actual()
         m.lista_aux.Rows.Add(Nothing, "18", "", "", "Alien", "08 - Notable", "Sigourney Weaver", "Ridley Scott", "Reino Unido", "Terror", "1979", "", "DVD", "avi")
-        m.lista_aux.Rows.Add(Nothing, "0", "", "", "Up", "No vista", "Ed Asner", "Pete Docter", "Estados Unidos", "Animación", "2009", "", "HD", "mkv")
-        Fila("Up")
+        ' The catalogue keeps the title as the program saved it, the list shows the file's name.
+        m.lista_aux.Rows.Add(Nothing, "0", "", "", "Mar Adentro", "No vista", "Javier Bardem", "Alejandro Amenábar", "España", "Drama", "2004", "", "HD", "mkv")
+        Fila("Mar adentro")
         m.MENU_estadisticas.PerformClick()
         Assert.All(Visibles(m.mp_btn_07, m.mp_btn_08), Sub(v) Assert.True(v))
 
@@ -125,7 +126,7 @@ Public Class MenusTests
             m.mp_btn_08.PerformClick()
             m.mp_btn_07.PerformClick()
         End Using
-        Assert.Equal({"Estadísticas de todo el catálogo: 2, Ridley Scott|Pete Docter", "Estadísticas de la lista actual: 1, Pete Docter"}, leido)
+        Assert.Equal({"Estadísticas de todo el catálogo: 2, Ridley Scott|Alejandro Amenábar", "Estadísticas de la lista actual: 1, Alejandro Amenábar"}, leido)
     End Sub
 
     <Fact>
