@@ -167,7 +167,8 @@ Partial Public Class main
             End If
 
             While i < lista_aux.Rows.Count
-                If lista_actual AndAlso Not titulos_lista.Contains(clave(lista_aux.Item(a4.Index, i).Value)) Then i += 1 : Continue While
+                Dim clave_fila As String = clave(lista_aux.Item(a4.Index, i).Value)
+                If lista_actual AndAlso Not titulos_lista.Contains(clave_fila) Then i += 1 : Continue While
                 num_filas += 1
                 ' Progress is refreshed only every tenth row.
                 If ((i Mod 10) = 0) Then
@@ -322,7 +323,7 @@ Partial Public Class main
 
                     ' The grid holds "AVI", the list of formats "avi". The format is that of the row of
                     ' lista holding this title.
-                    valor_busq2 = formato_de(clave(lista_aux.Item(a4.Index, i).Value)).ToString.ToLower
+                    valor_busq2 = formato_de(clave_fila).ToString.ToLower
 
                     valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
 
