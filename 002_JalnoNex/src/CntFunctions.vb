@@ -88,9 +88,9 @@ Public Class CntFunctions
             aux = Array_d_Names
         End If
         Dim i As Integer = 0
-        ' The bound is the upper index, so the array has Count + 1 slots and the last stays
-        ' Nothing: 3 names give 4 slots.
-        Dim nombres As String() = New String(aux.Count) {}
+        ' The bound is the upper index, so Count - 1 gives one slot per name: 3 names give
+        ' 3 slots.
+        Dim nombres As String() = New String(aux.Count - 1) {}
         GetAllNames = nombres
         While i < aux.Count
             nombres(i) = aux.Item(i).ToString
@@ -118,19 +118,20 @@ End Class
 Module CntMaker
 
     Friend Sub Serialize(ByVal strPath As String, ByVal myProps As CntFunctions)
-        ' OpenOrCreate does not truncate, so a shorter payload over a longer file leaves the old
-        ' trailing bytes.
-        Dim mystream As New System.IO.FileStream(strPath, IO.FileMode.OpenOrCreate)
+        ' Create truncates an existing file, so a shorter payload over a longer file leaves no
+        ' old trailing bytes.
+        Dim mystream As New System.IO.FileStream(strPath, IO.FileMode.Create)
 
         Dim bin As BinaryFormatter = New BinaryFormatter
         'serialize our properties
         Try
             bin.Serialize(mystream, myProps)
-            mystream.Close()
         Catch ex As SerializationException
             ' Only SerializationException is caught; IO errors reach the caller.
             MessageBox.Show(ex.StackTrace, ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            mystream.Close()
         End Try
     End Sub
 
@@ -143,12 +144,13 @@ Module CntMaker
             Dim bin As New BinaryFormatter
             bin.Binder = New CntBinder
             mysavedProps = bin.Deserialize(mystream)
-            mystream.Close()
             Return mysavedProps
         Catch ex As SerializationException
             ' On a rejected type or unreadable data the caller gets a new empty container, not an
             ' error.
             Return mysavedProps
+        Finally
+            mystream.Close()
         End Try
     End Function
 
