@@ -105,7 +105,7 @@ Repetir:
             Dim objArchivo As New System.IO.StreamWriter(plantilla_src, False, System.Text.Encoding.Default)
             objArchivo.Write(plantilla.Text)
             objArchivo.Close()
-            plantillas.Items.Add(f2.nombre.Text)
+            If plantillas.FindStringExact(f2.nombre.Text) = -1 Then plantillas.Items.Add(f2.nombre.Text)
             Dim x As New info_avanzada
             x.aviso_extendido(1, "Plantilla guardada con éxito.")
             If x.ShowDialog = Windows.Forms.DialogResult.Yes Then
