@@ -189,16 +189,16 @@ Partial Public Class main
             GB_TRAS_COMAS = MB_TRAS_COMAS / 1024
             TB_TRAS_COMAS = GB_TRAS_COMAS / 1024
 
-            If Not TB_TRAS_COMAS = 0 And Not TB_TRAS_COMAS.ToString.StartsWith("0,") Then
+            If TB_TRAS_COMAS >= 1 Then
                 Size_final = TB_TRAS_COMAS
                 Unidad_medida = " TB"
-            ElseIf Not GB_TRAS_COMAS = 0 And Not GB_TRAS_COMAS.ToString.StartsWith("0,") Then
+            ElseIf GB_TRAS_COMAS >= 1 Then
                 Size_final = GB_TRAS_COMAS
                 Unidad_medida = " GB"
-            ElseIf Not MB_TRAS_COMAS = 0 And Not MB_TRAS_COMAS.ToString.StartsWith("0,") Then
+            ElseIf MB_TRAS_COMAS >= 1 Then
                 Size_final = MB_TRAS_COMAS
                 Unidad_medida = " MB"
-            ElseIf Not KB_TRAS_COMAS = 0 And Not KB_TRAS_COMAS.ToString.StartsWith("0,") Then
+            ElseIf KB_TRAS_COMAS >= 1 Then
                 Size_final = KB_TRAS_COMAS
                 Unidad_medida = " KB"
             Else
@@ -206,7 +206,7 @@ Partial Public Class main
                 Unidad_medida = " Bytes"
             End If
             Dim SPL(3) As String
-            SPL = Size_final.Split(",")
+            SPL = Size_final.Replace(".", ",").Split(",")
             Try
                 SPL(1) = SPL(1).Substring(0, 2)
                 Size_final = SPL(0) & "," & SPL(1)
@@ -241,7 +241,7 @@ Partial Public Class main
                 Else
                     Value = CLng(SizeDirectory)
                     KB = 0 : MB = 0 : Bytes = 0 : TB = 0
-                    KB = (Value / 1024) : MB = (KB / 1024) : Bytes = (MB / 1024) : TB = (Bytes / 1024)
+                    KB = (Value \ 1024) : MB = (KB \ 1024) : Bytes = (MB \ 1024) : TB = (Bytes \ 1024)
                     If TB <> 0 Then
                         SizeDirectory = CStr(TB) & " TBytes"
                     ElseIf Bytes <> 0 Then
@@ -329,7 +329,7 @@ Partial Public Class main
                     End If
 
                 Catch ex As Exception
-                    lector.Close()
+                    Continue While
                 End Try
             End While
 
@@ -583,10 +583,12 @@ Partial Public Class main
             Dim line = lector.ReadLine
 
             While Not IsNothing(line)
-                newslog = CInt(line & vbCrLf)
+                Dim valor As Integer
+                If Integer.TryParse(line.Trim, valor) Then newslog = valor
                 line = lector.ReadLine()
             End While
             lector.Close()
+            response.Close()
 
             If newslog > backlog Then
 
