@@ -33,7 +33,7 @@ Partial Friend Class MyApplication
 
     Private Sub descargarLibreria(ByVal fRemote As String, ByVal fLocal As String, ByVal sustituir_si_existe As Boolean)
         If (My.Computer.Network.IsAvailable) Then
-            Dim ftemp As String
+            Dim ftemp As String = Nothing
             Try
                 If My.Computer.FileSystem.FileExists(fLocal) And (Not sustituir_si_existe) Then
                     Exit Sub
@@ -44,6 +44,13 @@ Partial Friend Class MyApplication
                     My.Computer.FileSystem.CopyFile(ftemp, fLocal, True)
                 End If
             Catch ex As Exception
+            Finally
+                Try
+                    If ftemp IsNot Nothing AndAlso My.Computer.FileSystem.FileExists(ftemp) Then
+                        My.Computer.FileSystem.DeleteFile(ftemp)
+                    End If
+                Catch ex As Exception
+                End Try
             End Try
         End If
     End Sub
