@@ -54,6 +54,7 @@ Public Class NewImgVirtual
                 nombres.Text = TXT.ReadToEnd
                 TXT.Close()
             Catch ex As Exception
+                MessageBox.Show("No se pudo leer el archivo: " & ex.Message, OFD.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
