@@ -103,9 +103,9 @@ Public Class SeleccionColorTablas
         estilos.Items.Clear()
         Try
             Dim folder As DirectoryInfo = New DirectoryInfo(d_schemes)
-            ' Searches subfolders too and matches the extension case-insensitively. The save
+            ' Searches only the top folder and matches the extension case-insensitively. The save
             ' dialog only lists the top folder.
-            Dim Files() As System.IO.FileInfo = folder.GetFiles("**", SearchOption.AllDirectories)
+            Dim Files() As System.IO.FileInfo = folder.GetFiles("**", SearchOption.TopDirectoryOnly)
             For Each ff As FileInfo In Files
                 If ff.Extension.ToLower = ".sch" Then
                     estilos.Items.Add(Path.GetFileNameWithoutExtension(ff.FullName))
