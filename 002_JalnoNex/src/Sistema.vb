@@ -73,6 +73,7 @@ Public Class Sistema
             shortcuts_pausarVerificacion = False
             Return True
         Catch ex As Exception
+            shortcuts_pausarVerificacion = False
             Return False
         End Try
     End Function
