@@ -162,6 +162,8 @@ Partial Public Class VisorCaratulas
                     archivo_number = "00" + archivo_number + ".jpg"
                 ElseIf archivo_number.Length = 2 Then
                     archivo_number = "0" + archivo_number + ".jpg"
+                Else
+                    archivo_number += ".jpg"
                 End If
 
                 archivo = dir_actual.Text + archivo_number
@@ -229,6 +231,8 @@ Partial Public Class VisorCaratulas
                         new_name = "00" + new_name + ".jpg"
                     ElseIf new_name.Length = 2 Then
                         new_name = "0" + new_name + ".jpg"
+                    Else
+                        new_name += ".jpg"
                     End If
                     old_name = fi.FullName
 
@@ -526,7 +530,7 @@ Partial Public Class VisorCaratulas
             parrilla.DocumentText = texto
 
         Catch ex As Exception
-
+            Return False
         End Try
 
         btn_prev.Visible = True
