@@ -27,7 +27,12 @@ Public Class YouTubePlayer
         f.aviso_extendido(3, "Archivo no encontrado")
         If f.ShowDialog() = Windows.Forms.DialogResult.Yes Then
         End If
-        Me.Hide()
+        f.Dispose()
+        If Me.IsHandleCreated Then
+            Me.BeginInvoke(New Windows.Forms.MethodInvoker(AddressOf Me.Hide))
+        Else
+            Me.Hide()
+        End If
     End Sub
 
     Private Sub btn_youtube_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_youtube.Click
