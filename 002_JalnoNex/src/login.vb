@@ -165,7 +165,7 @@ Public Class login
 
     Private Sub Button1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnOK.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If user.Text = "" And pass.Text = "" Then
+            If user.Text = "" Or pass.Text = "" Then
                 aviso_error.Text = "Rellena todos los datos"
                 pass.Focus()
             Else
