@@ -215,8 +215,8 @@ Partial Public Class main
                                 ' file of that name there.
                                 If My.Computer.FileSystem.FileExists(ForzarDirectorio & s_nueva) Then
                                     Try
-                                        My.Computer.FileSystem.CreateDirectory(ForzarDirectorio & "Repetidas\")
-                                        My.Computer.FileSystem.MoveFile(s_antigua, ForzarDirectorio & "Repetidas\" & old, True)
+                                        My.Computer.FileSystem.CreateDirectory(d_sinopsis & "Repetidas\")
+                                        My.Computer.FileSystem.MoveFile(s_antigua, d_sinopsis & "Repetidas\" & old, True)
 
                                     Catch ex2 As Exception
                                     End Try
@@ -315,8 +315,8 @@ Partial Public Class main
             Try
                 archivo = New System.IO.StreamReader(dir, System.Text.Encoding.Default, True)
                 Dim DIV As String = archivo.ReadLine
-                Dim s_depuracion As Integer = CInt(DIV)
                 archivo.Close()
+                Dim s_depuracion As Integer = CInt(DIV)
                 ' Only 1 to 100 is accepted. An out-of-range number leaves DIVISOR as it was. A
                 ' missing file or an unreadable value sets it to 1.
                 If s_depuracion > 0 And s_depuracion < 101 Then
