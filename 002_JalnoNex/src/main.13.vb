@@ -38,10 +38,12 @@ Partial Public Class main
     Public Sub formClose(ByVal e As System.Windows.Forms.FormClosingEventArgs)
         Try
 
-            ' Closing is always cancelled, even when the window is not hidden below, so this path
-            ' never ends the form; it is hidden instead unless it is already minimized or
+            ' A user close is always cancelled, even when the window is not hidden below, so that
+            ' path never ends the form; it is hidden instead unless it is already minimized or
             ' BLOQUEO_OCULTAR is set.
-            e.Cancel = True
+            If e.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
+                e.Cancel = True
+            End If
 
             If estaMinimizada() = False Then
                 If BLOQUEO_OCULTAR = False Then
@@ -214,14 +216,15 @@ Partial Public Class main
                         file_favs = d_recomendaciones & nombre_usuario.ToUpper & "_favs.ini"
 
 
-                        Dim reader As New StreamReader(file_favs, System.Text.Encoding.Default, True)
+                        Dim total_lineas As Integer = File.ReadAllLines(file_favs, System.Text.Encoding.Default).Length
+                        Using reader As New StreamReader(file_favs, System.Text.Encoding.Default, True)
                         While Not reader.EndOfStream
                             ' Lines are lowercased and compared with lowercased titles. A line
                             ' that matches no title is skipped without notice.
                             linea_raw = reader.ReadLine.ToLower
 
                             contador_progreso += 1
-                            PROGRESO("3", 100, contador_progreso, "Cargando lista de favoritos (" & CStr(contador_progreso) & "/" & CStr(100) & ")..")
+                            PROGRESO("3", total_lineas, contador_progreso, "Cargando lista de favoritos (" & CStr(contador_progreso) & "/" & CStr(total_lineas) & ")..")
 
                             If linea_raw <> "" Then
                                 contador_favoritos = 0
@@ -247,7 +250,7 @@ Partial Public Class main
                                 End While
                             End If
                         End While
-                        reader.Close()
+                        End Using
                     Catch ex As Exception
 
                     End Try
