@@ -17,11 +17,11 @@ Partial Public Class main
         Try
             Dim i As Integer = 0
             If Me.lista.Visible = True Then ' LISTA PRINCIPAL
-                ' The fill loop has its own Try. A Nothing cell throws on ToString and ends the
-                ' loop, but the sort below still runs.
+                ' The fill loop has its own Try. A Nothing cell counts as empty and gets "0"; any
+                ' other error ends the loop, but the sort below still runs.
                 Try
                     While (i < Me.lista.Rows.Count)
-                        If (lista.Item(clock_index.Index, i).Value.ToString = "") Then 'Alguna línea puede estar corrupta y no tener valor de cl_index
+                        If (Convert.ToString(lista.Item(clock_index.Index, i).Value) = "") Then 'Alguna línea puede estar corrupta y no tener valor de cl_index
                             lista(clock_index.Index, i).Value = "0"
                         End If
                         i += 1
@@ -41,7 +41,7 @@ Partial Public Class main
             Else ' LISTA FILTRADA  
                 Try
                     While (i < Me.lista_filtrado.Rows.Count)
-                        If (Me.lista_filtrado.Item(c1.Index, i).Value.ToString = "") Then 'Alguna línea puede estar corrupta y no tener valor
+                        If (Convert.ToString(Me.lista_filtrado.Item(c1.Index, i).Value) = "") Then 'Alguna línea puede estar corrupta y no tener valor
                             Me.lista_filtrado(c1.Index, i).Value = "0"
                         End If
                         i += 1
@@ -171,6 +171,7 @@ Partial Public Class main
                 Dim adv As New info_avanzada
                 adv.aviso_extendido(3, "No se encuentran los archivos del asistente")
                 Dim opc As DialogResult = adv.ShowDialog
+                adv.Dispose()
                 If opc = Windows.Forms.DialogResult.Yes Then
 
                 End If
@@ -313,7 +314,7 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = True
             ' A comma-separated value holds several entries, so the user chooses one. Without a
             ' Yes answer, the previous search text stays.
-            If nuevo_valor.Contains(",") Then
+            If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
                 Dim lista As New SeleccionIndividual
                 lista.VALOR = nuevo_valor
@@ -342,7 +343,7 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = False
             t_busq.SelectedIndex = 4
             GLOBAL_HACER_BUSQ = True
-            If nuevo_valor.Contains(",") Then
+            If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
                 Dim lista As New SeleccionIndividual
                 lista.VALOR = nuevo_valor
@@ -371,7 +372,7 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = False
             t_busq.SelectedIndex = 3
             GLOBAL_HACER_BUSQ = True
-            If nuevo_valor.Contains(",") Then
+            If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
                 Dim lista As New SeleccionIndividual
                 lista.VALOR = nuevo_valor
@@ -422,7 +423,7 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = False
             t_busq.SelectedIndex = 6
             GLOBAL_HACER_BUSQ = True
-            If nuevo_valor.Contains(",") Then
+            If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
                 Dim lista As New SeleccionIndividual
                 lista.VALOR = nuevo_valor
@@ -539,6 +540,7 @@ Partial Public Class main
             Dim adv As New info_avanzada
             adv.aviso_extendido(2, "Deseas actualizar la lista actual ??")
             Dim opc As DialogResult = adv.ShowDialog
+            adv.Dispose()
             If opc = Windows.Forms.DialogResult.Yes Then
                 btn_actualizar()
             End If
@@ -602,6 +604,7 @@ Partial Public Class main
                 Dim adv As New info_avanzada
                 adv.aviso_extendido(3, "Este archivo esta bloqueado para la sesión actual.")
                 Dim opc As DialogResult = adv.ShowDialog
+                adv.Dispose()
                 If opc = Windows.Forms.DialogResult.Yes Then
 
                 End If
