@@ -156,6 +156,10 @@ Partial Public Class main
             ' Loads from the database only when nothing is loaded yet. The second check then
             ' decides whether there is anything to count.
             If lista_aux.Rows.Count = 0 Then cargar_datos_solo_bbdd(False)
+            num_registros = lista_aux.Rows.Count
+            ReDim LISTA(num_registros), ANIOS(num_registros), DIRECTORES(num_registros), PAISES(num_registros)
+            ReDim CONTADOR_LISTA(num_registros), CONTADOR_ANIOS(num_registros), CONTADOR_DIR(num_registros), CONTADOR_PAIS(num_registros)
+            ReDim Preserve INDEXACION_TODOS_GENEROS(valor_contador2 + num_registros), CONTADOR_GENEROS(valor_contador2 + num_registros)
 
             If lista_aux.Rows.Count = 0 Then
                 Dim INFO_AVANZ As New info_avanzada
@@ -691,9 +695,11 @@ en_salir:
         ' Loops because one Replace pass turns "\\\" into "\\". For example, "C:\datos\\\" needs
         ' two passes to become "C:\datos\". d_datos itself is updated. The file names are appended
         ' directly, so d_datos must end with a separator.
+        Dim prefijo_red As String = If(d_datos.StartsWith("\\"), "\", "")
         While d_datos.Contains("\\")
             d_datos = d_datos.Replace("\\", "\")
         End While
+        d_datos = prefijo_red + d_datos
         Dim f_reg1 As String = d_datos + "registro_eventos1.html"
         Dim f_reg2 As String = d_datos + "registro_eventos2.html"
         Dim ERROR_SISTEMA As New ErroresSistema
