@@ -391,6 +391,7 @@ Partial Public Class main
                                     For Each dir_actual In amb
                                         otro_registro = dir_actual
                                         If este_registro.Contains(otro_registro) Then
+                                            coincidencia = otro_registro.Trim().ToUpperInvariant()
                                             If ramdom1 Then
                                                 ' In random mode, a matching row is kept only when
                                                 ' SiNo returns 1. Any other result leaves the loop
@@ -435,7 +436,7 @@ Partial Public Class main
 
                                         End If
                                     Next
-                                    Me.goRecomendaciones.MiFavControl.tipo_recom.Text = "Género (" & coincidencia & ")"
+                                    If coincidencia <> "" Or rrr = 0 Then Me.goRecomendaciones.MiFavControl.tipo_recom.Text = "Género (" & coincidencia & ")"
 
                                 Case 5
                                     amb = sesion_favs.PAIS.ToLower.Split(",")
