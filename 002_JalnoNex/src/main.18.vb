@@ -145,17 +145,17 @@ Partial Public Class main
                                 For Each VALOR In arr
                                     If VALOR <> "" And VALOR.Length > 3 Then 'Palabras de 3 o menos letras no
                                         ' Only words longer than three letters count, and the row
-                                        ' title must hold the word next to a space. For "el
-                                        ' padrino parte ii" the words tried are "padrino" and
-                                        ' "parte". A row titled just "padrino" contains none of "
-                                        ' padrino ", " padrino" or "padrino ", so it is not
-                                        ' suggested.
+                                        ' title must hold the word next to a space or be exactly
+                                        ' that word. For "el padrino parte ii" the words tried
+                                        ' are "padrino" and "parte". A row titled just "padrino"
+                                        ' matches as its whole title.
                                         Dim DATO1 As String = " " & VALOR.ToLower & " "
                                         Dim DATO2 As String = " " & VALOR.ToLower
                                         Dim DATO3 As String = VALOR.ToLower & " "
                                         If DATO.Contains(DATO1) = True _
                                             Or DATO.Contains(DATO2) = True _
-                                            Or DATO.Contains(DATO3) = True Then
+                                            Or DATO.Contains(DATO3) = True _
+                                            Or DATO = VALOR.ToLower Then
                                             '"longitud igual o superior a 3 letras (se aproxima)"
                                             Dim ORG As String = lista.Item(ctitulo.Index, Fila).Value.ToString.ToLower
                                             Dim DES As String = g.NOMBRE.ToLower
@@ -257,9 +257,9 @@ Partial Public Class main
                                 'Buscamos la coincidencia de cada actor con el campo seleccionado
                                 ActorAnterior = 0
                                 For Each VALOR In Actores
-                                    ' An empty entry makes VALOR(0) throw, which ends the search
-                                    ' in the outer Catch. This happens with an empty cast line or
-                                    ' with ",," inside it. Only one leading space is removed.
+                                    ' An empty entry, from an empty cast line or from ",," inside
+                                    ' it, is skipped. Only one leading space is removed.
+                                    If VALOR = "" Then Continue For
                                     If VALOR(0) = " " Then VALOR = VALOR.Substring(1, VALOR.Length - 1)
                                     If goRecomendaciones.MiFavControl.actores.Items.Contains(VALOR) = False Then
                                         goRecomendaciones.MiFavControl.actores.Items.Add(VALOR)
