@@ -54,6 +54,7 @@ Partial Public Class main
         PROGRESO("2", 0, 0, "Exportando..")
 
         Dim ListBox_Local As New ListBox
+        Dim metro_catalogo As StreamWriter = Nothing
 
         Try
             Dim RUTA_II$
@@ -75,7 +76,7 @@ Partial Public Class main
             ' Opens with append set to False, so any earlier index.html is emptied as soon as this
             ' line runs. The page is written in the system ANSI code page (Encoding.Default), not
             ' UTF-8.
-            Dim metro_catalogo As New StreamWriter(RUTA_CATALOGO$, False, Encoding.Default)
+            metro_catalogo = New StreamWriter(RUTA_CATALOGO$, False, Encoding.Default)
             ListBox_Local.Items.Clear()
 
             ' Only "seleccion", "tabla" and "bbdd" read rows. Any other value still writes the
@@ -756,6 +757,7 @@ Omitir_peli5:
             End Try
 et_seguir:
         Catch ex As Exception
+            If metro_catalogo IsNot Nothing Then metro_catalogo.Close()
             Dim info_as As New info_avanzada()
             info_as.aviso_extendido(3, "Se ha producido un error al exportar el catálogo")
             If info_as.ShowDialog() = System.Windows.Forms.DialogResult.Yes Then
