@@ -17,7 +17,7 @@ Partial Public Class main
         Dim dia, mes, ano As String
         Dim num_total As Integer
         Dim f As RenameBox
-        Dim w As StreamWriter
+        Dim w As StreamWriter = Nothing
         Dim t, g, d, a1, r, p, c, a2 As String
         t = ""
         d = ""
@@ -322,6 +322,7 @@ Partial Public Class main
             Catch ex As Exception
                 ' Any exception in the writing block lands here, including conversion or null
                 ' errors in a cell value.
+                If w IsNot Nothing Then w.Close()
                 Dim aviso As info_avanzada = New info_avanzada
                 aviso.aviso_extendido(3, "Se ha producido un error al exportar el catálogo")
                 If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
