@@ -200,7 +200,6 @@ Partial Public Class main
 
                                 Try
 
-                                    Dim den_file As String = My.Computer.FileSystem.GetTempFileName
                                     Dim datos_tmp As String = ""
                                     Dim separador As String = ":"
 
@@ -276,7 +275,6 @@ Partial Public Class main
 
                             Try
 
-                                Dim den_file As String = My.Computer.FileSystem.GetTempFileName
                                 Dim datos_tmp As String = ""
                                 Dim separador As String = ":"
 
@@ -340,7 +338,6 @@ Partial Public Class main
 
                             Try
 
-                                Dim den_file As String = My.Computer.FileSystem.GetTempFileName
                                 Dim datos_tmp As String = ""
                                 Dim separador As String = ":"
 
@@ -408,7 +405,6 @@ Partial Public Class main
 
                         Try
 
-                            Dim den_file As String = My.Computer.FileSystem.GetTempFileName
                             Dim datos_tmp As String = ""
                             Dim separador As String = ":"
 
@@ -527,6 +523,14 @@ Partial Public Class main
 ' so no container file is written. After success or failure the same progress hiding runs, as it
 ' does after a cancel.
 salir_do:
+
+        Try
+            System.IO.File.Delete(file_cnt_i)
+            System.IO.File.Delete(file_cnt_s)
+            System.IO.File.Delete(dat_den)
+        Catch ex As Exception
+
+        End Try
 
         ocultar_progreso(True)
 
