@@ -68,6 +68,9 @@ Partial Public Class main
                 End If
                 ' SIZE_1 puts every row into one container, so TAM equals the row count.
                 If c.SIZE_1.Checked = True Then
+                    If NUMERO = 0 Then
+                        GoTo terminar
+                    End If
                     TAM = NUMERO
                 Else
                     ' List index n means 100 × (n + 1) films per container, from 100 up to 1000.
@@ -106,12 +109,12 @@ Partial Public Class main
                 ' Cancelling the size dialog also ends without exporting.
                 GoTo terminar
             End If
-            ' NUMERO / TAM is floating-point division turned into text and split on a comma, so
+            ' NUMERO / TAM is floating-point division turned into text and split on a comma or dot, so
             ' with a comma decimal separator 250 rows at 100 per file give "2,5", which splits
             ' into "2" and "5" and yields 3 containers.
             Dim total_doble As String = (NUMERO / TAM)
             Dim myString As [String] = total_doble
-            Dim myChar() As Char = {","c}
+            Dim myChar() As Char = {","c, "."c}
             Dim myArr As [String]() = myString.Split(myChar)
             Dim total As Integer = 0
             If myArr.Length = 0 Then
@@ -232,9 +235,10 @@ Partial Public Class main
 
                                 End If
 
-                                ' Cancelling jumps straight to terminar, which skips the remaining
-                                ' containers, the temp-file cleanup and the result message.
+                                ' Cancelling removes this container's temp files and jumps straight to
+                                ' terminar, which skips the remaining containers and the result message.
                                 If CancelarOperacion() = True Then
+                                    BorrarTemporales(dburl, dbinfo, dbimage)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -257,7 +261,6 @@ Partial Public Class main
                                     Catch ex As Exception
                                     End Try
                                     Try
-                                        Dim temp_db As String = My.Computer.FileSystem.GetTempFileName
                                         Dim dbstr, dbtemp As String
                                         dbtemp = ""
                                         dbstr = ":"
@@ -277,6 +280,7 @@ Partial Public Class main
                                     End Try
                                 End If
                                 If CancelarOperacion() = True Then
+                                    BorrarTemporales(dburl, dbinfo, dbimage)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -300,7 +304,6 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 Try
-                                    Dim temp_db As String = My.Computer.FileSystem.GetTempFileName
                                     Dim dbstr, dbtemp As String
                                     dbtemp = ""
                                     dbstr = ":"
@@ -319,6 +322,7 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
+                                    BorrarTemporales(dburl, dbinfo, dbimage)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -340,7 +344,6 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 Try
-                                    Dim temp_db As String = My.Computer.FileSystem.GetTempFileName
                                     Dim dbstr, dbtemp As String
                                     dbtemp = ""
                                     dbstr = ":"
@@ -359,6 +362,7 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
+                                    BorrarTemporales(dburl, dbinfo, dbimage)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -382,7 +386,6 @@ Partial Public Class main
                             Catch ex As Exception
                             End Try
                             Try
-                                Dim temp_db As String = My.Computer.FileSystem.GetTempFileName
                                 Dim dbstr, dbtemp As String
                                 dbtemp = ""
                                 dbstr = ":"
@@ -401,6 +404,7 @@ Partial Public Class main
                             Catch ex As Exception
                             End Try
                             If CancelarOperacion() = True Then
+                                BorrarTemporales(dburl, dbinfo, dbimage)
                                 GoTo terminar
                             End If
                             i = i + 1
@@ -436,28 +440,25 @@ Partial Public Class main
                     End Try
                     Try
                         CNT.SaveFile("##CONTENEDOR_i", dburl)
-                        d1 = 0
                     Catch ex As Exception
                         d1 = 1
                     End Try
                     Try
                         CNT.SaveFile("##CONTENEDOR_s", dbinfo)
-                        d2 = 0
                     Catch ex As Exception
                         d2 = 1
                     End Try
                     Try
                         CNT.SaveFile("##CONTENEDOR_d", dbimage)
-                        d3 = 0
                     Catch ex As Exception
                         d3 = 1
                     End Try
                     ' The outer .cnt file is written only when all three embeds report success.
-                    ' val2 is overwritten on every pass, so the final message reflects the last
-                    ' container.
+                    ' val2 stays False once any container fails, so the final message reflects
+                    ' every container.
                     If d1 = 0 And d2 = 0 And d3 = 0 Then
                         CntMaker.Serialize(contenedor1, CNT)
-                        val2 = True
+                        val2 = (num = 1) Or val2
                     Else
                         val2 = False
                     End If
@@ -498,6 +499,15 @@ Partial Public Class main
 ' Every GoTo and the normal path end here so that the progress display is hidden.
 terminar:
         ocultar_progreso(True)
+    End Sub
+
+    Private Sub BorrarTemporales(ByVal ParamArray rutas() As String)
+        For Each ruta As String In rutas
+            Try
+                My.Computer.FileSystem.DeleteFile(ruta)
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
 
 End Class
