@@ -217,6 +217,7 @@ Partial Public Class main
                                         If GuardarImgFromPicturebox(pb, gsUbicacionFinalimg) Then
                                             Actualizar_imagenes_version_1_5("", False, False)
                                         End If
+                                        pb.Dispose()
 
                                     Catch ex As Exception
 
@@ -341,17 +342,20 @@ Partial Public Class main
 
 
                     Try
-                        Dim sw1 As New StreamWriter(CntSecundario_i, False, System.Text.Encoding.Default)
-                        Dim Str_sw1 As String = obj_cnt_principal.GetFile("##CONTENEDOR_i")
-                        sw1.Write(Str_sw1) : sw1.Close()
+                        Using sw1 As New StreamWriter(CntSecundario_i, False, System.Text.Encoding.Default)
+                            Dim Str_sw1 As String = obj_cnt_principal.GetFile("##CONTENEDOR_i")
+                            sw1.Write(Str_sw1) : sw1.Close()
+                        End Using
 
-                        Dim sw2 As New StreamWriter(CntSecundario_s, False, System.Text.Encoding.Default)
-                        Dim Str_sw2 As String = obj_cnt_principal.GetFile("##CONTENEDOR_s")
-                        sw2.Write(Str_sw2) : sw2.Close()
+                        Using sw2 As New StreamWriter(CntSecundario_s, False, System.Text.Encoding.Default)
+                            Dim Str_sw2 As String = obj_cnt_principal.GetFile("##CONTENEDOR_s")
+                            sw2.Write(Str_sw2) : sw2.Close()
+                        End Using
 
-                        Dim sw3 As New StreamWriter(CntSecundario_d, False, System.Text.Encoding.Default)
-                        Dim Str_sw3 As String = obj_cnt_principal.GetFile("##CONTENEDOR_d")
-                        sw3.Write(Str_sw3) : sw3.Close()
+                        Using sw3 As New StreamWriter(CntSecundario_d, False, System.Text.Encoding.Default)
+                            Dim Str_sw3 As String = obj_cnt_principal.GetFile("##CONTENEDOR_d")
+                            sw3.Write(Str_sw3) : sw3.Close()
+                        End Using
 
 
                         obj_cnt_imagen = CntMaker.Deserialize(CntSecundario_i)
@@ -362,6 +366,10 @@ Partial Public Class main
 
                     Catch ex As Exception
                         ValidoOnoValido = False
+                    Finally
+                        File.Delete(CntSecundario_i)
+                        File.Delete(CntSecundario_s)
+                        File.Delete(CntSecundario_d)
                     End Try
 
 
@@ -543,10 +551,11 @@ Partial Public Class main
                                             '//GUARDAR SINOPSIS (3)
                                             Try
 
-                                                Dim sw4 As New StreamWriter(Sistema.d_sinopsis & item_str3 & ".ini", False, System.Text.Encoding.Default)
-
                                                 Dim streamdone As String = obj_cnt_sinopsis.GetFile(item_str3)
-                                                sw4.Write(streamdone) : sw4.Close()
+
+                                                Using sw4 As New StreamWriter(Sistema.d_sinopsis & item_str3 & ".ini", False, System.Text.Encoding.Default)
+                                                    sw4.Write(streamdone) : sw4.Close()
+                                                End Using
 
                                             Catch ex As Exception
 
@@ -565,6 +574,7 @@ Partial Public Class main
                                                 If GuardarImgFromPicturebox(pic_actors, ubicacionFinalImg_actors) = True Then
                                                     Actualizar_imagenes_version_1_5("", False, False)
                                                 End If
+                                                pic_actors.Dispose()
 
 
                                             Catch ex As Exception
@@ -662,7 +672,7 @@ Partial Public Class main
 
                             End If
 
-                            If Contador_1 > 0 Then
+                            If Contador_1 > 0 Or huboEntradasRepetidas Then
                                 huboEntradasRepetidas = True
                             Else
                                 huboEntradasRepetidas = False
@@ -709,8 +719,9 @@ Partial Public Class main
     Public Function GuardarImgFromPicturebox(ByVal pic As PictureBox, ByVal destino As String) As Boolean
         Try
             destino = destino.Replace("\\", "\").Replace("\", IO.Path.DirectorySeparatorChar)
-            Dim resized As New Bitmap(pic.Image, pic.Width, pic.Height)
-            resized.Save(destino, Drawing.Imaging.ImageFormat.Jpeg)
+            Using resized As New Bitmap(pic.Image, pic.Width, pic.Height)
+                resized.Save(destino, Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
             Return True
         Catch ex As Exception
             Return False
