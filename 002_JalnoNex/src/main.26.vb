@@ -167,6 +167,7 @@ Partial Public Class main
         If HayRed(True) = True Then
             buscador = New SearchCNTinWeb
             buscador.ShowDialog()
+            buscador.Dispose()
         End If
         BAJO_CONSUMO(False, False)
     End Sub
@@ -288,8 +289,8 @@ Partial Public Class main
     Sub MoverPInfo()
         Dim x As Integer = 0
         Dim y As Integer = 0
-        x = MousePosition.X
-        y = MousePosition.Y
+        x = Me.PointToClient(MousePosition).X
+        y = Me.PointToClient(MousePosition).Y
         If x > Me.Width - p_info_extendido.Width And y > StatusStrip1.Location.Y - p_info_extendido.Height Then
             x = x - (p_info_extendido.Width + 30)
             y = y - (p_info_extendido.Height + 30)
