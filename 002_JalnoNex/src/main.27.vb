@@ -413,6 +413,10 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
                 GoTo 1
             End If
 
+            If GBBDD.bbdd_NUEVAS.Text = "" Then
+                Exit Sub
+            End If
+
             Dim sel_p As String = d_bbdd + "\" + GBBDD.bbdd_NUEVAS.Text + "\"
             While sel_p.Contains("\\")
                 sel_p = sel_p.Replace("\\", "\")
@@ -610,6 +614,8 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
             If p.ShowDialog = DialogResult.OK Then
                 Dim str As String = p.NewScore.Text
                 If str = "" Then
+                    BAJO_CONSUMO(False, False)
+                    ocultar_progreso(True)
                     Exit Sub
                 End If
                 If lista.Visible = True Then
@@ -635,6 +641,7 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
 
                         conta = conta + 1
                     End While
+                    actualizar_datos_tabla_original_de_tabla_filtrado()
 
                 End If
 
@@ -714,7 +721,7 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
             If p.ShowDialog = DialogResult.OK Then
                 Dim str As String = p.calidad.Text
                 If str = "" Then
-                    Exit Sub
+                    Exit Try
                 End If
                 If lista.Visible = True Then
                     While conta < lista.Rows.Count
