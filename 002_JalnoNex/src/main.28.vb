@@ -42,7 +42,7 @@ Partial Public Class main
             If selector.ShowDialog = DialogResult.OK Then
                 Dim v As String = selector.genero.Text
                 ' An empty genre leaves every row untouched.
-                If v = "" Then Exit Sub
+                If v = "" Then Exit Try
                 If lista.Visible Then
                     While n < lista.Rows.Count
                         PROGRESO("3", lista.Rows.Count, n, "Procesando..")
@@ -63,9 +63,9 @@ Partial Public Class main
                                     Try
                                         For Each dt As String In l
                                             ' Duplicates are detected by a case-insensitive
-                                            ' substring test on the whole cell, not by comparing
-                                            ' whole genre names.
-                                            If lista.Item(cgenero.Index, n).Value.ToString.ToLower.Contains(dt.ToLower) = False Then
+                                            ' comparison against each whole genre name already
+                                            ' in the cell.
+                                            If Array.IndexOf(lista.Item(cgenero.Index, n).Value.ToString.ToLower.Replace(", ", "·").Split("·"), dt.ToLower) < 0 Then
                                                 lista.Item(cgenero.Index, n).Value &= ", " & dt
                                             End If
                                         Next
@@ -89,7 +89,7 @@ Partial Public Class main
                                     Dim l() As String = v.Replace(", ", "·").Split("·")
                                     Try
                                         For Each dt As String In l
-                                            If lista_filtrado.Item(c9.Index, n).Value.ToString.ToLower.Contains(dt.ToLower) = False Then
+                                            If Array.IndexOf(lista_filtrado.Item(c9.Index, n).Value.ToString.ToLower.Replace(", ", "·").Split("·"), dt.ToLower) < 0 Then
                                                 lista_filtrado.Item(c9.Index, n).Value &= ", " & dt
                                             End If
                                         Next
