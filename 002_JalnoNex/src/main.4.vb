@@ -211,7 +211,7 @@ Partial Public Class main
                 OPC_ocultar_reproductor & "@" & _            ' 46
                 OPC_panel_reprocuctor                        ' 47
             ' Opening the StreamWriter with a path replaces any existing file. Any exception is
-            ' dropped with no message, so a failed save goes unreported.
+            ' shown to the user in a message box, so a failed save is reported.
             Try
                 Dim escribir As New System.IO.StreamWriter(Sistema.f_config)
                 ' Every encryption argument must match the ones used when the file is read back.
@@ -219,6 +219,7 @@ Partial Public Class main
                 escribir.WriteLine(AES.Encrypt(s_config, Sistema.PASS_DEF, "s@lTvAlUe", "SHA1", 5, "@1B2c3D4e5F6g7H8", 256))
                 escribir.Close()
             Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show("No se pudo guardar la configuración: " & ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             End Try
         End If
     End Sub
