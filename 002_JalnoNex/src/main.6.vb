@@ -308,15 +308,18 @@ Partial Public Class main
                 ' screen until it is restored below.
                 tempDGV = lista
             Else
-                color_para = lista.RowsDefaultCellStyle.ForeColor
+                color_para = lista_filtrado.RowsDefaultCellStyle.ForeColor
                 tempDGV = lista_filtrado
             End If
-            ' Text is forced to black for printing and restored after Print_DataGridView returns.
+            ' Text is forced to black for printing and restored once Print_DataGridView finishes.
             tempDGV.RowsDefaultCellStyle.ForeColor = Color.Black
             tempDGV.AlternatingRowsDefaultCellStyle.ForeColor = Color.Black
-            PrintDGV.Print_DataGridView(tempDGV)
-            tempDGV.RowsDefaultCellStyle.ForeColor = color_para
-            tempDGV.AlternatingRowsDefaultCellStyle.ForeColor = color_para
+            Try
+                PrintDGV.Print_DataGridView(tempDGV)
+            Finally
+                tempDGV.RowsDefaultCellStyle.ForeColor = color_para
+                tempDGV.AlternatingRowsDefaultCellStyle.ForeColor = color_para
+            End Try
         Catch ex As Exception
 
         End Try
@@ -586,17 +589,24 @@ Partial Public Class main
                 EmtryPic99.Height = 92
                 EmtryPic99.Load(RUTA)
                 Try
-                    Dim newBmp56 As New Bitmap(EmtryPic56.Image, EmtryPic56.Width, EmtryPic56.Height)
+                    Using newBmp56 As New Bitmap(EmtryPic56.Image, EmtryPic56.Width, EmtryPic56.Height)
                     ' The 72 x 92 thumbnail is built from the same loaded image and saved under
                     ' Miniaturas with the same file name.
-                    Dim newBmp99 As New Bitmap(EmtryPic56.Image, EmtryPic99.Width, EmtryPic99.Height)
+                    Using newBmp99 As New Bitmap(EmtryPic56.Image, EmtryPic99.Width, EmtryPic99.Height)
                     newBmp56.Save(RUTA, System.Drawing.Imaging.ImageFormat.Jpeg)
                     If CREAR_MINIATURAS Then
                         My.Computer.FileSystem.CreateDirectory(d_imagenes & "Miniaturas\")
                         newBmp99.Save(d_imagenes & "Miniaturas\" & System.IO.Path.GetFileName(RUTA), System.Drawing.Imaging.ImageFormat.Jpeg)
                     End If
+                    End Using
+                    End Using
                 Catch ex As Exception
 
+                Finally
+                    EmtryPic56.Image.Dispose()
+                    EmtryPic99.Image.Dispose()
+                    EmtryPic56.Dispose()
+                    EmtryPic99.Dispose()
                 End Try
             End If
         End If
@@ -633,7 +643,7 @@ Partial Public Class main
         Dim tit As String = titulo.Replace("""", "")
         ' FiltrarCadenas receives the title wrapped in double quotes, while buscar receives titulo
         ' itself.
-        tit = """" & titulo & """"
+        tit = """" & tit & """"
         Try
             FiltrarCadenas(tit, True)
             buscar(modo_imagenes, titulo)
