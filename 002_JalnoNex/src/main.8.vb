@@ -195,7 +195,7 @@ Partial Public Class main
             'creamos request and response object
             Dim req As System.Net.WebRequest
             If URL_AUX = "" Then
-                req = System.Net.WebRequest.Create("http://www.filmaffinity.com/" & IDIOMA_BUSQUEDA & "/search.php?stext=" & titulo & "&stype=all")
+                req = System.Net.WebRequest.Create("http://www.filmaffinity.com/" & IDIOMA_BUSQUEDA & "/search.php?stext=" & Uri.EscapeDataString(titulo) & "&stype=all")
             Else
 
                 req = System.Net.WebRequest.Create(URL_AUX)
@@ -226,7 +226,7 @@ Partial Public Class main
 
                 Try
                     CASTEO = ""
-                    Dim swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
+                    Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
                     While Not swa.EndOfStream
                         ' Parsing is line based. The cast is the line right after the first
                         ' "<dt>Reparto</dt>", and only that line is used.
@@ -269,13 +269,13 @@ Partial Public Class main
                             Exit While
                         End If
                     End While
-                    swa.Close()
+                    End Using
                 Catch ex As Exception
 
                 End Try
                 Try
                     DIRECTOR = ""
-                    Dim swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
+                    Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
                     While Not swa.EndOfStream
                         If Not HTML_secundario.Contains("<dt>Director</dt>") Then
                             HTML_secundario = swa.ReadLine
@@ -311,14 +311,14 @@ Partial Public Class main
                             Exit While
                         End If
                     End While
-                    swa.Close()
+                    End Using
                 Catch ex As Exception
 
                 End Try
 
                 Try
                     HTML_secundario = ""
-                    Dim swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
+                    Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
                     While Not swa.EndOfStream
                         If Not HTML_secundario.Contains("<dt>Pa&iacute;s</dt>") Then
 
@@ -340,14 +340,14 @@ Partial Public Class main
                             Exit While
                         End If
                     End While
-                    swa.Close()
+                    End Using
                 Catch ex As Exception
                     DI = ""
                 End Try
                 If Not DI = "" Then t.PAIS = DI
                 Try
                     HTML_secundario = ""
-                    Dim swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
+                    Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
                     While Not swa.EndOfStream
                         If Not HTML_secundario.Contains("<dt>A&ntilde;o</dt>") Then
                             HTML_secundario = swa.ReadLine
@@ -375,14 +375,14 @@ Partial Public Class main
                             Exit While
                         End If
                     End While
-                    swa.Close()
+                    End Using
                 Catch ex As Exception
                     AÑO = ""
                 End Try
                 If Not AÑO = "" Then t.AÑO = AÑO
                 Try
                     HTML_secundario = ""
-                    Dim swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
+                    Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
                     While Not swa.EndOfStream
                         If Not HTML_secundario.Contains("<dt>G&eacute;nero</dt>") Then
                             HTML_secundario = swa.ReadLine
@@ -416,7 +416,7 @@ Partial Public Class main
                             Exit While
                         End If
                     End While
-                    swa.Close()
+                    End Using
                 Catch ex As Exception
                     DI = ""
                 End Try
@@ -456,6 +456,7 @@ Partial Public Class main
                                 End If
                             End If
                         End While
+                        swa.Close()
                     Else
                         t.SINOPSIS = ""
                     End If
@@ -487,6 +488,7 @@ Partial Public Class main
                                 If RutaDentroDeCarpeta(d_imagenes, LF_IMG_FINAL) Then
                                     My.Computer.FileSystem.CopyFile(LF_IMG, LF_IMG_FINAL, True)
                                 End If
+                                My.Computer.FileSystem.DeleteFile(LF_IMG)
                             End If
                         Else
                             'NO TIENE IMAGEN
@@ -498,6 +500,8 @@ Partial Public Class main
 
                 End If
             End If
+            My.Computer.FileSystem.DeleteFile(F_secundario)
+            My.Computer.FileSystem.DeleteFile(F_temporal)
         Catch ex As Exception
 
         End Try
