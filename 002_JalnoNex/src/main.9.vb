@@ -43,6 +43,7 @@ Partial Public Class main
             If ENCO < 0 Then ENCO = 0
             ' If the plugin file is missing, the user gets a message and no row changes.
             If My.Computer.FileSystem.FileExists(f_scripts) Then
+                Dim ARCH As String = ""
                 Try
                     Dim assembly As System.Reflection.Assembly
                     assembly = System.Reflection.Assembly.LoadFrom(f_scripts)
@@ -54,7 +55,7 @@ Partial Public Class main
                     OBJ = assembly.CreateInstance("VideorganizerScripts.filmaffinity")
 
                     'archivo donde se almacena el resultado del buscador
-                    Dim ARCH = My.Computer.FileSystem.GetTempFileName
+                    ARCH = My.Computer.FileSystem.GetTempFileName
 
                     'configuracion del objeto de script
                     OBJ.DescargarImagenes(goCFG.OPC_descargarImagenes.Checked)
@@ -258,6 +259,11 @@ Partial Public Class main
                         End If
                     End If
                 Catch ex As Exception
+                Finally
+                    Try
+                        If ARCH <> "" AndAlso My.Computer.FileSystem.FileExists(ARCH) Then My.Computer.FileSystem.DeleteFile(ARCH)
+                    Catch ex As Exception
+                    End Try
                 End Try
             Else
                 Dim info_avz As New info_avanzada
@@ -410,7 +416,7 @@ Partial Public Class main
                     If pa1 <> titulo_buscado.ToLower Then
                         If similares = "" Then
                             similares = pa1
-                        ElseIf Not similares.ToLower.Contains(pa1.ToLower) Then
+                        ElseIf Not ("," & similares & ",").Contains("," & pa1 & ",") Then
                             similares += "," & pa1
                         End If
                     End If
