@@ -54,7 +54,14 @@ NEW_BUCLE_STRING:
             End If
 
             Dim objWriter1 As New System.IO.StreamWriter(REGISTROS1, False, System.Text.Encoding.Default)
-            Dim objWriter2 As New System.IO.StreamWriter(REGISTROS2, False, System.Text.Encoding.Default)
+            Dim objWriter2 As System.IO.StreamWriter = Nothing
+            Try
+                objWriter2 = New System.IO.StreamWriter(REGISTROS2, False, System.Text.Encoding.Default)
+            Catch
+                objWriter1.Write(DATOS1)
+                objWriter1.Close()
+                Throw
+            End Try
 
             ' The image path is relative, so it resolves to an Imagenes folder one level above the
             ' folder holding the log file.
@@ -252,10 +259,11 @@ NEW_BUCLE_STRING:
                 ' The library file is read only when lista_aux is empty. If it is missing or
                 ' unreadable the exception is swallowed, and the rows from lista alone then
                 ' replace the file contents.
+                Dim objReader4 As System.IO.StreamReader = Nothing
                 Try
 
                     '--------------------------------------------------------------------
-                    Dim objReader4 As New System.IO.StreamReader(f_bbdd, System.Text.Encoding.Default, True)
+                    objReader4 = New System.IO.StreamReader(f_bbdd, System.Text.Encoding.Default, True)
 
                     Do While objReader4.EndOfStream = False
 
@@ -327,6 +335,8 @@ NEW_BUCLE_STRING:
                 Catch ex As Exception
 
 
+                Finally
+                    If objReader4 IsNot Nothing Then objReader4.Close()
                 End Try
 
 
@@ -412,7 +422,7 @@ SALIR_BUCLE_DATOS:
                     ' In Visual Basic a Nothing string equals "", so cells with no value count as
                     ' empty here.
                     If str_ACTORES <> "" Or str_DIRECTOR <> "" Or str_PAIS <> "" Or str_GENERO <> "" Or str_AÑO <> "" Or _
-                        str_FORMATO.ToUpper = EXTENSION_IMAGEN Then
+                        (str_FORMATO & "").ToUpper = EXTENSION_IMAGEN Then
 
                         ' Este apartado no es necesario, ya que si existen las peliculas se insertan en el bloque proximo a este....
                         ' la ventaja es que nos permitim modificar la tabla, aunque no se hayn vistos nunca las peliculas en la maquina
