@@ -102,8 +102,8 @@ Public Class navegatorIMDB
                     Next
                 End If
                 'Intenta procesar la imagen.
+                Dim tempfile As String = My.Computer.FileSystem.GetTempFileName
                 Try
-                    Dim tempfile As String = My.Computer.FileSystem.GetTempFileName
                     ' Overwrites the temp file, times out after 4000 ms and throws on failure,
                     ' which is caught below.
                     My.Computer.Network.DownloadFile(link, tempfile, "", "", False, 4000, True)
@@ -114,6 +114,11 @@ Public Class navegatorIMDB
                     End If
                 Catch ex As Exception
                     aviso("La imagen seleccionada no es valida." & Chr(13) & Chr(13) & "Por favor selecciona otra.")
+                Finally
+                    Try
+                        If File.Exists(tempfile) Then File.Delete(tempfile)
+                    Catch
+                    End Try
                 End Try
             Else
                 'La direccion de la imagen no es correcta.
@@ -130,17 +135,22 @@ Public Class navegatorIMDB
         ORIGEN = ORIGEN.Replace("\", IO.Path.DirectorySeparatorChar)
         DESTINO = DESTINO.Replace("\", IO.Path.DirectorySeparatorChar)
         Try
-            Dim pic1 As New PictureBox
-            If My.Computer.FileSystem.FileExists(ORIGEN) Then
-                pic1.Load(ORIGEN)
-                pic1.SizeMode = PictureBoxSizeMode.AutoSize
-            End If
+            Using pic1 As New PictureBox
+                If My.Computer.FileSystem.FileExists(ORIGEN) Then
+                    pic1.Load(ORIGEN)
+                    pic1.SizeMode = PictureBoxSizeMode.AutoSize
+                End If
+                If pic1.Image IsNot Nothing Then pic1.Image.Dispose()
+            End Using
             Dim WIDTH As Integer = 214
             Dim HEIGHT As Integer = 314
             ' Stretches to the fixed 214x314 cover size without keeping the aspect ratio, and
             ' always writes JPEG whatever the source format. Any load or save error returns False.
-            Dim bmp As New Drawing.Bitmap(New Drawing.Bitmap(ORIGEN), WIDTH, HEIGHT)
-            bmp.Save(DESTINO, Drawing.Imaging.ImageFormat.Jpeg)
+            Using src As New Drawing.Bitmap(ORIGEN)
+                Using bmp As New Drawing.Bitmap(src, WIDTH, HEIGHT)
+                    bmp.Save(DESTINO, Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
+            End Using
             Return True
         Catch ex As Exception
             Return False
