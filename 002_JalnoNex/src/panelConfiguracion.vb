@@ -160,7 +160,10 @@ Partial Public Class panelConfiguracion
             ' it on its own.
             NecesarioActualizarLista = True
         Catch ex As Exception
-
+            Dim aviso_error As New info_avanzada
+            aviso_error.aviso_extendido(3, "No se pudo guardar el directorio de las películas: " & ex.Message)
+            If aviso_error.ShowDialog = Windows.Forms.DialogResult.Yes Then
+            End If
         End Try
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -176,8 +179,8 @@ Partial Public Class panelConfiguracion
 
     ''' <summary>
     ''' This uses MouseClick rather than CheckedChanged, so only a user's mouse click flags a list
-    ''' refresh. Keyboard toggles, and code that sets Checked such as the restore below, leave
-    ''' NecesarioActualizarLista as it was.
+    ''' refresh. Keyboard toggles and code that sets Checked leave NecesarioActualizarLista as it
+    ''' was; the restore below sets it itself.
     ''' </summary>
     Private Sub OPC_incluirSubdirs_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles OPC_incluirSubdirs.MouseClick
         NecesarioActualizarLista = True
@@ -207,6 +210,7 @@ Partial Public Class panelConfiguracion
             OPC_redimensionar.Checked = True
             OPC_descargarImagenes.Checked = True
 
+            If buscador_titulos_auto.Checked Or buscador_actores_auto.Checked Or buscador_directores_auto.Checked Or OPC_MOSTRAR_IMG_VIRTUALES.Checked Then NecesarioActualizarLista = True
             buscador_titulos_auto.Checked = False
             buscador_actores_auto.Checked = False
             buscador_directores_auto.Checked = False
