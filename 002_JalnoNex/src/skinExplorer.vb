@@ -44,6 +44,12 @@ Public Class skinExplorer
 
             cortar = wb.StatusText.Split("#")
 
+            If cortar.Length < 2 Then
+                actual.Text = "En espera."
+                actual.ForeColor = Drawing.Color.Black
+                Exit Sub
+            End If
+
             Dim url1, url2
             Dim destino1, destino2
 
