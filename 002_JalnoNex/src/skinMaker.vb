@@ -123,7 +123,9 @@ Public Class skinMaker
             If item.ImageIndex >= 0 And item.ImageIndex < IMAGENES.Images.Count Then
                 EVENTO.Graphics.DrawImage(IMAGENES.Images(item.ImageIndex), New PointF(EVENTO.Bounds.Left, EVENTO.Bounds.Top))
             End If
-            EVENTO.Graphics.DrawString(item.Etiqueta, EVENTO.Font, New SolidBrush(EVENTO.ForeColor), New PointF(EVENTO.Bounds.Left + IMAGENES.ImageSize.Width + 1, EVENTO.Bounds.Top))
+            Using brocha As New SolidBrush(EVENTO.ForeColor)
+                EVENTO.Graphics.DrawString(item.Etiqueta, EVENTO.Font, brocha, New PointF(EVENTO.Bounds.Left + IMAGENES.ImageSize.Width + 1, EVENTO.Bounds.Top))
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -450,6 +452,14 @@ Public Class skinMaker
         Catch ex As Exception
             'SKIN NO VALIDA
         End Try
+        Try
+            My.Computer.FileSystem.DeleteFile(DIR_CNT_IMG)
+        Catch ex As Exception
+        End Try
+        Try
+            My.Computer.FileSystem.DeleteFile(DIR_CNT_DATA)
+        Catch ex As Exception
+        End Try
         actualizarSkinPadre()
     End Sub
 
@@ -588,6 +598,10 @@ Public Class skinMaker
         Catch ex As Exception
             Estado = False
         End Try
+        If img_panel_superior IsNot Nothing Then img_panel_superior.Dispose()
+        If img_panel_inferior IsNot Nothing Then img_panel_inferior.Dispose()
+        If img_toolbar IsNot Nothing Then img_toolbar.Dispose()
+        If img_menu IsNot Nothing Then img_menu.Dispose()
         Return Estado
     End Function
 
