@@ -98,10 +98,12 @@ Public Class updates
             If My.Computer.Network.IsAvailable Then
                 Try
                     Dim sol As Net.WebRequest = Net.WebRequest.Create("http://www.videoapp-updates.example/conexion/videorganizer_free_version_1564.html")
-                    Dim respuesta As Net.WebResponse = sol.GetResponse
-                    Dim lector As New StreamReader(respuesta.GetResponseStream())
-                    contenido = lector.ReadToEnd
-                    lector.Close()
+                    Using respuesta As Net.WebResponse = sol.GetResponse
+                        Using lector As New StreamReader(respuesta.GetResponseStream())
+                            contenido = lector.ReadToEnd
+                            lector.Close()
+                        End Using
+                    End Using
                     ' Text that is not a number makes this conversion throw, which counts as a
                     ' failed attempt. The conversion follows the current culture.
                     Dim numero As Decimal = CType(contenido, Decimal)
