@@ -139,6 +139,8 @@ Public Class filmaffinity
         Dim ruta_imagen As String
         Dim texto_auxiliar As String
         Dim texto_auxiliar2 As String
+        Dim ruta_archivo As String = ""
+        Dim ruta_archivo_imagen As String = ""
 
         Dim ACTORES As String
         Dim DIRECTOR As String
@@ -166,7 +168,7 @@ Public Class filmaffinity
             'SI SE TRATA DE UNA BUSQUEDA SIMPLE
             If URL_AUX = "" Then
 
-                Network = HttpWebRequest.Create("http://www.filmaffinity.com/" & IDIOMA_BUSQUEDA & "/search.php?stext=" & titulo & "&stype=all")
+                Network = HttpWebRequest.Create("http://www.filmaffinity.com/" & IDIOMA_BUSQUEDA & "/search.php?stext=" & Uri.EscapeDataString(titulo) & "&stype=all")
 
                 'SI SE TRATA DE UNA NUEVA BUSQUEDA PERO A PARTIR DEL ENLACE DE ANTERIORES BUSQUEDAS
             Else
@@ -190,11 +192,11 @@ Public Class filmaffinity
 
             'NOS LO PASAMOS A UN FICHERO TEMPORAL --- VERDE
 
-            Dim ruta_archivo As String
             Dim ruta_archivo2 As String
 
             ruta_archivo = My.Computer.FileSystem.GetTempFileName()
             ruta_archivo2 = My.Computer.FileSystem.GetTempFileName()
+            File.Delete(ruta_archivo2)
 
             ' The page is saved to disk so that each field search can reread it from the start
             ' with its own reader.
@@ -225,7 +227,7 @@ Public Class filmaffinity
                     ACTORES = ""
 
                     Dim STRING_AUXILIAR As String
-                    Dim reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
+                    Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
                         If texto_auxiliar2.Contains("<dt>Reparto</dt>") = False Then
@@ -301,7 +303,7 @@ Public Class filmaffinity
 
                     Loop
 
-                    reader2.Close()
+                    End Using
 
                 Catch ex As Exception
 
@@ -315,7 +317,7 @@ Public Class filmaffinity
                     DIRECTOR = ""
 
                     Dim STRING_AUXILIAR As String
-                    Dim reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
+                    Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
                         If texto_auxiliar2.Contains("<dt>Director</dt>") = False Then
@@ -380,7 +382,7 @@ Public Class filmaffinity
 
                     Loop
 
-                    reader2.Close()
+                    End Using
 
                 Catch ex As Exception
 
@@ -392,7 +394,7 @@ Public Class filmaffinity
                 Try
                     texto_auxiliar2 = ""
 
-                    Dim reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
+                    Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
                         If texto_auxiliar2.Contains("<dt>Pa&iacute;s</dt>") = False Then
@@ -429,7 +431,7 @@ Public Class filmaffinity
 
                     Loop
 
-                    reader2.Close()
+                    End Using
 
 
                 Catch ex As Exception
@@ -446,7 +448,7 @@ Public Class filmaffinity
                 Try
                     texto_auxiliar2 = ""
 
-                    Dim reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
+                    Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
                         If texto_auxiliar2.Contains("<dt>A&ntilde;o</dt>") = False Then
@@ -490,7 +492,7 @@ Public Class filmaffinity
 
                     Loop
 
-                    reader2.Close()
+                    End Using
 
                 Catch ex As Exception
                     AÑO = ""
@@ -507,7 +509,7 @@ Public Class filmaffinity
                     texto_auxiliar2 = ""
 
                     Dim STRING_AUXILIAR As String
-                    Dim reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
+                    Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
                         If texto_auxiliar2.Contains("<dt>G&eacute;nero</dt>") = False Then
@@ -562,7 +564,7 @@ Public Class filmaffinity
 
                     Loop
 
-                    reader2.Close()
+                    End Using
 
 
                 Catch ex As Exception
@@ -582,7 +584,7 @@ Public Class filmaffinity
                         Dim bandera As Boolean = False
                         'LA SIGUIENTE LINEA NOS COGE LA SINOPSIS
                         texto_auxiliar = ""
-                        Dim reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
+                        Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
                         Dim texto_auxiliar_borrar As String
                         Do While reader2.EndOfStream = False
 
@@ -627,6 +629,7 @@ Public Class filmaffinity
 
 
                         Loop
+                        End Using
 
                     Else
                         PELICULA_INFO.SINOPSIS = ""
@@ -661,7 +664,7 @@ Public Class filmaffinity
                         ' range, the Catch runs and no image is saved.
                         ruta_imagen = Lista(3) 'la ruta de la imagen, siempre esta en la posicion 3
 
-                        Dim ruta_archivo_imagen As String = My.Computer.FileSystem.GetTempFileName()
+                        ruta_archivo_imagen = My.Computer.FileSystem.GetTempFileName()
 
                         ' The arguments are no user or password, no UI, a 100000 ms (100 s)
                         ' timeout, and overwrite. Overwrite is required because GetTempFileName
@@ -695,6 +698,12 @@ Public Class filmaffinity
 
         Catch ex As Exception
 
+        Finally
+            Try
+                If ruta_archivo <> "" Then File.Delete(ruta_archivo)
+                If ruta_archivo_imagen <> "" Then File.Delete(ruta_archivo_imagen)
+            Catch ex As Exception
+            End Try
         End Try
 
 
