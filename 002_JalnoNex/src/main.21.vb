@@ -124,6 +124,7 @@ Partial Public Class main
             goProgress.NoCancelable()
 
             Dim lista_ini As New ListBox
+            Dim objWriter As System.IO.StreamWriter = Nothing
             Try
                 ' The cover folder sits next to the HTML file. It is named after the file name
                 ' without its extension, passed through QuitarAcentos, with dots and spaces turned
@@ -148,7 +149,7 @@ Partial Public Class main
                 ' False overwrites any existing file, and Encoding.Default writes in the system
                 ' ANSI code page. The file is truncated here, before any row is read, so an error
                 ' later leaves a partial or empty page.
-                Dim objWriter As New System.IO.StreamWriter(ruta_html, False, System.Text.Encoding.Default)
+                objWriter = New System.IO.StreamWriter(ruta_html, False, System.Text.Encoding.Default)
                 lista_ini.Items.Clear()
                 ' Every row is walked and Selected is tested, so the page follows grid order, not
                 ' the order in which rows were selected.
@@ -1000,6 +1001,7 @@ saltar5:
 
 
             Catch ex As Exception
+                If objWriter IsNot Nothing Then objWriter.Close()
 
                 ' Any exception inside the block ends up here with one generic message, with no
                 ' detail about which title or step failed.
