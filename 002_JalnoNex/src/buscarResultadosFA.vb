@@ -46,7 +46,7 @@ Public Class buscarResultadosFA
         ENCONTRADAS = 0
         NoMasResultados = False
         offset = 0
-        rutaBusqueda = "http://www.filmaffinity.com/es/search.php?stext=" & busq.Text & "&stype=" & TYPEBUSQ & "&from=" & offset
+        rutaBusqueda = "http://www.filmaffinity.com/es/search.php?stext=" & Uri.EscapeDataString(busq.Text) & "&stype=" & TYPEBUSQ & "&from=" & offset
         ReDim PELICULAS(0)
     End Sub
 
@@ -136,7 +136,7 @@ Public Class buscarResultadosFA
 
                 If continuarPagina Then
                     offset = offset + 20
-                    rutaBusqueda = "http://www.filmaffinity.com/es/search.php?stext=" & busq.Text & "&stype=" & TYPEBUSQ & "&from=" & offset
+                    rutaBusqueda = "http://www.filmaffinity.com/es/search.php?stext=" & Uri.EscapeDataString(busq.Text) & "&stype=" & TYPEBUSQ & "&from=" & offset
 
                     'Si en la búsqueda hay más de 20 resultados, FA distribuye la información en otra página, si tiene que continuar, cargamos la segunda página y le analizamos el código HTML..
                     wbhide.Navigate(rutaBusqueda)
