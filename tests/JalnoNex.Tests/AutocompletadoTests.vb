@@ -113,6 +113,8 @@ Public Class AutocompletadoTests
 
     <Fact>
     Public Sub Una_entrada_parecida_elegida_da_a_la_fila_su_sinopsis_y_su_caratula()
+        ' An earlier entry whose title holds the chosen one.
+        m.lista_aux.Rows.Add(Nothing, "0", "", "", "El Laberinto del Fauno 2", "", "", "", "", "", "", "", "", "")
         Dim aux As DataGridViewRow = m.lista_aux.Rows(m.lista_aux.Rows.Add())
         For Each c As String In {"a5", "a6", "a7", "a8", "a9", "a10", "a11"}
             aux.Cells(c).Value = ""

@@ -245,4 +245,50 @@ Public Class CatalogoTests
         Assert.Equal(dirPelis.Replace("\", "/") & "Blade Runner 2.avi", m.lista("cdir", 1).Value)
     End Sub
 
+    <Fact>
+    Public Sub En_el_visor_de_caratulas_borrar_la_caratula_101_deja_las_100_primeras_numeradas()
+        EntrarComoAdministrador()
+        For n As Integer = 1 To 101
+            Caratula("Alien", n.ToString("000"))
+        Next
+        Dim r As DataGridViewRow = Fila("Alien")
+        For Each c As String In {"c5", "c8", "c11"}
+            r.Cells(c).Value = ""
+        Next
+        r.Selected = True
+        Dim borrada As Boolean = False
+        Using Contestar(Sub(f)
+                            If TypeOf f Is VisorCaratulas And Not borrada Then
+                                borrada = True
+                                CType(f, VisorCaratulas).contador_actual.Value = 101
+                                f.BeginInvoke(New Action(Sub()
+                                                             Pulsar(CType(f, VisorCaratulas).btn_del)
+                                                             f.Close()
+                                                         End Sub))
+                            ElseIf TypeOf f Is info_avanzada Then
+                                f.DialogResult = DialogResult.Yes
+                            End If
+                        End Sub)
+            m.ToolStripMenuItem6.PerformClick()
+        End Using
+        Dim caratulas As IEnumerable(Of String) = Directory.GetFiles(Sistema.d_imagenes.Replace("\", "/") & "Alien", "*.jpg").Select(Function(a) Path.GetFileName(a)).OrderBy(Function(a) a)
+        Assert.Equal(Enumerable.Range(1, 100).Select(Function(n) n.ToString("000") & ".jpg"), caratulas)
+    End Sub
+
+    <Fact>
+    Public Sub Añadir_un_genero_contenido_en_otro_de_la_celda_lo_añade()
+        Dim r As DataGridViewRow = Fila("Titanic")
+        r.Cells("c9").Value = "Drama romántico"
+        r.Selected = True
+        Using Contestar(Sub(f)
+                            If TypeOf f Is GeneroSelector Then
+                                CType(f, GeneroSelector).genero.Text = "Drama"
+                                Pulsar(CType(f, GeneroSelector).btnOK1)
+                            End If
+                        End Sub)
+            m.CambiarGenero()
+        End Using
+        Assert.Equal("Drama romántico, Drama", r.Cells("c9").Value)
+    End Sub
+
 End Class

@@ -127,4 +127,34 @@ Public Class EstadisticasTests
         Assert.True(File.Exists(Sistema.d_graphs.Replace("\", "/") & "pais.png"))
     End Sub
 
+    <Fact>
+    Public Sub Con_la_tabla_vacia_se_cuentan_las_peliculas_del_catalogo_guardado()
+        EntrarComoAdministrador()
+        Sistema.INICIADO = True
+        Apartar(Sistema.f_bbdd)
+        For Each p As String() In {({"Alien", "Ridley Scott", "Reino Unido", "Terror", "1979"}), ({"Up", "Pete Docter", "Estados Unidos", "Animación", "2009"})}
+            Dim r As DataGridViewRow = m.lista.Rows(m.lista.Rows.Add())
+            For Each c As String In {"cestado", "cactores", "ccalidad"}
+                r.Cells(c).Value = ""
+            Next
+            For c As Integer = 0 To 4
+                r.Cells({"ctitulo", "cdirector", "cpais", "cgenero", "caño"}(c)).Value = p(c)
+            Next
+            r.Cells("clock_index").Value = "0"
+            r.Cells("cformato").Value = "AVI"
+        Next
+        m.guardar_datos(False)
+        m.lista_aux.Rows.Clear()
+        Dim paises As Dictionary(Of String, String) = Nothing
+        Using Contestar(Sub(v)
+                            Dim f As Estadísticas = TryCast(v, Estadísticas)
+                            If f Is Nothing Then Exit Sub
+                            paises = Cantidades(f.lista2)
+                            f.Close()
+                        End Sub)
+            m.btn_estadisticas2()
+        End Using
+        Assert.Equal(New Dictionary(Of String, String) From {{"Reino Unido", "1"}, {"Estados Unidos", "1"}}, paises)
+    End Sub
+
 End Class

@@ -271,4 +271,31 @@ Public Class MenusTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Las_recomendaciones_por_titulo_incluyen_un_titulo_de_una_sola_palabra()
+        Apartar(Sistema.d_recomendaciones)
+        Directory.CreateDirectory(Sistema.d_recomendaciones.Replace("\", "/"))
+        m.indicador_cuenta.Text = "[ANA]"
+        File.WriteAllLines(Sistema.d_recomendaciones.Replace("\", "/") & "ANA.ini", {"El padrino parte II", "", "", "", "", ""})
+        For Each titulo As String In {"Padrino", "Alien"}
+            Caratula(titulo)
+            Dim r As DataGridViewRow = m.lista.Rows(m.lista.Rows.Add())
+            r.Cells("ctitulo").Value = titulo
+            r.Cells("cestado").Value = "No vista"
+            r.Cells("cdir").Value = ""
+        Next
+        Dim modos As RadioButton() = Privado(Of panelConfiguracion)("goCFG").Controls.Find("Recom_titulo", True)(0).Parent.Controls.OfType(Of RadioButton)().ToArray()
+        Dim previo As RadioButton = modos.FirstOrDefault(Function(b) b.Checked)
+        Dim recom As Favoritos = Privado(Of Favoritos)("goRecomendaciones")
+        modos.Single(Function(b) b.Name = "Recom_titulo").Checked = True
+        Try
+            m.Recomendaciones(False)
+            Assert.Equal({"PADRINO"}, recom.MiFavControl.nombres.Items.Cast(Of String)())
+        Finally
+            If previo IsNot Nothing Then previo.Checked = True
+            recom.MiFavControl.AccionBorrar()
+            recom.Hide()
+        End Try
+    End Sub
+
 End Class

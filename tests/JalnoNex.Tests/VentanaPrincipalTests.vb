@@ -203,6 +203,10 @@ Public Class VentanaPrincipalTests
             Assert.True(m.estaMinimizada())
             Assert.True(m.cm_restaurar.Available)
             Assert.False(m.cm_ocultar.Available)
+            ' Windows shutting down is let through.
+            Dim apagado As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+            m.formClose(apagado)
+            Assert.False(apagado.Cancel)
         Finally
             Sistema.ventanaMinimizada = False
             m.nicon.Visible = False
@@ -237,6 +241,23 @@ Public Class VentanaPrincipalTests
             visor.Hide()
             Sistema.vopediaSoloAdm = solo_adm
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Exportar_cnt_de_la_seleccion_sin_filas_elegidas_no_escribe_nada()
+        Fila("Alien").Selected = False
+        Using Contestar(Sub(f)
+                            If TypeOf f Is CNTsize Then
+                                DirectCast(f, CNTsize).SIZE_1.Checked = True
+                                DirectCast(f, CNTsize).btn_ok.PerformClick()
+                            ElseIf f.Text.StartsWith("Indica") Then
+                                Controles(f).OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("VideOrganizer_cnt")).Text = "seleccion.cnt"
+                                Controles(f).OfType(Of Button)().Single(Function(b) b.Text = "Save").PerformClick()
+                            End If
+                        End Sub)
+            m.exportar_cnt("seleccion")
+        End Using
+        Assert.False(File.Exists(Sistema.d_cnt & "seleccion.cnt"))
     End Sub
 
 End Class
