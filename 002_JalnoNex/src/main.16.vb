@@ -12,31 +12,31 @@ Partial Public Class main
     ''' </summary>
     Public Sub btn_estadisticas2(Optional ByVal lista_actual As Boolean = False)
         BAJO_CONSUMO(True, False)
-        Dim LISTA() As String
-        Dim ANIOS() As String
         Dim PAISES() As String
-        Dim DIRECTORES() As String
+        Dim GENEROS() As String
+        Dim CALIDADES() As String
+        Dim ANIOS() As String
 
 
-        Dim INDEXACION_TODOS_GENEROS() As String
-        Dim GENEROS_TOTAL(), ACTORES_TOTAL() As String
+        Dim FORMATOS() As String
+        Dim DIRECTORES(), ACTORES_TOTAL() As String
 
-        Dim CONTADOR_LISTA() As Integer
+        Dim CONTADOR_PAISES() As Integer
+        Dim CONTADOR_FORMATOS() As Integer
         Dim CONTADOR_GENEROS() As Integer
+        Dim CONTADOR_CALIDADES() As Integer
         Dim CONTADOR_ANIOS() As Integer
-        Dim CONTADOR_PAIS() As Integer
-        Dim CONTADOR_DIR() As Integer
 
-        Dim CONTADOR_GENEROS_TOTAL(), CONTADOR_ACTORES_TOTAL() As Integer
+        Dim CONTADOR_DIRECTORES(), CONTADOR_ACTORES_TOTAL() As Integer
 
-        Dim valor3, cum2, ValorFormacion As String
+        Dim PAIS, GENERO, ANIO As String
 
-        Dim PRESTADAS, NOPRESTADAS, calif2, Vistos1, calif3 As Integer
-        Dim valor_contador2, valor_contador3, Prestamos, SinPrestamos, contador_nst, numnst As Integer
-        Dim GENERO, valor_busq2, valor_busq3 As String
+        Dim libre_pais, libre_genero, libre_anio, libre_calidad, libre_actor As Integer
+        Dim libre_formato, libre_director, Prestamos, SinPrestamos, contador_nst, numnst As Integer
+        Dim CALIDAD, FORMATO, DIRECTOR As String
         Dim Media As Decimal
 
-        Dim ValorMoneda As String
+        Dim ACTOR As String
 
         Dim ESTIMACIONsinEVALUAR, ESTIMACIONinútil, ESTIMACIONmala, ESTIMACIONfloja, ESTIMACIONregular As Integer
         Dim ESTIMACIONpasable, ESTIMACIONinteresante, ESTIMACIONbuena, ESTIMACIONnotable, ESTIMACIONmuybuena, ESTIMACIONexcelente As Integer
@@ -75,44 +75,44 @@ Partial Public Class main
 
         Dim num_registros As Integer = lista_aux.Rows.Count
 
-        ' ReDim x(n) makes n + 1 slots. Each row adds at most one new list value, year, director
-        ' or country, so the free-slot counters never pass n - 1. Unused trailing slots stay
+        ' ReDim x(n) makes n + 1 slots. Each row adds at most one new country, genre, year or
+        ' quality, so the free-slot counters never pass n - 1. Unused trailing slots stay
         ' Nothing and are skipped when listing.
-        ReDim LISTA(num_registros)
-        ReDim ANIOS(num_registros)
-        ReDim DIRECTORES(num_registros)
         ReDim PAISES(num_registros)
-        ReDim INDEXACION_TODOS_GENEROS(num_registros)
-        ' A row can hold several genres or actors, so these arrays start with one slot and grow by
+        ReDim GENEROS(num_registros)
+        ReDim ANIOS(num_registros)
+        ReDim CALIDADES(num_registros)
+        ReDim FORMATOS(num_registros)
+        ' A row can hold several directors or actors, so these arrays start with one slot and grow by
         ' one per new name instead of being sized by the row count.
         ReDim ACTORES_TOTAL(0)
-        ReDim GENEROS_TOTAL(0)
-        ReDim CONTADOR_LISTA(num_registros)
-        ReDim CONTADOR_ANIOS(num_registros)
-        ReDim CONTADOR_DIR(num_registros)
-        ReDim CONTADOR_PAIS(num_registros)
+        ReDim DIRECTORES(0)
+        ReDim CONTADOR_PAISES(num_registros)
         ReDim CONTADOR_GENEROS(num_registros)
+        ReDim CONTADOR_ANIOS(num_registros)
+        ReDim CONTADOR_CALIDADES(num_registros)
+        ReDim CONTADOR_FORMATOS(num_registros)
         ReDim CONTADOR_ACTORES_TOTAL(0)
-        ReDim CONTADOR_GENEROS_TOTAL(0)
+        ReDim CONTADOR_DIRECTORES(0)
 
 
         Dim si_ratio_vistas As String
         Dim valor1 As String = ""
 
-        valor3 = ""
-        cum2 = ""
-        ValorFormacion = ""
+        PAIS = ""
         GENERO = ""
-        valor_busq2 = ""
-        ValorMoneda = ""
-        valor_busq3 = ""
-        PRESTADAS = 0
-        NOPRESTADAS = 0
-        calif2 = 0
-        Vistos1 = 0
-        valor_contador2 = 0
-        calif3 = 0
-        valor_contador3 = 0
+        ANIO = ""
+        CALIDAD = ""
+        FORMATO = ""
+        ACTOR = ""
+        DIRECTOR = ""
+        libre_pais = 0
+        libre_genero = 0
+        libre_anio = 0
+        libre_calidad = 0
+        libre_formato = 0
+        libre_actor = 0
+        libre_director = 0
         numnst = 0
         contador_nst = 0
         Media = 0
@@ -142,11 +142,11 @@ Partial Public Class main
         si_ratio_vistas = ""
 
         ' Replaces the array sized above with the one GestorFormatos.GetListFormats returns.
-        INDEXACION_TODOS_GENEROS = GestorFormatos.GetListFormats
+        FORMATOS = GestorFormatos.GetListFormats
         ' The known formats fill the first slots, so new ones go after them, with a counter for each slot.
-        valor_contador2 = INDEXACION_TODOS_GENEROS.Length
-        ReDim Preserve INDEXACION_TODOS_GENEROS(valor_contador2 + num_registros)
-        ReDim CONTADOR_GENEROS(valor_contador2 + num_registros)
+        libre_formato = FORMATOS.Length
+        ReDim Preserve FORMATOS(libre_formato + num_registros)
+        ReDim CONTADOR_FORMATOS(libre_formato + num_registros)
 
         Try
 
@@ -157,9 +157,9 @@ Partial Public Class main
             ' decides whether there is anything to count.
             If lista_aux.Rows.Count = 0 Then cargar_datos_solo_bbdd(False)
             num_registros = lista_aux.Rows.Count
-            ReDim LISTA(num_registros), ANIOS(num_registros), DIRECTORES(num_registros), PAISES(num_registros)
-            ReDim CONTADOR_LISTA(num_registros), CONTADOR_ANIOS(num_registros), CONTADOR_DIR(num_registros), CONTADOR_PAIS(num_registros)
-            ReDim Preserve INDEXACION_TODOS_GENEROS(valor_contador2 + num_registros), CONTADOR_GENEROS(valor_contador2 + num_registros)
+            ReDim PAISES(num_registros), GENEROS(num_registros), ANIOS(num_registros), CALIDADES(num_registros)
+            ReDim CONTADOR_PAISES(num_registros), CONTADOR_GENEROS(num_registros), CONTADOR_ANIOS(num_registros), CONTADOR_CALIDADES(num_registros)
+            ReDim Preserve FORMATOS(libre_formato + num_registros), CONTADOR_FORMATOS(libre_formato + num_registros)
 
             If lista_aux.Rows.Count = 0 Then
                 Dim INFO_AVANZ As New info_avanzada
@@ -271,54 +271,54 @@ Partial Public Class main
                 valor1 = lista_aux.Item(a5.Index, i).Value.ToString
                 valor1 = obtener_putuacion(valor1)
 
-                valor3 = lista_aux.Item(a8.Index, i).Value.ToString
+                PAIS = lista_aux.Item(a8.Index, i).Value.ToString
 
-                ' -1 is treated as not yet present. PRESTADAS then doubles as the next free index
-                ' of LISTA and CONTADOR_LISTA, which keeps both arrays aligned.
-                valor_contador = buscarEnArray(LISTA, valor3)
+                ' -1 is treated as not yet present. libre_pais then doubles as the next free index
+                ' of PAISES and CONTADOR_PAISES, which keeps both arrays aligned.
+                valor_contador = buscarEnArray(PAISES, PAIS)
 
                 If (valor_contador = -1) Then
-                    LISTA(PRESTADAS) = valor3
-                    CONTADOR_LISTA(PRESTADAS) += 1
-                    PRESTADAS += 1
+                    PAISES(libre_pais) = PAIS
+                    CONTADOR_PAISES(libre_pais) += 1
+                    libre_pais += 1
                 Else
-                    CONTADOR_LISTA(valor_contador) += 1
+                    CONTADOR_PAISES(valor_contador) += 1
                 End If
 
-                cum2 = lista_aux.Item(a9.Index, i).Value.ToString
+                GENERO = lista_aux.Item(a9.Index, i).Value.ToString
 
-                valor_contador = buscarEnArray(ANIOS, cum2)
+                valor_contador = buscarEnArray(GENEROS, GENERO)
 
                 If (valor_contador = -1) Then
-                    ANIOS(NOPRESTADAS) = cum2
-                    CONTADOR_ANIOS(NOPRESTADAS) += 1
-                    NOPRESTADAS += 1
+                    GENEROS(libre_genero) = GENERO
+                    CONTADOR_GENEROS(libre_genero) += 1
+                    libre_genero += 1
+                Else
+                    CONTADOR_GENEROS(valor_contador) += 1
+                End If
+
+                ANIO = lista_aux.Item(a10.Index, i).Value.ToString
+
+                valor_contador = buscarEnArray(ANIOS, ANIO)
+
+                If (valor_contador = -1) Then
+                    ANIOS(libre_anio) = ANIO
+                    CONTADOR_ANIOS(libre_anio) += 1
+                    libre_anio += 1
                 Else
                     CONTADOR_ANIOS(valor_contador) += 1
                 End If
 
-                ValorFormacion = lista_aux.Item(a10.Index, i).Value.ToString
+                CALIDAD = lista_aux.Item(a11.Index, i).Value.ToString
 
-                valor_contador = buscarEnArray(DIRECTORES, ValorFormacion)
-
-                If (valor_contador = -1) Then
-                    DIRECTORES(calif2) = ValorFormacion
-                    CONTADOR_DIR(calif2) += 1
-                    calif2 += 1
-                Else
-                    CONTADOR_DIR(valor_contador) += 1
-                End If
-
-                GENERO = lista_aux.Item(a11.Index, i).Value.ToString
-
-                valor_contador = buscarEnArray(PAISES, GENERO)
+                valor_contador = buscarEnArray(CALIDADES, CALIDAD)
 
                 If (valor_contador = -1) Then
-                    PAISES(Vistos1) = GENERO
-                    CONTADOR_PAIS(Vistos1) += 1
-                    Vistos1 += 1
+                    CALIDADES(libre_calidad) = CALIDAD
+                    CONTADOR_CALIDADES(libre_calidad) += 1
+                    libre_calidad += 1
                 Else
-                    CONTADOR_PAIS(valor_contador) += 1
+                    CONTADOR_CALIDADES(valor_contador) += 1
                 End If
 
 
@@ -327,16 +327,16 @@ Partial Public Class main
 
                     ' The grid holds "AVI", the list of formats "avi". The format is that of the row of
                     ' lista holding this title.
-                    valor_busq2 = formato_de(clave_fila).ToString.ToLower
+                    FORMATO = formato_de(clave_fila).ToString.ToLower
 
-                    valor_contador = buscarEnArray(INDEXACION_TODOS_GENEROS, valor_busq2)
+                    valor_contador = buscarEnArray(FORMATOS, FORMATO)
 
                     If (valor_contador = -1) Then
-                        INDEXACION_TODOS_GENEROS(valor_contador2) = valor_busq2
-                        CONTADOR_GENEROS(valor_contador2) += 1
-                        valor_contador2 += 1
+                        FORMATOS(libre_formato) = FORMATO
+                        CONTADOR_FORMATOS(libre_formato) += 1
+                        libre_formato += 1
                     Else
-                        CONTADOR_GENEROS(valor_contador) += 1
+                        CONTADOR_FORMATOS(valor_contador) += 1
                     End If
 
                 Catch ex As Exception
@@ -350,41 +350,41 @@ Partial Public Class main
 
                     Dim valores21() As String = New String(50) {}
 
-                    valor_busq3 = lista_aux.Item(a7.Index, i).Value.ToString
-                    ' Spaces around commas are removed so that "Drama , Comedia" and
-                    ' "Drama,Comedia" both split into "Drama" and "Comedia". The double-space
+                    DIRECTOR = lista_aux.Item(a7.Index, i).Value.ToString
+                    ' Spaces around commas are removed so that "Joel Coen , Ethan Coen" and
+                    ' "Joel Coen,Ethan Coen" both split into "Joel Coen" and "Ethan Coen". The double-space
                     ' replace runs once, so three spaces shrink to two, not one.
-                    valor_busq3 = valor_busq3.Replace(" , ", ",")
-                    valor_busq3 = valor_busq3.Replace(" ,", ",")
-                    valor_busq3 = valor_busq3.Replace(", ", ",")
-                    valor_busq3 = valor_busq3.Replace("  ", " ")
-                    valores21 = valor_busq3.Split(",")
+                    DIRECTOR = DIRECTOR.Replace(" , ", ",")
+                    DIRECTOR = DIRECTOR.Replace(" ,", ",")
+                    DIRECTOR = DIRECTOR.Replace(", ", ",")
+                    DIRECTOR = DIRECTOR.Replace("  ", " ")
+                    valores21 = DIRECTOR.Split(",")
                     For Each Val As String In valores21
 
-                        valor_busq3 = Val
+                        DIRECTOR = Val
 
-                        valor_contador = buscarEnArray(GENEROS_TOTAL, valor_busq3)
+                        valor_contador = buscarEnArray(DIRECTORES, DIRECTOR)
 
                         If (valor_contador = -1) Then
-                            GENEROS_TOTAL(valor_contador3) = valor_busq3
-                            CONTADOR_GENEROS_TOTAL(valor_contador3) += 1
+                            DIRECTORES(libre_director) = DIRECTOR
+                            CONTADOR_DIRECTORES(libre_director) += 1
                             ' New String(n) {} has n + 1 elements, so the copy is one slot longer.
-                            ' After this block GENEROS_TOTAL.Length is always valor_contador3 + 1,
+                            ' After this block DIRECTORES.Length is always libre_director + 1,
                             ' and the last slot is the free one written next.
-                            Dim nuevoArray1() As String = New String(GENEROS_TOTAL.Length) {}
-                            Dim nuevoArray11() As Integer = New Integer(CONTADOR_GENEROS_TOTAL.Length) {}
-                            For i2 = 0 To GENEROS_TOTAL.Length - 1
-                                nuevoArray1(i2) = GENEROS_TOTAL(i2)
-                                nuevoArray11(i2) = CONTADOR_GENEROS_TOTAL(i2)
+                            Dim nuevoArray1() As String = New String(DIRECTORES.Length) {}
+                            Dim nuevoArray11() As Integer = New Integer(CONTADOR_DIRECTORES.Length) {}
+                            For i2 = 0 To DIRECTORES.Length - 1
+                                nuevoArray1(i2) = DIRECTORES(i2)
+                                nuevoArray11(i2) = CONTADOR_DIRECTORES(i2)
                             Next
-                            ReDim GENEROS_TOTAL(GENEROS_TOTAL.Length)
-                            ReDim CONTADOR_GENEROS_TOTAL(GENEROS_TOTAL.Length)
+                            ReDim DIRECTORES(DIRECTORES.Length)
+                            ReDim CONTADOR_DIRECTORES(DIRECTORES.Length)
 
-                            GENEROS_TOTAL = nuevoArray1
-                            CONTADOR_GENEROS_TOTAL = nuevoArray11
-                            valor_contador3 += 1
+                            DIRECTORES = nuevoArray1
+                            CONTADOR_DIRECTORES = nuevoArray11
+                            libre_director += 1
                         Else
-                            CONTADOR_GENEROS_TOTAL(valor_contador) += 1
+                            CONTADOR_DIRECTORES(valor_contador) += 1
                         End If
 
                     Next
@@ -397,23 +397,23 @@ Partial Public Class main
 
                     Dim valores1() As String = New String(50) {}
 
-                    ValorMoneda = lista_aux.Item(a6.Index, i).Value.ToString
-                    ValorMoneda = ValorMoneda.Replace(" , ", ",")
-                    ValorMoneda = ValorMoneda.Replace(" ,", ",")
-                    ValorMoneda = ValorMoneda.Replace(", ", ",")
-                    ValorMoneda = ValorMoneda.Replace("  ", " ")
-                    valores1 = ValorMoneda.Split(",")
+                    ACTOR = lista_aux.Item(a6.Index, i).Value.ToString
+                    ACTOR = ACTOR.Replace(" , ", ",")
+                    ACTOR = ACTOR.Replace(" ,", ",")
+                    ACTOR = ACTOR.Replace(", ", ",")
+                    ACTOR = ACTOR.Replace("  ", " ")
+                    valores1 = ACTOR.Split(",")
                     For Each Val As String In valores1
 
-                        ValorMoneda = Val
+                        ACTOR = Val
 
-                        valor_contador = buscarEnArray(ACTORES_TOTAL, ValorMoneda)
+                        valor_contador = buscarEnArray(ACTORES_TOTAL, ACTOR)
 
                         If (valor_contador = -1) Then
-                            ' Grows the same way as the genres: calif3 always indexes the single
+                            ' Grows the same way as the directors: libre_actor always indexes the single
                             ' free slot at the end of ACTORES_TOTAL.
-                            ACTORES_TOTAL(calif3) = ValorMoneda
-                            CONTADOR_ACTORES_TOTAL(calif3) += 1
+                            ACTORES_TOTAL(libre_actor) = ACTOR
+                            CONTADOR_ACTORES_TOTAL(libre_actor) += 1
                             Dim nuevoArray1() As String = New String(ACTORES_TOTAL.Length) {}
                             Dim nuevoArray11() As Integer = New Integer(CONTADOR_ACTORES_TOTAL.Length) {}
                             For i2 = 0 To ACTORES_TOTAL.Length - 1
@@ -425,7 +425,7 @@ Partial Public Class main
 
                             ACTORES_TOTAL = nuevoArray1
                             CONTADOR_ACTORES_TOTAL = nuevoArray11
-                            calif3 += 1
+                            libre_actor += 1
                         Else
                             CONTADOR_ACTORES_TOTAL(valor_contador) += 1
                         End If
@@ -489,14 +489,27 @@ Partial Public Class main
 
             Dim cont As Integer = 0
             Dim cont_reg As String = ""
-            For Each valor11 As String In LISTA
+            For Each valor11 As String In PAISES
                 cont_reg = valor11
                 Try
                     ' Comparing a String with Nothing treats Nothing as "", so empty cells are
                     ' skipped as well as unused slots. cont still advances on skipped entries so
-                    ' it stays aligned with CONTADOR_LISTA.
+                    ' it stays aligned with CONTADOR_PAISES.
                     If (cont_reg <> Nothing) Then
-                        ESTADISTICAS.lista2.Rows.Add(cont_reg, CONTADOR_LISTA(cont))
+                        ESTADISTICAS.lista2.Rows.Add(cont_reg, CONTADOR_PAISES(cont))
+                    End If
+                Catch ex As Exception
+                End Try
+                cont += 1
+            Next
+            cont = 0
+            cont_reg = ""
+
+            For Each valor11 As String In GENEROS
+                cont_reg = valor11
+                Try
+                    If (cont_reg <> Nothing) Then
+                        ESTADISTICAS.lista3.Rows.Add(cont_reg, CONTADOR_GENEROS(cont))
                     End If
                 Catch ex As Exception
                 End Try
@@ -509,20 +522,7 @@ Partial Public Class main
                 cont_reg = valor11
                 Try
                     If (cont_reg <> Nothing) Then
-                        ESTADISTICAS.lista3.Rows.Add(cont_reg, CONTADOR_ANIOS(cont))
-                    End If
-                Catch ex As Exception
-                End Try
-                cont += 1
-            Next
-            cont = 0
-            cont_reg = ""
-
-            For Each valor11 As String In DIRECTORES
-                cont_reg = valor11
-                Try
-                    If (cont_reg <> Nothing) Then
-                        ESTADISTICAS.lista4.Rows.Add(cont_reg, CONTADOR_DIR(cont))
+                        ESTADISTICAS.lista4.Rows.Add(cont_reg, CONTADOR_ANIOS(cont))
                     End If
                 Catch ex As Exception
 
@@ -532,11 +532,11 @@ Partial Public Class main
             cont = 0
             cont_reg = ""
 
-            For Each valor11 As String In PAISES
+            For Each valor11 As String In CALIDADES
                 cont_reg = valor11
                 Try
                     If (cont_reg <> Nothing) Then
-                        ESTADISTICAS.lista5.Rows.Add(cont_reg, CONTADOR_PAIS(cont))
+                        ESTADISTICAS.lista5.Rows.Add(cont_reg, CONTADOR_CALIDADES(cont))
                     End If
                 Catch ex As Exception
 
@@ -546,11 +546,11 @@ Partial Public Class main
             cont = 0
             cont_reg = ""
 
-            For Each valor11 As String In INDEXACION_TODOS_GENEROS
+            For Each valor11 As String In FORMATOS
                 cont_reg = valor11
                 Try
                     If (cont_reg <> Nothing) Then
-                        ESTADISTICAS.lista6.Rows.Add(cont_reg.ToUpper, CONTADOR_GENEROS(cont))
+                        ESTADISTICAS.lista6.Rows.Add(cont_reg.ToUpper, CONTADOR_FORMATOS(cont))
                     End If
                 Catch EX As Exception
 
@@ -573,11 +573,11 @@ Partial Public Class main
             cont = 0
             cont_reg = ""
 
-            For Each valor11 As String In GENEROS_TOTAL
+            For Each valor11 As String In DIRECTORES
                 cont_reg = valor11
                 Try
                     If (cont_reg <> Nothing) Then
-                        ESTADISTICAS.lista8.Rows.Add(cont_reg, CONTADOR_GENEROS_TOTAL(cont))
+                        ESTADISTICAS.lista8.Rows.Add(cont_reg, CONTADOR_DIRECTORES(cont))
                     End If
                 Catch ex As Exception
                 End Try
