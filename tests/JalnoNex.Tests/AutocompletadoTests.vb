@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports JalnoNex
 
 ''' <summary>
-''' Issue 8: filling films from the film site through the program's own path (main.datos_automaticos,
+''' Filling films from the film site through the program's own path (main.datos_automaticos,
 ''' which loads scripts\VideorganizerScripts.dll) against the stand-in web server.
 ''' </summary>
 Public Class AutocompletadoTests

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports JalnoNex
 
 ''' <summary>
-''' Issue 9: the program run as on the machine it was written for (LANG=es_ES.ISO-8859-1: code page
+''' The program run as on the machine it was written for (LANG=es_ES.ISO-8859-1: code page
 ''' 1252, culture es-ES) and with the servers it calls at every start answered by the stand-in web
 ''' server. Where the program ends its process (a newer version), it runs as a child process.
 ''' </summary>
