@@ -10,7 +10,7 @@ Public Class AcercaDe
             Process.Start("https://www.safecreative.org/work/1002155523969")
         Else
             determ = New info_avanzada
-            determ.aviso_extendido(3, "Imposible contactar con el servidor, no hay red.")
+            determ.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Imposible contactar con el servidor, no hay red.")
             If determ.ShowDialog() = DialogResult.Yes Then
             End If
         End If
@@ -30,7 +30,7 @@ Public Class AcercaDe
         Else
             ' error al revisar.
             determ = New info_avanzada
-            determ.aviso_extendido(3, "Imposible contactar con el servidor, no hay red.")
+            determ.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Imposible contactar con el servidor, no hay red.")
             If determ.ShowDialog() = DialogResult.Yes Then
 
             End If

@@ -46,7 +46,7 @@ Public Class AdminUsuarios
         Catch ex As Exception
             If lector IsNot Nothing Then lector.Close()
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "El archivo de usuarios esta corrupto.")
+            info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "El archivo de usuarios esta corrupto.")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try
@@ -63,7 +63,7 @@ Public Class AdminUsuarios
             For Each celda As DataGridViewCell In fila.Cells
                 If celda.Value Is Nothing OrElse celda.Value.ToString = "" Then
                     Dim info As New info_avanzada
-                    info.aviso_extendido(3, "Rellena todos los datos de cada usuario.")
+                    info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Rellena todos los datos de cada usuario.")
                     If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     End If
                     Return False
@@ -75,7 +75,7 @@ Public Class AdminUsuarios
         Next
         If hay_admin = False Then
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Debe existir al menos una cuenta de administrador.")
+            info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Debe existir al menos una cuenta de administrador.")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
             Return False
@@ -101,7 +101,7 @@ Public Class AdminUsuarios
             Return True
         Catch ex As Exception
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Se ha producido un error al guardar los usuarios.")
+            info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al guardar los usuarios.")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
             Return False

@@ -98,7 +98,7 @@ Public Class ErroresSistema
 
         'borrar el registro actual
         Dim info As New info_avanzada
-        info.aviso_extendido(2, "Deseas borrar el registro actual ??")
+        info.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar el registro actual ??")
 
         If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
@@ -108,7 +108,7 @@ Public Class ErroresSistema
                 cargar_regs(True)
             Catch ex As Exception
                 Dim se As New info_avanzada
-                se.aviso_extendido(3, "Se ha producido un error al borrar el registro")
+                se.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al borrar el registro")
 
                 If se.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
@@ -137,7 +137,7 @@ Public Class ErroresSistema
 
         'borrar el registro de errores
         Dim info As New info_avanzada
-        info.aviso_extendido(2, "Deseas borrar el registro actual ??")
+        info.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar el registro actual ??")
 
         If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
@@ -148,7 +148,7 @@ Public Class ErroresSistema
             Catch ex As Exception
 
                 Dim se As New info_avanzada
-                se.aviso_extendido(3, "Se ha producido un error al realizar la operación.")
+                se.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación.")
                 If se.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 End If
@@ -169,14 +169,14 @@ Public Class ErroresSistema
 
             mensaje.SelectedIndex = tipo_error.SelectedIndex
             Dim win As New info_avanzada
-            win.aviso_extendido(3, "DETALLES:" & vbCr & vbCr & mensaje.Text)
+            win.aviso_extendido(main.TIPO_AVISO.CRITICAL, "DETALLES:" & vbCr & vbCr & mensaje.Text)
             If win.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
 
         Catch ex As Exception
 
             Dim win As New info_avanzada
-            win.aviso_extendido(3, "DETALLES:" & vbCr & vbCr & "No hay datos")
+            win.aviso_extendido(main.TIPO_AVISO.CRITICAL, "DETALLES:" & vbCr & vbCr & "No hay datos")
             If win.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             End If

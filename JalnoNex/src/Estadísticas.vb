@@ -231,9 +231,9 @@ Public Class Estadísticas
                     PieChart1.DrawToBitmap(imagen, New Rectangle(0, 0, imagen.Width, imagen.Height))
                     imagen.Save(SFD.FileName.Replace("\", IO.Path.DirectorySeparatorChar), formato)
                 End Using
-                INFO_AVANZ.aviso_extendido(1, "El gráfico se ha guardado correctamente.")
+                INFO_AVANZ.aviso_extendido(main.TIPO_AVISO.DONE, "El gráfico se ha guardado correctamente.")
             Catch ex As Exception
-                INFO_AVANZ.aviso_extendido(3, "No se ha podido guardar el gráfico.")
+                INFO_AVANZ.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No se ha podido guardar el gráfico.")
             End Try
             INFO_AVANZ.ShowDialog()
         End If

@@ -81,7 +81,7 @@ Repetir:
         ' Built-in names are reserved in any letter case, and the user is asked for a name again.
         If f2.nombre.Text.ToLower = "defecto 1" Or f2.nombre.Text.ToLower = "defecto 2" Or f2.nombre.Text.ToLower = "defecto 3" Then
             Dim x As New info_avanzada
-            x.aviso_extendido(3, "Nombre no válido")
+            x.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Nombre no válido")
             If x.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
             GoTo Repetir
@@ -107,12 +107,12 @@ Repetir:
             objArchivo.Close()
             If plantillas.FindStringExact(f2.nombre.Text) = -1 Then plantillas.Items.Add(f2.nombre.Text)
             Dim x As New info_avanzada
-            x.aviso_extendido(1, "Plantilla guardada con éxito.")
+            x.aviso_extendido(main.TIPO_AVISO.DONE, "Plantilla guardada con éxito.")
             If x.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         Catch ex As Exception
             Dim x As New info_avanzada
-            x.aviso_extendido(3, "Se ha producido un error al guardar la plantilla actual.")
+            x.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al guardar la plantilla actual.")
             If x.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try

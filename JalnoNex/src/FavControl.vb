@@ -150,7 +150,7 @@ Public Class FavControl
             eval_buttons()
         Catch ex As Exception
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Se ha producido un error al cargar el archivo seleccionado")
+            info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al cargar el archivo seleccionado")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try
@@ -216,7 +216,7 @@ Public Class FavControl
                 End If
             Catch ex As Exception
                 Dim info As New info_avanzada
-                info.aviso_extendido(3, "Se ha producido un error al cargar el archivo seleccionado")
+                info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al cargar el archivo seleccionado")
                 If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
             End Try
@@ -316,13 +316,13 @@ Public Class FavControl
         If confirmar Then
             If pcontenedor.Controls.Count <> 0 Then
                 Dim info As New info_avanzada
-                info.aviso_extendido(2, "Deseas borrar la lista actual ??")
+                info.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar la lista actual ??")
                 If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     AccionBorrar()
                 End If
             Else
                 Dim info As New info_avanzada
-                info.aviso_extendido(1, "No hay ningún título en la lista actual")
+                info.aviso_extendido(main.TIPO_AVISO.DONE, "No hay ningún título en la lista actual")
                 If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
             End If

@@ -44,7 +44,7 @@ Public Class GeneroSelector
 
     Private Sub btnDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDEL.Click
         Dim form As New info_avanzada
-        form.aviso_extendido(3, "Deseas borrar el género seleccionado ??")
+        form.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Deseas borrar el género seleccionado ??")
         If form.ShowDialog = Windows.Forms.DialogResult.Yes Then genero.Text = ""
     End Sub
 

@@ -71,7 +71,7 @@ Public Class GestorFormatos
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Se ha producido un error al guardar la lista de formatos.")
+            info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al guardar la lista de formatos.")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try

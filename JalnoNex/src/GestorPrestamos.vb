@@ -70,7 +70,7 @@ Public Class GestorPrestamos
             wt.Close()
             If avisar Then
                 Dim ven As New info_avanzada
-                ven.aviso_extendido(1, "Lista de prestamos actualizada")
+                ven.aviso_extendido(main.TIPO_AVISO.DONE, "Lista de prestamos actualizada")
                 If ven.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 End If
             End If
@@ -111,7 +111,7 @@ Public Class GestorPrestamos
         If lista.Rows.Count = 0 Then
             If avisar Then
                 Dim ven As New info_avanzada
-                ven.aviso_extendido(1, "Actualmente, no hay ningún prestamo pendiente.")
+                ven.aviso_extendido(main.TIPO_AVISO.DONE, "Actualmente, no hay ningún prestamo pendiente.")
                 If ven.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 End If
             End If
@@ -125,7 +125,7 @@ Public Class GestorPrestamos
         Dim i_sep As Integer = 0
         If My.Computer.Keyboard.CtrlKeyDown = False Then
             Dim ves As New info_avanzada
-            ves.aviso_extendido(2, "Deseas borrar los registros terminados ??")
+            ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar los registros terminados ??")
             If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 SeHanRealizadoCambios = True
                 While i_sep < lista.Rows.Count
@@ -140,7 +140,7 @@ Public Class GestorPrestamos
             End If
         Else
             Dim ves As New info_avanzada
-            ves.aviso_extendido(2, "Deseas borrar todos los registros ??")
+            ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar todos los registros ??")
             If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 SeHanRealizadoCambios = True
                 lista.Rows.Clear()
@@ -161,11 +161,11 @@ Public Class GestorPrestamos
         Dim i_sep As Integer = 0
         Dim marca_fecha As Boolean = False
         Dim ves As New info_avanzada
-        ves.aviso_extendido(2, "Deseas terminar todos los prestamos ??")
+        ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas terminar todos los prestamos ??")
         If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             SeHanRealizadoCambios = True
             Dim ves_2 As New info_avanzada
-            ves_2.aviso_extendido(2, "Deseas marcar como fecha de devolución el día de hoy ??")
+            ves_2.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas marcar como fecha de devolución el día de hoy ??")
             If ves_2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 marca_fecha = True
             End If
@@ -184,11 +184,11 @@ Public Class GestorPrestamos
         Dim i_sep As Integer = 0
         Dim marca_fecha As Boolean = False
         Dim ves As New info_avanzada
-        ves.aviso_extendido(2, "Deseas terminar los prestamos seleccionados ??")
+        ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas terminar los prestamos seleccionados ??")
         If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             SeHanRealizadoCambios = True
             Dim ves_2 As New info_avanzada
-            ves_2.aviso_extendido(2, "Deseas marcar como fecha de devolución el día de hoy ??")
+            ves_2.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas marcar como fecha de devolución el día de hoy ??")
             If ves_2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 marca_fecha = True
             End If
@@ -221,11 +221,11 @@ Public Class GestorPrestamos
             If e.ColumnIndex = C_INDICE Then
                 If lista.Item(C_INDICE, e.RowIndex).Value.ToString.ToLower = V_PENDIENTE Then
                     Dim ves As New info_avanzada
-                    ves.aviso_extendido(2, "Deseas marcar este prestamo como terminado ??")
+                    ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas marcar este prestamo como terminado ??")
                     If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                         SeHanRealizadoCambios = True
                         Dim ves_2 As New info_avanzada
-                        ves_2.aviso_extendido(2, "Deseas marcar como fecha de devolución el día de hoy ??")
+                        ves_2.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas marcar como fecha de devolución el día de hoy ??")
                         If ves_2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                             lista.Item(3, e.RowIndex).Value = HOY
                         End If

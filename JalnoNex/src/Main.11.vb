@@ -150,7 +150,7 @@ Partial Public Class main
     End Sub
     Public Sub excepcion(ByVal ex As Exception)
         Dim sms As New info_avanzada
-        sms.aviso_extendido(4, ex.Message)
+        sms.aviso_extendido(TIPO_AVISO.INFORMATION, ex.Message)
         If sms.ShowDialog = Windows.Forms.DialogResult.Yes Then
         End If
         ocultar_progreso()
@@ -161,7 +161,7 @@ Partial Public Class main
         Else
             If avisar = True Then
                 Dim SMS As New info_avanzada
-                SMS.aviso_extendido(3, "No hay acceso a internet")
+                SMS.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay acceso a internet")
                 If SMS.ShowDialog = DialogResult.Yes Then
                 End If
             End If
@@ -688,7 +688,7 @@ Partial Public Class main
 
         Catch ex As Exception
             Dim sms2 As New info_avanzada
-            sms2.aviso_extendido(3, "Se ha producido un error al reiniciar el programa.")
+            sms2.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al reiniciar el programa.")
             If sms2.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try
@@ -698,7 +698,7 @@ Partial Public Class main
         If LOGUEADO = True And restart = False Then
 
             Dim sms As New info_avanzada
-            sms.aviso_extendido(2, "Deseas salir del programa ??")
+            sms.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas salir del programa ??")
             If sms.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 OcultarGlobales(True)
                 goVideOpedia.Dispose()

@@ -84,7 +84,7 @@ Public Class NuevoPrestamo
 
             If My.Computer.Keyboard.CtrlKeyDown = True Then
                 Dim aviso As New info_avanzada
-                aviso.aviso_extendido(2, "Deseas borrar la lista de amigos / conocidos ??")
+                aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar la lista de amigos / conocidos ??")
                 If aviso.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                     lista_amigos.Items.Clear()
                 End If
@@ -93,14 +93,14 @@ Public Class NuevoPrestamo
                     lista_amigos.Items.RemoveAt(lista_amigos.SelectedIndex)
                 Else
                     Dim aviso As New info_avanzada
-                    aviso.aviso_extendido(3, "Debes seleccionar un elemento")
+                    aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Debes seleccionar un elemento")
                     If aviso.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                     End If
                 End If
             End If
         Else
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(3, "No hay ningún elemento en la lista")
+            aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No hay ningún elemento en la lista")
             If aviso.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             End If
         End If

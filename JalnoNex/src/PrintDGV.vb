@@ -32,7 +32,7 @@ Public Class PrintDGV
             End If
         Catch ex As Exception
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(3, "No se ha podido imprimir la tabla." & vbCr & vbCr & ex.Message)
+            aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No se ha podido imprimir la tabla." & vbCr & vbCr & ex.Message)
             If aviso.ShowDialog = DialogResult.Yes Then
             End If
         End Try

@@ -56,20 +56,20 @@ Public Class SearchCNTinWeb
             My.Computer.FileSystem.CreateDirectory(Sistema.d_cnt)
             If My.Computer.FileSystem.FileExists(destino) Then
                 Dim aviso As New info_avanzada
-                aviso.aviso_extendido(2, "El contenedor " & nombre & " ya existe, deseas sustituirlo ??")
+                aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "El contenedor " & nombre & " ya existe, deseas sustituirlo ??")
                 If aviso.ShowDialog <> Windows.Forms.DialogResult.Yes Then Exit Sub
             End If
             actual.Text = "Descargando: " & nombre
             My.Computer.Network.DownloadFile(url, destino, "", "", True, 10000, True)
             actual.Text = "Contenedor descargado: " & nombre
             Dim ok As New info_avanzada
-            ok.aviso_extendido(1, "Contenedor descargado con éxito." & vbCr & vbCr & "Puedes agregarlo desde Importar > Contenedor multimedia.")
+            ok.aviso_extendido(main.TIPO_AVISO.DONE, "Contenedor descargado con éxito." & vbCr & vbCr & "Puedes agregarlo desde Importar > Contenedor multimedia.")
             If ok.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         Catch ex As Exception
             actual.Text = "Se ha producido un error."
             Dim err As New info_avanzada
-            err.aviso_extendido(3, "Se ha producido un error al descargar el contenedor seleccionado.")
+            err.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al descargar el contenedor seleccionado.")
             If err.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try

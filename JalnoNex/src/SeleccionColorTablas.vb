@@ -326,7 +326,7 @@ Public Class SeleccionColorTablas
             Else
                 ' After the warning the loop shows the name box again.
                 Dim info As New info_avanzada
-                info.aviso_extendido(3, "Debes introducir un nombre para el esquema !!")
+                info.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Debes introducir un nombre para el esquema !!")
                 If info.ShowDialog() = Windows.Forms.DialogResult.Yes Then
 
                 End If
@@ -336,7 +336,7 @@ Public Class SeleccionColorTablas
 
     Private Sub btn_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
         Dim info As New info_avanzada
-        info.aviso_extendido(2, "Deseas borrar el esquema seleccionado ??")
+        info.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar el esquema seleccionado ??")
         If info.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             ' Deletes the file for the selected name. Errors are ignored and the list is rebuilt
             ' either way.

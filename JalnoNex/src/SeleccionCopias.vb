@@ -38,7 +38,7 @@ Public Class SeleccionCopias
 
     Private Sub btn_del_Click(sender As System.Object, e As System.EventArgs) Handles btn_del.Click
         Dim msg As New info_avanzada
-        msg.aviso_extendido(2, "Deseas borrar esta copia de seguridad ??")
+        msg.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar esta copia de seguridad ??")
         If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
             Button1.Enabled = False
             btn_cancel.Enabled = False
@@ -58,14 +58,14 @@ Public Class SeleccionCopias
          Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
                 cargar_copias()
                 Dim msg As New info_avanzada
-                msg.aviso_extendido(1, "Copia de seguridad borrada con exito")
+                msg.aviso_extendido(main.TIPO_AVISO.DONE, "Copia de seguridad borrada con exito")
                 If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 End If
             Else
                 cargar_copias()
                 Dim msg As New info_avanzada
-                msg.aviso_extendido(1, "Copia de seguridad borrada con exito")
+                msg.aviso_extendido(main.TIPO_AVISO.DONE, "Copia de seguridad borrada con exito")
                 If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 End If
@@ -73,7 +73,7 @@ Public Class SeleccionCopias
 
         Catch ex As Exception
             Dim msg As New info_avanzada
-            msg.aviso_extendido(3, "Se ha producido un error al realizar la operación")
+            msg.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación")
             If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             End If

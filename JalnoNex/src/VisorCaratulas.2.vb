@@ -136,7 +136,7 @@ Partial Public Class VisorCaratulas
 
         If CuentaAdministrador = False Then
             Dim usr_avanzado As New info_avanzada
-            usr_avanzado.aviso_extendido(3, "No tienes privilegios para realizar esta acción.")
+            usr_avanzado.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No tienes privilegios para realizar esta acción.")
             If usr_avanzado.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             End If
@@ -154,7 +154,7 @@ Partial Public Class VisorCaratulas
         If Not My.Computer.Keyboard.CtrlKeyDown Then
 
             Dim usr_avanzado As New info_avanzada
-            usr_avanzado.aviso_extendido(2, "Deseas borrar la carátula actual ??")
+            usr_avanzado.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar la carátula actual ??")
             If usr_avanzado.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 archivo_number = contador_actual.Value
@@ -176,7 +176,7 @@ Partial Public Class VisorCaratulas
             End If
         Else
             Dim usr_avanzado As New info_avanzada
-            usr_avanzado.aviso_extendido(2, "Deseas borrar todas las carátulas ??")
+            usr_avanzado.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar todas las carátulas ??")
             If usr_avanzado.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 My.Computer.FileSystem.DeleteDirectory(dir_actual.Text, FileIO.DeleteDirectoryOption.DeleteAllContents)
@@ -273,7 +273,7 @@ Partial Public Class VisorCaratulas
 
         If CuentaAdministrador = False Then
             Dim usr_avanzado As New info_avanzada
-            usr_avanzado.aviso_extendido(3, "No tienes privilegios para realizar esta acción.")
+            usr_avanzado.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No tienes privilegios para realizar esta acción.")
             If usr_avanzado.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             End If
@@ -601,7 +601,7 @@ Partial Public Class VisorCaratulas
                     End If
 
                     Dim usr_avanzado_ As New info_avanzada
-                    usr_avanzado_.aviso_extendido(2, "Deseas cargar la videOpedia ??")
+                    usr_avanzado_.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas cargar la videOpedia ??")
                     If usr_avanzado_.ShowDialog = Windows.Forms.DialogResult.Yes Then
                         seleccionarPerfil(temp)
                     End If

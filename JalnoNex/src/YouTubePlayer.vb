@@ -24,7 +24,7 @@ Public Class YouTubePlayer
     ''' </summary>
     Public Sub show_error()
         Dim f As New info_avanzada
-        f.aviso_extendido(3, "Archivo no encontrado")
+        f.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Archivo no encontrado")
         If f.ShowDialog() = Windows.Forms.DialogResult.Yes Then
         End If
         f.Dispose()

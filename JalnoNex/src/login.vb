@@ -202,7 +202,7 @@ Public Class login
         ' comprobar si había error critico.....
         If ARCHIVO_CORRUPTO = True Then
             Dim Vavisos As New info_avanzada
-            Vavisos.aviso_extendido(3, "El archivo de usuarios esta corrupto." & vbCr & vbCr & _
+            Vavisos.aviso_extendido(main.TIPO_AVISO.CRITICAL, "El archivo de usuarios esta corrupto." & vbCr & vbCr & _
                                        "Debes reiniciar el programa para continuar..")
             If Vavisos.ShowDialog() = DialogResult.Yes Then
             End If

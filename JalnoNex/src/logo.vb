@@ -87,7 +87,7 @@ Public Class logo
         ' other than Yes ends the program.
         If ancho < 1024 Or alto < 768 Then
             Dim ventana_info_av As New info_avanzada
-            ventana_info_av.aviso_extendido(2, "Para poder ver toda la interfaz correctamente requieres como mínimo una resolución de 1024x768 ppp." & vbCr & vbCr & "Deseas continuar de todas formas ??")
+            ventana_info_av.aviso_extendido(main.TIPO_AVISO.QUESTION, "Para poder ver toda la interfaz correctamente requieres como mínimo una resolución de 1024x768 ppp." & vbCr & vbCr & "Deseas continuar de todas formas ??")
             If ventana_info_av.ShowDialog <> Windows.Forms.DialogResult.Yes Then
                 End
             Else
@@ -247,7 +247,7 @@ Public Class logo
             Catch ex_registro As Exception
                 ventana_main.nicon.Visible = False
                 Dim ventana_info_av As New info_avanzada
-                ventana_info_av.aviso_extendido(3, "Se ha producido un error crítico, quieres lanzar el programa de nuevo ??")
+                ventana_info_av.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error crítico, quieres lanzar el programa de nuevo ??")
                 If ventana_info_av.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     restart()
                 Else

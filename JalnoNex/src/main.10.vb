@@ -370,7 +370,7 @@ Partial Public Class main
         If (lista.Rows.Count = 0) Then
 
             pregunta = New info_avanzada
-            pregunta.aviso_extendido(3, "No hay filas seleccionadas.")
+            pregunta.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay filas seleccionadas.")
 
             If pregunta.ShowDialog = vbYes Then
 
@@ -405,7 +405,7 @@ Partial Public Class main
                     My.Computer.FileSystem.CopyFile(archivo, FBD.SelectedPath & "\" & Path.GetFileName(archivo), True)
 
                     pregunta = New info_avanzada
-                    pregunta.aviso_extendido(1, "El archivo ha sido copiado con exito")
+                    pregunta.aviso_extendido(TIPO_AVISO.DONE, "El archivo ha sido copiado con exito")
 
                     If pregunta.ShowDialog = vbYes Then
 
@@ -423,7 +423,7 @@ Partial Public Class main
         Else
 
             pregunta = New info_avanzada
-            pregunta.aviso_extendido(3, "Este archivo no puede copiarse en otra ubicación")
+            pregunta.aviso_extendido(TIPO_AVISO.CRITICAL, "Este archivo no puede copiarse en otra ubicación")
 
             If pregunta.ShowDialog = vbYes Then
 
@@ -587,7 +587,7 @@ Partial Public Class main
                         End If
 
                         Dim aviso As New info_avanzada
-                        aviso.aviso_extendido(1, "La entrada ha sido renombrada con exito")
+                        aviso.aviso_extendido(TIPO_AVISO.DONE, "La entrada ha sido renombrada con exito")
 
                         If aviso.ShowDialog = vbYes Then
 
@@ -709,7 +709,7 @@ Partial Public Class main
                 End Try
 
                 Dim aviso As New info_avanzada
-                aviso.aviso_extendido(1, "Archivo renombrado con exito")
+                aviso.aviso_extendido(TIPO_AVISO.DONE, "Archivo renombrado con exito")
 
                 If aviso.ShowDialog = vbYes Then
 

@@ -337,7 +337,7 @@ Partial Public Class main
 
                         Dim ventana_aux_avz As New info_avanzada
 
-                        ventana_aux_avz.aviso_extendido(3, "El archivo seleccionado NO esta disponible.")
+                        ventana_aux_avz.aviso_extendido(TIPO_AVISO.CRITICAL, "El archivo seleccionado NO esta disponible.")
 
                         If ventana_aux_avz.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
@@ -421,7 +421,7 @@ Partial Public Class main
                 goCFG.NecesarioActualizarLista = False
                 Dim inf_aux As New info_avanzada
 
-                inf_aux.aviso_extendido(2, "Los cambios efectuados requieren actualizar la lista para que tengan efecto." + vbCr + vbCr + "Deseas actualizar la lista ahora ??")
+                inf_aux.aviso_extendido(TIPO_AVISO.QUESTION, "Los cambios efectuados requieren actualizar la lista para que tengan efecto." + vbCr + vbCr + "Deseas actualizar la lista ahora ??")
 
                 If inf_aux.ShowDialog = Windows.Forms.DialogResult.Yes Then : btn_actualizar()
                 End If

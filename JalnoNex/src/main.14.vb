@@ -169,7 +169,7 @@ Partial Public Class main
         Else
             If avisar Then
                 Dim adv As New info_avanzada
-                adv.aviso_extendido(3, "No se encuentran los archivos del asistente")
+                adv.aviso_extendido(TIPO_AVISO.CRITICAL, "No se encuentran los archivos del asistente")
                 Dim opc As DialogResult = adv.ShowDialog
                 adv.Dispose()
                 If opc = Windows.Forms.DialogResult.Yes Then
@@ -538,7 +538,7 @@ Partial Public Class main
     Sub actualizar_lista_con_posible_confirmacion()
         If goCFG.OPC_preguntarActualizar.Checked Then
             Dim adv As New info_avanzada
-            adv.aviso_extendido(2, "Deseas actualizar la lista actual ??")
+            adv.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas actualizar la lista actual ??")
             Dim opc As DialogResult = adv.ShowDialog
             adv.Dispose()
             If opc = Windows.Forms.DialogResult.Yes Then
@@ -602,7 +602,7 @@ Partial Public Class main
                 reproducir()
             Else
                 Dim adv As New info_avanzada
-                adv.aviso_extendido(3, "Este archivo esta bloqueado para la sesión actual.")
+                adv.aviso_extendido(TIPO_AVISO.CRITICAL, "Este archivo esta bloqueado para la sesión actual.")
                 Dim opc As DialogResult = adv.ShowDialog
                 adv.Dispose()
                 If opc = Windows.Forms.DialogResult.Yes Then

@@ -280,7 +280,7 @@ Partial Public Class main
             Dim info As New info_avanzada
             ' The note in the message reflects RowsDel(1): rows that are not of the
             ' EXTENSION_IMAGEN format only lose their information.
-            info.aviso_extendido(2, "Deseas eliminar las filas seleccionadas de la base de datos ??" & ChrW(13) & ChrW(13) & "NOTA: Si son archivos solo se borra la información.")
+            info.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas eliminar las filas seleccionadas de la base de datos ??" & ChrW(13) & ChrW(13) & "NOTA: Si son archivos solo se borra la información.")
             If info.ShowDialog <> Windows.Forms.DialogResult.Yes Then
                 GoTo fin
             End If
@@ -419,7 +419,7 @@ fin:
         End If
 
         Dim info As New info_avanzada
-        info.aviso_extendido(2, "Estas seguro de que deseas borrar el siguiente archivo ??" & ChrW(13) & ChrW(13) & ruta_file)
+        info.aviso_extendido(TIPO_AVISO.QUESTION, "Estas seguro de que deseas borrar el siguiente archivo ??" & ChrW(13) & ChrW(13) & ruta_file)
         If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             Dim icount As Integer = 0
@@ -429,7 +429,7 @@ fin:
             If My.Computer.FileSystem.FileExists(ruta_file) = False Then
 
                 Dim ax As New info_avanzada
-                ax.aviso_extendido(3, "Este archivo no puede borrarse.")
+                ax.aviso_extendido(TIPO_AVISO.CRITICAL, "Este archivo no puede borrarse.")
                 If ax.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
 
@@ -438,7 +438,7 @@ fin:
                 Try
                     My.Computer.FileSystem.DeleteFile(ruta_file)
                     Dim inf As New info_avanzada
-                    inf.aviso_extendido(1, "El archivo ha sido borrado con exito")
+                    inf.aviso_extendido(TIPO_AVISO.DONE, "El archivo ha sido borrado con exito")
                     If inf.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     End If
 
@@ -569,7 +569,7 @@ fin:
 
         Else
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Lo siento pero no tienes privilegios para realizar esta operación.")
+            info.aviso_extendido(TIPO_AVISO.CRITICAL, "Lo siento pero no tienes privilegios para realizar esta operación.")
             If info.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             End If
         End If
@@ -632,7 +632,7 @@ fin:
 
         Else
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Solo el administrador puede acceder a esta sección")
+            info.aviso_extendido(TIPO_AVISO.CRITICAL, "Solo el administrador puede acceder a esta sección")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End If
@@ -646,7 +646,7 @@ fin:
     ''' </summary>
     Public Sub cerrar_sesion()
         Dim info As New info_avanzada
-        info.aviso_extendido(2, "Deseas cerrar la sesión actual ??")
+        info.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas cerrar la sesión actual ??")
         If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
             reiniciar_guardando_solo_configuracion(True)
         End If
@@ -759,7 +759,7 @@ fin:
     Public Sub error_administrador()
 
         Dim info As New info_avanzada
-        info.aviso_extendido(3, "Esta opción solo esta disponible desde la cuenta del administrador")
+        info.aviso_extendido(TIPO_AVISO.CRITICAL, "Esta opción solo esta disponible desde la cuenta del administrador")
         ' Exit Sub here has no effect; the method ends either way.
         If info.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             Exit Sub

@@ -163,7 +163,7 @@ Partial Public Class main
 
             If lista_aux.Rows.Count = 0 Then
                 Dim INFO_AVANZ As New info_avanzada
-                INFO_AVANZ.aviso_extendido(3, "No hay información disponible.")
+                INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay información disponible.")
                 ' Either dialog result leaves through en_salir, so the statistics window is not
                 ' shown and BAJO_CONSUMO is still reset.
                 If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then GoTo en_salir
@@ -744,7 +744,7 @@ en_salir:
                 exportar("seleccion")
             Else
                 Dim INFO_AVANZ As New info_avanzada
-                INFO_AVANZ.aviso_extendido(3, "No hay ninguna fila seleccionada")
+                INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay ninguna fila seleccionada")
                 INFO_AVANZ.ShowDialog()
             End If
         Else
@@ -752,7 +752,7 @@ en_salir:
                 exportar("seleccion")
             Else
                 Dim INFO_AVANZ As New info_avanzada
-                INFO_AVANZ.aviso_extendido(3, "No hay ninguna fila seleccionada")
+                INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay ninguna fila seleccionada")
                 INFO_AVANZ.ShowDialog()
             End If
         End If
@@ -765,7 +765,7 @@ en_salir:
                 exportar("tabla")
             Else
                 Dim INFO_AVANZ As New info_avanzada
-                INFO_AVANZ.aviso_extendido(3, "No hay información para exportar")
+                INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay información para exportar")
                 If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
             End If
         Else
@@ -773,7 +773,7 @@ en_salir:
                 exportar("tabla")
             Else
                 Dim INFO_AVANZ As New info_avanzada
-                INFO_AVANZ.aviso_extendido(3, "No hay información para exportar")
+                INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay información para exportar")
                 If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
             End If
         End If
@@ -785,7 +785,7 @@ en_salir:
             exportar("bbdd")
         Else
             Dim INFO_AVANZ As New info_avanzada
-            INFO_AVANZ.aviso_extendido(3, "No hay información para exportar")
+            INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay información para exportar")
             If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
         End If
     End Sub
@@ -830,7 +830,7 @@ en_salir:
             System.Diagnostics.Process.Start(d_export)
         Catch ex As Exception
             Dim INFO_AVANZ As New info_avanzada
-            INFO_AVANZ.aviso_extendido(3, "Se ha producido un error al realizar la operación")
+            INFO_AVANZ.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación")
             If INFO_AVANZ.ShowDialog() = Windows.Forms.DialogResult.Yes Then Exit Sub
         End Try
 

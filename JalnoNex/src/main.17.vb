@@ -564,7 +564,7 @@ Partial Public Class main
         Else
             ' This is reached only when both grids have zero rows.
             panel_avanzada = New info_avanzada
-            panel_avanzada.aviso_extendido(3, "No hay recomendaciones disponibles")
+            panel_avanzada.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay recomendaciones disponibles")
             If panel_avanzada.ShowDialog() = Windows.Forms.DialogResult.Yes Then
 
             End If
@@ -703,7 +703,7 @@ Partial Public Class main
             End If
         Else
             panel_avanzada = New info_avanzada
-            panel_avanzada.aviso_extendido(3, "No hay recomendaciones disponibles")
+            panel_avanzada.aviso_extendido(TIPO_AVISO.CRITICAL, "No hay recomendaciones disponibles")
             If panel_avanzada.ShowDialog() = Windows.Forms.DialogResult.Yes Then
 
             End If

@@ -739,8 +739,8 @@ Omitir_peli5:
             Dim info_as As New info_avanzada()
             ' Singular and plural messages. An empty selection reports 0 entries and still writes
             ' an empty catalogue.
-            If CATALOGO - 1 = 1 Then info_as.aviso_extendido(1, "Catálogo exportado con exito" + vbCr + vbCr + "Se ha exportado 1 entrada.")
-            If Not CATALOGO - 1 = 1 Then info_as.aviso_extendido(1, "Catálogo exportado con exito" & vbCr & vbCr & "Se han exportado " & (CATALOGO - 1) & " entradas.")
+            If CATALOGO - 1 = 1 Then info_as.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" + vbCr + vbCr + "Se ha exportado 1 entrada.")
+            If Not CATALOGO - 1 = 1 Then info_as.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" & vbCr & vbCr & "Se han exportado " & (CATALOGO - 1) & " entradas.")
             If info_as.ShowDialog() = System.Windows.Forms.DialogResult.Yes Then
 
             End If
@@ -759,7 +759,7 @@ et_seguir:
         Catch ex As Exception
             If metro_catalogo IsNot Nothing Then metro_catalogo.Close()
             Dim info_as As New info_avanzada()
-            info_as.aviso_extendido(3, "Se ha producido un error al exportar el catálogo")
+            info_as.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al exportar el catálogo")
             If info_as.ShowDialog() = System.Windows.Forms.DialogResult.Yes Then
 
             End If

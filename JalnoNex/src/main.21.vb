@@ -978,9 +978,9 @@ saltar5:
                 ' This picks the singular wording for exactly one entry. Zero entries still get
                 ' the plural message.
                 If CONTADOR - 1 = 1 Then
-                    CONFIRM.aviso_extendido(1, "Catálogo exportado con exito" + vbCr + vbCr + "Se ha exportado 1 entrada.")
+                    CONFIRM.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" + vbCr + vbCr + "Se ha exportado 1 entrada.")
                 Else
-                    CONFIRM.aviso_extendido(1, "Catálogo exportado con exito" + vbCr + vbCr + "Se han exportado " + CStr(CONTADOR - 1) + " entradas.")
+                    CONFIRM.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" + vbCr + vbCr + "Se han exportado " + CStr(CONTADOR - 1) + " entradas.")
                 End If
 
 
@@ -1006,7 +1006,7 @@ saltar5:
                 ' Any exception inside the block ends up here with one generic message, with no
                 ' detail about which title or step failed.
                 Dim CONFIRM As New info_avanzada
-                CONFIRM.aviso_extendido(3, "Se ha producido un error al exportar el catálogo")
+                CONFIRM.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al exportar el catálogo")
                 If CONFIRM.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 End If
 

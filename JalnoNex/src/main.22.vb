@@ -313,9 +313,9 @@ Partial Public Class main
                 ' Singular text for exactly one entry. Three exported movies leave num_pelicula at
                 ' 4, which gives "Se han exportado 3 entradas."
                 If (num_pelicula - 1) = 1 Then
-                    aviso.aviso_extendido(1, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se ha exportado 1 entrada.")
+                    aviso.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se ha exportado 1 entrada.")
                 Else
-                    aviso.aviso_extendido(1, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se han exportado " & num_pelicula - 1 & " entradas.")
+                    aviso.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se han exportado " & num_pelicula - 1 & " entradas.")
                 End If
                 If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
@@ -324,7 +324,7 @@ Partial Public Class main
                 ' errors in a cell value.
                 If w IsNot Nothing Then w.Close()
                 Dim aviso As info_avanzada = New info_avanzada
-                aviso.aviso_extendido(3, "Se ha producido un error al exportar el catálogo")
+                aviso.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al exportar el catálogo")
                 If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
             End Try

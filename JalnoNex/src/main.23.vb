@@ -490,7 +490,7 @@ Partial Public Class main
                 Me.goProgress.NoCancelable()
                 Dim ai As info_avanzada = New info_avanzada
 
-                ai.aviso_extendido(1, "Contenedor exportado con éxito")
+                ai.aviso_extendido(TIPO_AVISO.DONE, "Contenedor exportado con éxito")
                 If ai.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 End If
@@ -509,7 +509,7 @@ Partial Public Class main
 
                 Dim ai As info_avanzada = New info_avanzada
 
-                ai.aviso_extendido(3, "Se ha producido un error al realizar la operación.")
+                ai.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación.")
                 If ai.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 End If

@@ -481,16 +481,16 @@ Partial Public Class main
                 goProgress.NoCancelable()
                 Dim INF As New info_avanzada
                 If total = 1 Then
-                    INF.aviso_extendido(1, "Contenedor exportado con éxito")
+                    INF.aviso_extendido(TIPO_AVISO.DONE, "Contenedor exportado con éxito")
                 Else
-                    INF.aviso_extendido(1, total & " contenedores exportados con éxito")
+                    INF.aviso_extendido(TIPO_AVISO.DONE, total & " contenedores exportados con éxito")
                 End If
                 If INF.ShowDialog = DialogResult.Yes Then
 
                 End If
             Else
                 Dim et7 As New info_avanzada
-                et7.aviso_extendido(3, "Se ha producido un error al realizar la operación.")
+                et7.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación.")
                 If et7.ShowDialog = DialogResult.Yes Then
 
                 End If

@@ -234,7 +234,7 @@ Partial Public Class main
                 End If
             Catch ex As Exception
                 Dim obj_info As New info_avanzada
-                obj_info.aviso_extendido(3, "Se ha producido un error al realizar la operación.")
+                obj_info.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación.")
                 If obj_info.ShowDialog = DialogResult.Yes Then
                     Exit Try
                 Else
@@ -253,7 +253,7 @@ Partial Public Class main
 
             If HuboCambios Then
                 Dim obj_info As New info_avanzada
-                obj_info.aviso_extendido(2, "Es necesario actualizar la lista, para quitar las posibles filas repetidas." & vbCr & vbCr & "Deseas actualizar la lista ahora ??")
+                obj_info.aviso_extendido(TIPO_AVISO.QUESTION, "Es necesario actualizar la lista, para quitar las posibles filas repetidas." & vbCr & vbCr & "Deseas actualizar la lista ahora ??")
                 If obj_info.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     btn_actualizar()
                 End If
@@ -489,7 +489,7 @@ Partial Public Class main
                         Dim objInfo As New info_avanzada
 
 
-                        objInfo.aviso_extendido(2, "Deseas importar la puntuación personal ??")
+                        objInfo.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas importar la puntuación personal ??")
                         If objInfo.ShowDialog = Windows.Forms.DialogResult.Yes Then
                             ElijoImportarScorePersonal = True
                         Else
@@ -643,7 +643,7 @@ Partial Public Class main
 
                         If lb_temp1.Items.Count = 0 Then
                             Dim objInfo1 As New info_avanzada
-                            objInfo1.aviso_extendido(3, "El contenedor multimedia esta incompleto.")
+                            objInfo1.aviso_extendido(TIPO_AVISO.CRITICAL, "El contenedor multimedia esta incompleto.")
                             If objInfo1.ShowDialog = Windows.Forms.DialogResult.Yes Then
                                 Continue For
                             Else
@@ -684,7 +684,7 @@ Partial Public Class main
 
                     Else
                         Dim myinfo As New info_avanzada
-                        myinfo.aviso_extendido(3, "El contenedor multimedia no es valido.")
+                        myinfo.aviso_extendido(TIPO_AVISO.CRITICAL, "El contenedor multimedia no es valido.")
                         If myinfo.ShowDialog = Windows.Forms.DialogResult.Yes Then
                             Continue For
                         Else
@@ -706,7 +706,7 @@ Partial Public Class main
 
         If huboEntradasRepetidas = True Then
             Dim obj_info As New info_avanzada
-            obj_info.aviso_extendido(2, "Es necesario actualizar la lista, para quitar las posibles filas repetidas." & vbCr & vbCr & "Deseas actualizar la lista ahora ??")
+            obj_info.aviso_extendido(TIPO_AVISO.QUESTION, "Es necesario actualizar la lista, para quitar las posibles filas repetidas." & vbCr & vbCr & "Deseas actualizar la lista ahora ??")
             If obj_info.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 btn_actualizar()
             End If

@@ -239,7 +239,7 @@ Partial Public Class main
                 Dim contador As Integer = 0
 
                 Dim x As New info_avanzada
-                x.aviso_extendido(2, "Deseas incluir los subdirectorios ??")
+                x.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas incluir los subdirectorios ??")
                 Dim archivos() As FileInfo
                 If x.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                     archivos = dir.GetFiles("*", SearchOption.AllDirectories)
@@ -267,7 +267,7 @@ Partial Public Class main
                 Next
 
                 Dim i As New info_avanzada
-                i.aviso_extendido(1, "Operación terminada con éxito." & Chr(13) & Chr(13) & "Se han renombrado: " & contador & "/" & archivos.Length & " archivos.")
+                i.aviso_extendido(TIPO_AVISO.DONE, "Operación terminada con éxito." & Chr(13) & Chr(13) & "Se han renombrado: " & contador & "/" & archivos.Length & " archivos.")
                 If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 End If
             End If
@@ -323,7 +323,7 @@ Partial Public Class main
                     Next
 
                     Dim i As New info_avanzada
-                    i.aviso_extendido(2, "Operación terminada con éxito." & Chr(13) & Chr(13) & "Se han movido: " & contador & "/" & archivos.Length & " archivos." & Chr(13) & Chr(13) & "Quieres cargar la ubicación de los archivos ??")
+                    i.aviso_extendido(TIPO_AVISO.QUESTION, "Operación terminada con éxito." & Chr(13) & Chr(13) & "Se han movido: " & contador & "/" & archivos.Length & " archivos." & Chr(13) & Chr(13) & "Quieres cargar la ubicación de los archivos ??")
                     If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                         Try
                             Process.Start(CARPETA)
@@ -333,13 +333,13 @@ Partial Public Class main
                     End If
                 Catch ex As Exception
                     Dim i As New info_avanzada
-                    i.aviso_extendido(3, "Se ha producido un error al realizar la operación")
+                    i.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación")
                     If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                     End If
                 End Try
             Else
                 Dim i As New info_avanzada
-                i.aviso_extendido(3, "Se ha producido un error al realizar la operación")
+                i.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación")
                 If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 End If
             End If
@@ -384,7 +384,7 @@ Partial Public Class main
             CARPETA = FBD.SelectedPath
             If CrearDirectoriosAlfabeticosEn(CARPETA) = True Then
                 Dim i As New info_avanzada
-                i.aviso_extendido(2, "Directorios creados con éxito" & Chr(13) & Chr(13) & "Quieres cargar la ubicación seleccionada ??")
+                i.aviso_extendido(TIPO_AVISO.QUESTION, "Directorios creados con éxito" & Chr(13) & Chr(13) & "Quieres cargar la ubicación seleccionada ??")
                 If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                     Try
                         Process.Start(CARPETA)
@@ -394,7 +394,7 @@ Partial Public Class main
                 End If
             Else
                 Dim i As New info_avanzada
-                i.aviso_extendido(3, "Se ha producido un error al realizar la operación")
+                i.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la operación")
                 If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 End If
             End If
@@ -475,7 +475,7 @@ Partial Public Class main
         Else
             goCFG.buscador_titulos_auto.Checked = True
             Dim i As New info_avanzada
-            i.aviso_extendido(2, "Debes actualizar la lista para cargar estos datos, deseas continuar ??")
+            i.aviso_extendido(TIPO_AVISO.QUESTION, "Debes actualizar la lista para cargar estos datos, deseas continuar ??")
             If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 btn_actualizar()
             End If
@@ -496,7 +496,7 @@ Partial Public Class main
         Else
             goCFG.buscador_actores_auto.Checked = True
             Dim i As New info_avanzada
-            i.aviso_extendido(2, "Debes actualizar la lista para cargar estos datos, deseas continuar ??")
+            i.aviso_extendido(TIPO_AVISO.QUESTION, "Debes actualizar la lista para cargar estos datos, deseas continuar ??")
             If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 btn_actualizar()
             End If
@@ -515,7 +515,7 @@ Partial Public Class main
         Else
             goCFG.buscador_directores_auto.Checked = True
             Dim i As New info_avanzada
-            i.aviso_extendido(2, "Debes actualizar la lista para cargar estos datos, deseas continuar ??")
+            i.aviso_extendido(TIPO_AVISO.QUESTION, "Debes actualizar la lista para cargar estos datos, deseas continuar ??")
             If i.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 btn_actualizar()
             End If

@@ -461,7 +461,7 @@ Partial Public Class main
             End If
         Else
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Lo siento pero no tienes privilegios para realizar esta operación.")
+            info.aviso_extendido(TIPO_AVISO.CRITICAL, "Lo siento pero no tienes privilegios para realizar esta operación.")
             If info.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             End If
         End If

@@ -24,9 +24,9 @@ Partial Public Class main
         Try
             My.Computer.FileSystem.CreateDirectory(NewDirCopias)
             My.Computer.FileSystem.CopyDirectory(d_padre, NewDirCopias, True)
-            aviso.aviso_extendido(1, "Copia de seguridad realizada con éxito.")
+            aviso.aviso_extendido(TIPO_AVISO.DONE, "Copia de seguridad realizada con éxito.")
         Catch ex As Exception
-            aviso.aviso_extendido(3, "Se ha producido un error al realizar la copia de seguridad.")
+            aviso.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al realizar la copia de seguridad.")
         End Try
         If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
         End If
@@ -45,9 +45,9 @@ Partial Public Class main
                 My.Computer.FileSystem.CopyDirectory(d_backup & copias.CopiaSeleccionada.Text & "\", d_padre, True)
                 lista_aux.Rows.Clear()
                 actualizar_lista(False, True)
-                aviso.aviso_extendido(1, "Copia de seguridad restaurada con éxito.")
+                aviso.aviso_extendido(TIPO_AVISO.DONE, "Copia de seguridad restaurada con éxito.")
             Catch ex As Exception
-                aviso.aviso_extendido(3, "Se ha producido un error al restaurar la copia de seguridad.")
+                aviso.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al restaurar la copia de seguridad.")
             End Try
             If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
@@ -75,7 +75,7 @@ Partial Public Class main
         BAJO_CONSUMO(False, False)
 
         Dim aviso As New info_avanzada
-        aviso.aviso_extendido(1, "Base de datos revisada con éxito." & vbCr & vbCr & "Entradas: " & lista_aux.Rows.Count)
+        aviso.aviso_extendido(TIPO_AVISO.DONE, "Base de datos revisada con éxito." & vbCr & vbCr & "Entradas: " & lista_aux.Rows.Count)
         If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
         End If
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class main
     ''' </summary>
     Public Sub DATOS_borrar_no_existente()
         Dim pregunta As New info_avanzada
-        pregunta.aviso_extendido(2, "Se borrará la información, carátulas y sinopsis de los títulos que no estan en la lista actual." & vbCr & vbCr & "Deseas continuar ??")
+        pregunta.aviso_extendido(TIPO_AVISO.QUESTION, "Se borrará la información, carátulas y sinopsis de los títulos que no estan en la lista actual." & vbCr & vbCr & "Deseas continuar ??")
         If pregunta.ShowDialog <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
         BAJO_CONSUMO(True, False)
@@ -140,7 +140,7 @@ Partial Public Class main
         BAJO_CONSUMO(False, False)
 
         Dim aviso As New info_avanzada
-        aviso.aviso_extendido(1, "Operación terminada con éxito.")
+        aviso.aviso_extendido(TIPO_AVISO.DONE, "Operación terminada con éxito.")
         If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
         End If
     End Sub
@@ -150,7 +150,7 @@ Partial Public Class main
     ''' </summary>
     Public Sub DATOS_borrar_todo()
         Dim pregunta As New info_avanzada
-        pregunta.aviso_extendido(2, "Se borrará toda la información de la base de datos actual, incluidas las carátulas y las sinopsis." & vbCr & vbCr & "Deseas continuar ??")
+        pregunta.aviso_extendido(TIPO_AVISO.QUESTION, "Se borrará toda la información de la base de datos actual, incluidas las carátulas y las sinopsis." & vbCr & vbCr & "Deseas continuar ??")
         If pregunta.ShowDialog <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
         BAJO_CONSUMO(True, False)
@@ -174,7 +174,7 @@ Partial Public Class main
         BAJO_CONSUMO(False, False)
 
         Dim aviso As New info_avanzada
-        aviso.aviso_extendido(1, "Operación terminada con éxito.")
+        aviso.aviso_extendido(TIPO_AVISO.DONE, "Operación terminada con éxito.")
         If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
         End If
     End Sub

@@ -45,7 +45,7 @@ Partial Public Class main
             End If
         Else
             Dim ventana_aux_avz As New info_avanzada
-            ventana_aux_avz.aviso_extendido(3, "El archivo seleccionado NO esta disponible.")
+            ventana_aux_avz.aviso_extendido(TIPO_AVISO.CRITICAL, "El archivo seleccionado NO esta disponible.")
             If ventana_aux_avz.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End If
@@ -179,16 +179,16 @@ Partial Public Class main
                 ocultar_progreso(True)
                 Dim aviso As info_avanzada = New info_avanzada
                 If num_pelicula = 1 Then
-                    aviso.aviso_extendido(1, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se ha exportado 1 entrada.")
+                    aviso.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se ha exportado 1 entrada.")
                 Else
-                    aviso.aviso_extendido(1, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se han exportado " & num_pelicula & " entradas.")
+                    aviso.aviso_extendido(TIPO_AVISO.DONE, "Catálogo exportado con exito" & Chr(13) & Chr(13) & "Se han exportado " & num_pelicula & " entradas.")
                 End If
                 If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
             Catch ex As Exception
                 ocultar_progreso(True)
                 Dim aviso As info_avanzada = New info_avanzada
-                aviso.aviso_extendido(3, "Se ha producido un error al exportar el catálogo")
+                aviso.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha producido un error al exportar el catálogo")
                 If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
             End Try

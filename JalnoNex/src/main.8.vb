@@ -30,7 +30,7 @@ Partial Public Class main
             End If
         Catch ex As Exception
             Dim info As New info_avanzada
-            info.aviso_extendido(3, "Lo siento pero se ha producido un error al cargar la información, por favor intentalo de nuevo más tarde.")
+            info.aviso_extendido(TIPO_AVISO.CRITICAL, "Lo siento pero se ha producido un error al cargar la información, por favor intentalo de nuevo más tarde.")
             If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             End If
@@ -43,7 +43,7 @@ Partial Public Class main
         ' Rows blocked for the current user get a notice and no search.
         If fila_bloqueada_para_usuario_actual(fila) = True Then
             Dim t As New info_avanzada
-            t.aviso_extendido(3, "Esta función esta bloqueada para la película seleccionada.")
+            t.aviso_extendido(TIPO_AVISO.CRITICAL, "Esta función esta bloqueada para la película seleccionada.")
             If t.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
             End If

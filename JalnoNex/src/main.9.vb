@@ -267,7 +267,7 @@ Partial Public Class main
                 End Try
             Else
                 Dim info_avz As New info_avanzada
-                info_avz.aviso_extendido(3, "Imposible encontrar la libreria .dll de descarga de información.")
+                info_avz.aviso_extendido(TIPO_AVISO.CRITICAL, "Imposible encontrar la libreria .dll de descarga de información.")
                 If info_avz.ShowDialog = DialogResult.Yes Then
                 End If
             End If
@@ -379,7 +379,7 @@ Partial Public Class main
                 End If
             Else
                 Dim info_avz As New info_avanzada
-                info_avz.aviso_extendido(3, "Se ha perdido la conexión con el servidor." & vbCr & vbCr & "La búsqueda se ha cancelado.")
+                info_avz.aviso_extendido(TIPO_AVISO.CRITICAL, "Se ha perdido la conexión con el servidor." & vbCr & vbCr & "La búsqueda se ha cancelado.")
                 If info_avz.ShowDialog = DialogResult.Yes Then
                 End If
 

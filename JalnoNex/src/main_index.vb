@@ -209,7 +209,7 @@ NEW_BUCLE_STRING:
         If preguntar_si_guardar = True Then
 
             NUEVO = New info_avanzada
-            NUEVO.aviso_extendido(2, "Deseas guardar los cambios realizados ??")
+            NUEVO.aviso_extendido(TIPO_AVISO.QUESTION, "Deseas guardar los cambios realizados ??")
             ' Declining the prompt returns before BAJO_CONSUMO and guardar_config, so neither the
             ' library nor the configuration is saved.
             If NUEVO.ShowDialog <> DialogResult.Yes Then

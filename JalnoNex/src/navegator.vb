@@ -238,7 +238,7 @@ Public Class navegator
         Catch ex As Exception
             If avisar_error Then
                 Dim AV As New info_avanzada
-                AV.aviso_extendido(3, "Se ha producido un error al cargar la direción url solicitada.")
+                AV.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al cargar la direción url solicitada.")
                 If AV.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     'CANCELAR OPERACION ACTUAL..
                 End If
@@ -367,7 +367,7 @@ Public Class navegator
             Next
             If TitulosCapturados.Items.Count = 0 Then 'No se ha cargado ningun título, por lo tanto la dirección es errónea (o la página tiene alguna alteración).
                 Dim AV As New info_avanzada
-                AV.aviso_extendido(3, "No se ha capturado ningún título.")
+                AV.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No se ha capturado ningún título.")
                 If AV.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     'CANCELAR OPERACION ACTUAL..
                 End If
@@ -438,7 +438,7 @@ Public Class navegator
         Dim SALTO_LINEA As String = vbCr
         Dim SALTO_LINEAS As String = vbCr & vbCr
         Dim AV As New info_avanzada
-        AV.aviso_extendido(4, "Pasos a seguir:" + SALTO_LINEAS + "1) Accede a FilmAffinity." + SALTO_LINEA + _
+        AV.aviso_extendido(main.TIPO_AVISO.INFORMATION, "Pasos a seguir:" + SALTO_LINEAS + "1) Accede a FilmAffinity." + SALTO_LINEA + _
                                 "2) Realiza la búsqueda que desees." + SALTO_LINEA + _
                                 "3) Una vez obtenidos unos resultados, haz clic en la opción 'Capturar títulos mostrados'.")
         If AV.ShowDialog = Windows.Forms.DialogResult.Yes Then
@@ -449,7 +449,7 @@ Public Class navegator
         Dim SALTO_LINEA As String = vbCr
         Dim SALTO_LINEAS As String = vbCr & vbCr
         Dim AV As New info_avanzada
-        AV.aviso_extendido(4, "Pasos a seguir::" + SALTO_LINEAS + "1) Accede a la sección de 'Mis Listas'." + SALTO_LINEA + _
+        AV.aviso_extendido(main.TIPO_AVISO.INFORMATION, "Pasos a seguir::" + SALTO_LINEAS + "1) Accede a la sección de 'Mis Listas'." + SALTO_LINEA + _
                                  "2) Selecciona la lista deseada." + SALTO_LINEA + _
                                  "3) Selecciona la opción 'Ordenar lista completa'." + SALTO_LINEA + _
                                  "4) Haz clic en 'Capturar lista actual'.")
@@ -474,7 +474,7 @@ Public Class navegator
         While True
             If TitulosCapturados.Items.Count = 0 Then
                 Dim AV As New info_avanzada
-                AV.aviso_extendido(3, "Debes capturar antes algún título.")
+                AV.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Debes capturar antes algún título.")
                 If AV.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     'CANCELAR OPERACION ACTUAL..
                 End If

@@ -163,7 +163,7 @@ Public Class navegatorIMDB
         Dim tt As Boolean = Me.TopMost
         Me.TopMost = False
         Dim avisador As New info_avanzada
-        avisador.aviso_extendido(3, str)
+        avisador.aviso_extendido(main.TIPO_AVISO.CRITICAL, str)
         If avisador.ShowDialog() = Windows.Forms.DialogResult.Yes Then
         End If
         Me.TopMost = tt

@@ -84,7 +84,7 @@ Partial Public Class panelConfiguracion
     Private Sub d_peliculas_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles d_peliculas.LostFocus
         If My.Computer.FileSystem.DirectoryExists(d_peliculas.Text) = False Then
             Dim aviso_otro As New info_avanzada
-            aviso_otro.aviso_extendido(3, "El directorio indicado no existe.")
+            aviso_otro.aviso_extendido(main.TIPO_AVISO.CRITICAL, "El directorio indicado no existe.")
             ' The answer is ignored; the dialog only informs.
             If aviso_otro.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
@@ -131,7 +131,7 @@ Partial Public Class panelConfiguracion
         ' asking.
         If SUBDIRS = True Then
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(2, "Deseas incluir los subdirectorios ??")
+            aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas incluir los subdirectorios ??")
             If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then OPC_incluirSubdirs.Checked = True Else OPC_incluirSubdirs.Checked = False
         Else
             OPC_incluirSubdirs.Checked = False
@@ -161,7 +161,7 @@ Partial Public Class panelConfiguracion
             NecesarioActualizarLista = True
         Catch ex As Exception
             Dim aviso_error As New info_avanzada
-            aviso_error.aviso_extendido(3, "No se pudo guardar el directorio de las películas: " & ex.Message)
+            aviso_error.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No se pudo guardar el directorio de las películas: " & ex.Message)
             If aviso_error.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
         End Try
@@ -171,7 +171,7 @@ Partial Public Class panelConfiguracion
     End Sub
     Sub DefectoRutaVideos()
         Dim aviso2 As New info_avanzada
-        aviso2.aviso_extendido(2, "Restablecer el directorio por defecto ??")
+        aviso2.aviso_extendido(main.TIPO_AVISO.QUESTION, "Restablecer el directorio por defecto ??")
         If aviso2.ShowDialog = Windows.Forms.DialogResult.Yes Then
             seleccionar_dir_pelis(True)
         End If
@@ -205,7 +205,7 @@ Partial Public Class panelConfiguracion
     ''' </summary>
     Private Sub BTN_restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_restore.Click
         Dim aviso As New info_avanzada
-        aviso.aviso_extendido(2, "Restaurar la configuración por defecto ??")
+        aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "Restaurar la configuración por defecto ??")
         If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
             OPC_redimensionar.Checked = True
             OPC_descargarImagenes.Checked = True
@@ -251,7 +251,7 @@ Partial Public Class panelConfiguracion
             OPC_panelRepr.Checked = True
 
             Dim aviso2 As New info_avanzada
-            aviso2.aviso_extendido(1, "Configuración restaurada con éxito.")
+            aviso2.aviso_extendido(main.TIPO_AVISO.DONE, "Configuración restaurada con éxito.")
             If aviso2.ShowDialog = Windows.Forms.DialogResult.Yes Then
             End If
             ' Setting Checked in code does not raise the Contextual Click handlers, so the menu

@@ -93,7 +93,7 @@ Public Class renombrador
                 lista.Sort(ctitulo1, System.ComponentModel.ListSortDirection.Ascending)
                 If lista.Rows.Count = 0 Then
                     Dim msg As New info_avanzada                            'Mostramos información al usuario..
-                    msg.aviso_extendido(3, "No se ha encontrado ningún archivo válido.")
+                    msg.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No se ha encontrado ningún archivo válido.")
                     If msg.ShowDialog() = DialogResult.Yes Then
                     End If
                 Else
@@ -181,7 +181,7 @@ Public Class renombrador
         'Confirmamos que el usuario quiera modificar los nombres de los archivos..
         If lista.Rows.Count = 0 = False Then
             Dim io As New info_avanzada
-            io.aviso_extendido(2, "Estas seguro de que deseas continuar ??")
+            io.aviso_extendido(main.TIPO_AVISO.QUESTION, "Estas seguro de que deseas continuar ??")
             If io.ShowDialog() = DialogResult.Yes Then
                 Procesar()                  'Pasamos a procesar los archivos..
             Else
@@ -189,7 +189,7 @@ Public Class renombrador
             End If
         Else
             Dim nf As New info_avanzada
-            nf.aviso_extendido(3, "No hay ningún archivo para procesar.")
+            nf.aviso_extendido(main.TIPO_AVISO.CRITICAL, "No hay ningún archivo para procesar.")
             If nf.ShowDialog() = DialogResult.Yes Then
             End If
         End If
@@ -303,7 +303,7 @@ saltar:
         Next
         PROGRESO(False)                  'Ocultamos el indicador de progreso..
         Dim info As New info_avanzada                'Mostramos información al usuario..
-        info.aviso_extendido(1, "Archivos procesados: " & n & Chr(13) & "Archivos modificados: " & nf)
+        info.aviso_extendido(main.TIPO_AVISO.DONE, "Archivos procesados: " & n & Chr(13) & "Archivos modificados: " & nf)
         If info.ShowDialog() = DialogResult.Yes Then
         Else
 
@@ -394,14 +394,14 @@ saltar:
             Else
                 btnFOLDER.Enabled = False
                 Dim m As New info_avanzada
-                m.aviso_extendido(3, "El directorio indicado no éxiste.")
+                m.aviso_extendido(main.TIPO_AVISO.CRITICAL, "El directorio indicado no éxiste.")
                 If m.ShowDialog() = DialogResult.Yes Then    'Avisamos al usuario sobre el error.
                 End If
             End If
         Catch ex As Exception
             btnFOLDER.Enabled = False
             Dim m As New info_avanzada
-            m.aviso_extendido(3, "El directorio indicado no éxiste.")
+            m.aviso_extendido(main.TIPO_AVISO.CRITICAL, "El directorio indicado no éxiste.")
             If m.ShowDialog() = DialogResult.Yes Then    'Avisamos al usuario sobre el error.
             End If
         End Try

@@ -76,14 +76,14 @@ Public Class skinExplorer
                     actual.Text = "El archivo seleccionado ya existe."
                     actual.ForeColor = Drawing.Color.Maroon
                     Dim aviso As New info_avanzada
-                    aviso.aviso_extendido(3, "El archivo seleccionado ya fue descargado el día: " + vbCr + vbCr + fecha)
+                    aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "El archivo seleccionado ya fue descargado el día: " + vbCr + vbCr + fecha)
                     If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     End If
                 Else
                     actual.Text = "El archivo seleccionado no existe, esperando confirmación.."
                     actual.ForeColor = Drawing.Color.Green
                     Dim aviso As New info_avanzada
-                    aviso.aviso_extendido(2, "Deseas descargar el siguiente archivo ??" & vbCr & vbCr & cortar(1))
+                    aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas descargar el siguiente archivo ??" & vbCr & vbCr & cortar(1))
                     If aviso.ShowDialog = Windows.Forms.DialogResult.Yes Then
                         actual.Text = "Descargando archivo.."
                         actual.ForeColor = Drawing.Color.Green
@@ -98,14 +98,14 @@ Public Class skinExplorer
                             actual.Text = "Archivo descargado con éxito."
                             actual.ForeColor = Drawing.Color.Blue
                             Dim avisosuper As New info_avanzada
-                            avisosuper.aviso_extendido(1, "Archivo descargado con éxito.")
+                            avisosuper.aviso_extendido(main.TIPO_AVISO.DONE, "Archivo descargado con éxito.")
                             If avisosuper.ShowDialog = Windows.Forms.DialogResult.Yes Then
                             End If
                         Else
                             actual.Text = "Se ha producido un error."
                             actual.ForeColor = Drawing.Color.Maroon
                             Dim aviso2 As New info_avanzada
-                            aviso2.aviso_extendido(3, "Se ha producido un error al descargar el archivo seleccionado.")
+                            aviso2.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al descargar el archivo seleccionado.")
                             If aviso2.ShowDialog = Windows.Forms.DialogResult.Yes Then
                             End If
                         End If
@@ -115,7 +115,7 @@ Public Class skinExplorer
                 actual.Text = "Se ha producido un error."
                 actual.ForeColor = Drawing.Color.Maroon
                 Dim aviso2 As New info_avanzada
-                aviso2.aviso_extendido(3, "Se ha producido un error al descargar el archivo seleccionado.")
+                aviso2.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al descargar el archivo seleccionado.")
                 If aviso2.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
             End Try

@@ -500,7 +500,7 @@ Public Class skinMaker
 
         If My.Computer.FileSystem.FileExists(f_skin) Then
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(2, "Ya existe una skin con este nombre, deseas sustituirla ??")
+            aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "Ya existe una skin con este nombre, deseas sustituirla ??")
             If aviso.ShowDialog() <> Windows.Forms.DialogResult.Yes Then Exit Function
         End If
         My.Computer.FileSystem.CreateDirectory(d_skins_main)
@@ -609,7 +609,7 @@ Public Class skinMaker
         ' A locked skin cannot be saved until its password is entered.
         If Me.G2.Enabled = False Then
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(3, "Esta skin esta protegida, por favor introduce la contraseña.")
+            aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Esta skin esta protegida, por favor introduce la contraseña.")
             If aviso.ShowDialog = DialogResult.Yes Then
             End If
             Exit Sub
@@ -635,7 +635,7 @@ Public Class skinMaker
         If NOMBRE_TO_SAVE.ToLower <> main_name.ToLower Then
             If guardarSkin(NOMBRE_TO_SAVE) Then
                 Dim aviso As New info_avanzada
-                aviso.aviso_extendido(1, "Diseño guardado con éxito.")
+                aviso.aviso_extendido(main.TIPO_AVISO.DONE, "Diseño guardado con éxito.")
                 If aviso.ShowDialog = DialogResult.Yes Then
                 End If
                 cargarListaSkins(False)
@@ -645,13 +645,13 @@ Public Class skinMaker
                 actualizarSkinPadre()
             Else
                 Dim aviso As New info_avanzada
-                aviso.aviso_extendido(3, "Se ha producido un error al guardar el diseño actual")
+                aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Se ha producido un error al guardar el diseño actual")
                 If aviso.ShowDialog = DialogResult.Yes Then
                 End If
             End If
         Else
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(3, "Debes introducir un nombre valido para la skin actual.")
+            aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Debes introducir un nombre valido para la skin actual.")
             If aviso.ShowDialog = DialogResult.Yes Then
             End If
         End If
@@ -877,7 +877,7 @@ Public Class skinMaker
 
     Private Sub btnDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDEL.Click
         Dim aviso As New info_avanzada
-        aviso.aviso_extendido(2, "Deseas borrar la skin seleccionada ??")
+        aviso.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar la skin seleccionada ??")
         If aviso.ShowDialog = DialogResult.Yes Then
             ' The paths come from the text shown in the list. The thumbnail .jpg is deleted along
             ' with the skin file.
@@ -897,7 +897,7 @@ Public Class skinMaker
                 If Not My.Computer.FileSystem.FileExists(DIR_SKIN) Then
                     'borrar con exito
                     Dim aviso2 As New info_avanzada
-                    aviso2.aviso_extendido(1, "Archivo borrado con éxito.")
+                    aviso2.aviso_extendido(main.TIPO_AVISO.DONE, "Archivo borrado con éxito.")
                     If aviso2.ShowDialog = DialogResult.Yes Then
                     End If
                     cargarListaSkins(False)
@@ -907,7 +907,7 @@ Public Class skinMaker
                 Else
                     'no se ha podido borrar
                     Dim aviso2 As New info_avanzada
-                    aviso2.aviso_extendido(3, "Imposible borrar el archivo seleccionado.")
+                    aviso2.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Imposible borrar el archivo seleccionado.")
                     If aviso2.ShowDialog = DialogResult.Yes Then
                     End If
                 End If
@@ -955,7 +955,7 @@ Public Class skinMaker
             cargarListaSkins(False)
         Else
             Dim aviso As New info_avanzada
-            aviso.aviso_extendido(3, "Imposible contactar con el servidor oficial." + vbCr + vbCr + "No hay acceso a la red.")
+            aviso.aviso_extendido(main.TIPO_AVISO.CRITICAL, "Imposible contactar con el servidor oficial." + vbCr + vbCr + "No hay acceso a la red.")
             If aviso.ShowDialog = DialogResult.Yes Then
             End If
         End If
