@@ -344,17 +344,17 @@ Partial Public Class main
                     Try
                         Using sw1 As New StreamWriter(CntSecundario_i, False, System.Text.Encoding.Default)
                             Dim Str_sw1 As String = obj_cnt_principal.GetFile("##CONTENEDOR_i")
-                            sw1.Write(Str_sw1) : sw1.Close()
+                            sw1.Write(Str_sw1)
                         End Using
 
                         Using sw2 As New StreamWriter(CntSecundario_s, False, System.Text.Encoding.Default)
                             Dim Str_sw2 As String = obj_cnt_principal.GetFile("##CONTENEDOR_s")
-                            sw2.Write(Str_sw2) : sw2.Close()
+                            sw2.Write(Str_sw2)
                         End Using
 
                         Using sw3 As New StreamWriter(CntSecundario_d, False, System.Text.Encoding.Default)
                             Dim Str_sw3 As String = obj_cnt_principal.GetFile("##CONTENEDOR_d")
-                            sw3.Write(Str_sw3) : sw3.Close()
+                            sw3.Write(Str_sw3)
                         End Using
 
 
@@ -554,7 +554,7 @@ Partial Public Class main
                                                 Dim streamdone As String = obj_cnt_sinopsis.GetFile(item_str3)
 
                                                 Using sw4 As New StreamWriter(Sistema.d_sinopsis & item_str3 & ".ini", False, System.Text.Encoding.Default)
-                                                    sw4.Write(streamdone) : sw4.Close()
+                                                    sw4.Write(streamdone)
                                                 End Using
 
                                             Catch ex As Exception

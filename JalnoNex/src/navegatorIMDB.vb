@@ -135,13 +135,6 @@ Public Class navegatorIMDB
         ORIGEN = ORIGEN.Replace("\", IO.Path.DirectorySeparatorChar)
         DESTINO = DESTINO.Replace("\", IO.Path.DirectorySeparatorChar)
         Try
-            Using pic1 As New PictureBox
-                If My.Computer.FileSystem.FileExists(ORIGEN) Then
-                    pic1.Load(ORIGEN)
-                    pic1.SizeMode = PictureBoxSizeMode.AutoSize
-                End If
-                If pic1.Image IsNot Nothing Then pic1.Image.Dispose()
-            End Using
             Dim WIDTH As Integer = 214
             Dim HEIGHT As Integer = 314
             ' Stretches to the fixed 214x314 cover size without keeping the aspect ratio, and

@@ -101,7 +101,6 @@ Public Class updates
                     Using respuesta As Net.WebResponse = sol.GetResponse
                         Using lector As New StreamReader(respuesta.GetResponseStream())
                             contenido = lector.ReadToEnd
-                            lector.Close()
                         End Using
                     End Using
                     ' Text that is not a number makes this conversion throw, which counts as a
