@@ -579,34 +579,34 @@ Partial Public Class main
         RUTA = RUTA.Replace("\", IO.Path.DirectorySeparatorChar)
         If goCFG.OPC_redimensionar.Checked Then
             If My.Computer.FileSystem.FileExists(RUTA) And System.IO.Path.GetExtension(RUTA).ToLower = ".jpg" Then
-                Dim EmtryPic56 As New PictureBox
-                Dim EmtryPic99 As New PictureBox
-                EmtryPic56.Width = W
-                EmtryPic56.Height = H
+                Dim pic_caratula As New PictureBox
+                Dim pic_miniatura As New PictureBox
+                pic_caratula.Width = W
+                pic_caratula.Height = H
                 ' Load is outside the Try, so a load error reaches the caller.
-                EmtryPic56.Load(RUTA)
-                EmtryPic99.Width = 72
-                EmtryPic99.Height = 92
-                EmtryPic99.Load(RUTA)
+                pic_caratula.Load(RUTA)
+                pic_miniatura.Width = 72
+                pic_miniatura.Height = 92
+                pic_miniatura.Load(RUTA)
                 Try
-                    Using newBmp56 As New Bitmap(EmtryPic56.Image, EmtryPic56.Width, EmtryPic56.Height)
+                    Using bmp_caratula As New Bitmap(pic_caratula.Image, pic_caratula.Width, pic_caratula.Height)
                     ' The 72 x 92 thumbnail is built from the same loaded image and saved under
                     ' Miniaturas with the same file name.
-                    Using newBmp99 As New Bitmap(EmtryPic56.Image, EmtryPic99.Width, EmtryPic99.Height)
-                    newBmp56.Save(RUTA, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Using bmp_miniatura As New Bitmap(pic_caratula.Image, pic_miniatura.Width, pic_miniatura.Height)
+                    bmp_caratula.Save(RUTA, System.Drawing.Imaging.ImageFormat.Jpeg)
                     If CREAR_MINIATURAS Then
                         My.Computer.FileSystem.CreateDirectory(d_imagenes & "Miniaturas\")
-                        newBmp99.Save(d_imagenes & "Miniaturas\" & System.IO.Path.GetFileName(RUTA), System.Drawing.Imaging.ImageFormat.Jpeg)
+                        bmp_miniatura.Save(d_imagenes & "Miniaturas\" & System.IO.Path.GetFileName(RUTA), System.Drawing.Imaging.ImageFormat.Jpeg)
                     End If
                     End Using
                     End Using
                 Catch ex As Exception
 
                 Finally
-                    EmtryPic56.Image.Dispose()
-                    EmtryPic99.Image.Dispose()
-                    EmtryPic56.Dispose()
-                    EmtryPic99.Dispose()
+                    pic_caratula.Image.Dispose()
+                    pic_miniatura.Image.Dispose()
+                    pic_caratula.Dispose()
+                    pic_miniatura.Dispose()
                 End Try
             End If
         End If
@@ -621,14 +621,14 @@ Partial Public Class main
         F_DESTINO = F_DESTINO.Replace("\", IO.Path.DirectorySeparatorChar)
 
         If My.Computer.FileSystem.FileExists(F_ORIGEN) And System.IO.Path.GetExtension(F_ORIGEN).ToLower = ".jpg" Then
-            Dim EmtryPic56 As New PictureBox
+            Dim pic_caratula As New PictureBox
             Dim name_origen As String = IO.Path.GetFileNameWithoutExtension(F_ORIGEN)
-            EmtryPic56.Width = Width
-            EmtryPic56.Height = Height
-            EmtryPic56.Load(F_ORIGEN)
+            pic_caratula.Width = Width
+            pic_caratula.Height = Height
+            pic_caratula.Load(F_ORIGEN)
             Try
-                Dim newBmp56 As New Bitmap(EmtryPic56.Image, EmtryPic56.Width, EmtryPic56.Height)
-                newBmp56.Save(F_DESTINO, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Dim bmp_caratula As New Bitmap(pic_caratula.Image, pic_caratula.Width, pic_caratula.Height)
+                bmp_caratula.Save(F_DESTINO, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Return True
             Catch ex As Exception
                 Return False
