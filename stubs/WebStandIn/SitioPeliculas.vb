@@ -1,6 +1,6 @@
 ' Stand-in for outside servers: the film site www.filmaffinity.com, answered from data\films.txt and
 ' data\posters\. Its pages carry each field on the lines where the program's parsers look for it
-' (003 filmaffinity.buscarInfo, main.buscarInfo, buscarResultadosFA.getInfoActual).
+' (VideorganizerScripts' filmaffinity.buscarInfo, main.buscarInfo, buscarResultadosFA.getInfoActual).
 
 Module SitioPeliculas
 

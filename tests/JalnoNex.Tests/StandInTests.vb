@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's film-site scraper (003 filmaffinity.buscarInfo, loaded by main.9.vb) reads
+''' The program's film-site scraper (VideorganizerScripts' filmaffinity.buscarInfo, loaded by main.9.vb) reads
 ''' the pages of the stand-in web server (stubs/WebStandIn) reached as an HTTP proxy.
 ''' </summary>
 Public Class StandInTests
