@@ -117,7 +117,6 @@ Public Class filmaffinity
         PELICULA_INFO.GENERO = ""
         PELICULA_INFO.PUNTUACION = ""
         PELICULA_INFO.PAIS = ""
-        PELICULA_INFO.PUNTUACION = ""
         PELICULA_INFO.GUION = ""
         PELICULA_INFO.MUSICA = ""
         PELICULA_INFO.PRODUCTORA = ""
@@ -138,7 +137,7 @@ Public Class filmaffinity
 
         Dim ruta_imagen As String
         Dim texto_auxiliar As String
-        Dim texto_auxiliar2 As String
+        Dim linea_actual As String
         Dim ruta_archivo As String = ""
         Dim ruta_archivo_imagen As String = ""
 
@@ -157,30 +156,30 @@ Public Class filmaffinity
             PAIS = ""
             AÑO = ""
             GENERO = ""
-            texto_auxiliar2 = ""
+            linea_actual = ""
 
             'SI TODAVIA NO EXISTE UN ENLACE PARA LA WEB QUE QUEREMOS COMPROBAR, SE AÑADE
             'SI YA EXISTE UN ENLACE PREVIO, SIGNIFICA QUE HEMOS REALIZADO UNA BUSQUEDA DE UN TÍTULO ANTERIORMENTE
             'YA QUE ES IMPOSIBLE LLEGAR A ESTA PARTE DEL CODIGO SIN HABER REALIZADO UNA PRIMERA BUSQUEDA
 
-            Dim Network As WebRequest
+            Dim peticion As WebRequest
 
             'SI SE TRATA DE UNA BUSQUEDA SIMPLE
             If URL_AUX = "" Then
 
-                Network = HttpWebRequest.Create("http://www.filmaffinity.com/" & IDIOMA_BUSQUEDA & "/search.php?stext=" & Uri.EscapeDataString(titulo) & "&stype=all")
+                peticion = HttpWebRequest.Create("http://www.filmaffinity.com/" & IDIOMA_BUSQUEDA & "/search.php?stext=" & Uri.EscapeDataString(titulo) & "&stype=all")
 
                 'SI SE TRATA DE UNA NUEVA BUSQUEDA PERO A PARTIR DEL ENLACE DE ANTERIORES BUSQUEDAS
             Else
 
-                Network = HttpWebRequest.Create(URL_AUX)
+                peticion = HttpWebRequest.Create(URL_AUX)
 
             End If
 
 
             ' GetResponse throws on HTTP errors, which ends in the outer Catch. Only the title
             ' then reaches the output file.
-            Dim response As WebResponse = Network.GetResponse
+            Dim response As WebResponse = peticion.GetResponse
 
             reader = New IO.StreamReader(response.GetResponseStream, System.Text.Encoding.Default, True)
 
@@ -192,11 +191,8 @@ Public Class filmaffinity
 
             'NOS LO PASAMOS A UN FICHERO TEMPORAL --- VERDE
 
-            Dim ruta_archivo2 As String
 
             ruta_archivo = My.Computer.FileSystem.GetTempFileName()
-            ruta_archivo2 = My.Computer.FileSystem.GetTempFileName()
-            File.Delete(ruta_archivo2)
 
             ' The page is saved to disk so that each field search can reread it from the start
             ' with its own reader.
@@ -230,29 +226,29 @@ Public Class filmaffinity
                     Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
-                        If texto_auxiliar2.Contains("<dt>Reparto</dt>") = False Then
+                        If linea_actual.Contains("<dt>Reparto</dt>") = False Then
 
                             ' The label test runs on the previously read line, so the value is
                             ' taken from the line after the <dt> label.
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                         Else
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                             'si lo hace con respecto a un div de imagenes, hay que tener cuidado con las comillas simples y las dobles en el dato a sacar
-                            'esto es con respecto al script del pais (texto_auxiliar2)
-                            texto_auxiliar2 = texto_auxiliar2.Replace(Chr(34), "'")
+                            'esto es con respecto al script del pais (linea_actual)
+                            linea_actual = linea_actual.Replace(Chr(34), "'")
 
                             'si lo hace con respecto a un div de imagenes (en el caso del pais)
-                            texto_auxiliar2 = texto_auxiliar2.Replace("<dd><a href='", "").Replace("</a></dd>", "")
+                            linea_actual = linea_actual.Replace("<dd><a href='", "").Replace("</a></dd>", "")
                             ' Each link becomes "·" separators. For example, <dd><a
                             ' href='/a.html'>Ana</a>, <a href='/b.html'>Luis</a></dd> becomes
                             ' "/a.html·Ana·/b.html·Luis".
-                            texto_auxiliar2 = texto_auxiliar2.Replace("'>", "·").Replace("</a>, <a href='", "·")
+                            linea_actual = linea_actual.Replace("'>", "·").Replace("</a>, <a href='", "·")
 
                             Dim Lista() As String
-                            Lista = texto_auxiliar2.Split("·"c)
+                            Lista = linea_actual.Split("·"c)
 
                             'ME ELIMINA LA DESCRIPCION DE PERSONAJES
 
@@ -320,24 +316,24 @@ Public Class filmaffinity
                     Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
-                        If texto_auxiliar2.Contains("<dt>Director</dt>") = False Then
+                        If linea_actual.Contains("<dt>Director</dt>") = False Then
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                         Else
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                             'si lo hace con respecto a un div de imagenes, hay que tener cuidado con las comillas simples y las dobles en el dato a sacar
-                            'esto es con respecto al script del pais (texto_auxiliar2)
-                            texto_auxiliar2 = texto_auxiliar2.Replace(Chr(34), "'")
+                            'esto es con respecto al script del pais (linea_actual)
+                            linea_actual = linea_actual.Replace(Chr(34), "'")
 
                             'si lo hace con respecto a un div de imagenes (en el caso del pais)
-                            texto_auxiliar2 = texto_auxiliar2.Replace("<dd><a href='", "").Replace("</a></dd>", "")
-                            texto_auxiliar2 = texto_auxiliar2.Replace("'>", "·").Replace("</a>, <a href='", "·")
+                            linea_actual = linea_actual.Replace("<dd><a href='", "").Replace("</a></dd>", "")
+                            linea_actual = linea_actual.Replace("'>", "·").Replace("</a>, <a href='", "·")
 
                             Dim Lista() As String
-                            Lista = texto_auxiliar2.Split("·"c)
+                            Lista = linea_actual.Split("·"c)
 
                             For i As Integer = 0 To Lista.Length - 1
 
@@ -392,33 +388,33 @@ Public Class filmaffinity
                 'BUSCAR PAIS
 
                 Try
-                    texto_auxiliar2 = ""
+                    linea_actual = ""
 
                     Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
-                        If texto_auxiliar2.Contains("<dt>Pa&iacute;s</dt>") = False Then
+                        If linea_actual.Contains("<dt>Pa&iacute;s</dt>") = False Then
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                         Else
 
                             ' This skips forward to the line carrying the flag image. Past end of
                             ' file ReadLine returns Nothing and Contains throws, which the Catch
                             ' turns into an empty country.
-                            Do While texto_auxiliar2.Contains(".jpg") = False And texto_auxiliar2.Contains("title=") = False
-                                texto_auxiliar2 = reader2.ReadLine()
+                            Do While linea_actual.Contains(".jpg") = False And linea_actual.Contains("title=") = False
+                                linea_actual = reader2.ReadLine()
                             Loop
 
                             'si lo hace con respecto a un div de imagenes, hay que tener cuidado con las comillas simples y las dobles en el dato a sacar
-                            'esto es con respecto al script del pais (texto_auxiliar2)
-                            texto_auxiliar2 = texto_auxiliar2.Replace(Chr(34), "'")
+                            'esto es con respecto al script del pais (linea_actual)
+                            linea_actual = linea_actual.Replace(Chr(34), "'")
 
                             'si lo hace con respecto a un div de imagenes (en el caso del pais)
-                            texto_auxiliar2 = texto_auxiliar2.Replace("title='", "·").Replace("' border='", "·")
+                            linea_actual = linea_actual.Replace("title='", "·").Replace("' border='", "·")
 
                             Dim Lista() As String
-                            Lista = texto_auxiliar2.Split("·"c)
+                            Lista = linea_actual.Split("·"c)
 
                             ' For example, <img src='flag.jpg' title='España' border='0'> splits
                             ' into ["<img src='flag.jpg' ", "España", "0'>"]. With no title= on
@@ -446,45 +442,45 @@ Public Class filmaffinity
                 'BUSCAR AÑO
 
                 Try
-                    texto_auxiliar2 = ""
+                    linea_actual = ""
 
                     Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
-                        If texto_auxiliar2.Contains("<dt>A&ntilde;o</dt>") = False Then
+                        If linea_actual.Contains("<dt>A&ntilde;o</dt>") = False Then
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                         Else
 
                             ' The year may sit on a later line, so reading continues until the
                             ' closing </dd>.
-                            Do While texto_auxiliar2.Contains("</dd>") = False
-                                texto_auxiliar2 = reader2.ReadLine()
+                            Do While linea_actual.Contains("</dd>") = False
+                                linea_actual = reader2.ReadLine()
                             Loop
 
-                            texto_auxiliar2 = texto_auxiliar2.Replace("<dd>", "").Replace("</dd>", "")
+                            linea_actual = linea_actual.Replace("<dd>", "").Replace("</dd>", "")
 
-                            While texto_auxiliar2.Contains("  ")
-                                texto_auxiliar2 = texto_auxiliar2.Replace("  ", " ")
+                            While linea_actual.Contains("  ")
+                                linea_actual = linea_actual.Replace("  ", " ")
                             End While
 
-                            While texto_auxiliar2.StartsWith(" ")
-                                texto_auxiliar2 = texto_auxiliar2.Substring(1)
+                            While linea_actual.StartsWith(" ")
+                                linea_actual = linea_actual.Substring(1)
                             End While
 
                             ' Only the first four characters are kept. For example, "2001
                             ' (rodaje)" becomes "2001".
-                            If texto_auxiliar2.Length > 4 Then
-                                texto_auxiliar2 = texto_auxiliar2.Substring(0, 4)
+                            If linea_actual.Length > 4 Then
+                                linea_actual = linea_actual.Substring(0, 4)
                             End If
 
                             ' A non-numeric start leaves AÑO empty rather than storing text.
-                            If IsNumeric(texto_auxiliar2) = False Then
+                            If IsNumeric(linea_actual) = False Then
                                 Exit Do
                             End If
 
-                            AÑO = texto_auxiliar2
+                            AÑO = linea_actual
 
                             Exit Do 'una vez obtenido el primer vector, se sale
 
@@ -506,31 +502,31 @@ Public Class filmaffinity
                 'BUSCAR GENERO
 
                 Try
-                    texto_auxiliar2 = ""
+                    linea_actual = ""
 
                     Dim STRING_AUXILIAR As String
                     Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
 
                     Do While reader2.EndOfStream = False
-                        If texto_auxiliar2.Contains("<dt>G&eacute;nero</dt>") = False Then
+                        If linea_actual.Contains("<dt>G&eacute;nero</dt>") = False Then
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
 
                         Else
 
-                            texto_auxiliar2 = reader2.ReadLine()
+                            linea_actual = reader2.ReadLine()
                             ' The genre links are on the second line after the label, not the
                             ' first.
-                            texto_auxiliar2 = reader2.ReadLine() 'salta a la segunda linea del html, donde hemos saltado
+                            linea_actual = reader2.ReadLine() 'salta a la segunda linea del html, donde hemos saltado
 
                             'si lo hace con respecto a un div de imagenes, hay que tener cuidado con las comillas simples y las dobles en el dato a sacar
-                            'esto es con respecto al script del pais (texto_auxiliar2)
-                            texto_auxiliar2 = texto_auxiliar2.Replace(Chr(34), "'")
+                            'esto es con respecto al script del pais (linea_actual)
+                            linea_actual = linea_actual.Replace(Chr(34), "'")
 
-                            texto_auxiliar2 = texto_auxiliar2.Replace("'>", "·").Replace("</a>", "·")
+                            linea_actual = linea_actual.Replace("'>", "·").Replace("</a>", "·")
 
                             Dim Lista() As String
-                            Lista = texto_auxiliar2.Split("·"c)
+                            Lista = linea_actual.Split("·"c)
 
                             For i As Integer = 0 To Lista.Length - 1
 
@@ -581,34 +577,34 @@ Public Class filmaffinity
                     ' synopsis label exists.
                     If responseData.Contains("<dt>Sinopsis</dt>") = True Then
 
-                        Dim bandera As Boolean = False
+                        Dim sinopsis_sigue As Boolean = False
                         'LA SIGUIENTE LINEA NOS COGE LA SINOPSIS
                         texto_auxiliar = ""
                         Using reader2 As New StreamReader(ruta_archivo, System.Text.Encoding.Default, True)
-                        Dim texto_auxiliar_borrar As String
+                        Dim linea_sinopsis As String
                         Do While reader2.EndOfStream = False
 
                             texto_auxiliar = reader2.ReadLine()
 
-                            ' bandera set means the label was on the previous line, so this line
+                            ' sinopsis_sigue set means the label was on the previous line, so this line
                             ' is taken as the synopsis. Only that one line is used.
-                            If bandera = True Then
+                            If sinopsis_sigue = True Then
 
-                                    texto_auxiliar_borrar = texto_auxiliar
+                                    linea_sinopsis = texto_auxiliar
 
-                                    texto_auxiliar_borrar = texto_auxiliar_borrar.Replace(Chr(34), "'")
-                                    texto_auxiliar_borrar = texto_auxiliar_borrar.Replace("<dd>", "")
-                                    texto_auxiliar_borrar = texto_auxiliar_borrar.Replace("&quot;", "")
-                                    texto_auxiliar_borrar = texto_auxiliar_borrar.Replace("(FILMAFFINITY)", "")
-                                    texto_auxiliar_borrar = texto_auxiliar_borrar.Replace("</dd>", "")
+                                    linea_sinopsis = linea_sinopsis.Replace(Chr(34), "'")
+                                    linea_sinopsis = linea_sinopsis.Replace("<dd>", "")
+                                    linea_sinopsis = linea_sinopsis.Replace("&quot;", "")
+                                    linea_sinopsis = linea_sinopsis.Replace("(FILMAFFINITY)", "")
+                                    linea_sinopsis = linea_sinopsis.Replace("</dd>", "")
 
-                                    While texto_auxiliar_borrar.StartsWith(" ")
-                                        texto_auxiliar_borrar = texto_auxiliar_borrar.Substring(1)
+                                    While linea_sinopsis.StartsWith(" ")
+                                        linea_sinopsis = linea_sinopsis.Substring(1)
                                     End While
 
-                                    If texto_auxiliar_borrar <> "" Then
-                                        texto_auxiliar_borrar = "SINOPSIS: " & texto_auxiliar_borrar
-                                        PELICULA_INFO.SINOPSIS = texto_auxiliar_borrar
+                                    If linea_sinopsis <> "" Then
+                                        linea_sinopsis = "SINOPSIS: " & linea_sinopsis
+                                        PELICULA_INFO.SINOPSIS = linea_sinopsis
                                         ' Exit Try leaves the loop at once, whether or not text
                                         ' was found.
                                         Exit Try
@@ -619,10 +615,10 @@ Public Class filmaffinity
 
                             End If
 
-                            If bandera = False Then
+                            If sinopsis_sigue = False Then
 
                                 If texto_auxiliar.Contains("<dt>Sinopsis</dt>") = True Then
-                                    bandera = True
+                                    sinopsis_sigue = True
                                 End If
 
                             End If
@@ -685,8 +681,6 @@ Public Class filmaffinity
                         End If
 
                     End If
-
-                    PELICULA_INFO.NOMBRE = titulo
 
                 Catch ex As Exception
 
