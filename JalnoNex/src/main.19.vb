@@ -21,15 +21,15 @@ Partial Public Class main
         ' always CATALOGO - 1.
         Dim l% = 0, CATALOGO% = 1
         Dim RUTA_CATALOGO$ = ""
-        Dim TIPO_EXPORT$ = ""
-        Dim SALIDA$ = ""
+        Dim ENTRADA_HTML$ = ""
+        Dim PUNTUACION$ = ""
         Dim titulo$ = ""
         Dim URL_EXPORT$ = ""
         ' Holds indexes 0 to 100000, so at most 100001 entries. Writing one more throws, which the
         ' outer Catch turns into the generic error message, and nothing is written to the page.
         Dim lineas_salida(100000) As String, ln$ = ""
         Dim conv_img As Boolean = False
-        Dim lf As String = ""
+        Dim SINOPSIS As String = ""
 
         'Directorio de exportación de HTML
         URL_EXPORT$ = d_export & "INT\"
@@ -99,7 +99,7 @@ Partial Public Class main
                         ' progress, so the bars move across the whole grid.
                         If lista.Rows(l).Selected = True Then
                             titulo = lista.Item(ctitulo.Index, l).Value
-                            SALIDA = lista.Item(cestado.Index, l).Value
+                            PUNTUACION = lista.Item(cestado.Index, l).Value
                             Dim ln_directores As String = lista.Item(cdirector.Index, l).Value
                             Dim ln_paises As String = lista.Item(cpais.Index, l).Value
                             Dim ln_generos As String = lista.Item(cgenero.Index, l).Value
@@ -134,33 +134,33 @@ Partial Public Class main
                             ' X" becomes "X". Replace works anywhere in the string, not only at
                             ' the start. If the cell value is Nothing, Replace throws and the
                             ' whole export ends in the outer Catch.
-                            SALIDA = SALIDA.Replace("00 - ", "")
-                            SALIDA = SALIDA.Replace("01 - ", "")
-                            SALIDA = SALIDA.Replace("02 - ", "")
-                            SALIDA = SALIDA.Replace("03 - ", "")
-                            SALIDA = SALIDA.Replace("04 - ", "")
-                            SALIDA = SALIDA.Replace("05 - ", "")
-                            SALIDA = SALIDA.Replace("06 - ", "")
-                            SALIDA = SALIDA.Replace("07 - ", "")
-                            SALIDA = SALIDA.Replace("08 - ", "")
-                            SALIDA = SALIDA.Replace("09 - ", "")
-                            SALIDA = SALIDA.Replace("10 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("00 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("01 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("02 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("03 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("04 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("05 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("06 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("07 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("08 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("09 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("10 - ", "")
 
                             ' A missing or unreadable synopsis file is not an error. The entry is
                             ' still exported, with an empty synopsis. Encoding detection is on, so
                             ' a byte-order mark takes precedence over Encoding.Default.
                             Try
                                 Dim reader As New System.IO.StreamReader(d_sinopsis & titulo & ".ini", System.Text.Encoding.Default, True)
-                                lf = reader.ReadToEnd()
+                                SINOPSIS = reader.ReadToEnd()
                                 reader.Close()
-                                lf = FiltrarSinopsis_INT(lf, int_resolucion)
+                                SINOPSIS = FiltrarSinopsis_INT(SINOPSIS, int_resolucion)
                             Catch efg As Exception
-                                lf = ""
+                                SINOPSIS = ""
                             End Try
 
                             ' A fresh copy of the entry template for every title, so the
                             ' replacements for one title never leak into the next.
-                            TIPO_EXPORT = Export_int_movie.Text
+                            ENTRADA_HTML = Export_int_movie.Text
 
                             If reducir = True Then
                                 ' Reduces the default cover to the size given by the two numbers
@@ -175,66 +175,66 @@ Partial Public Class main
                                     ' page. When the cover can't be reduced, only #IMAGEN# is
                                     ' removed; a #RUTA_IMG# written directly in the template still
                                     ' gets a path, even though no file was made for it.
-                                    TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "#RUTA_IMG#")
+                                    ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "#RUTA_IMG#")
                                 Else
-                                    TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                                    ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                                 End If
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                             End If
 
                             ' The same number is used for the file saved on disk with "\" and for
                             ' the relative link in the page with "/". Both rely on CATALOGO not
                             ' having moved on yet.
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##TITULO##", titulo)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##TITULO##", titulo)
 
                             ' Each v_fil flag decides whether its field is filled or its token is
                             ' removed. Tokens are replaced wherever they occur in the entry
                             ' template. Values go in as they are, without HTML escaping.
                             If v_fil_1 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", SALIDA)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", PUNTUACION)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", "")
                             End If
 
                             If v_fil_2 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", ln_directores)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", ln_directores)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", "")
                             End If
 
                             If v_fil_3 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", ln_paises)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", ln_paises)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", "")
                             End If
 
                             If v_fil_4 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", ln_generos)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", ln_generos)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", "")
                             End If
 
                             If v_fil_5 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", ln_años)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", ln_años)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", "")
                             End If
 
                             If v_fil_6 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", ln_actores)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", ln_actores)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", "")
                             End If
 
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##SINOPSIS##", lf)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##SINOPSIS##", SINOPSIS)
 
                             ' The entry goes into slot CATALOGO - 1, and then the counter moves
                             ' on. Skipped rows never reach this point, so slots stay gapless and
                             ' image numbers stay consecutive. For example, after three exported
                             ' titles CATALOGO is 4, and the next cover is saved as 4.jpg.
-                            lineas_salida(CATALOGO - 1) = TIPO_EXPORT
+                            lineas_salida(CATALOGO - 1) = ENTRADA_HTML
                             CATALOGO = CATALOGO + 1
                         End If
                         ' On cancel the writer is closed with nothing written and the code jumps
@@ -255,7 +255,7 @@ Omitir_peli:
                         conv_img = False
                         If lista_filtrado.Rows(l).Selected = True Then
                             titulo = lista_filtrado.Item(c4.Index, l).Value
-                            SALIDA = lista_filtrado.Item(c5.Index, l).Value
+                            PUNTUACION = lista_filtrado.Item(c5.Index, l).Value
                             Dim ln_directores As String = lista_filtrado.Item(c7.Index, l).Value
                             Dim ln_paises As String = lista_filtrado.Item(c8.Index, l).Value
                             Dim ln_generos As String = lista_filtrado.Item(c9.Index, l).Value
@@ -277,82 +277,82 @@ Omitir_peli:
                                 If My.Computer.FileSystem.FileExists(d_sinopsis & titulo & ".ini") = False Then GoTo Omitir_peli2
                             End If
 
-                            SALIDA = SALIDA.Replace("00 - ", "")
-                            SALIDA = SALIDA.Replace("01 - ", "")
-                            SALIDA = SALIDA.Replace("02 - ", "")
-                            SALIDA = SALIDA.Replace("03 - ", "")
-                            SALIDA = SALIDA.Replace("04 - ", "")
-                            SALIDA = SALIDA.Replace("05 - ", "")
-                            SALIDA = SALIDA.Replace("06 - ", "")
-                            SALIDA = SALIDA.Replace("07 - ", "")
-                            SALIDA = SALIDA.Replace("08 - ", "")
-                            SALIDA = SALIDA.Replace("09 - ", "")
-                            SALIDA = SALIDA.Replace("10 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("00 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("01 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("02 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("03 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("04 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("05 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("06 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("07 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("08 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("09 - ", "")
+                            PUNTUACION = PUNTUACION.Replace("10 - ", "")
 
                             Try
                                 Dim reader As New System.IO.StreamReader(d_sinopsis & titulo & ".ini", System.Text.Encoding.Default, True)
-                                lf = reader.ReadToEnd()
+                                SINOPSIS = reader.ReadToEnd()
                                 reader.Close()
-                                lf = FiltrarSinopsis_INT(lf, int_resolucion)
+                                SINOPSIS = FiltrarSinopsis_INT(SINOPSIS, int_resolucion)
                             Catch efg As Exception
-                                lf = ""
+                                SINOPSIS = ""
                             End Try
 
-                            TIPO_EXPORT = Export_int_movie.Text
+                            ENTRADA_HTML = Export_int_movie.Text
 
                             If reducir = True Then
                                 conv_img = ReducirImagenCatalogo(GetImagenDefecto(titulo), URL_EXPORT$ & RUTA_II & "\" & CATALOGO & ".jpg", 200, 286)
                                 If conv_img = True Then
-                                    TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "#RUTA_IMG#")
+                                    ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "#RUTA_IMG#")
                                 Else
-                                    TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                                    ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                                 End If
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                             End If
 
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##TITULO##", titulo)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##TITULO##", titulo)
 
                             If v_fil_1 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", SALIDA)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", PUNTUACION)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", "")
                             End If
 
                             If v_fil_2 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", ln_directores)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", ln_directores)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", "")
                             End If
 
                             If v_fil_3 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", ln_paises)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", ln_paises)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", "")
                             End If
 
                             If v_fil_4 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", ln_generos)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", ln_generos)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", "")
                             End If
 
                             If v_fil_5 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", ln_años)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", ln_años)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", "")
                             End If
 
                             If v_fil_6 = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", ln_actores)
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", ln_actores)
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", "")
                             End If
 
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##SINOPSIS##", lf)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##SINOPSIS##", SINOPSIS)
 
-                            lineas_salida(CATALOGO - 1) = TIPO_EXPORT
+                            lineas_salida(CATALOGO - 1) = ENTRADA_HTML
                             CATALOGO = CATALOGO + 1
                         End If
                         If CancelarOperacion() = True Then
@@ -373,7 +373,7 @@ Omitir_peli2:
                         PROGRESO("2", lista.Rows.Count, l, "Exportando..")
                         conv_img = False
                         titulo = lista.Item(ctitulo.Index, l).Value
-                        SALIDA = lista.Item(cestado.Index, l).Value
+                        PUNTUACION = lista.Item(cestado.Index, l).Value
                         Dim ln_directores As String = lista.Item(cdirector.Index, l).Value
                         Dim ln_paises As String = lista.Item(cpais.Index, l).Value
                         Dim ln_generos As String = lista.Item(cgenero.Index, l).Value
@@ -395,82 +395,82 @@ Omitir_peli2:
                             If My.Computer.FileSystem.FileExists(d_sinopsis & titulo & ".ini") = False Then GoTo Omitir_peli3
                         End If
 
-                        SALIDA = SALIDA.Replace("00 - ", "")
-                        SALIDA = SALIDA.Replace("01 - ", "")
-                        SALIDA = SALIDA.Replace("02 - ", "")
-                        SALIDA = SALIDA.Replace("03 - ", "")
-                        SALIDA = SALIDA.Replace("04 - ", "")
-                        SALIDA = SALIDA.Replace("05 - ", "")
-                        SALIDA = SALIDA.Replace("06 - ", "")
-                        SALIDA = SALIDA.Replace("07 - ", "")
-                        SALIDA = SALIDA.Replace("08 - ", "")
-                        SALIDA = SALIDA.Replace("09 - ", "")
-                        SALIDA = SALIDA.Replace("10 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("00 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("01 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("02 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("03 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("04 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("05 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("06 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("07 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("08 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("09 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("10 - ", "")
 
                         Try
                             Dim reader As New System.IO.StreamReader(d_sinopsis & titulo & ".ini", System.Text.Encoding.Default, True)
-                            lf = reader.ReadToEnd()
+                            SINOPSIS = reader.ReadToEnd()
                             reader.Close()
-                            lf = FiltrarSinopsis_INT(lf, int_resolucion)
+                            SINOPSIS = FiltrarSinopsis_INT(SINOPSIS, int_resolucion)
                         Catch efg As Exception
-                            lf = ""
+                            SINOPSIS = ""
                         End Try
 
-                        TIPO_EXPORT = Export_int_movie.Text
+                        ENTRADA_HTML = Export_int_movie.Text
 
                         If reducir = True Then
                             conv_img = ReducirImagenCatalogo(GetImagenDefecto(titulo), URL_EXPORT$ & RUTA_II & "\" & CATALOGO & ".jpg", 200, 286)
                             If conv_img = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "#RUTA_IMG#")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "#RUTA_IMG#")
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                             End If
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                         End If
 
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##TITULO##", titulo)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##TITULO##", titulo)
 
                         If v_fil_1 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", SALIDA)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", PUNTUACION)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", "")
                         End If
 
                         If v_fil_2 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", ln_directores)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", ln_directores)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", "")
                         End If
 
                         If v_fil_3 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", ln_paises)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", ln_paises)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", "")
                         End If
 
                         If v_fil_4 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", ln_generos)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", ln_generos)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", "")
                         End If
 
                         If v_fil_5 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", ln_años)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", ln_años)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", "")
                         End If
 
                         If v_fil_6 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", ln_actores)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", ln_actores)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", "")
                         End If
 
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##SINOPSIS##", lf)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##SINOPSIS##", SINOPSIS)
 
-                        lineas_salida(CATALOGO - 1) = TIPO_EXPORT
+                        lineas_salida(CATALOGO - 1) = ENTRADA_HTML
                         CATALOGO = CATALOGO + 1
                         If CancelarOperacion() = True Then
                             metro_catalogo.Close()
@@ -486,7 +486,7 @@ Omitir_peli3:
                         PROGRESO("2", lista_filtrado.Rows.Count, l, "Exportando..")
                         conv_img = False
                         titulo = lista_filtrado.Item(c4.Index, l).Value
-                        SALIDA = lista_filtrado.Item(c5.Index, l).Value
+                        PUNTUACION = lista_filtrado.Item(c5.Index, l).Value
                         Dim ln_directores As String = lista_filtrado.Item(c7.Index, l).Value
                         Dim ln_paises As String = lista_filtrado.Item(c8.Index, l).Value
                         Dim ln_generos As String = lista_filtrado.Item(c9.Index, l).Value
@@ -508,82 +508,82 @@ Omitir_peli3:
                             If My.Computer.FileSystem.FileExists(d_sinopsis & titulo & ".ini") = False Then GoTo Omitir_peli4
                         End If
 
-                        SALIDA = SALIDA.Replace("00 - ", "")
-                        SALIDA = SALIDA.Replace("01 - ", "")
-                        SALIDA = SALIDA.Replace("02 - ", "")
-                        SALIDA = SALIDA.Replace("03 - ", "")
-                        SALIDA = SALIDA.Replace("04 - ", "")
-                        SALIDA = SALIDA.Replace("05 - ", "")
-                        SALIDA = SALIDA.Replace("06 - ", "")
-                        SALIDA = SALIDA.Replace("07 - ", "")
-                        SALIDA = SALIDA.Replace("08 - ", "")
-                        SALIDA = SALIDA.Replace("09 - ", "")
-                        SALIDA = SALIDA.Replace("10 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("00 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("01 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("02 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("03 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("04 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("05 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("06 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("07 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("08 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("09 - ", "")
+                        PUNTUACION = PUNTUACION.Replace("10 - ", "")
 
                         Try
                             Dim reader As New System.IO.StreamReader(d_sinopsis & titulo & ".ini", System.Text.Encoding.Default, True)
-                            lf = reader.ReadToEnd()
+                            SINOPSIS = reader.ReadToEnd()
                             reader.Close()
-                            lf = FiltrarSinopsis_INT(lf, int_resolucion)
+                            SINOPSIS = FiltrarSinopsis_INT(SINOPSIS, int_resolucion)
                         Catch efg As Exception
-                            lf = ""
+                            SINOPSIS = ""
                         End Try
 
-                        TIPO_EXPORT = Export_int_movie.Text
+                        ENTRADA_HTML = Export_int_movie.Text
 
                         If reducir = True Then
                             conv_img = ReducirImagenCatalogo(GetImagenDefecto(titulo), URL_EXPORT$ & RUTA_II & "\" & CATALOGO & ".jpg", 200, 286)
                             If conv_img = True Then
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "#RUTA_IMG#")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "#RUTA_IMG#")
                             Else
-                                TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                                ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                             End If
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                         End If
 
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##TITULO##", titulo)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##TITULO##", titulo)
 
                         If v_fil_1 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", SALIDA)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", PUNTUACION)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", "")
                         End If
 
                         If v_fil_2 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", ln_directores)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", ln_directores)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", "")
                         End If
 
                         If v_fil_3 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", ln_paises)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", ln_paises)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", "")
                         End If
 
                         If v_fil_4 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", ln_generos)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", ln_generos)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", "")
                         End If
 
                         If v_fil_5 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", ln_años)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", ln_años)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", "")
                         End If
 
                         If v_fil_6 = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", ln_actores)
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", ln_actores)
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", "")
                         End If
 
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##SINOPSIS##", lf)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##SINOPSIS##", SINOPSIS)
 
-                        lineas_salida(CATALOGO - 1) = TIPO_EXPORT
+                        lineas_salida(CATALOGO - 1) = ENTRADA_HTML
                         CATALOGO = CATALOGO + 1
                         If CancelarOperacion() = True Then
                             metro_catalogo.Close()
@@ -605,7 +605,7 @@ Omitir_peli4:
                     ' lista_aux uses the a4 to a10 columns in the same layout as lista_filtrado,
                     ' with the cast in a6.
                     titulo = lista_aux.Item(a4.Index, l).Value
-                    SALIDA = lista_aux.Item(a5.Index, l).Value
+                    PUNTUACION = lista_aux.Item(a5.Index, l).Value
                     Dim ln_directores As String = lista_aux.Item(a7.Index, l).Value
                     Dim ln_paises As String = lista_aux.Item(a8.Index, l).Value
                     Dim ln_generos As String = lista_aux.Item(a9.Index, l).Value
@@ -627,82 +627,82 @@ Omitir_peli4:
                         If My.Computer.FileSystem.FileExists(d_sinopsis & titulo & ".ini") = False Then GoTo Omitir_peli5
                     End If
 
-                    SALIDA = SALIDA.Replace("00 - ", "")
-                    SALIDA = SALIDA.Replace("01 - ", "")
-                    SALIDA = SALIDA.Replace("02 - ", "")
-                    SALIDA = SALIDA.Replace("03 - ", "")
-                    SALIDA = SALIDA.Replace("04 - ", "")
-                    SALIDA = SALIDA.Replace("05 - ", "")
-                    SALIDA = SALIDA.Replace("06 - ", "")
-                    SALIDA = SALIDA.Replace("07 - ", "")
-                    SALIDA = SALIDA.Replace("08 - ", "")
-                    SALIDA = SALIDA.Replace("09 - ", "")
-                    SALIDA = SALIDA.Replace("10 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("00 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("01 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("02 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("03 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("04 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("05 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("06 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("07 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("08 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("09 - ", "")
+                    PUNTUACION = PUNTUACION.Replace("10 - ", "")
 
                     Try
                         Dim reader As New System.IO.StreamReader(d_sinopsis & titulo & ".ini", System.Text.Encoding.Default, True)
-                        lf = reader.ReadToEnd()
+                        SINOPSIS = reader.ReadToEnd()
                         reader.Close()
-                        lf = FiltrarSinopsis_INT(lf, int_resolucion)
+                        SINOPSIS = FiltrarSinopsis_INT(SINOPSIS, int_resolucion)
                     Catch efg As Exception
-                        lf = ""
+                        SINOPSIS = ""
                     End Try
 
-                    TIPO_EXPORT = Export_int_movie.Text
+                    ENTRADA_HTML = Export_int_movie.Text
 
                     If reducir = True Then
                         conv_img = ReducirImagenCatalogo(GetImagenDefecto(titulo), URL_EXPORT$ & RUTA_II & "\" & CATALOGO & ".jpg", 200, 286)
                         If conv_img = True Then
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "#RUTA_IMG#")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "#RUTA_IMG#")
                         Else
-                            TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                            ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                         End If
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("#IMAGEN#", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("#IMAGEN#", "")
                     End If
 
-                    TIPO_EXPORT = TIPO_EXPORT.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
-                    TIPO_EXPORT = TIPO_EXPORT.Replace("##TITULO##", titulo)
+                    ENTRADA_HTML = ENTRADA_HTML.Replace("#RUTA_IMG#", RUTA_II & "/" & CATALOGO & ".jpg")
+                    ENTRADA_HTML = ENTRADA_HTML.Replace("##TITULO##", titulo)
 
                     If v_fil_1 = True Then
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", SALIDA)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", PUNTUACION)
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##PUNTUACION##", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##PUNTUACION##", "")
                     End If
 
                     If v_fil_2 = True Then
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", ln_directores)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", ln_directores)
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##DIRECTOR##", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##DIRECTOR##", "")
                     End If
 
                     If v_fil_3 = True Then
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", ln_paises)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", ln_paises)
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##PAIS##", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##PAIS##", "")
                     End If
 
                     If v_fil_4 = True Then
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", ln_generos)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", ln_generos)
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##GENERO##", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##GENERO##", "")
                     End If
 
                     If v_fil_5 = True Then
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", ln_años)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", ln_años)
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##AÑO##", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##AÑO##", "")
                     End If
 
                     If v_fil_6 = True Then
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", ln_actores)
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", ln_actores)
                     Else
-                        TIPO_EXPORT = TIPO_EXPORT.Replace("##REPARTO##", "")
+                        ENTRADA_HTML = ENTRADA_HTML.Replace("##REPARTO##", "")
                     End If
 
-                    TIPO_EXPORT = TIPO_EXPORT.Replace("##SINOPSIS##", lf)
+                    ENTRADA_HTML = ENTRADA_HTML.Replace("##SINOPSIS##", SINOPSIS)
 
-                    lineas_salida(CATALOGO - 1) = TIPO_EXPORT
+                    lineas_salida(CATALOGO - 1) = ENTRADA_HTML
                     CATALOGO = CATALOGO + 1
                     If CancelarOperacion() = True Then
                         metro_catalogo.Close()

@@ -14,19 +14,18 @@ Partial Public Class main
         My.Computer.FileSystem.CreateDirectory(d_export)
         Dim destino As String
         Dim num_pelicula As Integer
-        Dim dia, mes, ano As String
-        Dim num_total As Integer
+        Dim dia, mes As String
+        Dim fila As Integer
         Dim f As RenameBox
         Dim w As StreamWriter = Nothing
-        Dim t, g, d, a1, r, p, c, a2 As String
-        t = ""
-        d = ""
-        p = ""
-        c = ""
-        g = ""
-        a1 = ""
-        a2 = ""
-        r = ""
+        Dim titulo, puntuacion, director, pais, año, reparto, genero As String
+        titulo = ""
+        director = ""
+        reparto = ""
+        puntuacion = ""
+        pais = ""
+        genero = ""
+        año = ""
         num_pelicula = 1
         f = New RenameBox
         f.Text = "Nombre del archivo.."
@@ -62,37 +61,37 @@ Partial Public Class main
                 ' visible and lista_filtrado otherwise. "bbdd" always uses lista_aux.
                 If TIPO = "seleccion" Then
                     If lista.Visible = True Then
-                        num_total = 0
-                        While num_total < lista.Rows.Count
+                        fila = 0
+                        While fila < lista.Rows.Count
                             ' Progress is reported over every row, not only the selected ones, so
                             ' the bar advances even across unselected rows.
-                            PROGRESO("1", lista.Rows.Count, num_total, "Exportando..")
-                            PROGRESO("2", lista.Rows.Count, num_total, "Exportando..")
-                            If lista.Rows.Item(num_total).Selected = True Then
+                            PROGRESO("1", lista.Rows.Count, fila, "Exportando..")
+                            PROGRESO("2", lista.Rows.Count, fila, "Exportando..")
+                            If lista.Rows.Item(fila).Selected = True Then
                                 ' Column roles in lista are ctitulo title, cestado rating,
                                 ' cdirector director, cpais country, cgenero genre, caño year and
                                 ' cactores cast.
-                                t = lista.Item(ctitulo.Index, num_total).Value
-                                g = lista.Item(cestado.Index, num_total).Value
-                                d = lista.Item(cdirector.Index, num_total).Value
-                                a1 = lista.Item(cpais.Index, num_total).Value
-                                a2 = lista.Item(cgenero.Index, num_total).Value
-                                r = lista.Item(caño.Index, num_total).Value
-                                p = lista.Item(cactores.Index, num_total).Value
+                                titulo = lista.Item(ctitulo.Index, fila).Value
+                                puntuacion = lista.Item(cestado.Index, fila).Value
+                                director = lista.Item(cdirector.Index, fila).Value
+                                pais = lista.Item(cpais.Index, fila).Value
+                                genero = lista.Item(cgenero.Index, fila).Value
+                                año = lista.Item(caño.Index, fila).Value
+                                reparto = lista.Item(cactores.Index, fila).Value
                                 ' Removes every "NN - " prefix from 00 to 10 in the rating text,
                                 ' so "07 - Buena" becomes "Buena". If the cell holds Nothing,
-                                ' g.Replace throws and the export ends in the error message below.
-                                g = g.Replace("00 - ", "")
-                                g = g.Replace("01 - ", "")
-                                g = g.Replace("02 - ", "")
-                                g = g.Replace("03 - ", "")
-                                g = g.Replace("04 - ", "")
-                                g = g.Replace("05 - ", "")
-                                g = g.Replace("06 - ", "")
-                                g = g.Replace("07 - ", "")
-                                g = g.Replace("08 - ", "")
-                                g = g.Replace("09 - ", "")
-                                g = g.Replace("10 - ", "")
+                                ' puntuacion.Replace throws and the export ends in the error message below.
+                                puntuacion = puntuacion.Replace("00 - ", "")
+                                puntuacion = puntuacion.Replace("01 - ", "")
+                                puntuacion = puntuacion.Replace("02 - ", "")
+                                puntuacion = puntuacion.Replace("03 - ", "")
+                                puntuacion = puntuacion.Replace("04 - ", "")
+                                puntuacion = puntuacion.Replace("05 - ", "")
+                                puntuacion = puntuacion.Replace("06 - ", "")
+                                puntuacion = puntuacion.Replace("07 - ", "")
+                                puntuacion = puntuacion.Replace("08 - ", "")
+                                puntuacion = puntuacion.Replace("09 - ", "")
+                                puntuacion = puntuacion.Replace("10 - ", "")
                                 ' The whole template is written once per movie, line by line. An
                                 ' empty template writes nothing per movie, but num_pelicula still
                                 ' counts the movie.
@@ -102,13 +101,13 @@ Partial Public Class main
                                     ' containing a later placeholder such as "##PAIS" is itself
                                     ' replaced. If a field is Nothing, Replace removes its
                                     ' placeholder.
-                                    l = l.Replace("##TITULO", t)
-                                    l = l.Replace("##PUNTUACION", g)
-                                    l = l.Replace("##DIRECTOR", d)
-                                    l = l.Replace("##PAIS", a1)
-                                    l = l.Replace("##GENERO", a2)
-                                    l = l.Replace("##AÑO", r)
-                                    l = l.Replace("##REPARTO", p)
+                                    l = l.Replace("##TITULO", titulo)
+                                    l = l.Replace("##PUNTUACION", puntuacion)
+                                    l = l.Replace("##DIRECTOR", director)
+                                    l = l.Replace("##PAIS", pais)
+                                    l = l.Replace("##GENERO", genero)
+                                    l = l.Replace("##AÑO", año)
+                                    l = l.Replace("##REPARTO", reparto)
                                     ' DateTime.Now and num_pelicula are converted to text
                                     ' implicitly, using the current culture's date format.
                                     l = l.Replace("##FECHA_ACTUAL", DateTime.Now)
@@ -119,51 +118,51 @@ Partial Public Class main
                                 ' the number of movies written.
                                 num_pelicula = num_pelicula + 1
                             End If
-                            num_total = num_total + 1
+                            fila = fila + 1
                         End While
                     Else
-                        num_total = 0
-                        While num_total < lista_filtrado.Rows.Count
-                            PROGRESO("1", lista_filtrado.Rows.Count, num_total, "Exportando..")
-                            PROGRESO("2", lista_filtrado.Rows.Count, num_total, "Exportando..")
-                            If lista_filtrado.Rows.Item(num_total).Selected = True Then
+                        fila = 0
+                        While fila < lista_filtrado.Rows.Count
+                            PROGRESO("1", lista_filtrado.Rows.Count, fila, "Exportando..")
+                            PROGRESO("2", lista_filtrado.Rows.Count, fila, "Exportando..")
+                            If lista_filtrado.Rows.Item(fila).Selected = True Then
                                 ' In lista_filtrado the column order differs from the displayed
                                 ' order. c4 is the title, c5 the rating, c6 the cast, c7 the
                                 ' director, c8 the country, c9 the genre and c10 the year.
-                                t = lista_filtrado.Item(c4.Index, num_total).Value
-                                g = lista_filtrado.Item(c5.Index, num_total).Value
-                                d = lista_filtrado.Item(c7.Index, num_total).Value
-                                a1 = lista_filtrado.Item(c8.Index, num_total).Value
-                                a2 = lista_filtrado.Item(c9.Index, num_total).Value
-                                r = lista_filtrado.Item(c10.Index, num_total).Value
-                                p = lista_filtrado.Item(c6.Index, num_total).Value
-                                g = g.Replace("00 - ", "")
-                                g = g.Replace("01 - ", "")
-                                g = g.Replace("02 - ", "")
-                                g = g.Replace("03 - ", "")
-                                g = g.Replace("04 - ", "")
-                                g = g.Replace("05 - ", "")
-                                g = g.Replace("06 - ", "")
-                                g = g.Replace("07 - ", "")
-                                g = g.Replace("08 - ", "")
-                                g = g.Replace("09 - ", "")
-                                g = g.Replace("10 - ", "")
+                                titulo = lista_filtrado.Item(c4.Index, fila).Value
+                                puntuacion = lista_filtrado.Item(c5.Index, fila).Value
+                                director = lista_filtrado.Item(c7.Index, fila).Value
+                                pais = lista_filtrado.Item(c8.Index, fila).Value
+                                genero = lista_filtrado.Item(c9.Index, fila).Value
+                                año = lista_filtrado.Item(c10.Index, fila).Value
+                                reparto = lista_filtrado.Item(c6.Index, fila).Value
+                                puntuacion = puntuacion.Replace("00 - ", "")
+                                puntuacion = puntuacion.Replace("01 - ", "")
+                                puntuacion = puntuacion.Replace("02 - ", "")
+                                puntuacion = puntuacion.Replace("03 - ", "")
+                                puntuacion = puntuacion.Replace("04 - ", "")
+                                puntuacion = puntuacion.Replace("05 - ", "")
+                                puntuacion = puntuacion.Replace("06 - ", "")
+                                puntuacion = puntuacion.Replace("07 - ", "")
+                                puntuacion = puntuacion.Replace("08 - ", "")
+                                puntuacion = puntuacion.Replace("09 - ", "")
+                                puntuacion = puntuacion.Replace("10 - ", "")
                                 For Each line As String In plantilla.plantilla.Lines
                                     Dim l As String = line
-                                    l = l.Replace("##TITULO", t)
-                                    l = l.Replace("##PUNTUACION", g)
-                                    l = l.Replace("##DIRECTOR", d)
-                                    l = l.Replace("##PAIS", a1)
-                                    l = l.Replace("##GENERO", a2)
-                                    l = l.Replace("##AÑO", r)
-                                    l = l.Replace("##REPARTO", p)
+                                    l = l.Replace("##TITULO", titulo)
+                                    l = l.Replace("##PUNTUACION", puntuacion)
+                                    l = l.Replace("##DIRECTOR", director)
+                                    l = l.Replace("##PAIS", pais)
+                                    l = l.Replace("##GENERO", genero)
+                                    l = l.Replace("##AÑO", año)
+                                    l = l.Replace("##REPARTO", reparto)
                                     l = l.Replace("##FECHA_ACTUAL", DateTime.Now)
                                     l = l.Replace("##NUM_PELICULA", num_pelicula)
                                     w.WriteLine(l)
                                 Next
                                 num_pelicula = num_pelicula + 1
                             End If
-                            num_total = num_total + 1
+                            fila = fila + 1
                         End While
                     End If
                 Else
@@ -171,78 +170,78 @@ Partial Public Class main
                     ' selected, and reports no per-row progress.
                     If TIPO = "tabla" Then
                         If lista.Visible = True Then
-                            num_total = 0
-                            While num_total < lista.Rows.Count
-                                t = lista.Item(ctitulo.Index, num_total).Value
-                                g = lista.Item(cestado.Index, num_total).Value
-                                d = lista.Item(cdirector.Index, num_total).Value
-                                a1 = lista.Item(cpais.Index, num_total).Value
-                                a2 = lista.Item(cgenero.Index, num_total).Value
-                                r = lista.Item(caño.Index, num_total).Value
-                                p = lista.Item(cactores.Index, num_total).Value
-                                g = g.Replace("00 - ", "")
-                                g = g.Replace("01 - ", "")
-                                g = g.Replace("02 - ", "")
-                                g = g.Replace("03 - ", "")
-                                g = g.Replace("04 - ", "")
-                                g = g.Replace("05 - ", "")
-                                g = g.Replace("06 - ", "")
-                                g = g.Replace("07 - ", "")
-                                g = g.Replace("08 - ", "")
-                                g = g.Replace("09 - ", "")
-                                g = g.Replace("10 - ", "")
+                            fila = 0
+                            While fila < lista.Rows.Count
+                                titulo = lista.Item(ctitulo.Index, fila).Value
+                                puntuacion = lista.Item(cestado.Index, fila).Value
+                                director = lista.Item(cdirector.Index, fila).Value
+                                pais = lista.Item(cpais.Index, fila).Value
+                                genero = lista.Item(cgenero.Index, fila).Value
+                                año = lista.Item(caño.Index, fila).Value
+                                reparto = lista.Item(cactores.Index, fila).Value
+                                puntuacion = puntuacion.Replace("00 - ", "")
+                                puntuacion = puntuacion.Replace("01 - ", "")
+                                puntuacion = puntuacion.Replace("02 - ", "")
+                                puntuacion = puntuacion.Replace("03 - ", "")
+                                puntuacion = puntuacion.Replace("04 - ", "")
+                                puntuacion = puntuacion.Replace("05 - ", "")
+                                puntuacion = puntuacion.Replace("06 - ", "")
+                                puntuacion = puntuacion.Replace("07 - ", "")
+                                puntuacion = puntuacion.Replace("08 - ", "")
+                                puntuacion = puntuacion.Replace("09 - ", "")
+                                puntuacion = puntuacion.Replace("10 - ", "")
                                 For Each line As String In plantilla.plantilla.Lines
                                     Dim l As String = line
-                                    l = l.Replace("##TITULO", t)
-                                    l = l.Replace("##PUNTUACION", g)
-                                    l = l.Replace("##DIRECTOR", d)
-                                    l = l.Replace("##PAIS", a1)
-                                    l = l.Replace("##GENERO", a2)
-                                    l = l.Replace("##AÑO", r)
-                                    l = l.Replace("##REPARTO", p)
+                                    l = l.Replace("##TITULO", titulo)
+                                    l = l.Replace("##PUNTUACION", puntuacion)
+                                    l = l.Replace("##DIRECTOR", director)
+                                    l = l.Replace("##PAIS", pais)
+                                    l = l.Replace("##GENERO", genero)
+                                    l = l.Replace("##AÑO", año)
+                                    l = l.Replace("##REPARTO", reparto)
                                     l = l.Replace("##FECHA_ACTUAL", DateTime.Now)
                                     l = l.Replace("##NUM_PELICULA", num_pelicula)
                                     w.WriteLine(l)
                                 Next
                                 num_pelicula = num_pelicula + 1
-                                num_total = num_total + 1
+                                fila = fila + 1
                             End While
                         Else
-                            num_total = 0
-                            While num_total < lista_filtrado.Rows.Count
-                                t = lista_filtrado.Item(c4.Index, num_total).Value
-                                g = lista_filtrado.Item(c5.Index, num_total).Value
-                                d = lista_filtrado.Item(c7.Index, num_total).Value
-                                a1 = lista_filtrado.Item(c8.Index, num_total).Value
-                                a2 = lista_filtrado.Item(c9.Index, num_total).Value
-                                r = lista_filtrado.Item(c10.Index, num_total).Value
-                                p = lista_filtrado.Item(c6.Index, num_total).Value
-                                g = g.Replace("00 - ", "")
-                                g = g.Replace("01 - ", "")
-                                g = g.Replace("02 - ", "")
-                                g = g.Replace("03 - ", "")
-                                g = g.Replace("04 - ", "")
-                                g = g.Replace("05 - ", "")
-                                g = g.Replace("06 - ", "")
-                                g = g.Replace("07 - ", "")
-                                g = g.Replace("08 - ", "")
-                                g = g.Replace("09 - ", "")
-                                g = g.Replace("10 - ", "")
+                            fila = 0
+                            While fila < lista_filtrado.Rows.Count
+                                titulo = lista_filtrado.Item(c4.Index, fila).Value
+                                puntuacion = lista_filtrado.Item(c5.Index, fila).Value
+                                director = lista_filtrado.Item(c7.Index, fila).Value
+                                pais = lista_filtrado.Item(c8.Index, fila).Value
+                                genero = lista_filtrado.Item(c9.Index, fila).Value
+                                año = lista_filtrado.Item(c10.Index, fila).Value
+                                reparto = lista_filtrado.Item(c6.Index, fila).Value
+                                puntuacion = puntuacion.Replace("00 - ", "")
+                                puntuacion = puntuacion.Replace("01 - ", "")
+                                puntuacion = puntuacion.Replace("02 - ", "")
+                                puntuacion = puntuacion.Replace("03 - ", "")
+                                puntuacion = puntuacion.Replace("04 - ", "")
+                                puntuacion = puntuacion.Replace("05 - ", "")
+                                puntuacion = puntuacion.Replace("06 - ", "")
+                                puntuacion = puntuacion.Replace("07 - ", "")
+                                puntuacion = puntuacion.Replace("08 - ", "")
+                                puntuacion = puntuacion.Replace("09 - ", "")
+                                puntuacion = puntuacion.Replace("10 - ", "")
                                 For Each line As String In plantilla.plantilla.Lines
                                     Dim l As String = line
-                                    l = l.Replace("##TITULO", t)
-                                    l = l.Replace("##PUNTUACION", g)
-                                    l = l.Replace("##DIRECTOR", d)
-                                    l = l.Replace("##PAIS", a1)
-                                    l = l.Replace("##GENERO", a2)
-                                    l = l.Replace("##AÑO", r)
-                                    l = l.Replace("##REPARTO", p)
+                                    l = l.Replace("##TITULO", titulo)
+                                    l = l.Replace("##PUNTUACION", puntuacion)
+                                    l = l.Replace("##DIRECTOR", director)
+                                    l = l.Replace("##PAIS", pais)
+                                    l = l.Replace("##GENERO", genero)
+                                    l = l.Replace("##AÑO", año)
+                                    l = l.Replace("##REPARTO", reparto)
                                     l = l.Replace("##FECHA_ACTUAL", DateTime.Now)
                                     l = l.Replace("##NUM_PELICULA", num_pelicula)
                                     w.WriteLine(l)
                                 Next
                                 num_pelicula = num_pelicula + 1
-                                num_total = num_total + 1
+                                fila = fila + 1
                             End While
                         End If
                     Else
@@ -251,44 +250,44 @@ Partial Public Class main
                             ' in ascending title order. The sort stays applied to lista_aux after
                             ' the export.
                             lista_aux.Sort(a4, System.ComponentModel.ListSortDirection.Ascending)
-                            num_total = 0
-                            While num_total < lista_aux.Rows.Count
+                            fila = 0
+                            While fila < lista_aux.Rows.Count
                                 ' lista_aux uses the same column roles as lista_filtrado: a4
                                 ' title, a5 rating, a6 cast, a7 director, a8 country, a9 genre and
                                 ' a10 year.
-                                t = lista_aux.Item(a4.Index, num_total).Value
-                                g = lista_aux.Item(a5.Index, num_total).Value
-                                d = lista_aux.Item(a7.Index, num_total).Value
-                                a1 = lista_aux.Item(a8.Index, num_total).Value
-                                a2 = lista_aux.Item(a9.Index, num_total).Value
-                                r = lista_aux.Item(a10.Index, num_total).Value
-                                p = lista_aux.Item(a6.Index, num_total).Value
-                                g = g.Replace("00 - ", "")
-                                g = g.Replace("01 - ", "")
-                                g = g.Replace("02 - ", "")
-                                g = g.Replace("03 - ", "")
-                                g = g.Replace("04 - ", "")
-                                g = g.Replace("05 - ", "")
-                                g = g.Replace("06 - ", "")
-                                g = g.Replace("07 - ", "")
-                                g = g.Replace("08 - ", "")
-                                g = g.Replace("09 - ", "")
-                                g = g.Replace("10 - ", "")
+                                titulo = lista_aux.Item(a4.Index, fila).Value
+                                puntuacion = lista_aux.Item(a5.Index, fila).Value
+                                director = lista_aux.Item(a7.Index, fila).Value
+                                pais = lista_aux.Item(a8.Index, fila).Value
+                                genero = lista_aux.Item(a9.Index, fila).Value
+                                año = lista_aux.Item(a10.Index, fila).Value
+                                reparto = lista_aux.Item(a6.Index, fila).Value
+                                puntuacion = puntuacion.Replace("00 - ", "")
+                                puntuacion = puntuacion.Replace("01 - ", "")
+                                puntuacion = puntuacion.Replace("02 - ", "")
+                                puntuacion = puntuacion.Replace("03 - ", "")
+                                puntuacion = puntuacion.Replace("04 - ", "")
+                                puntuacion = puntuacion.Replace("05 - ", "")
+                                puntuacion = puntuacion.Replace("06 - ", "")
+                                puntuacion = puntuacion.Replace("07 - ", "")
+                                puntuacion = puntuacion.Replace("08 - ", "")
+                                puntuacion = puntuacion.Replace("09 - ", "")
+                                puntuacion = puntuacion.Replace("10 - ", "")
                                 For Each line As String In plantilla.plantilla.Lines
                                     Dim l As String = line
-                                    l = l.Replace("##TITULO", t)
-                                    l = l.Replace("##PUNTUACION", g)
-                                    l = l.Replace("##DIRECTOR", d)
-                                    l = l.Replace("##PAIS", a1)
-                                    l = l.Replace("##GENERO", a2)
-                                    l = l.Replace("##AÑO", r)
-                                    l = l.Replace("##REPARTO", p)
+                                    l = l.Replace("##TITULO", titulo)
+                                    l = l.Replace("##PUNTUACION", puntuacion)
+                                    l = l.Replace("##DIRECTOR", director)
+                                    l = l.Replace("##PAIS", pais)
+                                    l = l.Replace("##GENERO", genero)
+                                    l = l.Replace("##AÑO", año)
+                                    l = l.Replace("##REPARTO", reparto)
                                     l = l.Replace("##FECHA_ACTUAL", DateTime.Now)
                                     l = l.Replace("##NUM_PELICULA", num_pelicula)
                                     w.WriteLine(l)
                                 Next
                                 num_pelicula = num_pelicula + 1
-                                num_total = num_total + 1
+                                fila = fila + 1
                             End While
                         End If
                     End If

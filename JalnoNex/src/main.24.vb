@@ -113,9 +113,8 @@ Partial Public Class main
             ' with a comma decimal separator 250 rows at 100 per file give "2,5", which splits
             ' into "2" and "5" and yields 3 containers.
             Dim total_doble As String = (NUMERO / TAM)
-            Dim myString As [String] = total_doble
             Dim myChar() As Char = {","c, "."c}
-            Dim myArr As [String]() = myString.Split(myChar)
+            Dim myArr As [String]() = total_doble.Split(myChar)
             Dim total As Integer = 0
             If myArr.Length = 0 Then
                 GoTo terminar
@@ -149,12 +148,12 @@ Partial Public Class main
                 Dim IMAGEN As New CntFunctions
                 Dim INI As New CntFunctions
                 Dim INFO As New CntFunctions
-                Dim dburl, dbinfo, dbimage As String
+                Dim tmp_imagenes, tmp_sinopsis, tmp_datos As String
                 ' GetTempFileName creates a new empty file on each call, giving three fresh temp
                 ' files per container.
-                dburl = My.Computer.FileSystem.GetTempFileName()
-                dbinfo = My.Computer.FileSystem.GetTempFileName()
-                dbimage = My.Computer.FileSystem.GetTempFileName()
+                tmp_imagenes = My.Computer.FileSystem.GetTempFileName()
+                tmp_sinopsis = My.Computer.FileSystem.GetTempFileName()
+                tmp_datos = My.Computer.FileSystem.GetTempFileName()
                 ' tops counts the films placed in the current container and caps it at TAM, so it
                 ' restarts at zero for every file.
                 tops = 0
@@ -238,7 +237,7 @@ Partial Public Class main
                                 ' Cancelling removes this container's temp files and jumps straight to
                                 ' terminar, which skips the remaining containers and the result message.
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(dburl, dbinfo, dbimage)
+                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -280,7 +279,7 @@ Partial Public Class main
                                     End Try
                                 End If
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(dburl, dbinfo, dbimage)
+                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -322,7 +321,7 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(dburl, dbinfo, dbimage)
+                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -362,7 +361,7 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(dburl, dbinfo, dbimage)
+                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -404,7 +403,7 @@ Partial Public Class main
                             Catch ex As Exception
                             End Try
                             If CancelarOperacion() = True Then
-                                BorrarTemporales(dburl, dbinfo, dbimage)
+                                BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                 GoTo terminar
                             End If
                             i = i + 1
@@ -421,35 +420,35 @@ Partial Public Class main
                         ' CNT under a fixed key. The images end up under "##CONTENEDOR_i", the
                         ' synopses under "##CONTENEDOR_s" and the metadata strings under
                         ' "##CONTENEDOR_d", and a reader of the file has to use the same keys.
-                        CntMaker.Serialize(dburl, IMAGEN)
+                        CntMaker.Serialize(tmp_imagenes, IMAGEN)
                         d1 = 0
                     Catch ex As Exception
                         d1 = 1
                     End Try
                     Try
-                        CntMaker.Serialize(dbinfo, INI)
+                        CntMaker.Serialize(tmp_sinopsis, INI)
                         d2 = 0
                     Catch ex As Exception
                         d2 = 1
                     End Try
                     Try
-                        CntMaker.Serialize(dbimage, INFO)
+                        CntMaker.Serialize(tmp_datos, INFO)
                         d3 = 0
                     Catch ex As Exception
                         d3 = 1
                     End Try
                     Try
-                        CNT.SaveFile("##CONTENEDOR_i", dburl)
+                        CNT.SaveFile("##CONTENEDOR_i", tmp_imagenes)
                     Catch ex As Exception
                         d1 = 1
                     End Try
                     Try
-                        CNT.SaveFile("##CONTENEDOR_s", dbinfo)
+                        CNT.SaveFile("##CONTENEDOR_s", tmp_sinopsis)
                     Catch ex As Exception
                         d2 = 1
                     End Try
                     Try
-                        CNT.SaveFile("##CONTENEDOR_d", dbimage)
+                        CNT.SaveFile("##CONTENEDOR_d", tmp_datos)
                     Catch ex As Exception
                         d3 = 1
                     End Try
@@ -465,9 +464,9 @@ Partial Public Class main
                     ' All three deletions share one Try, so if the first one fails the later temp
                     ' files stay on disk.
                     Try
-                        My.Computer.FileSystem.DeleteFile(dburl)
-                        My.Computer.FileSystem.DeleteFile(dbinfo)
-                        My.Computer.FileSystem.DeleteFile(dbimage)
+                        My.Computer.FileSystem.DeleteFile(tmp_imagenes)
+                        My.Computer.FileSystem.DeleteFile(tmp_sinopsis)
+                        My.Computer.FileSystem.DeleteFile(tmp_datos)
                     Catch ex As Exception
                     End Try
                 Catch ex As Exception

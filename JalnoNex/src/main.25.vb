@@ -38,7 +38,6 @@ Partial Public Class main
         End If
 
         BAJO_CONSUMO(True, True) 'No ordenar la bbdd automáticamente
-        Dim txConteo As String = ""
 
         Dim HuboCambios As Boolean = False
 
@@ -343,18 +342,15 @@ Partial Public Class main
 
                     Try
                         Using sw1 As New StreamWriter(CntSecundario_i, False, System.Text.Encoding.Default)
-                            Dim Str_sw1 As String = obj_cnt_principal.GetFile("##CONTENEDOR_i")
-                            sw1.Write(Str_sw1)
+                            sw1.Write(obj_cnt_principal.GetFile("##CONTENEDOR_i"))
                         End Using
 
                         Using sw2 As New StreamWriter(CntSecundario_s, False, System.Text.Encoding.Default)
-                            Dim Str_sw2 As String = obj_cnt_principal.GetFile("##CONTENEDOR_s")
-                            sw2.Write(Str_sw2)
+                            sw2.Write(obj_cnt_principal.GetFile("##CONTENEDOR_s"))
                         End Using
 
                         Using sw3 As New StreamWriter(CntSecundario_d, False, System.Text.Encoding.Default)
-                            Dim Str_sw3 As String = obj_cnt_principal.GetFile("##CONTENEDOR_d")
-                            sw3.Write(Str_sw3)
+                            sw3.Write(obj_cnt_principal.GetFile("##CONTENEDOR_d"))
                         End Using
 
 
@@ -428,7 +424,7 @@ Partial Public Class main
 
                         Dim frmChecks As New TitulosCNT
 
-                        Dim contadorScores As Integer = 0
+                        Dim fila_nueva As Integer = 0
 
                         frmChecks.NOMBRE_CNT.Text = System.IO.Path.GetFileNameWithoutExtension(contenedor)
                         If frmChecks.NOMBRE_CNT.Text = "" Then
@@ -442,9 +438,9 @@ Partial Public Class main
                             If itm <> "" And itm <> Nothing Then
 
                                 frmChecks.lista.Rows.Add()
-                                contadorScores = frmChecks.lista.Rows.Count - 1
-                                frmChecks.lista.Item(0, contadorScores).Value = True
-                                frmChecks.lista.Item(1, contadorScores).Value = itm
+                                fila_nueva = frmChecks.lista.Rows.Count - 1
+                                frmChecks.lista.Item(0, fila_nueva).Value = True
+                                frmChecks.lista.Item(1, fila_nueva).Value = itm
 
                             End If
                         Next
@@ -524,15 +520,15 @@ Partial Public Class main
                         LiberarMemoria(60)
 
                         '//LISTA SUPERIOR
-                        Dim c_seleccionados_en_lista_superior As Integer = 0
+                        Dim fila_check As Integer = 0
 
-                        While c_seleccionados_en_lista_superior < frmChecks.lista.Rows.Count
+                        While fila_check < frmChecks.lista.Rows.Count
 
                             goProgress.NoCancelable()
-                            PROGRESO("2", frmChecks.lista.Rows.Count, c_seleccionados_en_lista_superior, "Agregando filas importadas..")
+                            PROGRESO("2", frmChecks.lista.Rows.Count, fila_check, "Agregando filas importadas..")
 
-                            Dim seleccionado As Boolean = frmChecks.lista.Item(frmChecks.c0.Index, c_seleccionados_en_lista_superior).Value
-                            Dim item_str3 As String = frmChecks.lista.Item(frmChecks.c1.Index, c_seleccionados_en_lista_superior).Value
+                            Dim seleccionado As Boolean = frmChecks.lista.Item(frmChecks.c0.Index, fila_check).Value
+                            Dim item_str3 As String = frmChecks.lista.Item(frmChecks.c1.Index, fila_check).Value
 
                             If seleccionado = True Then
 
@@ -542,10 +538,10 @@ Partial Public Class main
                                 If lb_temp2.Items.Contains(item_str3) = False Then
 
                                     Try
-                                        Dim cnt_score As String = obj_cnt_data.GetStr(item_str3)
-                                        Dim arr_cnt_score() = cnt_score.Split(CChar(":"))
+                                        Dim cnt_datos As String = obj_cnt_data.GetStr(item_str3)
+                                        Dim arr_cnt_datos() = cnt_datos.Split(CChar(":"))
 
-                                        If AgregarRowFromCNT(item_str3, arr_cnt_score, lb_temp2, ElijoImportarScorePersonal) = True Then
+                                        If AgregarRowFromCNT(item_str3, arr_cnt_datos, lb_temp2, ElijoImportarScorePersonal) = True Then
                                             Contador_1 += 1
 
                                             '//GUARDAR SINOPSIS (3)
@@ -565,16 +561,16 @@ Partial Public Class main
                                             Try
 
 
-                                                Dim ubicacionFinalImg_actors As String = Sistema.d_imagenes & item_str3 & ".jpg"
+                                                Dim ubicacion_caratula As String = Sistema.d_imagenes & item_str3 & ".jpg"
 
-                                                Dim pic_actors As New PictureBox
-                                                pic_actors.Image = obj_cnt_imagen.GetImagen(item_str3)
-                                                pic_actors.SizeMode = PictureBoxSizeMode.AutoSize
+                                                Dim pic_caratula As New PictureBox
+                                                pic_caratula.Image = obj_cnt_imagen.GetImagen(item_str3)
+                                                pic_caratula.SizeMode = PictureBoxSizeMode.AutoSize
 
-                                                If GuardarImgFromPicturebox(pic_actors, ubicacionFinalImg_actors) = True Then
+                                                If GuardarImgFromPicturebox(pic_caratula, ubicacion_caratula) = True Then
                                                     Actualizar_imagenes_version_1_5("", False, False)
                                                 End If
-                                                pic_actors.Dispose()
+                                                pic_caratula.Dispose()
 
 
                                             Catch ex As Exception
@@ -605,7 +601,7 @@ Partial Public Class main
                                 End If
                             End If
 
-                            c_seleccionados_en_lista_superior += 1
+                            fila_check += 1
                         End While
 
                         LiberarMemoria(60)

@@ -155,14 +155,14 @@ Partial Public Class main
             Try
                 Dim w As New StreamWriter(destino, False, System.Text.Encoding.Default)
                 w.WriteLine(linea_csv(New Object() {"Título", "Puntuación", "Director", "País", "Género", "Año", "Reparto"}))
-                For num_total As Integer = 0 To tabla.Rows.Count - 1
-                    PROGRESO("3", tabla.Rows.Count, num_total, "Exportando..")
+                For fila As Integer = 0 To tabla.Rows.Count - 1
+                    PROGRESO("3", tabla.Rows.Count, fila, "Exportando..")
                     Dim exportar_fila As Boolean = (TIPO = "bbdd" Or TIPO = "tabla")
-                    If TIPO = "seleccion" Then exportar_fila = tabla.Rows(num_total).Selected
-                    If exportar_fila And Not tabla.Rows(num_total).IsNewRow Then
+                    If TIPO = "seleccion" Then exportar_fila = tabla.Rows(fila).Selected
+                    If exportar_fila And Not tabla.Rows(fila).IsNewRow Then
                         Dim valores(columnas.Length - 1) As Object
                         For c As Integer = 0 To columnas.Length - 1
-                            valores(c) = tabla.Item(columnas(c).Index, num_total).Value
+                            valores(c) = tabla.Item(columnas(c).Index, fila).Value
                         Next
                         w.WriteLine(linea_csv(valores))
                         num_pelicula = num_pelicula + 1
