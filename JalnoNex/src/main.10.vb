@@ -15,7 +15,7 @@ Partial Public Class main
         ' Nothing is cleared or loaded unless LOGUEADO is True.
         If LOGUEADO = True Then
             Dim p As PELICULA
-            Dim cprogress As Object = 0
+            Dim fila_aux As Object = 0
             Dim row As Object = 0
             Dim contador As Integer = 0
             Dim titulo_aux As String = ""
@@ -102,7 +102,7 @@ Partial Public Class main
 
             End Try
 
-            cprogress = 0
+            fila_aux = 0
             row = 0
 
             ' Sorting before the match loop means that when the catalogue holds the same title
@@ -121,15 +121,15 @@ Partial Public Class main
                     PROGRESO("2", lista.Rows.Count, row, "Cargando información desde la base de datos [" & row & "/" & lista.Rows.Count & "]")
                 End If
 
-                cprogress = 0
+                fila_aux = 0
                 peli = False
 
                 ' This is a linear scan of the whole catalogue for every list row, so the cost is
                 ' rows × catalogue entries. Titles match ignoring case and the accented vowels
                 ' handled by QuitarAcentos; other differences, such as ñ, still count.
-                While cprogress < lista_aux.Rows.Count
+                While fila_aux < lista_aux.Rows.Count
 
-                    titulo_aux = CStr(lista_aux.Item(a4.Index, CInt(cprogress)).Value)
+                    titulo_aux = CStr(lista_aux.Item(a4.Index, CInt(fila_aux)).Value)
                     FiltrarCadenas(titulo_aux, True)
 
                     QuitarAcentos(p_titulo)
@@ -141,7 +141,7 @@ Partial Public Class main
                     End If
 
                     peli = False
-                    cprogress = cprogress + 1
+                    fila_aux = fila_aux + 1
 
                 End While
 
@@ -149,15 +149,15 @@ Partial Public Class main
                 ' are written.
                 If peli = True Then
 
-                    p.NOMBRE = CStr(lista_aux.Item(a4.Index, CInt(cprogress)).Value)
-                    p.PUNTUACION = CStr(lista_aux.Item(a5.Index, CInt(cprogress)).Value)
-                    p.ACTORES = CStr(lista_aux.Item(a6.Index, CInt(cprogress)).Value)
-                    p.DIRECTOR = CStr(lista_aux.Item(a7.Index, CInt(cprogress)).Value)
-                    p.PAIS = CStr(lista_aux.Item(a8.Index, CInt(cprogress)).Value)
-                    p.GENERO = CStr(lista_aux.Item(a9.Index, CInt(cprogress)).Value)
-                    p.AÑO = CStr(lista_aux.Item(a10.Index, CInt(cprogress)).Value)
-                    p.CALIDAD = CStr(lista_aux.Item(a11.Index, CInt(cprogress)).Value)
-                    p.BLOQUEO = CStr(lista_aux.Item(a1.Index, CInt(cprogress)).Value)
+                    p.NOMBRE = CStr(lista_aux.Item(a4.Index, CInt(fila_aux)).Value)
+                    p.PUNTUACION = CStr(lista_aux.Item(a5.Index, CInt(fila_aux)).Value)
+                    p.ACTORES = CStr(lista_aux.Item(a6.Index, CInt(fila_aux)).Value)
+                    p.DIRECTOR = CStr(lista_aux.Item(a7.Index, CInt(fila_aux)).Value)
+                    p.PAIS = CStr(lista_aux.Item(a8.Index, CInt(fila_aux)).Value)
+                    p.GENERO = CStr(lista_aux.Item(a9.Index, CInt(fila_aux)).Value)
+                    p.AÑO = CStr(lista_aux.Item(a10.Index, CInt(fila_aux)).Value)
+                    p.CALIDAD = CStr(lista_aux.Item(a11.Index, CInt(fila_aux)).Value)
+                    p.BLOQUEO = CStr(lista_aux.Item(a1.Index, CInt(fila_aux)).Value)
 
                     If p.BLOQUEO.Contains("99") Then
                         lista.Item(clock.Index, CInt(row)).Value = rate99.Image
@@ -198,36 +198,36 @@ Partial Public Class main
                         ' d_imagenes.
                         If (imagen = True) And (sinopsis = True) Then
 
-                            lista.Item(cimagen.Index, CInt(crow)).Value = logo_3_on.Image
-                            lista.Item(cis_index.Index, CInt(crow)).Value = "3"
+                            lista.Item(cimagen.Index, crow).Value = logo_3_on.Image
+                            lista.Item(cis_index.Index, crow).Value = "3"
 
                         ElseIf (imagen = False) And (sinopsis = True) Then
 
-                            lista.Item(cimagen.Index, CInt(crow)).Value = logo_2_on.Image
-                            lista.Item(cis_index.Index, CInt(crow)).Value = "2"
+                            lista.Item(cimagen.Index, crow).Value = logo_2_on.Image
+                            lista.Item(cis_index.Index, crow).Value = "2"
 
                         ElseIf (imagen = True) And (sinopsis = False) Then
 
-                            lista.Item(cimagen.Index, CInt(crow)).Value = logo_1_on.Image
-                            lista.Item(cis_index.Index, CInt(crow)).Value = "1"
+                            lista.Item(cimagen.Index, crow).Value = logo_1_on.Image
+                            lista.Item(cis_index.Index, crow).Value = "1"
 
                         ElseIf (imagen = False) And (sinopsis = False) Then
-                            lista.Item(cimagen.Index, CInt(crow)).Value = img_NULL.Image
-                            lista.Item(cis_index.Index, CInt(crow)).Value = "0"
+                            lista.Item(cimagen.Index, crow).Value = img_NULL.Image
+                            lista.Item(cis_index.Index, crow).Value = "0"
 
                         Else
-                            lista.Item(cimagen.Index, CInt(crow)).Value = img_NULL.Image
-                            lista.Item(cis_index.Index, CInt(crow)).Value = "0"
+                            lista.Item(cimagen.Index, crow).Value = img_NULL.Image
+                            lista.Item(cis_index.Index, crow).Value = "0"
 
                         End If
 
                         If Prestada(nombre) = True Then
-                            lista.Item(cprestada.Index, CInt(crow)).Value = logo_prestado.Image
-                            lista.Item(cp_index.Index, CInt(crow)).Value = "1"
+                            lista.Item(cprestada.Index, crow).Value = logo_prestado.Image
+                            lista.Item(cp_index.Index, crow).Value = "1"
 
                         Else
-                            lista.Item(cprestada.Index, CInt(crow)).Value = img_NULL.Image
-                            lista.Item(cp_index.Index, CInt(crow)).Value = "0"
+                            lista.Item(cprestada.Index, crow).Value = img_NULL.Image
+                            lista.Item(cp_index.Index, crow).Value = "0"
 
                         End If
 
@@ -363,7 +363,7 @@ Partial Public Class main
     End Sub
     Public Sub copiar_archivo_seleccionado()
 
-        Dim balance As Integer
+        Dim fila As Integer
         Dim archivo As String = ""
         Dim pregunta As info_avanzada
 
@@ -380,13 +380,13 @@ Partial Public Class main
         End If
 
         ' The index is used on whichever grid is visible, lista or lista_filtrado.
-        balance = ObtenerRowSelected()
+        fila = ObtenerRowSelected()
 
         If lista.Visible = True Then
-            archivo = CStr(lista.Item(cdir.Index, balance).Value)
+            archivo = CStr(lista.Item(cdir.Index, fila).Value)
 
         Else
-            archivo = CStr(lista_filtrado.Item(c3.Index, balance).Value)
+            archivo = CStr(lista_filtrado.Item(c3.Index, fila).Value)
 
         End If
 
@@ -493,7 +493,7 @@ Partial Public Class main
         new_renombre.nombre.AutoCompleteCustomSource.Clear()
         new_renombre.nombre.AutoCompleteCustomSource.Add(titulo)
 
-        new_renombre.nombre.Text = CStr(titulo)
+        new_renombre.nombre.Text = titulo
 
         If new_renombre.ShowDialog = vbOK Then
 

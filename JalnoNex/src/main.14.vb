@@ -282,14 +282,12 @@ Partial Public Class main
             ' search box keeps its previous text, but NewBusqueda still runs after the Try.
             If nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
-                ' This local shadows the lista grid for the rest of the block. lista.lista below
-                ' is the dialog's own control, not the grid.
-                Dim lista As New SeleccionIndividual
-                lista.MOSTRAR_CADENA_ORIGINAL = False
-                lista.VALOR = nuevo_valor
-                Dim opcion = (lista.ShowDialog)
+                Dim seleccion As New SeleccionIndividual
+                seleccion.MOSTRAR_CADENA_ORIGINAL = False
+                seleccion.VALOR = nuevo_valor
+                Dim opcion = (seleccion.ShowDialog)
                 If opcion = Windows.Forms.DialogResult.Yes Then
-                    nuevo_valor = lista.lista.Text ' Dato seleccionado IMPORTANTISIMO DATO CLAVE
+                    nuevo_valor = seleccion.lista.Text ' Dato seleccionado IMPORTANTISIMO DATO CLAVE
                     CambiarCampoBusqueda(nuevo_valor)
                 End If
             Else
@@ -316,11 +314,11 @@ Partial Public Class main
             ' Yes answer, the previous search text stays.
             If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
-                Dim lista As New SeleccionIndividual
-                lista.VALOR = nuevo_valor
-                Dim opcion = (lista.ShowDialog)
+                Dim seleccion As New SeleccionIndividual
+                seleccion.VALOR = nuevo_valor
+                Dim opcion = (seleccion.ShowDialog)
                 If opcion = Windows.Forms.DialogResult.Yes Then
-                    nuevo_valor = lista.lista.Text
+                    nuevo_valor = seleccion.lista.Text
                     CambiarCampoBusqueda(nuevo_valor)
                 End If
             Else
@@ -345,11 +343,11 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = True
             If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
-                Dim lista As New SeleccionIndividual
-                lista.VALOR = nuevo_valor
-                Dim opcion = (lista.ShowDialog)
+                Dim seleccion As New SeleccionIndividual
+                seleccion.VALOR = nuevo_valor
+                Dim opcion = (seleccion.ShowDialog)
                 If opcion = Windows.Forms.DialogResult.Yes Then
-                    nuevo_valor = lista.lista.Text
+                    nuevo_valor = seleccion.lista.Text
                     CambiarCampoBusqueda(nuevo_valor)
                 End If
             Else
@@ -374,11 +372,11 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = True
             If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
-                Dim lista As New SeleccionIndividual
-                lista.VALOR = nuevo_valor
-                Dim opcion = (lista.ShowDialog)
+                Dim seleccion As New SeleccionIndividual
+                seleccion.VALOR = nuevo_valor
+                Dim opcion = (seleccion.ShowDialog)
                 If opcion = Windows.Forms.DialogResult.Yes Then
-                    nuevo_valor = lista.lista.Text
+                    nuevo_valor = seleccion.lista.Text
                     CambiarCampoBusqueda(nuevo_valor)
                 End If
             Else
@@ -425,11 +423,11 @@ Partial Public Class main
             GLOBAL_HACER_BUSQ = True
             If nuevo_valor IsNot Nothing AndAlso nuevo_valor.Contains(",") Then
                 OcultarGlobales(True)
-                Dim lista As New SeleccionIndividual
-                lista.VALOR = nuevo_valor
-                Dim opcion = (lista.ShowDialog)
+                Dim seleccion As New SeleccionIndividual
+                seleccion.VALOR = nuevo_valor
+                Dim opcion = (seleccion.ShowDialog)
                 If opcion = Windows.Forms.DialogResult.Yes Then
-                    nuevo_valor = lista.lista.Text
+                    nuevo_valor = seleccion.lista.Text
                     CambiarCampoBusqueda(nuevo_valor)
                 End If
             Else

@@ -353,14 +353,14 @@ Partial Public Class main
             Dim ix As Integer = 0
             Dim itemp As Integer = 0
             Dim tit_lista1 As String = ""
-            Dim tit_lista3 As String
-            Dim tit_lista5 As String
-            Dim tit_lista8 As String
-            Dim tit_lista9 As String
-            Dim tit_lista10 As String
-            Dim tit_listan As String
-            Dim strw_normal As String
-            Dim strw As String
+            Dim actores As String
+            Dim director As String
+            Dim pais As String
+            Dim año As String
+            Dim calidad As String
+            Dim genero As String
+            Dim titulo_filtrado As String
+            Dim puntuacion As String
 
             While ix < lista_filtrado.Rows.Count
                 ' On each new filtered row, jump past the increment so the current lista row is
@@ -376,33 +376,33 @@ evaluar:
                 End If
                 'valores  normales 
                 tit_lista1 = lista(ctitulo.Index, itemp).Value
-                strw_normal = lista_filtrado(c4.Index, ix).Value
+                titulo_filtrado = lista_filtrado(c4.Index, ix).Value
                 'the same?
-                If tit_lista1 = strw_normal Then
+                If tit_lista1 = titulo_filtrado Then
                     'check all 
                     tit_lista1 = lista_filtrado(c1.Index, ix).Value
-                    strw = lista_filtrado(c5.Index, ix).Value
+                    puntuacion = lista_filtrado(c5.Index, ix).Value
 
-                    tit_lista3 = lista_filtrado(c6.Index, ix).Value
-                    tit_lista5 = lista_filtrado(c7.Index, ix).Value
-                    tit_lista8 = lista_filtrado(c8.Index, ix).Value
+                    actores = lista_filtrado(c6.Index, ix).Value
+                    director = lista_filtrado(c7.Index, ix).Value
+                    pais = lista_filtrado(c8.Index, ix).Value
 
-                    tit_listan = lista_filtrado(c9.Index, ix).Value
-                    tit_lista9 = lista_filtrado(c10.Index, ix).Value
-                    tit_lista10 = lista_filtrado(c11.Index, ix).Value
+                    genero = lista_filtrado(c9.Index, ix).Value
+                    año = lista_filtrado(c10.Index, ix).Value
+                    calidad = lista_filtrado(c11.Index, ix).Value
 
                     ' Only these columns are written back: c1 to clock_index, c5 to cestado, c6 to
                     ' cactores, c7 to cdirector, c8 to cpais, c9 to cgenero, c10 to caño and c11
                     ' to ccalidad.
                     lista(clock_index.Index, itemp).Value = tit_lista1
                     lista(clock.Index, itemp).Value = GetRateImage(tit_lista1)
-                    lista(cestado.Index, itemp).Value = strw
-                    lista(cactores.Index, itemp).Value = tit_lista3
-                    lista(cdirector.Index, itemp).Value = tit_lista5
-                    lista(cpais.Index, itemp).Value = tit_lista8
-                    lista(cgenero.Index, itemp).Value = tit_listan
-                    lista(caño.Index, itemp).Value = tit_lista9
-                    lista(ccalidad.Index, itemp).Value = tit_lista10
+                    lista(cestado.Index, itemp).Value = puntuacion
+                    lista(cactores.Index, itemp).Value = actores
+                    lista(cdirector.Index, itemp).Value = director
+                    lista(cpais.Index, itemp).Value = pais
+                    lista(cgenero.Index, itemp).Value = genero
+                    lista(caño.Index, itemp).Value = año
+                    lista(ccalidad.Index, itemp).Value = calidad
                     'not the same 
                 Else
                     GoTo siguiente_valor
@@ -418,11 +418,9 @@ evaluar:
     Sub filtrar(ByVal criterio As String)
         Try
 
-            Dim n_campo As Integer = 0
             Dim tf As Integer = 0
             Dim tb As Integer = 0 ' indicie buscado 
 
-            Dim filas() As String
             Dim col1 As String = ""  ' la tabla
             Dim col2 As String = ""  ' la busqueda
 
@@ -445,7 +443,6 @@ evaluar:
 
 
             tf = 0
-            n_campo = Len(criterio)
             tb = 0
 
             ' Maps the t_busq index to a grid column. Any index beyond 11 leaves tb at 0.
@@ -476,7 +473,6 @@ evaluar:
                     tb = cestado.Index
             End Select
 
-            filas = Nothing
             While tf < lista.Rows.Count
                 If criterio <> "" Then
                     PROGRESO("3", lista.Rows.Count, tf, "Filtrando (" + CStr(tf) + "/" + CStr(lista.Rows.Count) + ")..")
@@ -629,20 +625,20 @@ evaluar:
         Try
             If dato.Length >= 2 Then
                 If dato(0) <> "" And dato(1) <> "" Then
-                    Dim min, max As Integer
-                    max = CInt(dato(0))
-                    min = CInt(dato(1))
+                    Dim hasta, desde As Integer
+                    desde = CInt(dato(0))
+                    hasta = CInt(dato(1))
                     Dim aux As Integer = 0
                     Dim it As Integer = 0
-                    ' After this swap, max holds the lower bound and min the upper one, so the
+                    ' After this swap, desde holds the lower bound and hasta the upper one, so the
                     ' loop always counts upward.
-                    If min < max Then
-                        aux = max
-                        max = min
-                        min = aux
+                    If hasta < desde Then
+                        aux = desde
+                        desde = hasta
+                        hasta = aux
                     End If
-                    it = max
-                    While it <= min
+                    it = desde
+                    While it <= hasta
                         ' This is a substring test, so "19951" also matches 1995. A wide range
                         ' costs one Contains call per integer.
                         If valor_fila.Contains(CStr(it)) Then

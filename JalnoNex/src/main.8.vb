@@ -190,7 +190,7 @@ Partial Public Class main
             Dim DIRECTOR As String = ""
             Dim GENERO As String = ""
             Dim AÑO As String = ""
-            Dim DI As String = ""
+            Dim PAIS As String = ""
 
             'creamos request and response object
             Dim req As System.Net.WebRequest
@@ -289,15 +289,15 @@ Partial Public Class main
                             Dim ii As Integer = 0
                             While ii < trozos.Length
                                 If Not trozos(ii).Contains("/") Then
-                                    Dim actorX As String = trozos(ii)
-                                    While actorX.StartsWith(" ")
-                                        actorX = actorX.Substring(1)
+                                    Dim directorX As String = trozos(ii)
+                                    While directorX.StartsWith(" ")
+                                        directorX = directorX.Substring(1)
                                     End While
-                                    If Not actorX = "" Then
+                                    If Not directorX = "" Then
                                         If DIRECTOR = "" Then
-                                            DIRECTOR = actorX
+                                            DIRECTOR = directorX
                                         Else
-                                            DIRECTOR += ", " + actorX
+                                            DIRECTOR += ", " + directorX
                                         End If
                                     End If
                                 End If
@@ -336,15 +336,15 @@ Partial Public Class main
                             HTML_secundario = HTML_secundario.Replace("""", "'")
                             HTML_secundario = HTML_secundario.Replace("title='", "·").Replace("' border='", "·")
                             Dim trozos() As String = HTML_secundario.Split("·")
-                            DI = trozos(1)
+                            PAIS = trozos(1)
                             Exit While
                         End If
                     End While
                     End Using
                 Catch ex As Exception
-                    DI = ""
+                    PAIS = ""
                 End Try
-                If Not DI = "" Then t.PAIS = DI
+                If Not PAIS = "" Then t.PAIS = PAIS
                 Try
                     HTML_secundario = ""
                     Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
@@ -398,15 +398,15 @@ Partial Public Class main
                             While ii < trozos.Length
                                 ' Pieces holding "<" are leftover markup, not genre names.
                                 If Not trozos(ii).Contains("/") And Not trozos(ii).Contains("<") Then
-                                    Dim actorX As String = trozos(ii)
-                                    While actorX.StartsWith(" ")
-                                        actorX = actorX.Substring(1)
+                                    Dim generoX As String = trozos(ii)
+                                    While generoX.StartsWith(" ")
+                                        generoX = generoX.Substring(1)
                                     End While
-                                    If Not actorX = "" Then
+                                    If Not generoX = "" Then
                                         If GENERO = "" Then
-                                            GENERO = actorX
+                                            GENERO = generoX
                                         Else
-                                            GENERO += ", " + actorX
+                                            GENERO += ", " + generoX
                                         End If
                                     End If
                                 End If
@@ -418,7 +418,6 @@ Partial Public Class main
                     End While
                     End Using
                 Catch ex As Exception
-                    DI = ""
                 End Try
                 If Not GENERO = "" Then t.GENERO = GENERO
 

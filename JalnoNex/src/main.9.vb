@@ -401,23 +401,23 @@ Partial Public Class main
     Function BuscarSimilitudes(ByVal titulo_buscado As String, ByVal R As Integer)
         Try
             Dim CONTADOR As Integer = 0
-            Dim pa1 As String = "" 'entrada
+            Dim titulo_aux As String = "" 'entrada
             Dim similares = ""
             FiltrarCadenas(titulo_buscado, True)
 
             While CONTADOR < lista_aux.Rows.Count
-                pa1 = lista_aux.Item(a4.Index, CONTADOR).Value.ToString.ToLower
+                titulo_aux = lista_aux.Item(a4.Index, CONTADOR).Value.ToString.ToLower
 
                 ' A match is when either title contains the other, ignoring case: "alien" and
                 ' "aliens" match, while an exact equal is skipped by the next test. An empty
                 ' searched title is contained in every entry, so every entry with a non-empty
                 ' title is offered.
-                If pa1.Contains(titulo_buscado.ToLower) Or titulo_buscado.ToLower.Contains(pa1) Then
-                    If pa1 <> titulo_buscado.ToLower Then
+                If titulo_aux.Contains(titulo_buscado.ToLower) Or titulo_buscado.ToLower.Contains(titulo_aux) Then
+                    If titulo_aux <> titulo_buscado.ToLower Then
                         If similares = "" Then
-                            similares = pa1
-                        ElseIf Not ("," & similares & ",").Contains("," & pa1 & ",") Then
-                            similares += "," & pa1
+                            similares = titulo_aux
+                        ElseIf Not ("," & similares & ",").Contains("," & titulo_aux & ",") Then
+                            similares += "," & titulo_aux
                         End If
                     End If
                 End If
@@ -427,19 +427,19 @@ Partial Public Class main
 
             Dim actual = ""
             If similares <> "" Then
-                Dim VALOR As New SeleccionIndividual
-                VALOR.MOSTRAR_CADENA_ORIGINAL = False
-                VALOR.aviso.Text = "Entradas similares a '" & titulo_buscado & "'"
-                VALOR.VALOR = similares
-                If VALOR.ShowDialog = DialogResult.Yes Then
+                Dim seleccion As New SeleccionIndividual
+                seleccion.MOSTRAR_CADENA_ORIGINAL = False
+                seleccion.aviso.Text = "Entradas similares a '" & titulo_buscado & "'"
+                seleccion.VALOR = similares
+                If seleccion.ShowDialog = DialogResult.Yes Then
                     CONTADOR = 0
                     'buscar fila con el valor seleccionado
                     While CONTADOR < lista_aux.Rows.Count
                         'capturo una entrada de la lista auxiliar
-                        pa1 = lista_aux.Item(a4.Index, CONTADOR).Value.ToString.ToLower
+                        titulo_aux = lista_aux.Item(a4.Index, CONTADOR).Value.ToString.ToLower
 
                         'comparo si ha sido el elemento seleccionado
-                        If pa1 = VALOR.lista.Text.ToLower Then
+                        If titulo_aux = seleccion.lista.Text.ToLower Then
                             'si lo ha sido leo sus datos y los salvo en mi entidad
                             Dim info_pelicula As New PELICULA
                             info_pelicula.NOMBRE = CType(lista_aux.Item(a4.Index, CONTADOR).Value, String)

@@ -202,7 +202,7 @@ NEW_BUCLE_STRING:
 
         Dim str_PUNTUACION, str_ACTORES, str_DIRECTOR, str_PAIS, str_GENERO As String
         Dim str_AÑO, str_CALIDAD, str_FORMATO, str_CLOCK_INDEX As String
-        Dim int_RATE As Integer
+        Dim id_pelicula As Integer
         Dim NUEVO As info_avanzada
         Dim str_typo_PELICULA As PELICULA
 
@@ -228,7 +228,7 @@ NEW_BUCLE_STRING:
             Index_A = 0
             Index_B = 0
             Index_C = 0
-            int_RATE = 0
+            id_pelicula = 0
             BOOLEANO_EXISTE = False
             TITULO = ""
             datos_temp = ""
@@ -511,11 +511,11 @@ SALIR_BUCLE_DATOS:
                             ' The ids run 1, 2, 3 in written order and are regenerated on every
                             ' save; skipped empty or repeated titles leave no gaps. For titles
                             ' "A", "", "A", "B" the ids are 1 for A and 2 for B.
-                            int_RATE = int_RATE + 1
+                            id_pelicula = id_pelicula + 1
 
                             TMP_LISTA.Items.Add(str_typo_PELICULA.NOMBRE)
 
-                            objWriter.WriteLine("<PELICULA id=" & Chr(34) & int_RATE & Chr(34) & ">")
+                            objWriter.WriteLine("<PELICULA id=" & Chr(34) & id_pelicula & Chr(34) & ">")
                             objWriter.WriteLine("<NOMBRE> " & str_typo_PELICULA.NOMBRE & " </NOMBRE>")
                             objWriter.WriteLine("<PUNTUACION> " & str_typo_PELICULA.PUNTUACION & " </PUNTUACION>")
                             objWriter.WriteLine("<ACTORES> " & str_typo_PELICULA.ACTORES & " </ACTORES>")
