@@ -221,7 +221,6 @@ Partial Public Class main
         End Try
     End Function
     Public Function SizeFolder(ByVal PROG_DIR As String) As String
-        Dim SizeDirectoryFinal As String
         Try
             If My.Computer.FileSystem.DirectoryExists(PROG_DIR) = False Then
                 SizeFolder = "0 Bytes"
@@ -232,7 +231,7 @@ Partial Public Class main
             Dim Value As Long
             Dim KB As Long = 0
             Dim MB As Long = 0
-            Dim Bytes As Long = 0
+            Dim GB As Long = 0
             Dim TB As Long = 0
             If My.Computer.FileSystem.DirectoryExists(PROG_DIR) Then
                 SizeDirectory = GetFolderSize(PROG_DIR, True)
@@ -240,12 +239,12 @@ Partial Public Class main
                     SizeDirectory = "N/D"
                 Else
                     Value = CLng(SizeDirectory)
-                    KB = 0 : MB = 0 : Bytes = 0 : TB = 0
-                    KB = (Value \ 1024) : MB = (KB \ 1024) : Bytes = (MB \ 1024) : TB = (Bytes \ 1024)
+                    KB = 0 : MB = 0 : GB = 0 : TB = 0
+                    KB = (Value \ 1024) : MB = (KB \ 1024) : GB = (MB \ 1024) : TB = (GB \ 1024)
                     If TB <> 0 Then
                         SizeDirectory = CStr(TB) & " TBytes"
-                    ElseIf Bytes <> 0 Then
-                        SizeDirectory = CStr(Bytes) & " GBytes"
+                    ElseIf GB <> 0 Then
+                        SizeDirectory = CStr(GB) & " GBytes"
                     ElseIf MB <> 0 Then
                         SizeDirectory = CStr(MB) & " MBytes"
                     ElseIf KB <> 0 Then
@@ -259,8 +258,7 @@ Partial Public Class main
             Else
                 SizeDirectory = "N/D"
             End If
-            SizeDirectoryFinal = SizeDirectory
-            SizeFolder = SizeDirectoryFinal
+            SizeFolder = SizeDirectory
         Catch ex As Exception
             SizeFolder = "Error al procesar"
         End Try
@@ -473,20 +471,20 @@ Partial Public Class main
 
     End Sub
     Public Sub checkMenuContextualVisibilidad()
-        Dim t As Boolean = goCFG.OPC_Contextual1.Checked ''' menu 1
-        Dim f As Boolean = goCFG.OPC_Contextual2.Checked ''' menu 2
-        Dim r As Boolean = goCFG.OPC_Contextual3.Checked ''' menu 3
-        Dim pf As Boolean = goCFG.OPC_Contextual4.Checked ''' menu 4
-        Dim pr As Boolean = goCFG.OPC_Contextual5.Checked ''' menu 5
-        Dim pl As Boolean = goCFG.OPC_Contextual6.Checked ''' menu 6
+        Dim contextual1 As Boolean = goCFG.OPC_Contextual1.Checked ''' menu 1
+        Dim contextual2 As Boolean = goCFG.OPC_Contextual2.Checked ''' menu 2
+        Dim contextual3 As Boolean = goCFG.OPC_Contextual3.Checked ''' menu 3
+        Dim contextual4 As Boolean = goCFG.OPC_Contextual4.Checked ''' menu 4
+        Dim contextual5 As Boolean = goCFG.OPC_Contextual5.Checked ''' menu 5
+        Dim contextual6 As Boolean = goCFG.OPC_Contextual6.Checked ''' menu 6
 
         If CuentaAdministrador = False Then
             btn_gestor_archivos.Visible = False
             CargarUbicacionArchivo.Visible = False
         Else
-            btn_gestor_archivos.Visible = t
+            btn_gestor_archivos.Visible = contextual1
 
-            CargarUbicacionArchivo.Visible = t
+            CargarUbicacionArchivo.Visible = contextual1
         End If
 
 
@@ -498,53 +496,53 @@ Partial Public Class main
             Rellenar5.Visible = False
             Rellenar6.Visible = False
         Else
-            sp1.Visible = f
-            sp2.Visible = f
-            sp3.Visible = f
-            Rellenar4.Visible = f
-            Rellenar5.Visible = f
-            Rellenar6.Visible = f
+            sp1.Visible = contextual2
+            sp2.Visible = contextual2
+            sp3.Visible = contextual2
+            Rellenar4.Visible = contextual2
+            Rellenar5.Visible = contextual2
+            Rellenar6.Visible = contextual2
         End If
 
-        sp4.Visible = r
-        sp5.Visible = r
-        sp6.Visible = r
-        BuscarVideos1.Visible = r
-        BuscarPor0.Visible = r
-        BuscarPor1.Visible = r
-        BuscarPor2.Visible = r
-        BuscarPor3.Visible = r
-        BuscarPor4.Visible = r
-        BuscarPor5.Visible = r
-        BuscarPor6.Visible = r
-        BuscarPor7.Visible = r
-        BuscarPor10.Visible = r
-        BuscarPor11.Visible = r
+        sp4.Visible = contextual3
+        sp5.Visible = contextual3
+        sp6.Visible = contextual3
+        BuscarVideos1.Visible = contextual3
+        BuscarPor0.Visible = contextual3
+        BuscarPor1.Visible = contextual3
+        BuscarPor2.Visible = contextual3
+        BuscarPor3.Visible = contextual3
+        BuscarPor4.Visible = contextual3
+        BuscarPor5.Visible = contextual3
+        BuscarPor6.Visible = contextual3
+        BuscarPor7.Visible = contextual3
+        BuscarPor10.Visible = contextual3
+        BuscarPor11.Visible = contextual3
 
-        sp7.Visible = pf
-        sp8.Visible = pf
-        sp9.Visible = pf
-        BuscarVideos2.Visible = pf
-        BuscarPor8.Visible = pf
-        BuscarPor9.Visible = pf
+        sp7.Visible = contextual4
+        sp8.Visible = contextual4
+        sp9.Visible = contextual4
+        BuscarVideos2.Visible = contextual4
+        BuscarPor8.Visible = contextual4
+        BuscarPor9.Visible = contextual4
 
-        sp10.Visible = pr
-        sp11.Visible = pr
-        sp12.Visible = pr
-        btn_recom1.Visible = pr
-        btn_recom2.Visible = pr
-        sp13.Visible = pr
-        btn_recom3.Visible = pr
-        btn_recom4.Visible = pr
+        sp10.Visible = contextual5
+        sp11.Visible = contextual5
+        sp12.Visible = contextual5
+        btn_recom1.Visible = contextual5
+        btn_recom2.Visible = contextual5
+        sp13.Visible = contextual5
+        btn_recom3.Visible = contextual5
+        btn_recom4.Visible = contextual5
 
         If CuentaAdministrador = False Then
             sp14.Visible = False
             btn_prestar.Visible = False
             btn_devolver.Visible = False
         Else
-            sp14.Visible = pr
-            btn_prestar.Visible = pl
-            btn_devolver.Visible = pl
+            sp14.Visible = contextual5
+            btn_prestar.Visible = contextual6
+            btn_devolver.Visible = contextual6
 
         End If
 
@@ -556,7 +554,6 @@ Partial Public Class main
             ' AVISOS SOBRE NOVEDADES
             '' COMPROBAMOS SI EXISTE REGISTRO DE VERSIONES
             Dim lector As System.IO.StreamReader
-            Dim Linea = ""
 
 
             Dim newslog As Integer
@@ -719,8 +716,8 @@ Partial Public Class main
 
     End Sub
     Public Function HayFilasSeleccionadas() As Boolean
-        Dim dtg As New DataGridView
-        Dim rows_count = 0
+        Dim dtg As DataGridView
+        Dim i = 0
 
         If lista.Visible = True Then
             dtg = lista
@@ -728,9 +725,9 @@ Partial Public Class main
             dtg = lista_filtrado
         End If
 
-        While rows_count < dtg.Rows.Count
-            If dtg.Rows(rows_count).Selected = True Then Return True
-            rows_count += 1
+        While i < dtg.Rows.Count
+            If dtg.Rows(i).Selected = True Then Return True
+            i += 1
         End While
 
         Return False

@@ -188,11 +188,9 @@ Partial Public Class main
                 Dim dir As DirectoryInfo = New DirectoryInfo(ForzarDirectorio)
                 Dim files() As FileInfo
                 files = dir.GetFiles("**", SearchOption.TopDirectoryOnly)
-                Dim c As Integer = 0
                 Dim c2 As Integer = 0
                 For Each f As FileInfo In files
                     goProgress.NoCancelable()
-                    c += 1
                     If f.Extension.ToLower = ".ini" Then
                         goProgress.NoCancelable()
                         c2 += 1
@@ -230,18 +228,18 @@ Partial Public Class main
                         Dim dir2 As DirectoryInfo = New DirectoryInfo(ForzarDirectorio)
                         Dim files2() As FileInfo
                         files2 = dir2.GetFiles("**", SearchOption.TopDirectoryOnly)
-                        Dim s_old As String = ""
+                        Dim s_destino As String = ""
                         Dim cs As Integer = 0
                         goProgress.NoCancelable()
                         For Each f As FileInfo In files2
                             goProgress.NoCancelable()
                             cs += 1
-                            s_old = d_sinopsis & Path.GetFileName(f.FullName)
+                            s_destino = d_sinopsis & Path.GetFileName(f.FullName)
                             PROGRESO("3", files2.Length, cs, "Actualizando sinopsis a la última versión..")
                             Try
                                 ' Top-level files are moved into d_sinopsis under the same name,
                                 ' replacing existing synopses.
-                                My.Computer.FileSystem.MoveFile(f.FullName, s_old, True)
+                                My.Computer.FileSystem.MoveFile(f.FullName, s_destino, True)
                             Catch ex As Exception
                             End Try
                         Next

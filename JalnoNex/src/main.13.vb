@@ -212,7 +212,6 @@ Partial Public Class main
                         Dim contador_favoritos As Integer = 0
                         Dim contador_progreso As Integer = 0
                         Dim file_favs As String = ""
-                        file_favs = indicador_cuenta.Text.Replace("[", "").Replace("]", "").ToUpper
                         file_favs = d_recomendaciones & nombre_usuario.ToUpper & "_favs.ini"
 
 

@@ -422,7 +422,6 @@ fin:
         info.aviso_extendido(TIPO_AVISO.QUESTION, "Estas seguro de que deseas borrar el siguiente archivo ??" & ChrW(13) & ChrW(13) & ruta_file)
         If info.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
-            Dim icount As Integer = 0
 
             ' A path that doesn't exist as a file only shows the warning. Nothing is deleted and
             ' the list is not refreshed.

@@ -160,9 +160,9 @@ Partial Public Class main
                                     Me.goRecomendaciones.MiFavControl.tipo_recom.Text = "Título"
                                     amb = sesion_favs.NOMBRE.ToLower().Split(" ")
                                     If Me.lista.Visible Then
-                                        este_registro = Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower
                                     Else
-                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c4.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c4.Index).Value.ToString().ToLower
                                     End If
 
 
@@ -244,9 +244,9 @@ Partial Public Class main
                                     End If
                                     Me.goRecomendaciones.MiFavControl.tipo_recom.Text = "Reparto"
                                     If Me.lista.Visible Then
-                                        este_registro = Me.lista.Rows(rrr).Cells(cactores.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista.Rows(rrr).Cells(cactores.Index).Value.ToString().ToLower
                                     Else
-                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c6.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c6.Index).Value.ToString().ToLower
                                     End If
                                     ' For example, "Ana, Luis" becomes "ana,luis". The test is a
                                     ' substring test, so "ana" also matches "anabel".
@@ -340,9 +340,9 @@ Partial Public Class main
                                     Me.goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por director.."
 
                                     If Me.lista.Visible Then
-                                        este_registro = Me.lista.Rows(rrr).Cells(cdirector.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista.Rows(rrr).Cells(cdirector.Index).Value.ToString().ToLower
                                     Else
-                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c7.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c7.Index).Value.ToString().ToLower
                                     End If
                                     For Each dir_actual In amb
                                         otro_registro = dir_actual
@@ -383,9 +383,9 @@ Partial Public Class main
                                     Me.goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por género.."
 
                                     If Me.lista.Visible Then
-                                        este_registro = Me.lista.Rows(rrr).Cells(cgenero.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista.Rows(rrr).Cells(cgenero.Index).Value.ToString().ToLower
                                     Else
-                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c9.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c9.Index).Value.ToString().ToLower
                                     End If
                                     posicion_actual = 0
                                     For Each dir_actual In amb
@@ -443,9 +443,9 @@ Partial Public Class main
                                     Me.goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por país.."
 
                                     If Me.lista.Visible Then
-                                        este_registro = Me.lista.Rows(rrr).Cells(cpais.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista.Rows(rrr).Cells(cpais.Index).Value.ToString().ToLower
                                     Else
-                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c8.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(c8.Index).Value.ToString().ToLower
                                     End If
                                     For Each dir_actual In amb
                                         otro_registro = dir_actual
@@ -491,9 +491,9 @@ Partial Public Class main
                                 Case 6
                                     Me.goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por año.."
                                     If Me.lista.Visible Then
-                                        este_registro = Me.lista.Rows(rrr).Cells(Me.caño.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista.Rows(rrr).Cells(Me.caño.Index).Value.ToString().ToLower
                                     Else
-                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(Me.c10.Index).Value.ToString().ToString().ToLower
+                                        este_registro = Me.lista_filtrado.Rows(rrr).Cells(Me.c10.Index).Value.ToString().ToLower
                                     End If
                                     ' The year match is a substring test on the year cell of the
                                     ' row.
@@ -635,7 +635,7 @@ Partial Public Class main
                             amb = sesion_favs.ACTORES.Split(",")
                             pos = 0
                             Me.goRecomendaciones.MiFavControl.tipo_recom.Text = "Reparto"
-                            este_registro = Me.lista.Rows(rrr).Cells(cactores.Index).Value.ToString().ToString().ToLower
+                            este_registro = Me.lista.Rows(rrr).Cells(cactores.Index).Value.ToString().ToLower
                             este_registro = este_registro.Replace(", ", ",")
                             pos = 0
 

@@ -209,36 +209,36 @@ Partial Public Class main
                             'Recorre la tabla buscando relaciones entre el campo actores de la peli última reproducida 
                             'y el mismo campo con el resto de películas
                             Dim Actores() As String = g.ACTORES.Split(",")
-                            Dim ActorAnterior As Integer = 0
-                            Dim ActoresEnComun As Integer = -1
+                            Dim ActoresProbados As Integer = 0
+                            Dim MaxActores As Integer = -1
 
                             If goCFG.cant_actores1.Checked = True Then
-                                ActoresEnComun = 1
+                                MaxActores = 1
                             ElseIf goCFG.cant_actores2.Checked = True Then
-                                ActoresEnComun = 2
+                                MaxActores = 2
                             ElseIf goCFG.cant_actores3.Checked = True Then
-                                ActoresEnComun = 3
+                                MaxActores = 3
                             ElseIf goCFG.cant_actores4.Checked = True Then
-                                ActoresEnComun = 4
+                                MaxActores = 4
                             ElseIf goCFG.cant_actores5.Checked = True Then
-                                ActoresEnComun = 5
+                                MaxActores = 5
                             ElseIf goCFG.cant_actores6.Checked = True Then
-                                ActoresEnComun = 6
+                                MaxActores = 6
                             ElseIf goCFG.cant_actores7.Checked = True Then
-                                ActoresEnComun = 7
+                                MaxActores = 7
                             ElseIf goCFG.cant_actores8.Checked = True Then
-                                ActoresEnComun = 8
+                                MaxActores = 8
                             Else
                                 ' With no count option checked, 0 means all of the film's actors
                                 ' are tried per row.
-                                ActoresEnComun = 0
+                                MaxActores = 0
                             End If
 
-                            If ActoresEnComun = 1 Then
-                                goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por reparto (" & ActoresEnComun & " actor).."
-                            ElseIf ActoresEnComun > 1 Then
-                                goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por reparto (" & ActoresEnComun & " actores).."
-                            ElseIf ActoresEnComun = 0 Then
+                            If MaxActores = 1 Then
+                                goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por reparto (" & MaxActores & " actor).."
+                            ElseIf MaxActores > 1 Then
+                                goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por reparto (" & MaxActores & " actores).."
+                            ElseIf MaxActores = 0 Then
                                 goRecomendaciones.Text = "VideOrganizer - Títulos recomendados por reparto (todos).."
                             End If
                             goRecomendaciones.MiFavControl.tipo_recom.Text = "Reparto"
@@ -255,7 +255,7 @@ Partial Public Class main
                                 DATO = DATO.Replace(", ", ",")
 
                                 'Buscamos la coincidencia de cada actor con el campo seleccionado
-                                ActorAnterior = 0
+                                ActoresProbados = 0
                                 For Each VALOR In Actores
                                     ' An empty entry, from an empty cast line or from ",," inside
                                     ' it, is skipped. Only one leading space is removed.
@@ -265,7 +265,7 @@ Partial Public Class main
                                         goRecomendaciones.MiFavControl.actores.Items.Add(VALOR)
                                     End If
                                     VALOR = VALOR.ToLower
-                                    ActorAnterior += 1
+                                    ActoresProbados += 1
 
                                     ' The plain Contains test below already covers the three
                                     ' comma-bounded forms. So a name matches anywhere in the row's
@@ -310,15 +310,14 @@ Partial Public Class main
 
                                         Exit For
 
-                                    ElseIf ActorAnterior > 0 Then 'Se detiene al llegar a la cantidad de actores configurada
-                                        ' ActoresEnComun limits how many of the last film's
+                                    ElseIf ActoresProbados > 0 Then 'Se detiene al llegar a la cantidad de actores configurada
+                                        ' MaxActores limits how many of the last film's
                                         ' actors, taken from the front of the list, are tried per
-                                        ' row. It is not a count of shared actors. With "A, B, C"
-                                        ' and a setting of 2, a row is dropped once A and B miss,
-                                        ' and C is never compared nor added to the actores list.
-                                        ' With 0 this never equals ActorAnterior, so every actor
+                                        ' row. With "A, B, C" and a setting of 2, a row is dropped once A and B
+                                        ' miss, and C is never compared nor added to the actores list.
+                                        ' With 0 this never equals ActoresProbados, so every actor
                                         ' is tried.
-                                        If ActorAnterior = ActoresEnComun Then
+                                        If ActoresProbados = MaxActores Then
                                             Exit For
                                         End If
                                     End If

@@ -279,12 +279,12 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
         End If
 
         ' Same move for an old folder that already held a .vdb file.
-        Dim ver_val As String = d_programa + "Datos\VideOrganizer.vdb"
-        If My.Computer.FileSystem.FileExists(ver_val) = True Then
+        Dim ant_vdb As String = d_programa + "Datos\VideOrganizer.vdb"
+        If My.Computer.FileSystem.FileExists(ant_vdb) = True Then
             Try
                 Try
                     My.Computer.FileSystem.CreateDirectory(def_datos)
-                    My.Computer.FileSystem.CopyFile(ver_val, def_datos + "VideOrganizer.vdb", True)
+                    My.Computer.FileSystem.CopyFile(ant_vdb, def_datos + "VideOrganizer.vdb", True)
                     My.Computer.FileSystem.DeleteDirectory(d_programa + "Datos\", FileIO.DeleteDirectoryOption.DeleteAllContents)
                 Catch ex As Exception
                 End Try

@@ -229,7 +229,6 @@ Partial Public Class main
             FBD.SelectedPath = ""
             FBD.ShowNewFolderButton = False
             Dim CARPETA As String = ""
-            Dim extension_archivo As String = ""
 
             If FBD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 CARPETA = FBD.SelectedPath
@@ -250,18 +249,15 @@ Partial Public Class main
                 For Each archivo As FileInfo In archivos
                     n += 1
                     PROGRESO("3", archivos.Length, n, "Renombrando..")
-                    extension_archivo = Path.GetExtension(archivo.FullName)
 
-                    ' Despite its name, ext holds the file name with its extension. Parentheses
-                    ' are turned into square brackets, so "Alien (1979).avi" becomes "Alien
-                    ' [1979].avi".
-                    Dim ext As String = Path.GetFileName(archivo.FullName)
-                    Dim data As String = ext.Replace("(", "[").Replace(")", "]")
-                    If ext <> data Then
-                        ext = archivo.FullName
+                    ' Parentheses are turned into square brackets, so "Alien (1979).avi" becomes
+                    ' "Alien [1979].avi".
+                    Dim nombre_archivo As String = Path.GetFileName(archivo.FullName)
+                    Dim nombre_nuevo As String = nombre_archivo.Replace("(", "[").Replace(")", "]")
+                    If nombre_archivo <> nombre_nuevo Then
                         ' RenameFile takes only the new name, not a path, so the file stays in its
                         ' folder. Only files whose name actually changed are counted.
-                        My.Computer.FileSystem.RenameFile(ext, data)
+                        My.Computer.FileSystem.RenameFile(archivo.FullName, nombre_nuevo)
                         contador += 1
                     End If
                 Next
@@ -287,7 +283,6 @@ Partial Public Class main
         FBD.SelectedPath = ""
         FBD.ShowNewFolderButton = False
         Dim CARPETA As String = ""
-        Dim extension_archivo As String = ""
         If FBD.ShowDialog = Windows.Forms.DialogResult.OK Then
             CARPETA = FBD.SelectedPath
             ' The letter folders are created first. If that fails, no file is moved and only the
@@ -379,7 +374,6 @@ Partial Public Class main
         FBD.SelectedPath = ""
         FBD.ShowNewFolderButton = True
         Dim CARPETA As String = ""
-        Dim extension_archivo As String = ""
         If FBD.ShowDialog = Windows.Forms.DialogResult.OK Then
             CARPETA = FBD.SelectedPath
             If CrearDirectoriosAlfabeticosEn(CARPETA) = True Then

@@ -60,16 +60,16 @@ Partial Public Class main
     ''' </summary>
     Private Sub TrailersDisponiblesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles _
         TrailersDisponiblesToolStripMenuItem.Click
-        Dim busqueda As String = Uri.EscapeDataString(ObtenerTituloSeleccionado(-1, True) + " trailer")
+        Dim busqueda_trailer As String = Uri.EscapeDataString(ObtenerTituloSeleccionado(-1, True) + " trailer")
         If HayRed(True) = True Then
             BAJO_CONSUMO(True, False)
             OcultarGlobales(True)
             Try
-                My.Computer.FileSystem.WriteAllText(f_youtube, YouTubeScript.Text.Replace("#URL#", "http://www.youtube.com/embed?listType=search&list=" + busqueda), False, System.Text.Encoding.Default)
+                My.Computer.FileSystem.WriteAllText(f_youtube, YouTubeScript.Text.Replace("#URL#", "http://www.youtube.com/embed?listType=search&list=" + busqueda_trailer), False, System.Text.Encoding.Default)
                 Dim yt As New YouTubePlayer
                 yt.URL_REQUEST = f_youtube
                 If yt.ShowDialog() = Windows.Forms.DialogResult.No Then
-                    NAVEGADOR("http://www.youtube.com/results?search_query=" + busqueda, False)
+                    NAVEGADOR("http://www.youtube.com/results?search_query=" + busqueda_trailer, False)
                 End If
             Catch ex As Exception
             End Try

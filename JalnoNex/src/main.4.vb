@@ -23,13 +23,13 @@ Partial Public Class main
             Dim s_auxiliar_activo As String
             Dim s_mostrar_sinpsosis As String
             Dim s_cobertura As String
-            Dim contextual1 As String
-            Dim contextual2 As String
-            Dim contextual3 As String
-            Dim contextual4 As String
-            Dim contextual5 As String
-            Dim contextual6 As String
-            Dim contextual7 As String
+            Dim ver1 As String
+            Dim ver2 As String
+            Dim ver3 As String
+            Dim ver4 As String
+            Dim ver5 As String
+            Dim ver6 As String
+            Dim ver7 As String
             Dim s_frases_barrera As String
             Dim s_ver_archivo_memoria As String
             Dim s_opc_show_comentarios As String
@@ -85,13 +85,13 @@ Partial Public Class main
                              If(cobertura0.Checked, "0", "1"))))))))))
 
             ' These seven view flags fill fields 8 to 14 in OPC_VER order.
-            contextual1 = If(OPC_VER1.Checked, "1", "0")
-            contextual2 = If(OPC_VER2.Checked, "1", "0")
-            contextual3 = If(OPC_VER3.Checked, "1", "0")
-            contextual4 = If(OPC_VER4.Checked, "1", "0")
-            contextual5 = If(OPC_VER5.Checked, "1", "0")
-            contextual6 = If(OPC_VER6.Checked, "1", "0")
-            contextual7 = If(OPC_VER7.Checked, "1", "0")
+            ver1 = If(OPC_VER1.Checked, "1", "0")
+            ver2 = If(OPC_VER2.Checked, "1", "0")
+            ver3 = If(OPC_VER3.Checked, "1", "0")
+            ver4 = If(OPC_VER4.Checked, "1", "0")
+            ver5 = If(OPC_VER5.Checked, "1", "0")
+            ver6 = If(OPC_VER6.Checked, "1", "0")
+            ver7 = If(OPC_VER7.Checked, "1", "0")
 
             ' The branches are Integers stored in a String, which relies on implicit conversion,
             ' so Option Strict must stay off. Title through year map to 1 through 6, and the
@@ -170,13 +170,13 @@ Partial Public Class main
                 s_MostrarImgVirtuales & "@" & _              ' 5
                 s_skin & "@" & _                             ' 6
                 s_cobertura & "@" & _                        ' 7
-                contextual1 & "@" & _                        ' 8
-                contextual2 & "@" & _                        ' 9
-                contextual3 & "@" & _                        ' 10
-                contextual4 & "@" & _                        ' 11
-                contextual5 & "@" & _                        ' 12
-                contextual6 & "@" & _                        ' 13
-                contextual7 & "@" & _                        ' 14
+                ver1 & "@" & _                        ' 8
+                ver2 & "@" & _                        ' 9
+                ver3 & "@" & _                        ' 10
+                ver4 & "@" & _                        ' 11
+                ver5 & "@" & _                        ' 12
+                ver6 & "@" & _                        ' 13
+                ver7 & "@" & _                        ' 14
                 recom_inicio & "@" & _                       ' 15
                 cant_actor & "@" & _                          ' 16
                 recom_actualizar & "@" & _                    ' 17

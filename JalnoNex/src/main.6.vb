@@ -300,7 +300,7 @@ Partial Public Class main
 
     Public Sub imprimir()
         Try
-            Dim tempDGV As New DataGridView
+            Dim tempDGV As DataGridView
             Dim color_para As Color
             If lista.Visible Then
                 color_para = lista.RowsDefaultCellStyle.ForeColor
@@ -327,7 +327,7 @@ Partial Public Class main
 
     Public Sub cargar_Actores_peli_actual()
         Dim r As Integer = ObtenerRowSelected()
-        Dim array(400) As String
+        Dim array() As String
         Dim actores As String
         Dim i As Integer = 0
         Dim lista_incluidos As New ListBox
@@ -622,7 +622,6 @@ Partial Public Class main
 
         If My.Computer.FileSystem.FileExists(F_ORIGEN) And System.IO.Path.GetExtension(F_ORIGEN).ToLower = ".jpg" Then
             Dim pic_caratula As New PictureBox
-            Dim name_origen As String = IO.Path.GetFileNameWithoutExtension(F_ORIGEN)
             pic_caratula.Width = Width
             pic_caratula.Height = Height
             pic_caratula.Load(F_ORIGEN)
