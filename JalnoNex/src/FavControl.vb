@@ -101,7 +101,6 @@ Public Class FavControl
                     AddHandler pic.MouseLeave, AddressOf EVENTO_MOUSELEAVE
                     Try
                         pic.Load(rImg)
-                        Dim Cod_img As Integer = 0
                         pcontenedor.Controls.Add(pic)
                         OrdenarImagenes()
 
@@ -166,11 +165,11 @@ Public Class FavControl
             titulo_aux = nTitulo.Replace("_", "").Replace("-", "").ToUpper
         End If
         CARTEL_TITULO.Text = nTitulo
-        CType(Sender, PictureBox).BorderStyle = 1
+        CType(Sender, PictureBox).BorderStyle = BorderStyle.FixedSingle
     End Sub
     Public Sub EVENTO_MOUSELEAVE(ByVal Sender As Object, ByVal e As EventArgs)
         CARTEL_TITULO.Text = "Nada seleccionado"
-        CType(Sender, PictureBox).BorderStyle = 1
+        CType(Sender, PictureBox).BorderStyle = BorderStyle.FixedSingle
     End Sub
     Public Sub eval_cantidad()
         CARTEL_CANTIDAD.Text = "Películas: " & contador_objetos
@@ -293,8 +292,6 @@ Public Class FavControl
     End Sub
     Public Function CalcularMaximo(ByVal ANCHO_IMG As Integer) As Integer
         Dim Ancho_total As Integer = Width
-        Dim Margen As Integer = 20
-        Dim TamanoPosters As Integer = 10
 
         Dim VISIBLES_HORIZONTAL As Integer = 0
         VISIBLES_HORIZONTAL = Ancho_total / (ANCHO_IMG + 10)

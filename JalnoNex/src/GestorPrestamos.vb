@@ -9,7 +9,7 @@ Public Class GestorPrestamos
 
     Public V_DEVUELTO As String = "terminado"
     Public V_PENDIENTE As String = "pendiente"
-    Private C_INDICE As Integer = 4
+    Private COL_ESTADO As Integer = 4
     Private HOY As String = ""
 
     Public SeHanRealizadoCambios As Boolean = False
@@ -45,26 +45,26 @@ Public Class GestorPrestamos
     End Sub
 
     Public Sub actualizar_prestamos(Optional ByVal avisar As Boolean = True)
-        Dim i_sep As Integer = 0
-        Dim str As String = "|"
+        Dim fila As Integer = 0
+        Dim sep As String = "|"
         Try
             Dim wt As New StreamWriter(f_prestamos, False, System.Text.Encoding.Default)
             Dim wt_done As New StreamWriter(f_prestamos_terminados, False, System.Text.Encoding.Default)
-            While i_sep < lista.Rows.Count
-                Dim c_titulo As String = lista.Item(c1.Index, i_sep).Value
-                Dim c_prestada As String = lista.Item(c2.Index, i_sep).Value
-                Dim c_fecha_in As String = lista.Item(c3.Index, i_sep).Value
-                Dim c_fecha_out As String = lista.Item(c4.Index, i_sep).Value
-                Dim c_estado As String = lista.Rows(i_sep).Cells(C_INDICE).Value.ToString.ToLower
+            While fila < lista.Rows.Count
+                Dim c_titulo As String = lista.Item(c1.Index, fila).Value
+                Dim c_prestada As String = lista.Item(c2.Index, fila).Value
+                Dim c_fecha_in As String = lista.Item(c3.Index, fila).Value
+                Dim c_fecha_out As String = lista.Item(c4.Index, fila).Value
+                Dim c_estado As String = lista.Rows(fila).Cells(COL_ESTADO).Value.ToString.ToLower
                 Dim c_valor As String = Nothing
                 If c_estado = V_DEVUELTO Then
                     c_valor = V_DEVUELTO
-                    wt_done.WriteLine(c_titulo & str & c_prestada & str & c_fecha_in & str & c_fecha_out & str & c_valor)
+                    wt_done.WriteLine(c_titulo & sep & c_prestada & sep & c_fecha_in & sep & c_fecha_out & sep & c_valor)
                 Else
                     c_valor = V_PENDIENTE
-                    wt.WriteLine(c_titulo & str & c_prestada & str & c_fecha_in & str & c_fecha_out & str & c_valor)
+                    wt.WriteLine(c_titulo & sep & c_prestada & sep & c_fecha_in & sep & c_fecha_out & sep & c_valor)
                 End If
-                i_sep += 1
+                fila += 1
             End While
             wt_done.Close()
             wt.Close()
@@ -82,11 +82,11 @@ Public Class GestorPrestamos
         crear_dirs()
         lista.Rows.Clear()
         Try
-            Dim str As String = "|"
+            Dim sep As String = "|"
             Dim rd As New StreamReader(f_prestamos, System.Text.Encoding.Default, True)
             While (rd.EndOfStream = False)
                 Dim grp As String = rd.ReadLine
-                Dim data_split() As String = grp.Split(str)
+                Dim data_split() As String = grp.Split(sep)
                 If data_split(4) = V_DEVUELTO Then
                     lista.Rows.Add(data_split(0), data_split(1), data_split(2), data_split(3), V_DEVUELTO)
                 Else
@@ -97,7 +97,7 @@ Public Class GestorPrestamos
             Dim rd_done As New StreamReader(f_prestamos_terminados, System.Text.Encoding.Default, True)
             While (rd_done.EndOfStream = False)
                 Dim grp As String = rd_done.ReadLine
-                Dim data_split() As String = grp.Split(str)
+                Dim data_split() As String = grp.Split(sep)
                 If data_split(4) = V_DEVUELTO Then
                     lista.Rows.Add(data_split(0), data_split(1), data_split(2), data_split(3), V_DEVUELTO)
                 Else
@@ -122,19 +122,19 @@ Public Class GestorPrestamos
     End Sub
 
     Private Sub btn_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
-        Dim i_sep As Integer = 0
+        Dim fila As Integer = 0
         If My.Computer.Keyboard.CtrlKeyDown = False Then
             Dim ves As New info_avanzada
             ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas borrar los registros terminados ??")
             If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 SeHanRealizadoCambios = True
-                While i_sep < lista.Rows.Count
-                    Dim c_estado As String = lista.Item(C_INDICE, i_sep).Value.ToString.ToLower
+                While fila < lista.Rows.Count
+                    Dim c_estado As String = lista.Item(COL_ESTADO, fila).Value.ToString.ToLower
                     If c_estado = V_DEVUELTO Then
-                        lista.Rows.RemoveAt(i_sep)
-                        i_sep = 0
+                        lista.Rows.RemoveAt(fila)
+                        fila = 0
                     Else
-                        i_sep = i_sep + 1
+                        fila = fila + 1
                     End If
                 End While
             End If
@@ -158,7 +158,7 @@ Public Class GestorPrestamos
     End Sub
 
     Public Sub DevolverTodo()
-        Dim i_sep As Integer = 0
+        Dim fila As Integer = 0
         Dim marca_fecha As Boolean = False
         Dim ves As New info_avanzada
         ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas terminar todos los prestamos ??")
@@ -169,19 +169,19 @@ Public Class GestorPrestamos
             If ves_2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 marca_fecha = True
             End If
-            While i_sep < lista.Rows.Count
+            While fila < lista.Rows.Count
                 If marca_fecha Then
-                    lista.Item(3, i_sep).Value = HOY
+                    lista.Item(3, fila).Value = HOY
                 End If
-                lista.Item(C_INDICE, i_sep).Value = V_DEVUELTO
+                lista.Item(COL_ESTADO, fila).Value = V_DEVUELTO
                 Call colorearEtiquetas()
-                i_sep += 1
+                fila += 1
             End While
         End If
     End Sub
 
     Public Sub DevolverSeleccion()
-        Dim i_sep As Integer = 0
+        Dim fila As Integer = 0
         Dim marca_fecha As Boolean = False
         Dim ves As New info_avanzada
         ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas terminar los prestamos seleccionados ??")
@@ -192,15 +192,15 @@ Public Class GestorPrestamos
             If ves_2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 marca_fecha = True
             End If
-            While i_sep < lista.Rows.Count
-                If lista.Rows(i_sep).Selected Then
+            While fila < lista.Rows.Count
+                If lista.Rows(fila).Selected Then
                     If marca_fecha Then
-                        lista.Item(3, i_sep).Value = HOY
+                        lista.Item(3, fila).Value = HOY
                     End If
-                    lista.Item(C_INDICE, i_sep).Value = V_DEVUELTO
+                    lista.Item(COL_ESTADO, fila).Value = V_DEVUELTO
                     Call colorearEtiquetas()
                 End If
-                i_sep += 1
+                fila += 1
             End While
         End If
     End Sub
@@ -218,8 +218,8 @@ Public Class GestorPrestamos
 
     Private Sub lista_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lista.CellContentClick
         Try
-            If e.ColumnIndex = C_INDICE Then
-                If lista.Item(C_INDICE, e.RowIndex).Value.ToString.ToLower = V_PENDIENTE Then
+            If e.ColumnIndex = COL_ESTADO Then
+                If lista.Item(COL_ESTADO, e.RowIndex).Value.ToString.ToLower = V_PENDIENTE Then
                     Dim ves As New info_avanzada
                     ves.aviso_extendido(main.TIPO_AVISO.QUESTION, "Deseas marcar este prestamo como terminado ??")
                     If ves.ShowDialog() = Windows.Forms.DialogResult.Yes Then
@@ -229,7 +229,7 @@ Public Class GestorPrestamos
                         If ves_2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                             lista.Item(3, e.RowIndex).Value = HOY
                         End If
-                        lista.Item(C_INDICE, e.RowIndex).Value = V_DEVUELTO
+                        lista.Item(COL_ESTADO, e.RowIndex).Value = V_DEVUELTO
                         Call colorearEtiquetas()
                     End If
                 End If
@@ -240,16 +240,16 @@ Public Class GestorPrestamos
 
     Public Sub colorearEtiquetas()
         Try
-            Dim i_sep As Integer = 0
-            While i_sep < lista.Rows.Count
-                If lista.Item(C_INDICE, i_sep).Value.ToString.ToLower = V_PENDIENTE Then
-                    lista.Item(C_INDICE, i_sep).Style.BackColor = Color.White
-                    lista.Item(C_INDICE, i_sep).Style.ForeColor = Color.Maroon
+            Dim fila As Integer = 0
+            While fila < lista.Rows.Count
+                If lista.Item(COL_ESTADO, fila).Value.ToString.ToLower = V_PENDIENTE Then
+                    lista.Item(COL_ESTADO, fila).Style.BackColor = Color.White
+                    lista.Item(COL_ESTADO, fila).Style.ForeColor = Color.Maroon
                 Else
-                    lista.Item(C_INDICE, i_sep).Style.BackColor = Color.White
-                    lista.Item(C_INDICE, i_sep).Style.ForeColor = Color.Green
+                    lista.Item(COL_ESTADO, fila).Style.BackColor = Color.White
+                    lista.Item(COL_ESTADO, fila).Style.ForeColor = Color.Green
                 End If
-                i_sep += 1
+                fila += 1
             End While
         Catch ex As Exception
         End Try

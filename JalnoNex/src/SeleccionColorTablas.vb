@@ -3,10 +3,6 @@ Imports System.IO
 
 Public Class SeleccionColorTablas
     Public d_schemes As String = ""
-    Private x As Integer = 0
-    Private y As Integer = 0
-    Private contHor As Integer = 0
-    Private contVer As Integer = 0
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         DialogResult = DialogResult.Cancel
@@ -283,28 +279,28 @@ Public Class SeleccionColorTablas
 
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
         Dim guardar As Boolean = False
-        Dim continuar = New RenameBox
+        Dim dialogo_nombre = New RenameBox
         Try
             Dim folder As DirectoryInfo = New DirectoryInfo(d_schemes)
             Dim Files() As System.IO.FileInfo = folder.GetFiles("*.sch", SearchOption.TopDirectoryOnly)
 
-            continuar.nombre.AutoCompleteCustomSource.Clear()
+            dialogo_nombre.nombre.AutoCompleteCustomSource.Clear()
             For Each ff As FileInfo In Files
                 Dim titulo As String = Path.GetFileNameWithoutExtension(ff.FullName)
-                continuar.nombre.AutoCompleteCustomSource.Add(titulo)
+                dialogo_nombre.nombre.AutoCompleteCustomSource.Add(titulo)
             Next
         Catch ex As Exception
 
         End Try
 
-        continuar.Text = "Introduce el nombre del esquema.."
+        dialogo_nombre.Text = "Introduce el nombre del esquema.."
         ' The name box is shown again after an empty name or after answering No to overwriting.
         ' Cancel on the message box leaves without saving.
-        While continuar.ShowDialog() = Windows.Forms.DialogResult.OK
-            If continuar.nombre.Text <> "" Then
-                Dim nuevo As String = d_schemes & continuar.nombre.Text & ".sch"
+        While dialogo_nombre.ShowDialog() = Windows.Forms.DialogResult.OK
+            If dialogo_nombre.nombre.Text <> "" Then
+                Dim nuevo As String = d_schemes & dialogo_nombre.nombre.Text & ".sch"
 
-                If My.Computer.FileSystem.FileExists(d_schemes & continuar.nombre.Text & ".sch") Then
+                If My.Computer.FileSystem.FileExists(d_schemes & dialogo_nombre.nombre.Text & ".sch") Then
                     Select Case MsgBox("Ya existe un esquema con el nombre indicado deseas sustituirlo ??", MsgBoxStyle.YesNoCancel, "Confirmación")
                         Case MsgBoxResult.Yes
                             guardar = True

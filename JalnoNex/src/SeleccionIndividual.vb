@@ -19,7 +19,7 @@ Public Class SeleccionIndividual
     End Sub
     Private Sub SeleccionIndividual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim text As String
-        Dim session(10000) As String
+        Dim valores() As String
         lista.Items.Clear()
         If MOSTRAR_CADENA_ORIGINAL = True Then
             lista.Items.Add(VALOR)
@@ -28,8 +28,8 @@ Public Class SeleccionIndividual
         VALOR = VALOR.Replace(", ", ",")
         VALOR = VALOR.Replace(" ,", ",")
 
-        session = VALOR.Split(","c)
-        For Each text In session
+        valores = VALOR.Split(","c)
+        For Each text In valores
             lista.Items.Add(text)
         Next
         tcontrol.Enabled = True

@@ -2,11 +2,6 @@ Public Class soporte
 
 #Region "Héroes y ciudadanos de Tebas:"
     Private OCUPADO As Boolean = False
-    Private lista1 As New ListBox
-    Private lista2 As New ListBox
-
-    Private lista3 As New ListBox
-    Private lista4 As New ListBox
 
 #End Region
 

@@ -200,7 +200,6 @@ Partial Public Class VisorCaratulas
             archivos = info.GetFiles("**", IO.SearchOption.TopDirectoryOnly)
 
             Dim contador As Integer = 0
-            Dim ATMP As Integer = 1
             Dim old_name As String
             Dim new_name As String
 
@@ -209,7 +208,6 @@ Partial Public Class VisorCaratulas
 
                     old_name = fi.FullName
                     new_name = IO.Path.GetFileNameWithoutExtension(fi.FullName) + ".tmp"
-                    ATMP += 1
                     Try
                         My.Computer.FileSystem.RenameFile(old_name, new_name)
                     Catch ex As Exception
@@ -363,10 +361,10 @@ Partial Public Class VisorCaratulas
 
             Dim contador_elementos As Integer = 0
             Dim CONTADOR_UI As Integer = 0
-            Dim encontrado As Boolean = False
+            Dim ya_descargada As Boolean = False
 
             For Each ACTOR As String In listaNombres
-                encontrado = False
+                ya_descargada = False
 
                 If CANCELAR = True Then
                     pVideOpedia.Visible = False
@@ -393,7 +391,6 @@ Partial Public Class VisorCaratulas
                     ARCHIVO_LOCAL = di_videopedia + ACTOR + ".jpg"
                     ARCHIVO_URL = s_videopedia + ACTOR + ".jpg"
 
-                    Dim DESCARGADA As Boolean = False
                     Dim IMGLocal As Boolean
 
                     ' After a successful download the loop runs once more, so FileExists sees the
@@ -423,8 +420,8 @@ Partial Public Class VisorCaratulas
                                 ' existing local file is overwritten.
                                 My.Computer.Network.DownloadFile(ARCHIVO_URL, ARCHIVO_LOCAL, "", "", False, 500, True)
 
-                                If encontrado = False Then
-                                    encontrado = True
+                                If ya_descargada = False Then
+                                    ya_descargada = True
                                     Continue Do
                                 Else
                                     Exit Do
@@ -503,20 +500,20 @@ Partial Public Class VisorCaratulas
             ' Placeholders are replaced from the highest index down. Replacing "##NAME1" before
             ' "##NAME12" would corrupt the longer token, so both the grid loop and this loop must
             ' keep counting down.
-            For Each nombre_perfil As String In lista.Items
+            For Each ruta_foto As String In lista.Items
                 If CANCELAR = True Then
                     pVideOpedia.Visible = False
                     Exit Function
                 End If
 
-                Dim nombre_perfil_ As String = IO.Path.GetFileNameWithoutExtension(nombre_perfil)
+                Dim nombre_perfil As String = IO.Path.GetFileNameWithoutExtension(ruta_foto)
                 Dim imgThumbnail As Integer = 100
                 Dim imgThumbnail_H As Integer = 150
 
-                If Not nombre_perfil = Nothing Then
-                    texto = texto.Replace("##NAME" & j, nombre_perfil_)
-                    texto = texto.Replace("##ELEM" & j, "<a href='#" & nombre_perfil_ & "' title='" & nombre_perfil_ & "'>" _
-                        & "<img border='0' src='" & nombre_perfil & "'" _
+                If Not ruta_foto = Nothing Then
+                    texto = texto.Replace("##NAME" & j, nombre_perfil)
+                    texto = texto.Replace("##ELEM" & j, "<a href='#" & nombre_perfil & "' title='" & nombre_perfil & "'>" _
+                        & "<img border='0' src='" & ruta_foto & "'" _
                         & " width='" & imgThumbnail & "' height='" & imgThumbnail_H & "'></a>")
                 End If
 

@@ -434,7 +434,7 @@ Public Class buscarResultadosFA
         If ruta.Contains(separador) Then
             Dim camposRuta() As String = ruta.Split(CChar(separador))
 
-            Dim i As Boolean = False
+            Dim ficha_encontrada As Boolean = False
             Dim ruta_ficha As String = ""
 
             'Revisamos el campo en cuestión donde se almacena la ruta de la ficha..
@@ -442,13 +442,13 @@ Public Class buscarResultadosFA
                 ruta_ficha = temp_ruta
                 'Necesitamos un campo que posea númericos..
                 If IsNumeric(ruta_ficha) Then
-                    i = True
+                    ficha_encontrada = True
                     Exit For
                 End If
             Next
 
             'Concretamos si en este último campo, existen datos númericos..
-            If IsNumeric(ruta_ficha) And i Then
+            If IsNumeric(ruta_ficha) And ficha_encontrada Then
                 'Marcamos la ruta seleccionada y cerramos..
                 RUTA_SELECCIONADA = "http://www.filmaffinity.com/es/film" & ruta_ficha & ".html"
                 Me.DialogResult = Windows.Forms.DialogResult.Yes

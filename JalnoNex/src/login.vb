@@ -5,7 +5,6 @@ Public Class login
     Public RATE As String = "tp"
     Dim d_programa As String = My.Application.Info.DirectoryPath & "\"
     Dim d_usuarios As String = d_programa & "Usuarios\"
-    Dim d_sonido As String = d_programa & "Sound\"
     Dim f_usuarios As String = d_usuarios & "Usuarios.ini"
 
     Public Structure USUARIO
@@ -232,8 +231,6 @@ Public Class login
     Dim USER_ACTUAL As USUARIO
 
     Sub ok()
-        Dim df_usuarios As String = My.Application.Info.DirectoryPath & "\Usuarios\"
-        Dim destino As String = df_usuarios & user.Text
         If USER_ACTUAL.vnombre IsNot Nothing AndAlso (user.Text.ToLower = USER_ACTUAL.vnombre.ToLower And pass.Text = USER_ACTUAL.vpassword) Then
             If USER_ACTUAL.vtipo.ToLower.Contains("18") Then
                 usuario_ok(False, "18")

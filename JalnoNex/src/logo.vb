@@ -176,11 +176,11 @@ Public Class logo
         Try
 
             Dim file As FileInfo = New FileInfo(f_error)
-            Dim MaxBytes As Integer
-            MaxBytes = file.Length
+            Dim tam As Integer
+            tam = file.Length
             ' 2097152 bytes is 2 MiB. A larger log is deleted before a new one is written. A
             ' missing log throws on Length, and that is ignored.
-            If MaxBytes > 2097152 Then
+            If tam > 2097152 Then
                 My.Computer.FileSystem.DeleteFile(f_error)
             End If
         Catch ex As Exception

@@ -9,13 +9,6 @@ Public Class navegator
     Public IMAGEN_TEMP As String = "" 'Ruta de la imagen TEMPORAL (que es la que se carga al elegir imagen desde el programa principal).
     Public IMAGEN_ACTUAL As String = "" 'Ruta de la imagen actual (que es la que se muestra en el programa principal).
     Public titulo As String = "" 'Título de la película para la que se obtienen caratulas.
-    Private REBUSQUEDA_REALIZADA As Boolean = False 'Indica si ya se ha realizado alguna búsqueda actual (en la que se pulso BUSCAR (IMAGENES)).
-
-    'Directorios:
-    Dim d_programa As String = My.Application.Info.DirectoryPath + "\" 'Directorio raíz del programa.
-    Dim d_peliculas As String = d_programa + "Películas\" 'Directorio donde se guardarán los videoclips.
-    Dim d_imagenes As String = d_programa + "Imagenes\" 'Directorio donde se guardarán las imagenes (carátulas).
-    Dim d_datos As String = d_programa + "Datos\" 'Directorio donde se guardarán los datos de los videoclips (información).
 
     Public COLOR_TOP As Color 'Color asignado para el TOP de la interfaz.
     Public COLOR_DOWN As Color 'Color asignado para el DOWN de la interfaz.
@@ -130,13 +123,13 @@ Public Class navegator
         End Try
     End Sub
 
-    Public Sub BorrarImagen(ByVal pcombobox As String, ByVal pimagen As Integer)
+    Public Sub BorrarImagen(ByVal ruta_imagen As String, ByVal indice_imagen As Integer)
         Try
-            imagenes_para_guardar.Text = pcombobox
+            imagenes_para_guardar.Text = ruta_imagen
             imagenes_para_guardar.Items.RemoveAt(imagenes_para_guardar.SelectedIndex)
             Dim i As Integer = 0
             For Each PB As PictureBox In pauxiliar.Controls
-                If CDbl(PB.Name) = pimagen Then pauxiliar.Controls.RemoveAt(i)
+                If CDbl(PB.Name) = indice_imagen Then pauxiliar.Controls.RemoveAt(i)
                 i = i + 1
             Next
             ReordenarImagenes()
@@ -166,9 +159,9 @@ Public Class navegator
 
     Public Sub EVENTO_PULSACION(ByVal Sender As Object, ByVal e As System.EventArgs)
         Try
-            Dim combobox As String = DirectCast(Sender, PictureBox).Tag
+            Dim ruta_imagen As String = DirectCast(Sender, PictureBox).Tag
             Dim numerador As Integer = DirectCast(Sender, PictureBox).Name
-            BorrarImagen(combobox, numerador)
+            BorrarImagen(ruta_imagen, numerador)
         Catch ex As Exception
 
         End Try
@@ -307,8 +300,6 @@ Public Class navegator
 
     Public Sub ImportTitulos()
         ListaPersonalizada.Text = ""
-        Dim SALTO_LINEA As String = vbCr
-        Dim SALTO_LINEAS As String = vbCr & vbCr
         Try
             'Obtenemos la dirección actual
             Dim url_actual = wb.Url.ToString
@@ -322,9 +313,7 @@ Public Class navegator
             If HTML = "" Then btn_explicacion1() : Exit Sub
             Dim TEXTBOX_HTML As New RichTextBox
             TEXTBOX_HTML.Text = HTML
-            Dim lineas As Integer = 0
             For Each linea As String In TEXTBOX_HTML.Lines
-                lineas = lineas + 1
                 linea = linea.Replace("""", "'")
                 If linea <> Nothing And linea <> "" Then
                     'BUSCAMOS LAS LINEAS QUE CONTIENEN DATOS DE TITULOS:
@@ -381,8 +370,6 @@ Public Class navegator
 
     Public Sub ImportLista()
         ListaPersonalizada.Text = ""
-        Dim SALTO_LINEA As String = vbCr
-        Dim SALTO_LINEAS As String = vbCr & vbCr
         Try
             Dim LISTA = wb.Document.GetElementsByTagName("option")
             Dim ArrayListado(LISTA.Count) As String

@@ -42,7 +42,6 @@ Public Class progress2
         btn_cancel.Text = "Cancelando la operación, espera unos instantes.."
 
     End Sub
-    Private OPACIDAD_MINIMA As Decimal = 0.1D
     Private Sub progress_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Opacity = 1
     End Sub

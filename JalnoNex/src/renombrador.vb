@@ -267,7 +267,7 @@ Public Class renombrador
                 ntitulo = MaximizarCadenasDetalles(ntitulo)
             End If
             If titulo <> ntitulo Then   'No es necesario renombrar el archivo si el título no ha sido modificado..
-                Dim ex As String = System.IO.Path.GetExtension(file)    'Obtenemos la extensión del archivo..
+                Dim extension As String = System.IO.Path.GetExtension(file)    'Obtenemos la extensión del archivo..
                 Try
                     If titulo.ToLower = ntitulo.ToLower Then
                         '****Workaround*****
@@ -279,15 +279,15 @@ Public Class renombrador
                         Dim temp As String = "AUXVO"
                         My.Computer.FileSystem.RenameFile(file, temp)      'Renombramos el archivo a un nombre temporal..
                         file = file.Replace(System.IO.Path.GetFileName(file), temp)     'Actualizamos la ubicación del archivo después de renombrarlo..
-                        My.Computer.FileSystem.RenameFile(file, ntitulo & ex)   'Ahora cumplimos nuestro objetivo, renombrar el archivo..
-                        file = file.Replace(System.IO.Path.GetFileName(file), ntitulo & ex)
+                        My.Computer.FileSystem.RenameFile(file, ntitulo & extension)   'Ahora cumplimos nuestro objetivo, renombrar el archivo..
+                        file = file.Replace(System.IO.Path.GetFileName(file), ntitulo & extension)
                     Else
-                        My.Computer.FileSystem.RenameFile(file, ntitulo & ex)   'Renombramos el archivo...
+                        My.Computer.FileSystem.RenameFile(file, ntitulo & extension)   'Renombramos el archivo...
                     End If
 
                     Dim file_modificado As String = lista.Item(cruta.Index, n).Value
                     Dim nombrecorto As String = System.IO.Path.GetFileName(file_modificado)
-                    Dim nruta As String = file_modificado.Replace(nombrecorto, ntitulo & ex)      'Actualizamos el datagridview con la ruta nueva..
+                    Dim nruta As String = file_modificado.Replace(nombrecorto, ntitulo & extension)      'Actualizamos el datagridview con la ruta nueva..
                     'Actualizamos el control..
                     lista.Item(cruta.Index, n).Value = nruta
                     lista.Item(ctitulo1.Index, n).Value = ntitulo
@@ -312,20 +312,20 @@ saltar:
     Public Function MaximizarCadenasDetalles(ByVal str As String) As String
         Try
             Dim CadenaOriginal As String = str
-            Dim Palabra As String = ""                              'Contendra la cadena resultante...
-            Dim PalabraTemp As String = ""
+            Dim resultado As String = ""                              'Contendra la cadena resultante...
+            Dim caracter As String = ""
             Dim EstadoGrupo As Boolean = False
             For x As Integer = 0 To CadenaOriginal.Length - 1       'Obtenemos cada carácter de la cadena..
-                PalabraTemp = CadenaOriginal(x).ToString    'Obtenemos el carácter actual..
-                If PalabraTemp = "[" Then EstadoGrupo = True     'Comienza un grupo: sus caracteres se convertiran a mayúsculas..
-                If PalabraTemp = "]" Then EstadoGrupo = False    'Termina el grupo..
+                caracter = CadenaOriginal(x).ToString    'Obtenemos el carácter actual..
+                If caracter = "[" Then EstadoGrupo = True     'Comienza un grupo: sus caracteres se convertiran a mayúsculas..
+                If caracter = "]" Then EstadoGrupo = False    'Termina el grupo..
                 If EstadoGrupo = False Then
-                    Palabra += PalabraTemp  'Fuera de un grupo el carácter se agrega sin cambios...
+                    resultado += caracter  'Fuera de un grupo el carácter se agrega sin cambios...
                 Else
-                    Palabra += PalabraTemp.ToUpper              'Dentro de un grupo agregamos el carácter en mayúsculas..
+                    resultado += caracter.ToUpper              'Dentro de un grupo agregamos el carácter en mayúsculas..
                 End If
             Next
-            Return Palabra             'Devolvemos el resultado..
+            Return resultado             'Devolvemos el resultado..
         Catch ex As Exception
             Return str
         End Try
@@ -334,7 +334,7 @@ saltar:
         Dim Original As String = str
         Dim Palabras() As String = Original.Split(" ")      'Creamos un array de palabras usando el espacio en blanco como delimitador..
         Dim ContadorCaracteres As Integer = 0               'Lo usaremos para poder recorrer cada carácter en la palabra...
-        Dim CaracterTemp As String = ""                     'Aqui almacenamos uno de los caracteres de la palabra en proceso...
+        Dim PalabraNueva As String = ""                     'Aqui construimos la palabra en proceso, carácter a carácter...
         Dim CadenaMayusculas As String = ""                 'En esta variable almacenamos todas las palabras modificadas...
         Dim UmbralMayusculas As Integer = 3                 'Usado para limitar la longitud de las palabras que serán normalizadas..
         'Definimos variables usadas para corregir algunos errores...
@@ -344,25 +344,25 @@ saltar:
             'A partir de aquí procesamos cada palabra de la cadena lista
             For Each Palabra As String In Palabras
                 ContadorCaracteres = 0                          'Reseteamos el contador de caracteres.. esto es muy importante
-                CaracterTemp = ""                               'Dejamos vacio el buffer...
+                PalabraNueva = ""                               'Dejamos vacio el buffer...
                 Palabra = Palabra.ToLower                       'Convertimos la palabra tratada a minusculas...
                 While ContadorCaracteres < Palabra.Length
                     If ContadorCaracteres = 0 Then              'Caracter inicial de la palabra..                    
                         If Palabra.Length > UmbralMayusculas Then          'Solo se normalizaran las palabras mayores a X caracteres...
-                            CaracterTemp = Palabra(ContadorCaracteres)  'Obtenemos el primer carácter y lo convertimos a mayúscula.                       
-                            CaracterTemp = CaracterTemp.ToString.ToUpper  'Convertimos la primera letra a mayúsculas...
+                            PalabraNueva = Palabra(ContadorCaracteres)  'Obtenemos el primer carácter y lo convertimos a mayúscula.                       
+                            PalabraNueva = PalabraNueva.ToString.ToUpper  'Convertimos la primera letra a mayúsculas...
                         Else
-                            CaracterTemp = Palabra(ContadorCaracteres)  'No tocamos la palabra...
+                            PalabraNueva = Palabra(ContadorCaracteres)  'No tocamos la palabra...
                         End If
                     Else
-                        CaracterTemp += Palabra(ContadorCaracteres) 'Caracterres no iniciales
+                        PalabraNueva += Palabra(ContadorCaracteres) 'Caracterres no iniciales
                     End If
                     ContadorCaracteres += 1                     'Incrementamos el contador de caracteres...
                 End While
                 If CadenaMayusculas = "" Then
-                    CadenaMayusculas = CaracterTemp
+                    CadenaMayusculas = PalabraNueva
                 Else
-                    CadenaMayusculas = CadenaMayusculas & " " & CaracterTemp
+                    CadenaMayusculas = CadenaMayusculas & " " & PalabraNueva
                 End If
                 'Procesaremos el siguiente palabra.. las palabras se van agregando a la cadena porque cadena mayusculas deberia tener una frase... 
             Next

@@ -140,7 +140,6 @@ Public Class skinMaker
 
         Try
             If My.Computer.FileSystem.FileExists(DIR_SKIN) Then
-                Dim contador As Integer = 0
                 Try
                     Dim pictureBox As New PictureBox
                     Dim img_indice As Integer = 0
@@ -274,7 +273,7 @@ Public Class skinMaker
     ''' missing file loads the default skin instead.
     ''' </summary>
     Public Sub cargarSkin(ByVal f_skin As String)
-        Dim p_name As String
+        Dim contenido_cnt As String
 
         NOMBRE_SKIN_ACTUAL = f_skin
 
@@ -315,14 +314,14 @@ Public Class skinMaker
             cntMain = CntMaker.Deserialize(f_skin)
             'cargar las imagenes
             cntStream = New IO.StreamWriter(DIR_CNT_IMG, False, System.Text.Encoding.Default)
-            p_name = cntMain.GetFile("##CNT_IMAGENES")
-            cntStream.Write(p_name)
+            contenido_cnt = cntMain.GetFile("##CNT_IMAGENES")
+            cntStream.Write(contenido_cnt)
             cntStream.Close()
 
             'cargar los datos
             cntStream = New IO.StreamWriter(DIR_CNT_DATA, False, System.Text.Encoding.Default)
-            p_name = cntMain.GetFile("##CNT_DATOS")
-            cntStream.Write(p_name)
+            contenido_cnt = cntMain.GetFile("##CNT_DATOS")
+            cntStream.Write(contenido_cnt)
             cntStream.Close()
 
             cnt_img = CntMaker.Deserialize(DIR_CNT_IMG)
@@ -334,26 +333,26 @@ Public Class skinMaker
                 ' 14 the alpha. The order must match guardarSkin. A shorter record throws here and
                 ' lands in the "old skin" catch: colours and the lock state are kept from before,
                 ' but the images below are still loaded.
-                Dim CCC() As String = datos_skin.Split("·")
-                Dim password As String = CCC(0)
-                Dim autor As String = CCC(1)
-                Dim versionSkin As String = CCC(2)
+                Dim campos() As String = datos_skin.Split("·")
+                Dim password As String = campos(0)
+                Dim autor As String = campos(1)
+                Dim versionSkin As String = campos(2)
 
-                Dim t, ct, ch, tc, agr_sel, mt, mft, ma As String
-                Dim layout_tr, layout_tc, layout_ch, layout_ct As String
-                layout_tr = CCC(3)
-                layout_tc = CCC(4)
-                layout_ch = CCC(5)
-                layout_ct = CCC(6)
+                Dim color_texto_top, color_toolbar, color_menu, color_menu_sel, color_inferior, color_sinopsis, fondo_sinopsis, alpha_sinopsis As String
+                Dim layout_superior, layout_inferior, layout_toolbar, layout_menu As String
+                layout_superior = campos(3)
+                layout_inferior = campos(4)
+                layout_toolbar = campos(5)
+                layout_menu = campos(6)
 
-                t = CCC(7)
-                ch = CCC(8)
-                tc = CCC(9)
-                ct = CCC(10)
-                agr_sel = CCC(11)
-                mt = CCC(12)
-                mft = CCC(13)
-                ma = CCC(14)
+                color_texto_top = campos(7)
+                color_menu = campos(8)
+                color_menu_sel = campos(9)
+                color_toolbar = campos(10)
+                color_inferior = campos(11)
+                color_sinopsis = campos(12)
+                fondo_sinopsis = campos(13)
+                alpha_sinopsis = campos(14)
 
                 Me.autor.Text = autor
                 Me.ver.Text = versionSkin
@@ -367,19 +366,19 @@ Public Class skinMaker
 
 
                 'opc1 son los layouts
-                If layout_tr = "0" Then Me.opc1.SelectedIndex = 0 Else Me.opc1.SelectedIndex = 1
-                If layout_tc = "0" Then Me.opc2.SelectedIndex = 0 Else Me.opc2.SelectedIndex = 1
-                If layout_ch = "0" Then Me.opc3.SelectedIndex = 0 Else Me.opc3.SelectedIndex = 1
-                If layout_ct = "0" Then Me.opc4.SelectedIndex = 0 Else Me.opc4.SelectedIndex = 1
+                If layout_superior = "0" Then Me.opc1.SelectedIndex = 0 Else Me.opc1.SelectedIndex = 1
+                If layout_inferior = "0" Then Me.opc2.SelectedIndex = 0 Else Me.opc2.SelectedIndex = 1
+                If layout_toolbar = "0" Then Me.opc3.SelectedIndex = 0 Else Me.opc3.SelectedIndex = 1
+                If layout_menu = "0" Then Me.opc4.SelectedIndex = 0 Else Me.opc4.SelectedIndex = 1
 
                 ' BackAlpha is clamped to 0..100, and a non-numeric value gives 50.
-                If IsNumeric(ma) Then
-                    If CInt(ma) < 0 Then
+                If IsNumeric(alpha_sinopsis) Then
+                    If CInt(alpha_sinopsis) < 0 Then
                         Me.skin_sinopsis.BackAlpha = 0
-                    ElseIf CInt(ma) > 100 Then
+                    ElseIf CInt(alpha_sinopsis) > 100 Then
                         Me.skin_sinopsis.BackAlpha = 100
                     Else
-                        Me.skin_sinopsis.BackAlpha = CInt(ma)
+                        Me.skin_sinopsis.BackAlpha = CInt(alpha_sinopsis)
                     End If
                 Else
                     Me.skin_sinopsis.BackAlpha = 50
@@ -408,17 +407,17 @@ Public Class skinMaker
 
                 '-------------------------------------------------
                 'COLOR DEL TEXTO SUPERIOR
-                Me.texto_top.ForeColor = getColorFromString(t)
+                Me.texto_top.ForeColor = getColorFromString(color_texto_top)
                 'COLOR DEL MENU
-                cambiarColorMenu(getColorFromString(ch))
+                cambiarColorMenu(getColorFromString(color_menu))
                 'COLOR DEL MENU SELECCIONADO
-                Me.skin_menu_seleccionado.ForeColor = getColorFromString(tc)
+                Me.skin_menu_seleccionado.ForeColor = getColorFromString(color_menu_sel)
                 'COLOR DE LA BARRA INFERIOR
-                cambiarColorToolbar(getColorFromString(ct))
+                cambiarColorToolbar(getColorFromString(color_toolbar))
                 'COLOR DEL CUADRO DE SINOPSIS/COMENTARIOS
-                Me.skin_inferior.ForeColor = getColorFromString(agr_sel)
-                Me.skin_sinopsis.ForeColor = getColorFromString(mt)
-                Me.skin_sinopsis.BackColor = getColorFromString(mft)
+                Me.skin_inferior.ForeColor = getColorFromString(color_inferior)
+                Me.skin_sinopsis.ForeColor = getColorFromString(color_sinopsis)
+                Me.skin_sinopsis.BackColor = getColorFromString(fondo_sinopsis)
                 '-------------------------------------------------
             Catch ex As Exception
                 'INFORMACION DE UNA ESKIN VIEJA
@@ -541,8 +540,8 @@ Public Class skinMaker
                 Dim signo As String = "·"
                 Dim px As String = ""
 
-                Dim t, ct, ch, tc, agr_sel, mt, mft, ma As String
-                Dim layout_tr, layout_tc, layout_ch, layout_ct, autor, version As String
+                Dim color_texto_top, color_toolbar, color_menu, color_menu_sel, color_inferior, color_sinopsis, fondo_sinopsis, alpha_sinopsis As String
+                Dim layout_superior, layout_inferior, layout_toolbar, layout_menu, autor, version As String
 
                 autor = Me.autor.Text
                 version = Me.ver.Text
@@ -551,22 +550,22 @@ Public Class skinMaker
                 ' The password text is never stored, only its DES.CicloEncriptar value. An empty
                 ' password stores an empty field, which keeps the skin unlocked.
                 If Me.password.Text <> "" Then px = DES.CicloEncriptar(Me.password.Text, Me.password.Text, 1) Else px = ""
-                layout_tr = Me.opc1.SelectedIndex.ToString
-                layout_tc = Me.opc2.SelectedIndex.ToString
-                layout_ch = Me.opc3.SelectedIndex.ToString
-                layout_ct = Me.opc4.SelectedIndex.ToString
-                t = Me.texto_top.ForeColor.ToString
-                ch = Me.skin_menu.ForeColor.ToString
-                tc = Me.skin_menu_seleccionado.ForeColor.ToString
-                ct = Me.skin_toolbar.ForeColor.ToString
-                agr_sel = Me.skin_inferior.ForeColor.ToString
-                mt = Me.skin_sinopsis.ForeColor.ToString
-                mft = Me.skin_sinopsis.BackColor.ToString
-                ma = Me.skin_sinopsis.BackAlpha.ToString
+                layout_superior = Me.opc1.SelectedIndex.ToString
+                layout_inferior = Me.opc2.SelectedIndex.ToString
+                layout_toolbar = Me.opc3.SelectedIndex.ToString
+                layout_menu = Me.opc4.SelectedIndex.ToString
+                color_texto_top = Me.texto_top.ForeColor.ToString
+                color_menu = Me.skin_menu.ForeColor.ToString
+                color_menu_sel = Me.skin_menu_seleccionado.ForeColor.ToString
+                color_toolbar = Me.skin_toolbar.ForeColor.ToString
+                color_inferior = Me.skin_inferior.ForeColor.ToString
+                color_sinopsis = Me.skin_sinopsis.ForeColor.ToString
+                fondo_sinopsis = Me.skin_sinopsis.BackColor.ToString
+                alpha_sinopsis = Me.skin_sinopsis.BackAlpha.ToString
 
                 ' Author and version are free text. A "·" typed into either one shifts every later
                 ' field when the skin is read back.
-                datos_skin = px + signo + autor + signo + version + signo + layout_tr + signo + layout_tc + signo + layout_ch + signo + layout_ct + signo + t + signo + ch + signo + tc + signo + ct + signo + agr_sel + signo + mt + signo + mft + signo + ma
+                datos_skin = px + signo + autor + signo + version + signo + layout_superior + signo + layout_inferior + signo + layout_toolbar + signo + layout_menu + signo + color_texto_top + signo + color_menu + signo + color_menu_sel + signo + color_toolbar + signo + color_inferior + signo + color_sinopsis + signo + fondo_sinopsis + signo + alpha_sinopsis
                 cnt_data.SaveStr("datos_skin", datos_skin)
 
             Catch ex As Exception
