@@ -73,6 +73,10 @@ Partial Public Class main
         CambiarColores(ESTADISTICAS.lista7)
         CambiarColores(ESTADISTICAS.lista8)
 
+        ' Loads from the database only when nothing is loaded yet, so that the arrays below are
+        ' sized for the rows that are counted. The check in the Try then decides whether there
+        ' is anything to count.
+        If lista_aux.Rows.Count = 0 Then cargar_datos_solo_bbdd(False)
         Dim num_registros As Integer = lista_aux.Rows.Count
 
         ' ReDim x(n) makes n + 1 slots. Each row adds at most one new country, genre, year or
@@ -152,14 +156,6 @@ Partial Public Class main
 
             ESTADISTICAS.btn_filtrar_x_seleccion.Visible = lista_actual
             ESTADISTICAS.Contiene.Visible = lista_actual
-
-            ' Loads from the database only when nothing is loaded yet. The second check then
-            ' decides whether there is anything to count.
-            If lista_aux.Rows.Count = 0 Then cargar_datos_solo_bbdd(False)
-            num_registros = lista_aux.Rows.Count
-            ReDim PAISES(num_registros), GENEROS(num_registros), ANIOS(num_registros), CALIDADES(num_registros)
-            ReDim CONTADOR_PAISES(num_registros), CONTADOR_GENEROS(num_registros), CONTADOR_ANIOS(num_registros), CONTADOR_CALIDADES(num_registros)
-            ReDim Preserve FORMATOS(libre_formato + num_registros), CONTADOR_FORMATOS(libre_formato + num_registros)
 
             If lista_aux.Rows.Count = 0 Then
                 Dim INFO_AVANZ As New info_avanzada
