@@ -215,15 +215,14 @@ Partial Public Class main
                         file_favs = d_recomendaciones & nombre_usuario.ToUpper & "_favs.ini"
 
 
-                        Dim total_lineas As Integer = File.ReadAllLines(file_favs, System.Text.Encoding.Default).Length
-                        Using reader As New StreamReader(file_favs, System.Text.Encoding.Default, True)
-                        While Not reader.EndOfStream
+                        Dim lineas_favs() As String = File.ReadAllLines(file_favs, System.Text.Encoding.Default)
+                        For Each linea_favs As String In lineas_favs
                             ' Lines are lowercased and compared with lowercased titles. A line
                             ' that matches no title is skipped without notice.
-                            linea_raw = reader.ReadLine.ToLower
+                            linea_raw = linea_favs.ToLower
 
                             contador_progreso += 1
-                            PROGRESO("3", total_lineas, contador_progreso, "Cargando lista de favoritos (" & CStr(contador_progreso) & "/" & CStr(total_lineas) & ")..")
+                            PROGRESO("3", lineas_favs.Length, contador_progreso, "Cargando lista de favoritos (" & CStr(contador_progreso) & "/" & CStr(lineas_favs.Length) & ")..")
 
                             If linea_raw <> "" Then
                                 contador_favoritos = 0
@@ -248,8 +247,7 @@ Partial Public Class main
 
                                 End While
                             End If
-                        End While
-                        End Using
+                        Next
                     Catch ex As Exception
 
                     End Try
