@@ -524,13 +524,7 @@ Partial Public Class main
 ' does after a cancel.
 salir_do:
 
-        Try
-            System.IO.File.Delete(file_cnt_i)
-            System.IO.File.Delete(file_cnt_s)
-            System.IO.File.Delete(dat_den)
-        Catch ex As Exception
-
-        End Try
+        BorrarTemporales(file_cnt_i, file_cnt_s, dat_den)
 
         ocultar_progreso(True)
 

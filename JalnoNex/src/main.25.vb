@@ -363,9 +363,7 @@ Partial Public Class main
                     Catch ex As Exception
                         ValidoOnoValido = False
                     Finally
-                        File.Delete(CntSecundario_i)
-                        File.Delete(CntSecundario_s)
-                        File.Delete(CntSecundario_d)
+                        BorrarTemporales(CntSecundario_i, CntSecundario_s, CntSecundario_d)
                     End Try
 
 

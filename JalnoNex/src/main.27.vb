@@ -614,9 +614,7 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
             If p.ShowDialog = DialogResult.OK Then
                 Dim str As String = p.NewScore.Text
                 If str = "" Then
-                    BAJO_CONSUMO(False, False)
-                    ocultar_progreso(True)
-                    Exit Sub
+                    Exit Try
                 End If
                 If lista.Visible = True Then
                     While conta < lista.Rows.Count

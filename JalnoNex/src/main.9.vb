@@ -260,10 +260,7 @@ Partial Public Class main
                     End If
                 Catch ex As Exception
                 Finally
-                    Try
-                        If ARCH <> "" AndAlso My.Computer.FileSystem.FileExists(ARCH) Then My.Computer.FileSystem.DeleteFile(ARCH)
-                    Catch ex As Exception
-                    End Try
+                    BorrarTemporales(ARCH)
                 End Try
             Else
                 Dim info_avz As New info_avanzada
