@@ -25,9 +25,11 @@ Public MustInherit Class Programa
     Private Shared ReadOnly sinContestar As New List(Of String)
     Private ReadOnly vigia As Timer
 
-    ' The settings file, which the program rewrites from many places.
+    ' The settings file, which the program rewrites from many places, in the folder that the
+    ' program's start always makes and guardar_config writes into.
     Protected Sub New()
         Apartar(Sistema.f_config)
+        Directory.CreateDirectory(Sistema.d_config)
         vigia = Contestar(Sub(f)
                           End Sub)
     End Sub
