@@ -62,7 +62,6 @@ Public Class EntornoTests
 
     <Fact>
     Public Sub La_comprobacion_de_version_con_la_actual_borra_el_contador_de_fallos()
-        Directory.CreateDirectory(Sistema.d_config)
         File.WriteAllLines(contador, {"14/12/2026 10:00:00", "14/12/2026 11:00:00"})
         Using New ServidorStandIn
             updates.buscar_actualizaciones()

@@ -10,7 +10,6 @@ Public Class VentanaPrincipalTests
 
     <Fact>
     Public Sub La_configuracion_que_escribe_guardar_config_la_lee_cargar_config()
-        Directory.CreateDirectory(Sistema.d_config)
         Sistema.CuentaAdministrador = True
         m.cargar_cobertura(4)
         m.guardar_config()
@@ -163,7 +162,6 @@ Public Class VentanaPrincipalTests
     <Fact>
     Public Sub La_skin_aplicada_se_guarda_y_se_vuelve_a_aplicar_al_arrancar()
         Dim skin As skinMaker = Privado(Of skinMaker)("goSkin")
-        Directory.CreateDirectory(Sistema.d_config)
         Directory.CreateDirectory(Sistema.d_skins_main)
         File.WriteAllText(Sistema.d_skins_main & "Azul.voskin", "")
         Sistema.CuentaAdministrador = True

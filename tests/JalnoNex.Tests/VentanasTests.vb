@@ -139,7 +139,6 @@ Public Class VentanasTests
     Public Sub SearchCNTinWeb_offers_the_servers_of_ServidoresCnt()
         Dim f As String = Sistema.d_config & "ServidoresCnt.ini"
         Apartar(f)
-        Directory.CreateDirectory(Sistema.d_config)
         File.WriteAllLines(f, New String() {"http://127.0.0.1/cnt1/", "", "http://127.0.0.1/cnt2/"})
         Using s As New SearchCNTinWeb
             Cargar(s)
