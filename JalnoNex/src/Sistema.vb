@@ -190,6 +190,19 @@ Public Class Sistema
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Deletes each temporary file on its own, so one that is missing or locked does not keep the
+    ''' others.
+    ''' </summary>
+    Public Shared Sub BorrarArchivosTemporales(ByVal ParamArray rutas() As String)
+        For Each ruta As String In rutas
+            Try
+                My.Computer.FileSystem.DeleteFile(ruta)
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
     'CARPETAS DE MI ORDENADOR
     Public Shared d_programa As String = My.Application.Info.DirectoryPath + "\"
     Public Shared d_bbdd As String = Sistema.d_programa + "bbdd\"

@@ -524,7 +524,7 @@ Partial Public Class main
 ' does after a cancel.
 salir_do:
 
-        BorrarTemporales(file_cnt_i, file_cnt_s, dat_den)
+        BorrarArchivosTemporales(file_cnt_i, file_cnt_s, dat_den)
 
         ocultar_progreso(True)
 

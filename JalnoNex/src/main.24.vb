@@ -237,7 +237,7 @@ Partial Public Class main
                                 ' Cancelling removes this container's temp files and jumps straight to
                                 ' terminar, which skips the remaining containers and the result message.
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
+                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -279,7 +279,7 @@ Partial Public Class main
                                     End Try
                                 End If
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
+                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -321,7 +321,7 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
+                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -361,7 +361,7 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
-                                    BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
+                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -403,7 +403,7 @@ Partial Public Class main
                             Catch ex As Exception
                             End Try
                             If CancelarOperacion() = True Then
-                                BorrarTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
+                                BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                 GoTo terminar
                             End If
                             i = i + 1
@@ -498,15 +498,6 @@ Partial Public Class main
 ' Every GoTo and the normal path end here so that the progress display is hidden.
 terminar:
         ocultar_progreso(True)
-    End Sub
-
-    Private Sub BorrarTemporales(ByVal ParamArray rutas() As String)
-        For Each ruta As String In rutas
-            Try
-                My.Computer.FileSystem.DeleteFile(ruta)
-            Catch ex As Exception
-            End Try
-        Next
     End Sub
 
 End Class

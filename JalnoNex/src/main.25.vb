@@ -363,7 +363,7 @@ Partial Public Class main
                     Catch ex As Exception
                         ValidoOnoValido = False
                     Finally
-                        BorrarTemporales(CntSecundario_i, CntSecundario_s, CntSecundario_d)
+                        BorrarArchivosTemporales(CntSecundario_i, CntSecundario_s, CntSecundario_d)
                     End Try
 
 

@@ -260,7 +260,7 @@ Partial Public Class main
                     End If
                 Catch ex As Exception
                 Finally
-                    BorrarTemporales(ARCH)
+                    BorrarArchivosTemporales(ARCH)
                 End Try
             Else
                 Dim info_avz As New info_avanzada

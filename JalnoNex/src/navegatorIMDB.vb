@@ -115,10 +115,7 @@ Public Class navegatorIMDB
                 Catch ex As Exception
                     aviso("La imagen seleccionada no es valida." & Chr(13) & Chr(13) & "Por favor selecciona otra.")
                 Finally
-                    Try
-                        If File.Exists(tempfile) Then File.Delete(tempfile)
-                    Catch
-                    End Try
+                    BorrarArchivosTemporales(tempfile)
                 End Try
             Else
                 'La direccion de la imagen no es correcta.

@@ -451,14 +451,7 @@ Public Class skinMaker
         Catch ex As Exception
             'SKIN NO VALIDA
         End Try
-        Try
-            My.Computer.FileSystem.DeleteFile(DIR_CNT_IMG)
-        Catch ex As Exception
-        End Try
-        Try
-            My.Computer.FileSystem.DeleteFile(DIR_CNT_DATA)
-        Catch ex As Exception
-        End Try
+        BorrarArchivosTemporales(DIR_CNT_IMG, DIR_CNT_DATA)
         actualizarSkinPadre()
     End Sub
 

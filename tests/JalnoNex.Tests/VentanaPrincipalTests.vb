@@ -212,6 +212,27 @@ Public Class VentanaPrincipalTests
     End Sub
 
     <Fact>
+    Public Sub Cerrar_el_programa_borra_las_imagenes_temporales()
+        Dim animaciones As CheckBox = Privado(Of panelConfiguracion)("goCFG").OPC_animaciones
+        Dim con_animaciones As Boolean = animaciones.Checked
+        Dim eventos As Boolean = m.tcontrol_eventos.Enabled
+        Dim timers As Boolean = m.tcontrol_timers.Enabled
+        Apartar(Sistema.d_programa & "Temporal")
+        File.WriteAllText(Sistema.getTemporal(), "")
+        ' With animations the process ends on the fade's last tick, which the test never lets run.
+        animaciones.Checked = True
+        Try
+            m.cerrar_programa()
+            Assert.False(Directory.Exists(Sistema.d_programa & "Temporal"))
+        Finally
+            m.tfade.Enabled = False
+            animaciones.Checked = con_animaciones
+            m.tcontrol_eventos.Enabled = eventos
+            m.tcontrol_timers.Enabled = timers
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub La_opacidad_elegida_en_el_editor_de_skins_pasa_a_los_cuadros_de_sinopsis_y_comentarios()
         Privado(Of skinMaker)("goSkin").opacidadCuadro.SelectedIndex = 7
         Assert.Equal(70, m.tbSinopsis.BackAlpha)

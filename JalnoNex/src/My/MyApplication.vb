@@ -45,12 +45,7 @@ Partial Friend Class MyApplication
                 End If
             Catch ex As Exception
             Finally
-                Try
-                    If ftemp IsNot Nothing AndAlso My.Computer.FileSystem.FileExists(ftemp) Then
-                        My.Computer.FileSystem.DeleteFile(ftemp)
-                    End If
-                Catch ex As Exception
-                End Try
+                Sistema.BorrarArchivosTemporales(ftemp)
             End Try
         End If
     End Sub
