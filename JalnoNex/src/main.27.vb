@@ -413,6 +413,7 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
                 GoTo 1
             End If
 
+            ' An empty name creates nothing.
             If GBBDD.bbdd_NUEVAS.Text = "" Then
                 Exit Sub
             End If
@@ -450,25 +451,19 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
 
             Try
 
-                ' An empty name creates nothing.
-                If GBBDD.bbdd_NUEVAS.Text = "" Then
-                    Exit Sub
-                Else
-                    n_bbdd = GBBDD.bbdd_NUEVAS.Text
-                    ' The paths are switched and the configuration is saved before the grids are
-                    ' cleared. guardar_datos then writes the empty grids into the new f_bbdd.
-                    GetNewBBDD(n_bbdd)
-                    guardar_config()
-                    lista_aux.Rows.Clear()
-                    lista.Rows.Clear()
-                    lista_imagenes.Items.Clear()
-                    guardar_datos(False)
+                n_bbdd = GBBDD.bbdd_NUEVAS.Text
+                ' The paths are switched and the configuration is saved before the grids are
+                ' cleared. guardar_datos then writes the empty grids into the new f_bbdd.
+                GetNewBBDD(n_bbdd)
+                guardar_config()
+                lista_aux.Rows.Clear()
+                lista.Rows.Clear()
+                lista_imagenes.Items.Clear()
+                guardar_datos(False)
 
-                    Dim nota As New info_avanzada
-                    nota.aviso_extendido(TIPO_AVISO.INFORMATION, "Base de datos creada con éxito")
-                    If nota.ShowDialog = Windows.Forms.DialogResult.Yes Then
-                    End If
-
+                Dim nota As New info_avanzada
+                nota.aviso_extendido(TIPO_AVISO.INFORMATION, "Base de datos creada con éxito")
+                If nota.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 End If
 
             Catch ex As Exception
