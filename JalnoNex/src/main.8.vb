@@ -212,7 +212,6 @@ Partial Public Class main
             ' The page is saved to a temporary file so each field below can reopen it and scan it
             ' from the top on its own.
             Dim F_temporal As String = My.Computer.FileSystem.GetTempFileName
-            Dim F_secundario As String = My.Computer.FileSystem.GetTempFileName
             Dim sw As New StreamWriter(F_temporal, False, System.Text.Encoding.Default)
             sw.Write(contents)
             sw.Close()
@@ -427,7 +426,7 @@ Partial Public Class main
                     If HTML_general.Contains("<dt>Sinopsis</dt>") Then
                         Dim inicio As Boolean = False
                         Dim trozo As String = ""
-                        Dim swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
+                        Using swa As New StreamReader(F_temporal, System.Text.Encoding.Default, True)
                         'SINOPSIS
                         While Not swa.EndOfStream
                             trozo = swa.ReadLine
@@ -455,7 +454,7 @@ Partial Public Class main
                                 End If
                             End If
                         End While
-                        swa.Close()
+                        End Using
                     Else
                         t.SINOPSIS = ""
                     End If
@@ -499,7 +498,6 @@ Partial Public Class main
 
                 End If
             End If
-            My.Computer.FileSystem.DeleteFile(F_secundario)
             My.Computer.FileSystem.DeleteFile(F_temporal)
         Catch ex As Exception
 
