@@ -497,12 +497,10 @@ Partial Public Class main
 
             Else
                 'ha ocurrido un error al crear el archivo cnt. eliminamos y borramos los temporales.
+                ' The temp files are deleted at salir_do, as on every path.
 
                 Try
                     My.Computer.FileSystem.DeleteFile(file_nm)
-                    My.Computer.FileSystem.DeleteFile(file_cnt_i)
-                    My.Computer.FileSystem.DeleteFile(file_cnt_s)
-                    My.Computer.FileSystem.DeleteFile(dat_den)
                 Catch ex As Exception
 
                 End Try
