@@ -580,33 +580,27 @@ Partial Public Class main
         If goCFG.OPC_redimensionar.Checked Then
             If My.Computer.FileSystem.FileExists(RUTA) And System.IO.Path.GetExtension(RUTA).ToLower = ".jpg" Then
                 Dim pic_caratula As New PictureBox
-                Dim pic_miniatura As New PictureBox
                 pic_caratula.Width = W
                 pic_caratula.Height = H
                 ' Load is outside the Try, so a load error reaches the caller.
                 pic_caratula.Load(RUTA)
-                pic_miniatura.Width = 72
-                pic_miniatura.Height = 92
-                pic_miniatura.Load(RUTA)
                 Try
                     Using bmp_caratula As New Bitmap(pic_caratula.Image, pic_caratula.Width, pic_caratula.Height)
+                    bmp_caratula.Save(RUTA, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    End Using
                     ' The 72 x 92 thumbnail is built from the same loaded image and saved under
                     ' Miniaturas with the same file name.
-                    Using bmp_miniatura As New Bitmap(pic_caratula.Image, pic_miniatura.Width, pic_miniatura.Height)
-                    bmp_caratula.Save(RUTA, System.Drawing.Imaging.ImageFormat.Jpeg)
                     If CREAR_MINIATURAS Then
                         My.Computer.FileSystem.CreateDirectory(d_imagenes & "Miniaturas\")
+                        Using bmp_miniatura As New Bitmap(pic_caratula.Image, 72, 92)
                         bmp_miniatura.Save(d_imagenes & "Miniaturas\" & System.IO.Path.GetFileName(RUTA), System.Drawing.Imaging.ImageFormat.Jpeg)
+                        End Using
                     End If
-                    End Using
-                    End Using
                 Catch ex As Exception
 
                 Finally
                     pic_caratula.Image.Dispose()
-                    pic_miniatura.Image.Dispose()
                     pic_caratula.Dispose()
-                    pic_miniatura.Dispose()
                 End Try
             End If
         End If
