@@ -109,27 +109,9 @@ Partial Public Class main
                 ' Cancelling the size dialog also ends without exporting.
                 GoTo terminar
             End If
-            ' NUMERO / TAM is floating-point division turned into text and split on a comma or dot, so
-            ' with a comma decimal separator 250 rows at 100 per file give "2,5", which splits
-            ' into "2" and "5" and yields 3 containers.
-            Dim total_doble As String = (NUMERO / TAM)
-            Dim myChar() As Char = {","c, "."c}
-            Dim myArr As [String]() = total_doble.Split(myChar)
-            Dim total As Integer = 0
-            If myArr.Length = 0 Then
-                GoTo terminar
-            ElseIf myArr.Length = 1 Then
-                total = CInt(myArr(0))
-            Else
-                ' Any fractional part adds one more container for the leftover rows. This makes
-                ' total a rounded-up quotient: 250 / 100 gives 3 and 200 / 100 gives 2.
-                If CDbl(myArr(1)) > 0 Then
-                    ' myArr(0) is a string, so VB converts it to a number before adding 1.
-                    total = myArr(0) + 1
-                Else
-                    total = CInt(myArr(0))
-                End If
-            End If
+            ' Any leftover rows add one more container, so total is the rounded-up quotient:
+            ' 250 rows at 100 per file give 3 containers and 200 give 2.
+            Dim total As Integer = (NUMERO + TAM - 1) \ TAM
             If total <= -1 Then
                 GoTo terminar
             ElseIf total = 0 Then
@@ -140,6 +122,8 @@ Partial Public Class main
             ' c_act keeps the row index between containers, so each new file resumes at the row
             ' where the previous one stopped.
             Dim c_act As Integer = 0 'Fila actual
+            ' Any container that fails sets it back to False for the final message.
+            val2 = True
             Do While num < total
                 'Limpiamos todo 
                 LiberarMemoria(60)
@@ -453,11 +437,8 @@ Partial Public Class main
                         d3 = 1
                     End Try
                     ' The outer .cnt file is written only when all three embeds report success.
-                    ' val2 stays False once any container fails, so the final message reflects
-                    ' every container.
                     If d1 = 0 And d2 = 0 And d3 = 0 Then
                         CntMaker.Serialize(contenedor1, CNT)
-                        val2 = (num = 1) Or val2
                     Else
                         val2 = False
                     End If
