@@ -132,12 +132,6 @@ Partial Public Class main
                 Dim IMAGEN As New CntFunctions
                 Dim INI As New CntFunctions
                 Dim INFO As New CntFunctions
-                Dim tmp_imagenes, tmp_sinopsis, tmp_datos As String
-                ' GetTempFileName creates a new empty file on each call, giving three fresh temp
-                ' files per container.
-                tmp_imagenes = My.Computer.FileSystem.GetTempFileName()
-                tmp_sinopsis = My.Computer.FileSystem.GetTempFileName()
-                tmp_datos = My.Computer.FileSystem.GetTempFileName()
                 ' tops counts the films placed in the current container and caps it at TAM, so it
                 ' restarts at zero for every file.
                 tops = 0
@@ -218,10 +212,9 @@ Partial Public Class main
 
                                 End If
 
-                                ' Cancelling removes this container's temp files and jumps straight to
-                                ' terminar, which skips the remaining containers and the result message.
+                                ' Cancelling jumps straight to terminar, which skips the remaining
+                                ' containers and the result message.
                                 If CancelarOperacion() = True Then
-                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -263,7 +256,6 @@ Partial Public Class main
                                     End Try
                                 End If
                                 If CancelarOperacion() = True Then
-                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -305,7 +297,6 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
-                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -345,7 +336,6 @@ Partial Public Class main
                                 Catch ex As Exception
                                 End Try
                                 If CancelarOperacion() = True Then
-                                    BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                     GoTo terminar
                                 End If
                                 i = i + 1
@@ -387,7 +377,6 @@ Partial Public Class main
                             Catch ex As Exception
                             End Try
                             If CancelarOperacion() = True Then
-                                BorrarArchivosTemporales(tmp_imagenes, tmp_sinopsis, tmp_datos)
                                 GoTo terminar
                             End If
                             i = i + 1
@@ -397,6 +386,12 @@ Partial Public Class main
                 Catch ex As Exception
 
                 End Try
+                ' GetTempFileName creates a new empty file on each call, giving three fresh temp
+                ' files per container, made only now, so a cancel above leaves none.
+                Dim tmp_imagenes, tmp_sinopsis, tmp_datos As String
+                tmp_imagenes = My.Computer.FileSystem.GetTempFileName()
+                tmp_sinopsis = My.Computer.FileSystem.GetTempFileName()
+                tmp_datos = My.Computer.FileSystem.GetTempFileName()
                 Try
                     Dim d1, d2, d3 As Integer
                     Try
