@@ -666,10 +666,8 @@ Partial Public Class main
 
                             End If
 
-                            If Contador_1 > 0 Or huboEntradasRepetidas Then
+                            If Contador_1 > 0 Then
                                 huboEntradasRepetidas = True
-                            Else
-                                huboEntradasRepetidas = False
                             End If
 
                             MsgBox("Contenedor cargado con éxito." & vbCr & vbCr & TxtSeleccionados & vbCr & TxtAgregados & vbCr & TxtRepetidos & vbCr & TxtLicencia, MsgBoxStyle.Information, "Importación terminada..")
