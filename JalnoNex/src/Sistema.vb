@@ -203,6 +203,19 @@ Public Class Sistema
         Next
     End Sub
 
+    ''' <summary>
+    ''' Collapses every run of backslashes to one, so "C:\\datos\" becomes "C:\datos\", but keeps
+    ''' the leading "\\" of a network path (\\servidor\carpeta\), where the program may be run
+    ''' from.
+    ''' </summary>
+    Public Shared Function QuitarBarrasDobles(ByVal ruta As String) As String
+        Dim prefijo_red As String = If(ruta.StartsWith("\\"), "\", "")
+        While ruta.Contains("\\")
+            ruta = ruta.Replace("\\", "\")
+        End While
+        Return prefijo_red + ruta
+    End Function
+
     'CARPETAS DE MI ORDENADOR
     Public Shared d_programa As String = My.Application.Info.DirectoryPath + "\"
     Public Shared d_bbdd As String = Sistema.d_programa + "bbdd\"

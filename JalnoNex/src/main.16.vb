@@ -688,14 +688,9 @@ en_salir:
     ''' </summary>
     Public Sub cargar_registro_eventos()
 
-        ' Loops because one Replace pass turns "\\\" into "\\". For example, "C:\datos\\\" needs
-        ' two passes to become "C:\datos\". d_datos itself is updated. The file names are appended
-        ' directly, so d_datos must end with a separator.
-        Dim prefijo_red As String = If(d_datos.StartsWith("\\"), "\", "")
-        While d_datos.Contains("\\")
-            d_datos = d_datos.Replace("\\", "\")
-        End While
-        d_datos = prefijo_red + d_datos
+        ' d_datos itself is updated. The file names are appended directly, so d_datos must end
+        ' with a separator.
+        d_datos = QuitarBarrasDobles(d_datos)
         Dim f_reg1 As String = d_datos + "registro_eventos1.html"
         Dim f_reg2 As String = d_datos + "registro_eventos2.html"
         Dim ERROR_SISTEMA As New ErroresSistema

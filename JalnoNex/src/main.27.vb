@@ -315,8 +315,8 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
             d = d_padre
         Else
             d_padre = d_bbdd + d + "\"
-            ' This leaves d ending in "\\". The loops below collapse it again in the three
-            ' subfolder paths.
+            ' This leaves d ending in "\\". QuitarBarrasDobles below collapses it again in the
+            ' three subfolder paths.
             d = d_padre + "\"
         End If
 
@@ -324,21 +324,9 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
         My.Computer.FileSystem.CreateDirectory(d)
 
 
-        d_datos = d + "Datos\"
-        d_imagenes = d + "Imagenes\"
-        d_sinopsis = d + "Sinopsis\"
-
-        While d_datos.Contains("\\")
-            d_datos = d_datos.Replace("\\", "\")
-        End While
-
-        While d_imagenes.Contains("\\")
-            d_imagenes = d_imagenes.Replace("\\", "\")
-        End While
-
-        While d_sinopsis.Contains("\\")
-            d_sinopsis = d_sinopsis.Replace("\\", "\")
-        End While
+        d_datos = QuitarBarrasDobles(d + "Datos\")
+        d_imagenes = QuitarBarrasDobles(d + "Imagenes\")
+        d_sinopsis = QuitarBarrasDobles(d + "Sinopsis\")
 
         '*******************************************
         'FAV-REC
@@ -418,10 +406,7 @@ Private Shared Function SetProcessWorkingSetSize(procHandle As IntPtr, min As In
                 Exit Sub
             End If
 
-            Dim sel_p As String = d_bbdd + "\" + GBBDD.bbdd_NUEVAS.Text + "\"
-            While sel_p.Contains("\\")
-                sel_p = sel_p.Replace("\\", "\")
-            End While
+            Dim sel_p As String = QuitarBarrasDobles(d_bbdd + "\" + GBBDD.bbdd_NUEVAS.Text + "\")
 
 
             ' Yes deletes the existing collection and all its contents before recreating it. No

@@ -11,16 +11,8 @@ Partial Public Class main
         Dim REGISTROS1, REGISTROS2, FECHA, RUTA_IMG, DATOS1, DATOS2 As String
 
         'Sustituye las barras dobles \\ por una sola \ en la ruta
-NEW_BUCLE_STRING:
-        ' The replacement repeats until no pair remains, so a run of any length collapses to one
-        ' backslash: "C:\\\\datos" becomes "C:\\datos" and then "C:\datos". d_datos itself is
-        ' rewritten, so the change lasts for later callers.
-        If d_datos.Contains("\\") = True Then
-
-            d_datos = d_datos.Replace("\\", "\")
-            GoTo NEW_BUCLE_STRING
-
-        End If
+        ' d_datos itself is rewritten, so the change lasts for later callers.
+        d_datos = QuitarBarrasDobles(d_datos)
 
         REGISTROS1 = d_datos & "registro_eventos1.html"
         REGISTROS2 = d_datos & "registro_eventos2.html"
