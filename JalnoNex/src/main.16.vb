@@ -95,7 +95,6 @@ Partial Public Class main
         ReDim CONTADOR_GENEROS(num_registros)
         ReDim CONTADOR_ANIOS(num_registros)
         ReDim CONTADOR_CALIDADES(num_registros)
-        ReDim CONTADOR_FORMATOS(num_registros)
         ReDim CONTADOR_ACTORES_TOTAL(0)
         ReDim CONTADOR_DIRECTORES(0)
 
