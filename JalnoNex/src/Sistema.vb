@@ -69,12 +69,12 @@ Public Class Sistema
             fast = ShellLinks.LINK.Exists(final, Sistema.ID_PROGRAMA)
             desktop = ShellLinks.LINK.Exists(System.Environment.SpecialFolder.DesktopDirectory, Sistema.ID_PROGRAMA)
 
-            'reset
-            shortcuts_pausarVerificacion = False
             Return True
         Catch ex As Exception
-            shortcuts_pausarVerificacion = False
             Return False
+        Finally
+            'reset
+            shortcuts_pausarVerificacion = False
         End Try
     End Function
     ''' <summary>
