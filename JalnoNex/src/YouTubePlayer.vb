@@ -28,11 +28,7 @@ Public Class YouTubePlayer
         If f.ShowDialog() = Windows.Forms.DialogResult.Yes Then
         End If
         f.Dispose()
-        If Me.IsHandleCreated Then
-            Me.BeginInvoke(New Windows.Forms.MethodInvoker(AddressOf Me.Hide))
-        Else
-            Me.Hide()
-        End If
+        Me.BeginInvoke(New Windows.Forms.MethodInvoker(AddressOf Me.Hide))
     End Sub
 
     Private Sub btn_youtube_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_youtube.Click
