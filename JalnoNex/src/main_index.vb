@@ -321,7 +321,6 @@ Partial Public Class main
 
                     Loop
 
-                    objReader4.Close()
                     '-------------------------------------------------------------
 
                 Catch ex As Exception
