@@ -289,8 +289,9 @@ Partial Public Class main
     Sub MoverPInfo()
         Dim x As Integer = 0
         Dim y As Integer = 0
-        x = Me.PointToClient(MousePosition).X
-        y = Me.PointToClient(MousePosition).Y
+        Dim posicion_raton As Point = Me.PointToClient(MousePosition)
+        x = posicion_raton.X
+        y = posicion_raton.Y
         If x > Me.Width - p_info_extendido.Width And y > StatusStrip1.Location.Y - p_info_extendido.Height Then
             x = x - (p_info_extendido.Width + 30)
             y = y - (p_info_extendido.Height + 30)
