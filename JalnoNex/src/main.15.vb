@@ -45,11 +45,10 @@ Partial Public Class main
 
                 'SI EL LISTANUM ES 0, SE AGREGARA A LA LISTA STATICA.........
                 If listaNum = 0 Then
+                    'AGREGAMOS UNA FILA A LA LISTA RESPALDO.
                     lista_aux.Rows.Add()
                     nueva_fila = lista_aux.Rows.Count - 1
 
-                    'AGREGAMOS UNA FILA A LA LISTA RESPALDO.
-                    lista_aux.Rows.Add()
                     'Obteniendo el index de la nueva fila insertada.
                     lista_aux(a4.Index, nueva_fila).Value = peli.NOMBRE
                     lista_aux(a5.Index, nueva_fila).Value = peli.PUNTUACION
