@@ -175,7 +175,7 @@ Partial Public Class main
                                         ' "darkness".
                                         If otro_registro <> "" And otro_registro.Length > 3 Then
                                             If este_registro.Contains(otro_registro) Then
-                                                Dim t1 As String = Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower
+                                                Dim t1 As String = dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower
                                                 Dim t2 As String = sesion_favs.NOMBRE.ToLower
                                                 ' This skips the film being played, compared
                                                 ' case-insensitively.
@@ -187,17 +187,17 @@ Partial Public Class main
                                                     If soloPuntuadas Then
                                                         ' A cdir cell that is Nothing or "" compares equal
                                                         ' to "" here, so AddImg receives the title instead.
-                                                        If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                        If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                         Else
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                         End If
                                                     Else
-                                                        If Me.lista.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
-                                                            If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                                Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                        If dg_recoms.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
+                                                            If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                                Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                             Else
-                                                                Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                                Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                             End If
                                                         Else
 
@@ -275,24 +275,24 @@ Partial Public Class main
                                         cantidad += 1
 
                                         If este_registro.Contains(otro_registro) Then
-                                            c_opcion = Me.lista.Rows(rrr).Cells(ctitulo.Index).Value
+                                            c_opcion = dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value
 
                                             If c_opcion <> sesion_favs.NOMBRE Then
 
 
-                                                formato = Me.lista.Rows(rrr).Cells(cformato.Index).Value
+                                                formato = dg_recoms.Rows(rrr).Cells(cformato.Index).Value
                                                 If soloPuntuadas Then
-                                                    If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                     Else
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                     End If
                                                 Else
-                                                    If Me.lista.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
-                                                        If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
+                                                        If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                         Else
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                         End If
                                                     Else
 
@@ -347,20 +347,20 @@ Partial Public Class main
                                     For Each dir_actual In amb
                                         otro_registro = dir_actual
                                         If este_registro.Contains(otro_registro) Then
-                                            If Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
+                                            If dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
 
                                                 If soloPuntuadas Then
-                                                    If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                     Else
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                     End If
                                                 Else
-                                                    If Me.lista.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
-                                                        If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
+                                                        If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                         Else
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                         End If
                                                     Else
 
@@ -402,20 +402,20 @@ Partial Public Class main
                                                     Exit For
                                                 End If
                                             End If
-                                            If Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
+                                            If dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
 
                                                 If soloPuntuadas Then
-                                                    If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                     Else
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                     End If
                                                 Else
-                                                    If Me.lista.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
-                                                        If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
+                                                        If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                         Else
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                         End If
                                                     Else
 
@@ -459,21 +459,21 @@ Partial Public Class main
                                                 End If
                                             End If
 
-                                            If Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
+                                            If dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
 
 
                                                 If soloPuntuadas Then
-                                                    If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                     Else
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                     End If
                                                 Else
-                                                    If Me.lista.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
-                                                        If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
+                                                        If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                         Else
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                         End If
                                                     Else
 
@@ -502,21 +502,21 @@ Partial Public Class main
                                         ' is on.
                                         If Not ramdom1 OrElse SiNo(Me.goRecomendaciones.MiFavControl.contador_objetos, rrr) = 1 Then
 
-                                            If Me.lista.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
+                                            If dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value.ToString().ToLower() <> sesion_favs.NOMBRE.ToLower Then
 
 
                                                 If soloPuntuadas Then
-                                                    If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                     Else
-                                                        Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                        Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                     End If
                                                 Else
-                                                    If Me.lista.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
-                                                        If Me.lista.Rows(rrr).Cells(cdir.Index).Value = "" Then
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(ctitulo.Index).Value)
+                                                    If dg_recoms.Rows(rrr).Cells(cestado.Index).Value.ToString().ToLower() = "no vista" Then
+                                                        If dg_recoms.Rows(rrr).Cells(cdir.Index).Value = "" Then
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(ctitulo.Index).Value)
                                                         Else
-                                                            Me.goRecomendaciones.MiFavControl.AddImg(Me.lista.Rows(rrr).Cells(cdir.Index).Value)
+                                                            Me.goRecomendaciones.MiFavControl.AddImg(dg_recoms.Rows(rrr).Cells(cdir.Index).Value)
                                                         End If
                                                     Else
 
