@@ -191,6 +191,7 @@ Partial Public Class main
         Try
             For Each palabra In sets
                 set_length = 0
+                new_str = ""
                 palabra = palabra.ToLower
                 While set_length < palabra.Length
                     If set_length = 0 Then
