@@ -14,8 +14,8 @@ Partial Public Class main
                 DETALLES = DETALLES.Replace("  ", " ")
             End While
             If Not MAXCHARS = -1 Then
-                ' A MAXCHARS longer than the text throws, which ends in the no-data message.
-                DETALLES = DETALLES.Substring(0, MAXCHARS)
+                ' A text shorter than MAXCHARS is kept whole.
+                DETALLES = DETALLES.Substring(0, Math.Min(MAXCHARS, DETALLES.Length))
             Else
                 Dim Finfaf As Integer = DETALLES.ToUpper.IndexOf("(FILMAFFINITY)")
 
