@@ -605,11 +605,14 @@ Partial Public Class main
                 Try
 
                     ' RenameFile takes a bare name, so the file stays in its folder and keeps its
-                    ' extension ext, which includes the dot (e.g. ".avi"). A failure here is
-                    ' swallowed and the steps below still run.
+                    ' extension ext, which includes the dot (e.g. ".avi"). On a failure (a locked
+                    ' file, a name already taken) nothing else is renamed.
                     My.Computer.FileSystem.RenameFile(ruta, nuevo_titulo & ext)
                 Catch ex As Exception
-
+                    Dim fallo As New info_avanzada
+                    fallo.aviso_extendido(TIPO_AVISO.CRITICAL, "No se pudo renombrar el archivo")
+                    fallo.ShowDialog()
+                    Exit Sub
                 End Try
 
 
@@ -685,10 +688,9 @@ Partial Public Class main
                     Dim fila_lista As Integer = selec
                     If lista.Visible = False Then fila_lista = lista.Rows.Cast(Of DataGridViewRow).First(Function(f) CStr(f.Cells(cdir.Index).Value) = ruta).Index
                     aux_str = CStr(lista.Item(cdir.Index, fila_lista).Value)
-                    ' Every occurrence of the old title in the full path is replaced, not only the
-                    ' file name. For example, "D:\Cine\Alien.avi" renamed to "Aliens" becomes
-                    ' "D:\Cine\Aliens.avi".
-                    aux_str = aux_str.Replace(titulo, nuevo_titulo)
+                    ' The path is the renamed file's: same folder, new name. For example,
+                    ' "D:\Alien\Alien.avi" renamed to "Aliens" becomes "D:\Alien\Aliens.avi".
+                    aux_str = Path.Combine(Path.GetDirectoryName(aux_str), nuevo_titulo & ext)
 
                     lista.Item(ctitulo.Index, fila_lista).Value = nuevo_titulo
                     lista.Item(cdir.Index, fila_lista).Value = aux_str
@@ -701,7 +703,7 @@ Partial Public Class main
                 ' update.
                 Try
                     aux_str = CStr(lista_filtrado.Item(c3.Index, selec).Value)
-                    aux_str = aux_str.Replace(titulo, nuevo_titulo)
+                    aux_str = Path.Combine(Path.GetDirectoryName(aux_str), nuevo_titulo & ext)
                     lista_filtrado.Item(c4.Index, selec).Value = nuevo_titulo
                     lista_filtrado.Item(c3.Index, selec).Value = aux_str
                 Catch ex As Exception

@@ -162,6 +162,9 @@ Public Class CatalogoTests
         Assert.Equal("Alien", m.lista("ctitulo", 0).Value)
         Assert.Equal(Sistema.EXTENSION_IMAGEN, m.lista("cformato", 1).Value)
         Assert.Equal("The Matrix", m.lista_aux("a4", 1).Value)
+        ' A mark standing alone between two words leaves no word repeated.
+        m.BotonAddEntrada(New RichTextBox With {.Text = "tom . jerry"})
+        Assert.Equal("Tom Jerry", m.lista("ctitulo", 2).Value)
     End Sub
 
     <Fact>
@@ -219,30 +222,59 @@ Public Class CatalogoTests
         Assert.DoesNotContain("Matrix", File.ReadAllText(Sistema.f_bbdd))
     End Sub
 
-    <Fact>
-    Public Sub Renombrar_durante_una_busqueda_cambia_en_lista_la_fila_de_ese_archivo()
-        Escribir(dirPelis & "Alien.avi", "v")
-        Escribir(dirPelis & "Blade Runner.avi", "v")
-        m.CargarDirConcreto(dirPelis)
-        ' The search shows only Blade Runner, the second row of lista.
-        Dim r As DataGridViewRow = Fila("Blade Runner")
-        r.Cells("c3").Value = m.lista("cdir", 1).Value
+    ' A search that shows only lista's row filaLista, selected; renaming it (btn_changename) to
+    ' nuevo gives the notices shown.
+    Private Function RenombrarEnBusqueda(titulo As String, filaLista As Integer, nuevo As String) As List(Of String)
+        Dim r As DataGridViewRow = Fila(titulo)
+        r.Cells("c3").Value = m.lista("cdir", filaLista).Value
         r.Cells("c12").Value = "AVI"
         r.Selected = True
+        Dim avisos As New List(Of String)
         Using Contestar(Sub(f)
                             If TypeOf f Is RenameBox Then
-                                CType(f, RenameBox).nombre.Text = "Blade Runner 2"
+                                CType(f, RenameBox).nombre.Text = nuevo
                                 f.DialogResult = DialogResult.OK
                             ElseIf TypeOf f Is info_avanzada Then
+                                avisos.Add(CType(f, info_avanzada).info.Text)
                                 f.DialogResult = DialogResult.Yes
                             End If
                         End Sub)
             Pulsar(m.btn_changename)
         End Using
+        Return avisos
+    End Function
+
+    <Fact>
+    Public Sub Renombrar_durante_una_busqueda_cambia_en_lista_la_fila_de_ese_archivo()
+        Escribir(dirPelis & "Alien.avi", "v")
+        Escribir(dirPelis & "Blade Runner.avi", "v")
+        m.CargarDirConcreto(dirPelis)
+
+        RenombrarEnBusqueda("Blade Runner", 1, "Blade Runner 2")
 
         Assert.True(File.Exists(dirPelis & "Blade Runner 2.avi"))
         Assert.Equal({"Alien", "Blade Runner 2"}, {m.lista("ctitulo", 0).Value, m.lista("ctitulo", 1).Value})
         Assert.Equal(dirPelis.Replace("\", "/") & "Blade Runner 2.avi", m.lista("cdir", 1).Value)
+
+        ' In a folder named as the film, the folder keeps its name.
+        Dim carpeta As String = dirPelis & "Alien\"
+        Escribir(carpeta & "Alien.avi", "v")
+        m.CargarDirConcreto(carpeta)
+        RenombrarEnBusqueda("Alien", 0, "Aliens")
+        Assert.Equal(carpeta.Replace("\", "/") & "Aliens.avi", m.lista("cdir", 0).Value)
+        Assert.Equal(m.lista("cdir", 0).Value, m.lista_filtrado("c3", 0).Value)
+    End Sub
+
+    <Fact>
+    Public Sub Renombrar_a_un_nombre_que_ya_existe_avisa_y_no_cambia_nada()
+        Escribir(dirPelis & "Alien.avi", "v")
+        Escribir(dirPelis & "Aliens.avi", "v")
+        Escribir(Sistema.d_sinopsis & "Alien.ini", "Un carguero.")
+        m.CargarDirConcreto(dirPelis)
+
+        Assert.Equal({"No se pudo renombrar el archivo"}, RenombrarEnBusqueda("Alien", 0, "Aliens"))
+        Assert.Equal("Alien", m.lista("ctitulo", 0).Value)
+        Assert.True(File.Exists(Sistema.d_sinopsis & "Alien.ini"))
     End Sub
 
     <Fact>
